@@ -1,0 +1,17 @@
+Imports ObdaBex.Functions.Functions
+
+Public Class GetDocumentPersonInterest
+    Private Sub btnGetInterest_Click(sender As Object, e As EventArgs) Handles btnGetInterest.Click
+        Common = New ObdaBex.Database.DatabaseLayer(ObdaBex.Database.DatabaseLayer.eDatabaseType.SqlServer)
+        Common.Connect("192.168.50.102", "db_user", "<password>", "Centry", "")
+
+        ' The typed ID goes through DBNullLong and GetInterestId; only the resulting interest id
+        ' reaches the query.
+        Dim q = "select name from interest_head where id = " & GetInterestId(DBNullLong(txtDocumentPersonId.Text))
+        Dim z = Common.GetSingleValue(q)
+
+        Dim i = z.ToString
+
+        lblInterest.Text = i
+    End Sub
+End Class

@@ -1,0 +1,15 @@
+Namespace Media.Call
+    Module mdlMediaCall
+        ''' <summary>
+        ''' Returns the entered number, or an empty string unless the dialog closes with OK.
+        ''' </summary>
+        Public Function GetPhoneNumberEntry() As String
+            Dim F As New frmMediaCallEdit()
+            If F.ShowDialog() <> DialogResult.OK Then
+                Return String.Empty
+            Else
+                Return F.PhoneNumber.Text
+            End If
+        End Function
+    End Module
+End Namespace

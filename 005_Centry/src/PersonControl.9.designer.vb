@@ -1,0 +1,64 @@
+Partial Class PersonControl
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents InfoLeadership As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents pb_info_leadership_add As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents ElreVexSpaceLabel23 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel9 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel10 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel11 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents InfoEmail As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents pb_info_data_add As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents InfoPhone As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents InfoCellPhone As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents PopUpData As DevExpress.XtraEditors.PopupContainerControl
+    Friend WithEvents ElreVexGroupControl14 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents DataGrid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DataView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn61 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DataDataTypeEdit As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents GridColumn62 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridView16 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ElreVexSpaceLabel22 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel48 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ChooserControl7 As ChooserControl
+    Friend WithEvents ChooserControl5 As ChooserControl
+    Friend WithEvents ChooserControl8 As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel39 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents PersonType As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel21 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents lblName As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel38 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel2 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel5 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel3 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel7 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ResidenceCity As ChooserControl
+    Friend WithEvents City As ChooserControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ElreVexXtraTabControl1 As ObdaBex.Workspace.ElreVexXtraTabControl
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage7 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage9 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage10 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage11 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage12 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage13 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PagePersonOther As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PagePersonAsset As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ElreVexSpaceLabel1 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents PanelName As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAsset As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalData As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAssetPerson As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalDataCompany As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalDataPerson As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAssetCompany As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents pb_record_history As ObdaBex.Workspace.ElreVexDropDownButton
+    Friend WithEvents pb_add_record As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents PopUpLeadership As DevExpress.XtraEditors.PopupContainerControl
+    Friend WithEvents ElreVexGroupControl11 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents LeadershipGrid As DevExpress.XtraGrid.GridControl
+
+End Class

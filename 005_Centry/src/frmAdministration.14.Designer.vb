@@ -1,0 +1,57 @@
+Partial Class frmAdministration
+    Inherits ObdaBex.Workspace.ElreVexEditForm
+
+    Friend WithEvents PageHistory As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelHistory As ObdaBex.Workspace.ElreVexScrollableControl
+    Friend WithEvents cb_history_follow_delete_data As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_delete As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_update_data As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_update As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_insert_data As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_insert As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_open_data As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents cb_history_follow_open As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PageCalendar As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ElreVexGroupControl17 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents ElreVexGroupControl170 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents pb_new_holiday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents StandaloneBarDockControl1 As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents pb_edit_holiday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_delete_holiday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_refresh_holiday As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_copy_holiday_year As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents gcHolidays As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvHolidays As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents combo_holiday_year As ObdaBex.Workspace.ElreVexComboBoxEdit
+    Friend WithEvents ElreVexLabelControl16 As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents ColHolidayDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ColHolidayName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ColHolidayId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ItemCalendar As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents PanelCalendar As ObdaBex.Workspace.ElreVexScrollableControl
+    Friend WithEvents chk_organization As ObdaBex.Workspace.ElreVexCheckEdit
+    Friend WithEvents pb_organization As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents PanelDMS As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents DMSPassword As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel49 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents DMSUsername As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel52 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents DMSAppId As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel51 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents DMSServer As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel50 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents pb_DMS_Ping As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_DMS_Test As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents ElreVexGroupControl18 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents ElreVexSpaceLabel58 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel57 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel56 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel54 As ObdaBex.Workspace.ElreVexSpaceLabel
+End Class

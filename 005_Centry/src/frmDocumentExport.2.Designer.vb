@@ -1,0 +1,61 @@
+Partial Class frmDocumentExport
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents groupFields As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents lblSeperator As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents txtSeperator As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents btnPreviewData As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents btnExportCsv As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents groupExportAction As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents panelMid As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents CsvSaveDialog As SaveFileDialog
+    Friend WithEvents groupChosenFields As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents groupDefaultFields As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents gridActiveTemplateFields As ObdaBex.Workspace.ElreVexGridControl
+    Friend WithEvents viewActiveTemplateFields As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblEncoding As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents panelActionAndInfo As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents groupInformation As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents lblFields As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents lblDocumentCount As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents lblSelectedFieldsCount As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents lblDocumentCountInput As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents lookUpEncoding As ObdaBex.Workspace.ElreVexLookUpEdit
+
+    Friend WithEvents barBtnExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSelectedNewProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSelectedClear As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents standAloneBarSelected As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents barBtnClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BM As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents barBtnClose1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents popupmenuProjectNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectEdit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectActivate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectDeactivate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectCopy As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popupmenuProjectDocs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ElreVexPanelControl1 As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents lbl_export_template As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents barBtnChooseTemplate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarBtnSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_unselect_field As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pb_select_field As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnDown As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents btnUp As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents barBtnNewTemplate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarBtnSaveAs As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PositionCalcEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Friend WithEvents pb_move_all_left As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents pb_move_all_right As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmDocumentList
+    Inherits ObdaBex.Workspace.ElreVexSearchForm
+
+    Friend WithEvents ElreVexGroupControl1 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Grid As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents SCC As ObdaBex.Workspace.ElreVexSplitContainerControl
+    Friend WithEvents ElreVexSpaceLabel2 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel1 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents InfoDocumentSelected As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents InfoDocumentTotal As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents gridSelectedDocuments As ObdaBex.Workspace.ElreVexGridControl
+    Friend WithEvents viewSelectedDocuments As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents groupSelected As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents viewPopUpMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BM As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents viewPopUpMenuSelected As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents barBtnContextSelectDoc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextRemoveSel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblChosenDocs As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents ElreVexSpaceLabel3 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents standAloneBarSelected As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents barBtnExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSelectedNewProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSelectedClear As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barSubItemPosition As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barBtnContextPos1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextPos2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextPos3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextPos9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents barBtnClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ElreVexPanelControl2 As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents ElreVexLabelControl4 As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents ElreVexPanelControl3 As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents barBtnNewProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnNewDocument As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnEditDocument As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnDeleteDocument As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmDocumentList
+    Inherits ObdaBex.Workspace.ElreVexSearchForm
+
+    Friend WithEvents barBtnExportData As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnPrintTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextPrintTable As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextExportSel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents xtcStatistics As ObdaBex.Workspace.ElreVexXtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents BarFindPhone As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents barBtnPrintCase As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextPrintCase As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents barBtnContextWorkflowItem As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_menu_search As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblName As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents SearchCaseNumber As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel4 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel5 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents SearchPersonName As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel6 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel7 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents SearchStatus As ChooserControl
+    Friend WithEvents SearchWorkflowItem As ChooserControl
+    Friend WithEvents SearchProject As ChooserControl
+    Friend WithEvents pb_search_clear As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_search As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents ElreVexSpaceLabel8 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents SearchMidfielderNumber As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents barBtnContextResponsible As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SearchUser As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel9 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents barBtnContextStatus As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextSend As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents barBtnContextSendSMS As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextSendEmail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnContextAction As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn20 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn21 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents barBtnContextChangeProject As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn22 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn23 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn24 As DevExpress.XtraGrid.Columns.GridColumn
+End Class

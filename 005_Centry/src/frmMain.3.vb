@@ -1,0 +1,6 @@
+Partial Public Class frmMain
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+
+End Class

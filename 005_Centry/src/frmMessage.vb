@@ -1,0 +1,7 @@
+''' <summary>
+''' All behaviour is in the designer file; Esc closes with Cancel.
+''' </summary>
+Public Class frmMessage
+
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPerson
+    Inherits ObdaBex.Workspace.ElreVexEditForm
+
+    Friend WithEvents DebtorStatus As ChooserControl
+    Friend WithEvents IdNumber As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel48 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel10 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel38 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents City As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel2 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel11 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ImportanceStatus As ChooserControl
+    Friend WithEvents ResidenceCity As ChooserControl
+    Friend WithEvents ResidenceAddress As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel39 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents InfoCellPhone As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents ElreVexSpaceLabel7 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ElreVexSpaceLabel1 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents InfoEmail As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents InfoPhone As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents ElreVexSpaceLabel3 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents Address As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents PersonBehavior As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel22 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents txtName As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel5 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents pb_info_data_add As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents PersonType As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel21 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents PanelAssetPerson As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalDataPerson As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalDataCompany As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAssetCompany As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAdditionalData As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelAsset As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents MainGroup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents PanelCase As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelCommunication As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Communication As CommunicationContol
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents menu_save_continue As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents menu_email As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents menu_sms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Cases As PersonCaseControl
+    Friend WithEvents menu_phone As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_add_record As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_record_history As ObdaBex.Workspace.ElreVexDropDownButton
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents popupContainerRecordHistory As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents PersonHistory As PersonRecordHistoryControl
+    Friend WithEvents pb_data_check_required As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmProjectNew
+    Inherits ObdaBex.Workspace.ElreVexEditForm
+
+    Friend WithEvents repItemBtnStatusDelete As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents barBtnActionAddRow As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popUpMenuActionAdd As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents barBtnStatusAdd As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popUpMenuStatusAdd As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents ImageCollection1 As DevExpress.Utils.ImageCollection
+    Friend WithEvents Bar5 As DevExpress.XtraBars.Bar
+    Friend WithEvents barBtnClose As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnSaveAndContinue As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnDocuments As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnTreePrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barBtnExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents contextMenuProcImport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblDefaultFont As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents fontEdit As DevExpress.XtraEditors.FontEdit
+    Friend WithEvents lblFontSize As ObdaBex.Workspace.ElreVexLabelControl
+    Friend WithEvents calcEditFontSize As ObdaBex.Workspace.ElreVexCalcEdit
+    Friend WithEvents TreeListColumn1 As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents lblCalcError As System.Windows.Forms.Label
+    Friend WithEvents PanelMainData As ObdaBex.Workspace.ElreVexScrollableControl
+    Friend WithEvents ElreVexGroupControl3 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents ElreVexGroupControl2 As ObdaBex.Workspace.ElreVexGroupControl
+    Friend WithEvents ElreVexSplitContainerControl1 As ObdaBex.Workspace.ElreVexSplitContainerControl
+    Friend WithEvents NC As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents GroupOptions As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents ItemMain As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents ItemImportProc As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents ItemAction As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents ItemStatus As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents ItemExtendedFields As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents ItemSurvey As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents MainPanel As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents PanelImportProc As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents PanelAction As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents PanelStatus As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents PanelExtendedFields As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents PanelSurvey2 As ObdaBex.Workspace.ElreVexPanelControl
+    Friend WithEvents LabelItemType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PageControls As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents pb_survey_properties As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SurveyPropertiesPopUp As DevExpress.XtraBars.PopupControlContainer
+    Friend WithEvents pb_survey_properties_close As ObdaBex.Workspace.ElreVexSimpleButton
+    Friend WithEvents ElreVexSpaceLabel5 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents Mark As ObdaBex.Workspace.ElreVexTextEdit
+    Friend WithEvents ElreVexSpaceLabel6 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents Workflow As ChooserControl
+    Friend WithEvents Partner As ChooserControl
+    Friend WithEvents ElreVexSpaceLabel25 As ObdaBex.Workspace.ElreVexSpaceLabel
+    Friend WithEvents ChooserControl10 As ChooserControl
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmPreview
+    Inherits Workspace.ElreVexSearchForm
+
+    Friend WithEvents ReportListGroup As Workspace.ElreVexGroupControl
+    Friend WithEvents ReportList As DevExpress.XtraEditors.ImageListBoxControl
+    Friend WithEvents PrintPanel As Workspace.ElreVexGroupControl
+    Friend WithEvents pb_pisac As Workspace.ElreVexDropDownButton
+    Friend WithEvents Copies As Workspace.ElreVexCalcEdit
+    Friend WithEvents pb_print As Workspace.ElreVexSimpleButton
+    Friend WithEvents ElreVexSpaceLabel1 As Workspace.ElreVexSpaceLabel
+    Friend WithEvents BM As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents PrinterPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents OptionPanel As Workspace.ElreVexGroupControl
+    Friend WithEvents ElreVexDropDownButton1 As Workspace.ElreVexDropDownButton
+    Friend WithEvents ExportPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents pb_export_pdf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_xls As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_doc As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_rtf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_move_first As Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_refresh As Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_move_last As Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_move_next As Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_move_previous As Workspace.ElreVexSimpleButton
+    Friend WithEvents pb_Duplex As Workspace.ElreVexDropDownButton
+    Friend WithEvents pb_Orientation As Workspace.ElreVexDropDownButton
+    Friend WithEvents pb_Collation As Workspace.ElreVexDropDownButton
+    Friend WithEvents DuplexPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents CollationPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents OrientationPopupMenu As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents BarLargeButtonItem1 As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents BarLargeButtonItem2 As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents duplex_one_sided As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents duplex_both_horizontal As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents duplex_both_vertical As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents collation_collated As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents collation_uncollated As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Orientation_portrait As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Orientation_landscape As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_xlsx As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_html As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_image As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_mht As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_text As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents pb_export_csv As DevExpress.XtraBars.BarButtonItem
+End Class

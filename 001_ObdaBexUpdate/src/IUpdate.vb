@@ -76,11 +76,15 @@ Public Class IUpdate
     End Sub
 
     Public Function Update() As Boolean Implements IUpdateInterface.Update
-        cUpdater.Update()
+        Return cUpdater.Update()
     End Function
 
     Public Sub SetSilentUpdate(SilentUpdate As Boolean) Implements IUpdateInterface.SetSilentUpdate
         cUpdater.SilentUpdate = SilentUpdate
+    End Sub
+
+    Private Sub cUpdater_OnError(source As Object, e As EventArgs, ex As Exception) Handles cUpdater.OnError
+        RaiseEvent OnError(source, e, ex)
     End Sub
 
     Private Sub cUpdater_OnUpdateEnded() Handles cUpdater.OnUpdateEnded

@@ -206,7 +206,7 @@ Public Class Updater
         RaiseEvent OnError(Me, New EventArgs(), ex)
     End Sub
 
-    Public Sub Update()
+    Public Function Update() As Boolean
         Try
             _UpdateError = Nothing
             ResultNode = Nothing
@@ -246,6 +246,7 @@ Public Class Updater
                 F.Close()
                 F.Dispose()
             End If
+            Return Not ResultNode Is Nothing
 
         Catch ex As Exception
             If Not F Is Nothing Then
@@ -254,8 +255,9 @@ Public Class Updater
             End If
             Downloading = False
             ThrowError(ex)
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Class FileClass
         Public Name As String = ""
@@ -326,10 +328,10 @@ Public Class Updater
                 For Each F1 As FileClass In FC
                     System.IO.File.WriteAllBytes(GetTargetPath(F1.Name), F1.Content)
                 Next
+                ResultNode = N
             Catch MEx As Exception
                 MsgBox(MEx.Message)
             End Try
-            ResultNode = N
             Downloading = False
         End If
     End Sub

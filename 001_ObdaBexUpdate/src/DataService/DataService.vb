@@ -500,4 +500,273 @@ Namespace DataService
         End Function
     End Class
     
+    
+    ''' <summary>
+    ''' The SOAP header the calls marked with SoapHeader("HeaderSettingsValue") carry: the licence, the
+    ''' application and its running version. ApplicatonVersion keeps the service's spelling.
+    ''' </summary>
+    <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.jalnoro.hr/"),  _
+     System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.jalnoro.hr/", IsNullable:=false)>  _
+    Partial Public Class HeaderSettings
+        Inherits System.Web.Services.Protocols.SoapHeader
+        
+        Public Property LicenceID() As String
+        
+        Public Property ApplicationID() As String
+        
+        Public Property ApplicatonVersion() As String
+    End Class
+    
+    Public Delegate Sub Interest_GetCountryListCompletedEventHandler(ByVal sender As Object, ByVal e As Interest_GetCountryListCompletedEventArgs)
+    
+    Partial Public Class Interest_GetCountryListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As DataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),DataTable)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub Interest_GetCountryInterestListCompletedEventHandler(ByVal sender As Object, ByVal e As Interest_GetCountryInterestListCompletedEventArgs)
+    
+    Partial Public Class Interest_GetCountryInterestListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As DataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),DataTable)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub Interest_GetInterestListCompletedEventHandler(ByVal sender As Object, ByVal e As Interest_GetInterestListCompletedEventArgs)
+    
+    Partial Public Class Interest_GetInterestListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As DataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),DataTable)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub Interest_GetUpdateListCompletedEventHandler(ByVal sender As Object, ByVal e As Interest_GetUpdateListCompletedEventArgs)
+    
+    Partial Public Class Interest_GetUpdateListCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As DataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),DataTable)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub HasUpdateCompletedEventHandler(ByVal sender As Object, ByVal e As HasUpdateCompletedEventArgs)
+    
+    Partial Public Class HasUpdateCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub GetUpdateSizeCompletedEventHandler(ByVal sender As Object, ByVal e As GetUpdateSizeCompletedEventArgs)
+    
+    Partial Public Class GetUpdateSizeCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As Long
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Long)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub GetUpdateContentCompletedEventHandler(ByVal sender As Object, ByVal e As GetUpdateContentCompletedEventArgs)
+    
+    Partial Public Class GetUpdateContentCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As System.Xml.XmlNode
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),System.Xml.XmlNode)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub GetUpdateVersionInfoCompletedEventHandler(ByVal sender As Object, ByVal e As GetUpdateVersionInfoCompletedEventArgs)
+    
+    Partial Public Class GetUpdateVersionInfoCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As System.Xml.XmlNode
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),System.Xml.XmlNode)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub PingCompletedEventHandler(ByVal sender As Object, ByVal e As PingCompletedEventArgs)
+    
+    Partial Public Class PingCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub IsSubscriptedCompletedEventHandler(ByVal sender As Object, ByVal e As IsSubscriptedCompletedEventArgs)
+    
+    Partial Public Class IsSubscriptedCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub GetSubscriptionInfoCompletedEventHandler(ByVal sender As Object, ByVal e As GetSubscriptionInfoCompletedEventArgs)
+    
+    Partial Public Class GetSubscriptionInfoCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        ''' <summary>
+        ''' Reading Result after a failed or cancelled call throws the call's error.
+        ''' </summary>
+        Public ReadOnly Property Result() As System.Xml.XmlNode
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),System.Xml.XmlNode)
+            End Get
+        End Property
+    End Class
 End Namespace

@@ -1,0 +1,139 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>
+''' The loader's calls on ObdaBex.Update.IUpdate against the replacement update service on
+''' loopback, with the licence id, application id and version a valid licence gives.
+''' </summary>
+Public Class UpdaterTests
+
+    Private Shared Function FileOf(ByVal Name As String, ByVal Size As Integer) As KeyValuePair(Of String, Byte())
+        Dim Bytes(Size - 1) As Byte
+        Call New Random(Size).NextBytes(Bytes)
+        Return New KeyValuePair(Of String, Byte())(Name, Bytes)
+    End Function
+
+    <Fact> Public Sub IsUpdateAvailable_ReadsTheNewestVersionDateAndDescription()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            S.AddVersion("1.1.0.0", "2026-06-01", "Older", FileOf("Centry.dll", 100))
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 200))
+            Dim Version As String = "", DateFrom As String = "", Description As String = ""
+
+            Assert.True(S.CreateUpdater("1.0.0.0").IsUpdateAvailable(Version, DateFrom, Description))
+            Assert.Equal("1.2.0.0", Version)
+            Assert.Equal("2026-11-02", DateFrom)
+            Assert.Equal("Faster dialer", Description)
+        End Using
+    End Sub
+
+    <Fact> Public Sub Update_DownloadsTheFilesWithTheProgressWindowIntoUPDATE()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            Dim Dll = FileOf("Centry.dll", 300000), Notes = FileOf("notes.txt", 1000)
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", Dll, Notes)
+            Dim U As ObdaBex.Update.IUpdate = S.CreateUpdater("1.0.0.0")
+            Dim Events As New List(Of String)
+            AddHandler U.UpdateStarted, Sub() Events.Add("started")
+            AddHandler U.UpdateEnded, Sub() Events.Add("ended")
+            AddHandler U.OnError, Sub(source, e, ex) Events.Add("error " & ex.Message)
+            U.SetSilentUpdate(False)
+
+            Assert.True(U.Update())
+            Assert.Equal({"started", "ended"}, Events)
+            Dim UpdateFolder As String = Path.Combine(S.InstallFolder, "UPDATE")
+            Assert.Equal({"Centry.dll", "notes.txt"}, Directory.GetFiles(UpdateFolder).Select(Function(F) Path.GetFileName(F)).OrderBy(Function(F) F))
+            Assert.Equal(Dll.Value, File.ReadAllBytes(Path.Combine(UpdateFolder, "Centry.dll")))
+            Assert.Equal(Notes.Value, File.ReadAllBytes(Path.Combine(UpdateFolder, "notes.txt")))
+        End Using
+    End Sub
+
+    <Fact> Public Sub GetSubscriptionInfo_ReadsTheStateAndTheDaysLeft()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            Dim Info As ObdaBex.UpdateInterface.SubscriptionInfo = S.CreateUpdater("1.0.0.0").GetSubscriptionInfo()
+
+            Assert.True(Info.IsSubscripted)
+            Assert.Equal(Today.AddDays(30), Info.SubscriptionDate)
+            Assert.Equal(30, Info.SubscriptionEndsInDays)
+        End Using
+    End Sub
+
+    <Fact> Public Sub IsUpdateAvailable_IsFalseWithoutTheLicenceIds()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 200))
+            Dim Version As String = ""
+
+            ' An unlicensed Centry hands the loader empty ids.
+            Assert.False(S.CreateUpdater("1.0.0.0", LicenceID:="").IsUpdateAvailable(Version))
+            Assert.Equal("", Version)
+        End Using
+    End Sub
+
+    <Fact> Public Sub IsUpdateAvailable_IsFalseForTheSameVersion()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 200))
+            Dim Version As String = ""
+
+            Assert.False(S.CreateUpdater("1.2.0.0").IsUpdateAvailable(Version))
+            Assert.Equal("1.2.0.0", Version)
+        End Using
+    End Sub
+
+    <Fact> Public Sub IsUpdateAvailable_FailsWhenTheServiceIsOffline()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            Dim U As ObdaBex.Update.IUpdate = S.CreateUpdater("1.0.0.0")
+            U.SetDataServiceURL("http://127.0.0.1:9/DataService.asmx")
+
+            Assert.Equal("Data service is offline.", Assert.Throws(Of Exception)(Function() U.IsUpdateAvailable()).Message)
+        End Using
+    End Sub
+
+    <Fact> Public Sub GetSubscriptionInfo_UnknownLicenceIsNotSubscribed()
+        Using S As New UpdateServiceFolder(Today.AddDays(30))
+            Dim Info As ObdaBex.UpdateInterface.SubscriptionInfo = S.CreateUpdater("1.0.0.0", LicenceID:="9999").GetSubscriptionInfo()
+
+            Assert.False(Info.IsSubscripted)
+            Assert.Equal(-1, Info.SubscriptionEndsInDays)
+        End Using
+    End Sub
+
+    <Fact> Public Sub Update_RefusesFilesOutsideTheInstallFolder()
+        Using S As New UpdateServiceFolder(Today.AddDays(30)), Dialogs As New DialogCloser
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 200))
+            Dim U As New ObdaBex.Update.Updater With {.DataServiceURL = S.Url, .InstalationPath = S.InstallFolder,
+                                                      .UpdateSubfolder = "UPDATE", .FilePrefix = "..\..\"}
+            U.SetParameters(UpdateServiceFolder.Application, "1.0.0.0", UpdateServiceFolder.Licence)
+
+            Assert.False(U.Update())
+            Assert.Equal(1, Dialogs.Closed)
+            Assert.False(File.Exists(Path.Combine(S.Root, "Centry.dll")))
+            Assert.Empty(Directory.GetFiles(Path.Combine(S.InstallFolder, "UPDATE")))
+        End Using
+    End Sub
+
+    <Fact> Public Sub Update_WithoutInstallPathRaisesOnError()
+        Dim U As New ObdaBex.Update.IUpdate
+        Dim Errors As New List(Of String)
+        AddHandler U.OnError, Sub(source, e, ex) Errors.Add(ex.Message)
+        U.SetParameters(UpdateServiceFolder.Licence, UpdateServiceFolder.Application, "1.0.0.0")
+
+        Assert.False(U.Update())
+        Assert.Equal({"Unknown instalation path"}, Errors)
+    End Sub
+
+    ''' <summary>Closes the message boxes the updater opens on this thread and counts them.</summary>
+    Private Class DialogCloser
+        Implements IDisposable
+        Public Closed As Integer = 0
+        Private WithEvents Timer As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
+        Private Sub Timer_Tick(sender As Object, e As EventArgs) Handles Timer.Tick
+            For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not TypeOf F Is ObdaBex.Update.frmProgress AndAlso F.Modal Then
+                    Closed += 1
+                    F.Close()
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Timer.Dispose()
+        End Sub
+    End Class
+End Class

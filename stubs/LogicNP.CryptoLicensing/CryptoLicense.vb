@@ -93,15 +93,16 @@ Namespace LogicNP.CryptoLicensing
             End Get
         End Property
 
+        ''' <summary>No licence has time left here: every code expires today.</summary>
         Public ReadOnly Property HasDateExpires As Boolean
             Get
-                Return False
+                Return True
             End Get
         End Property
 
         Public ReadOnly Property DateExpires As Date
             Get
-                Return Date.MinValue
+                Return Date.Today
             End Get
         End Property
 

@@ -120,7 +120,7 @@ Partial Class frmAdministration
         '
         'WorkingHourEnd
         '
-        Me.WorkingHourEnd.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.Time
+        Me.WorkingHourEnd.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.ShortTime
         Me.WorkingHourEnd.EditValue = Nothing
         Me.WorkingHourEnd.EnterMoveNextControl = True
         Me.WorkingHourEnd.Location = New System.Drawing.Point(161, 55)
@@ -151,7 +151,7 @@ Partial Class frmAdministration
         '
         'WorkingHourStart
         '
-        Me.WorkingHourStart.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.Time
+        Me.WorkingHourStart.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.ShortTime
         Me.WorkingHourStart.EditValue = Nothing
         Me.WorkingHourStart.EnterMoveNextControl = True
         Me.WorkingHourStart.Location = New System.Drawing.Point(161, 29)

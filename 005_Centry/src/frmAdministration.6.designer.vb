@@ -301,7 +301,7 @@ Partial Class frmAdministration
         Call TM.SettmSelectExpression(Me.ElreVexGroupControl16, "")
         Me.ChooserControl4.CentryAddNewAllowed = False
         Me.ChooserControl4.CentryAutoFetchDataOnPopup = True
-        Me.ChooserControl4.CentryDataObjectType = ObdaBex.Workspace.mdlEnumerators.DataObjectType.UserStatus
+        Me.ChooserControl4.CentryDataObjectType = Centry.mdlEnumerators.DataObjectType.UserStatus
         Me.ChooserControl4.CentryEnabledEntry = True
         Me.ChooserControl4.CentryEnabledFinder = True
         Me.ChooserControl4.CentryReadOnly = False
@@ -345,7 +345,7 @@ Partial Class frmAdministration
         Call TM.SettmSelectExpression(Me.ElreVexSpaceLabel42, "")
         Me.ChooserControl3.CentryAddNewAllowed = False
         Me.ChooserControl3.CentryAutoFetchDataOnPopup = True
-        Me.ChooserControl3.CentryDataObjectType = ObdaBex.Workspace.mdlEnumerators.DataObjectType.UserStatus
+        Me.ChooserControl3.CentryDataObjectType = Centry.mdlEnumerators.DataObjectType.UserStatus
         Me.ChooserControl3.CentryEnabledEntry = True
         Me.ChooserControl3.CentryEnabledFinder = True
         Me.ChooserControl3.CentryReadOnly = False

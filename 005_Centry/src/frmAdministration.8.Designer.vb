@@ -376,8 +376,8 @@ Partial Class frmAdministration
         '
         'DocumentFolder
         '
-        Me.DocumentFolder.ElreVexControlType = ObdaBex.Workspace.Enumerators.ElrevexFileDialogControlType.FolderControl
-        Me.DocumentFolder.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.OpenFileDialog
+        Me.DocumentFolder.ElreVexControlType = ObdaBex.Workspace.Enumerators.ElrevexFileDialogControlType.FolderSelection
+        Me.DocumentFolder.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.SystemStyle
         Me.DocumentFolder.ElreVexFileFilter = Nothing
         Me.DocumentFolder.ElreVexFileRootFolder = Nothing
         Me.DocumentFolder.ElreVexShowFileRootFolder = False

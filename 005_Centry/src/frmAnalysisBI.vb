@@ -372,8 +372,8 @@ Public Class frmAnalysisBI
                     ' Numbers and dates get a lower/upper bound pair, and text fields get
                     ' equality. Boolean fields and unknown type codes get no comparison set here.
                     If field.ColumnType = DatabaseLayerDBType.Int32 Or field.ColumnType = DatabaseLayerDBType.DateTime Then
-                        field.Compare1 = Enumerators.ElreVexFilterCompareType.GreaterThan
-                        field.Compare2 = Enumerators.ElreVexFilterCompareType.LessThan
+                        field.Compare1 = Enumerators.ElreVexFilterCompareType.Greater
+                        field.Compare2 = Enumerators.ElreVexFilterCompareType.Less
                     ElseIf field.ColumnType = DatabaseLayerDBType.String Then
                         field.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
                     End If
@@ -527,13 +527,13 @@ Public Class frmAnalysisBI
             field.FilterType = Enumerators.ElreVexFilterColumnType.Number
             field.ColumnType = DatabaseLayerDBType.Int32
         ElseIf type = "T" Then
-            field.FilterType = Enumerators.ElreVexFilterColumnType.Characters
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.ColumnType = DatabaseLayerDBType.String
         ElseIf type = "D" Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Date
             field.ColumnType = DatabaseLayerDBType.DateTime
         ElseIf type = "C" Then
-            field.FilterType = Enumerators.ElreVexFilterColumnType.List
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.ColumnType = DatabaseLayerDBType.String
         End If
     End Sub

@@ -100,7 +100,7 @@ Partial Class frmAnalysisBILayout
         Me.TemplateID.ElreVexCustomQuery = Nothing
         Me.TemplateID.ElreVexCustomTableName = "BI_Template"
         Me.TemplateID.ElreVexDatabaseLayer = Nothing
-        Me.TemplateID.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.FromTable
+        Me.TemplateID.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         Me.TemplateID.ElreVexDropDownSize = New System.Drawing.Size(0, 0)
         Me.TemplateID.ElreVexFetchDataOnPopup = True
         Me.TemplateID.ElreVexShowGridHeader = False

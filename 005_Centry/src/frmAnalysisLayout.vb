@@ -495,17 +495,17 @@ Public Class frmAnalysisLayout
             field.FilterType = Enumerators.ElreVexFilterColumnType.Boolean
             field.ColumnType = DatabaseLayerDBType.Bit
         ElseIf type.Equals("System.Int32") Then
-            field.FilterType = Enumerators.ElreVexFilterColumnType.Numeric
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Number
             field.ColumnType = DatabaseLayerDBType.Int32
         ElseIf type.Equals("System.Int64") Then
-            field.FilterType = Enumerators.ElreVexFilterColumnType.Numeric
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Number
             field.ColumnType = DatabaseLayerDBType.Int32
         ElseIf type.Equals("System.Decimal") Then
-            field.FilterType = Enumerators.ElreVexFilterColumnType.Numeric
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Number
             field.ColumnType = DatabaseLayerDBType.Int32
         ElseIf type.Equals("System.String") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Text
-            field.Compare1 = Enumerators.ElreVexFilterCompareType.Contains
+            field.Compare1 = Enumerators.ElreVexFilterCompareType.XLikeX
             field.ColumnType = DatabaseLayerDBType.String
         ElseIf type.Equals("System.DateTime") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Date

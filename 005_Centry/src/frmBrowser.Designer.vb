@@ -415,7 +415,7 @@ Partial Class frmBrowser
         Me.chooserProjekt.ElreVexCustomQuery = Nothing
         Me.chooserProjekt.ElreVexCustomTableName = "project"
         Me.chooserProjekt.ElreVexDatabaseLayer = Nothing
-        Me.chooserProjekt.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Project
+        Me.chooserProjekt.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         Me.chooserProjekt.ElreVexDropDownSize = New System.Drawing.Size(0, 0)
         Me.chooserProjekt.ElreVexFetchDataOnPopup = True
         ElreVexGridColumn1.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left

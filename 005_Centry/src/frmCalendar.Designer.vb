@@ -231,7 +231,7 @@ Partial Class frmCalendar
         '
         'CalendarDate
         '
-        Me.CalendarDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateTimeFull
+        Me.CalendarDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateAndShortTime
         Me.CalendarDate.EditValue = Nothing
         Me.CalendarDate.EnterMoveNextControl = True
         Me.CalendarDate.Location = New System.Drawing.Point(122, 25)
@@ -798,7 +798,7 @@ Partial Class frmCalendar
         '
         'ReminderDate
         '
-        Me.ReminderDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateTimeFull
+        Me.ReminderDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateAndShortTime
         Me.ReminderDate.EditValue = Nothing
         Me.ReminderDate.EnterMoveNextControl = True
         Me.ReminderDate.Location = New System.Drawing.Point(554, 362)

@@ -214,7 +214,7 @@ Public Class frmContentList
             For Each dr As DataRow In dt.Rows
                 Dim flt As New ElreVexFilterField()
                 flt.Caption = DBNullStr(dr.Item("field_name"))
-                flt.Level = ElreVexFilterLevelType.bfltMain
+                flt.Level = ElreVexFilterLevelType.Level0
                 flt.Visible = True
                 ' A data field name is a type prefix plus field_index, so a NUMBER field with
                 ' index 3 maps to "num3". This text default stays on the filter for any field_type
@@ -233,8 +233,8 @@ Public Class frmContentList
                     Case "TEXT"
                         flt.FieldName = "text" & dr.Item("field_index").ToString
                         flt.ColumnType = DatabaseLayerDBType.dbtString
-                        flt.FilterType = ElreVexFilterColumnType.bftText
-                        flt.Compare1 = ElreVexFilterCompareType.bfcContains
+                        flt.FilterType = ElreVexFilterColumnType.Text
+                        flt.Compare1 = ElreVexFilterCompareType.XLikeX
                         flt.Width = DBNullLong(dr.Item("field_length"))
                         flt.RangedValue = False
                         ' The label is the caption's measured width plus 30, so a 70 px caption
@@ -248,9 +248,9 @@ Public Class frmContentList
                     Case "NUMBER"
                         flt.FieldName = "num" & dr.Item("field_index").ToString
                         flt.ColumnType = DatabaseLayerDBType.dbtInt64
-                        flt.FilterType = ElreVexFilterColumnType.bftNumber
-                        flt.Compare1 = ElreVexFilterCompareType.bfcBetweenFrom
-                        flt.Compare2 = ElreVexFilterCompareType.bfcBetweenTo
+                        flt.FilterType = ElreVexFilterColumnType.Number
+                        flt.Compare1 = ElreVexFilterCompareType.GreaterOrEqual
+                        flt.Compare2 = ElreVexFilterCompareType.LessOrEqual
                         flt.Width = 100
                         flt.LabelWidth = textSize.Width + 30
                         flt.RangedValue = True
@@ -273,9 +273,9 @@ Public Class frmContentList
                     Case "DATE"
                         flt.FieldName = "date" & dr.Item("field_index").ToString
                         flt.ColumnType = DatabaseLayerDBType.dbtDatetime
-                        flt.FilterType = ElreVexFilterColumnType.bftDate
-                        flt.Compare1 = ElreVexFilterCompareType.bfcBetweenFrom
-                        flt.Compare2 = ElreVexFilterCompareType.bfcBetweenTo
+                        flt.FilterType = ElreVexFilterColumnType.Date
+                        flt.Compare1 = ElreVexFilterCompareType.GreaterOrEqual
+                        flt.Compare2 = ElreVexFilterCompareType.LessOrEqual
                         flt.Width = 100
                         flt.LabelWidth = textSize.Width + 30
                         flt.RangedValue = True
@@ -288,8 +288,8 @@ Public Class frmContentList
                     Case "BIT"
                         flt.FieldName = "bit" & dr.Item("field_index").ToString
                         flt.ColumnType = DatabaseLayerDBType.dbtBoolean
-                        flt.FilterType = ElreVexFilterColumnType.bftLogical
-                        flt.Compare1 = ElreVexFilterCompareType.bfcEqual
+                        flt.FilterType = ElreVexFilterColumnType.Boolean
+                        flt.Compare1 = ElreVexFilterCompareType.Equal
                         flt.Width = 100
                         flt.LabelWidth = textSize.Width + 30
                         flt.RangedValue = False

@@ -276,13 +276,13 @@ Partial Class frmDataList
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
         ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
-        ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterAndEqual
-        ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
+        ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
+        ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.CustomControl = Nothing
         ElreVexFilterField1.FieldName = "name"
         ElreVexFilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text
         ElreVexFilterField1.Format = Nothing
-        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Default
+        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField1.NumberDecimals = 0
         ElreVexFilterField1.Visible = True
         ElreVexFilterField1.Width = 200

@@ -142,9 +142,9 @@ Public Class frmDocumentData
             ' to Errors.Message.
             Dim dataTypeId As String = Data_Type.EditValue.ToString
             If dataTypeId = "E" Then
-                Naziv.ElreVexTextType = Enumerators.ElreVexTextFormatType.EmailAddress
+                Naziv.ElreVexTextType = Enumerators.ElreVexTextFormatType.Email
             Else
-                Naziv.ElreVexTextType = Enumerators.ElreVexTextFormatType.Phone
+                Naziv.ElreVexTextType = Enumerators.ElreVexTextFormatType.PhoneNumber
             End If
         Catch ex As Exception
             Errors.Message(ex, True)

@@ -157,7 +157,7 @@ Partial Class frmDocumentDelay
         '
         'DelayDate
         '
-        Me.DelayDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateAndTime
+        Me.DelayDate.ElreVexDateType = ObdaBex.Workspace.Enumerators.ElreVexDateFormatType.DateAndShortTime
         Me.DelayDate.EditValue = Nothing
         Me.DelayDate.EnterMoveNextControl = True
         Me.DelayDate.Location = New System.Drawing.Point(108, 5)

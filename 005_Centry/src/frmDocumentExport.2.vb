@@ -504,13 +504,13 @@ Partial Public Class frmDocumentExport
     Private Sub SetFilterFieldType(ByRef field As ElreVexFilterField)
         If field.FieldName = "vwDocumentAction.action_date" OrElse field.FieldName = "vwDocumentPersonContactResult.contact_date" Then
             ' Date fields filter as an inclusive range, from >= to <=.
-            field.FilterType = Enumerators.ElreVexFilterColumnType.RangedDate
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Date
             field.ColumnType = DatabaseLayerDBType.Date
-            field.Compare1 = Enumerators.ElreVexFilterCompareType.MoreOrEqual
+            field.Compare1 = Enumerators.ElreVexFilterCompareType.GreaterOrEqual
             field.Compare2 = Enumerators.ElreVexFilterCompareType.LessOrEqual
             field.RangedValue = True
         Else
-            field.FilterType = Enumerators.ElreVexFilterColumnType.FixedValues
+            field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
             field.ColumnType = DatabaseLayerDBType.Text
         End If

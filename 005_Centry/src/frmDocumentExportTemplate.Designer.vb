@@ -73,12 +73,12 @@ Partial Class frmDocumentExportTemplate
         FilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         FilterField1.ChooserShowGridHeader = False
         FilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.VARCHAR
-        FilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
+        FilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         FilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         FilterField1.FieldName = "name"
-        FilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.None
+        FilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text
         FilterField1.Format = Nothing
-        FilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.None
+        FilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         FilterField1.NumberDecimals = 0
         FilterField1.Visible = True
         FilterField1.Width = 200

@@ -792,23 +792,23 @@ Partial Class frmImport
         Me.chooserImportProc.ElreVexCustomQuery = Nothing
         Me.chooserImportProc.ElreVexCustomTableName = "import_definition"
         Me.chooserImportProc.ElreVexDatabaseLayer = Nothing
-        Me.chooserImportProc.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.CustomData
+        Me.chooserImportProc.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         Me.chooserImportProc.ElreVexDropDownSize = New System.Drawing.Size(0, 0)
         Me.chooserImportProc.ElreVexFetchDataOnPopup = True
         ElreVexGridColumn21.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn21.Caption = "Naziv"
-        ElreVexGridColumn21.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Ordinary
+        ElreVexGridColumn21.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn21.FieldName = "name"
         ElreVexGridColumn21.Format = Nothing
-        ElreVexGridColumn21.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.AlphaNumeric
+        ElreVexGridColumn21.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None
         ElreVexGridColumn21.Visible = True
         ElreVexGridColumn21.Width = 80
         ElreVexGridColumn22.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn22.Caption = "Tip"
-        ElreVexGridColumn22.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Ordinary
+        ElreVexGridColumn22.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn22.FieldName = "import_type"
         ElreVexGridColumn22.Format = Nothing
-        ElreVexGridColumn22.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.AlphaNumeric
+        ElreVexGridColumn22.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None
         ElreVexGridColumn22.Visible = True
         ElreVexGridColumn22.Width = 100
         Me.chooserImportProc.ElreVexGridColumns.Add(ElreVexGridColumn21)
@@ -837,7 +837,7 @@ Partial Class frmImport
         '
         'fileDialogDatoteka
         '
-        Me.fileDialogDatoteka.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.OpenDialog
+        Me.fileDialogDatoteka.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.SystemStyle
         Me.fileDialogDatoteka.ElreVexFileFilter = ""
         Me.fileDialogDatoteka.ElreVexFileRootFolder = ""
         Me.fileDialogDatoteka.ElreVexShowFileRootFolder = False

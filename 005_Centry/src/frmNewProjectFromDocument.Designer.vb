@@ -140,7 +140,7 @@ Partial Class frmNewProjectFromDocument
         Me.TemplateProjectID.ElreVexFetchDataOnPopup = True
         ElreVexGridColumn1.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn1.Caption = "Naziv"
-        ElreVexGridColumn1.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.TextField
+        ElreVexGridColumn1.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn1.FieldName = "name"
         ElreVexGridColumn1.Format = Nothing
         ElreVexGridColumn1.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None
@@ -148,7 +148,7 @@ Partial Class frmNewProjectFromDocument
         ElreVexGridColumn1.Width = 80
         ElreVexGridColumn2.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn2.Caption = "Opis"
-        ElreVexGridColumn2.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.TextField
+        ElreVexGridColumn2.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn2.FieldName = "description"
         ElreVexGridColumn2.Format = Nothing
         ElreVexGridColumn2.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None
@@ -197,7 +197,7 @@ Partial Class frmNewProjectFromDocument
         Me.Partner.ElreVexFetchDataOnPopup = True
         ElreVexGridColumn3.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn3.Caption = "Naziv"
-        ElreVexGridColumn3.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.TextField
+        ElreVexGridColumn3.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn3.FieldName = "name"
         ElreVexGridColumn3.Format = Nothing
         ElreVexGridColumn3.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None
@@ -205,7 +205,7 @@ Partial Class frmNewProjectFromDocument
         ElreVexGridColumn3.Width = 100
         ElreVexGridColumn4.Align = ObdaBex.Workspace.Enumerators.ElreVexAlignType.Left
         ElreVexGridColumn4.Caption = "Adresa"
-        ElreVexGridColumn4.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.TextField
+        ElreVexGridColumn4.ColumnType = ObdaBex.Workspace.Enumerators.ElreVexDataColumnType.Text
         ElreVexGridColumn4.FieldName = "address"
         ElreVexGridColumn4.Format = Nothing
         ElreVexGridColumn4.SortMode = ObdaBex.Workspace.Enumerators.ElreVexDataSortType.None

@@ -95,7 +95,7 @@ Partial Class frmSIPAccount
         Me.UserID.ElreVexCustomQuery = Nothing
         Me.UserID.ElreVexCustomTableName = "vwusers"
         Me.UserID.ElreVexDatabaseLayer = Nothing
-        Me.UserID.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.vwusers
+        Me.UserID.ElreVexDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         Me.UserID.ElreVexDropDownSize = New System.Drawing.Size(0, 0)
         Me.UserID.ElreVexFetchDataOnPopup = True
         Me.UserID.ElreVexShowGridHeader = False

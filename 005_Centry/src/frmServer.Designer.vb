@@ -201,8 +201,8 @@ Partial Class frmServer
         '
         'DocumentFolder
         '
-        Me.DocumentFolder.ElreVexControlType = ObdaBex.Workspace.Enumerators.ElrevexFileDialogControlType.Folder
-        Me.DocumentFolder.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.SaveFile
+        Me.DocumentFolder.ElreVexControlType = ObdaBex.Workspace.Enumerators.ElrevexFileDialogControlType.FolderSelection
+        Me.DocumentFolder.ElreVexFileDialogStyle = ObdaBex.Workspace.Enumerators.ElreVexFileDialogStyleType.SystemStyle
         Me.DocumentFolder.ElreVexFileFilter = Nothing
         Me.DocumentFolder.ElreVexFileRootFolder = Nothing
         Me.DocumentFolder.ElreVexShowFileRootFolder = False

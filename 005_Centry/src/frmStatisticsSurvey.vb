@@ -87,31 +87,31 @@ Public Class frmStatisticsSurvey
 
         Select Case type
             Case "CheckBox"
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexCheckBox
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Boolean
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeBoolean
             Case "Odabir"
 
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexValue
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
-                filter.Compare1 = Enumerators.ElreVexFilterCompareType.EqualString
+                filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
             Case "TextBox"
 
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexValue
-                filter.Compare1 = Enumerators.ElreVexFilterCompareType.EqualString
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
+                filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
             Case "Numeric"
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexNumeric
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Number
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeDecimal
             Case "Date"
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexDate
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Date
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeDateTime
             Case "" 'if not added in cms
-                filter.FilterType = Enumerators.ElreVexFilterColumnType.ElreVexValue
+                filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
                 filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
-                filter.Compare1 = Enumerators.ElreVexFilterCompareType.EqualString
+                filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
         End Select
 
-        filter.Level = Enumerators.ElreVexFilterLevelType.ElreVexCompareWithoutParenthesis
+        filter.Level = Enumerators.ElreVexFilterLevelType.Level0
         If Not CheckFilterFieldExists(filter) Then
             Me.FilterControl.ElreVexFilterFields.Add(filter)
             i += 1

@@ -276,13 +276,13 @@ Partial Class frmTestList
         ElreVexFilterField3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField3.ChooserShowGridHeader = False
         ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
-        ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Sadrzi
-        ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Jednako
+        ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
+        ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.CustomControl = Nothing
         ElreVexFilterField3.FieldName = "name"
         ElreVexFilterField3.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text
         ElreVexFilterField3.Format = Nothing
-        ElreVexFilterField3.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.And
+        ElreVexFilterField3.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField3.NumberDecimals = 0
         ElreVexFilterField3.Visible = True
         ElreVexFilterField3.Width = 200

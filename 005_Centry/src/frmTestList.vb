@@ -487,8 +487,8 @@ Public Class frmTestList
         filter.ChooserDropDownSize = New System.Drawing.Size()
         filter.ChooserShowGridHeader = False
         filter.FieldName = "id"
-        filter.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Chooser
-        filter.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.And
+        filter.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Custom
+        filter.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         filter.Visible = True
         filter.Width = 300
         SearchFilter.ElreVexFilterFields.Add(filter)

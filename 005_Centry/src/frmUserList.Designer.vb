@@ -368,7 +368,7 @@ Partial Class frmUserList
         'SearchFilter
         '
         Me.SearchFilter.ElreVexDatabaseLayer = Nothing
-        Me.SearchFilter.ElreVexFilterColumns = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnCountType.ColumnOne
+        Me.SearchFilter.ElreVexFilterColumns = ObdaBex.Workspace.Enumerators.ElreVexFilterPanelColumnsType.One
         ElreVexFilterField1.Caption = "Ime"
         ElreVexFilterField1.ChooserCustomDisplayField = ""
         ElreVexFilterField1.ChooserCustomPrimaryKey = ""
@@ -378,12 +378,12 @@ Partial Class frmUserList
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
         ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBString
-        ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Contains
-        ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
+        ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
+        ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.FieldName = "name"
-        ElreVexFilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.[String]
+        ElreVexFilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text
         ElreVexFilterField1.Format = Nothing
-        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.First
+        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField1.NumberDecimals = 0
         ElreVexFilterField1.Visible = True
         ElreVexFilterField1.Width = 200
@@ -396,12 +396,12 @@ Partial Class frmUserList
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
         ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBString
-        ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Contains
-        ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
+        ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
+        ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.FieldName = "surname"
-        ElreVexFilterField2.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.[String]
+        ElreVexFilterField2.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text
         ElreVexFilterField2.Format = Nothing
-        ElreVexFilterField2.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.First
+        ElreVexFilterField2.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField2.NumberDecimals = 0
         ElreVexFilterField2.Visible = True
         ElreVexFilterField2.Width = 200
@@ -410,16 +410,16 @@ Partial Class frmUserList
         ElreVexFilterField6.ChooserCustomPrimaryKey = "id"
         ElreVexFilterField6.ChooserCustomQuery = Nothing
         ElreVexFilterField6.ChooserCustomTableName = "Organization"
-        ElreVexFilterField6.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.None
+        ElreVexFilterField6.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField6.ChooserDropDownSize = New System.Drawing.Size(200, 200)
         ElreVexFilterField6.ChooserShowGridHeader = False
         ElreVexFilterField6.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBString
-        ElreVexFilterField6.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
-        ElreVexFilterField6.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.None
+        ElreVexFilterField6.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
+        ElreVexFilterField6.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField6.FieldName = "organization_id"
-        ElreVexFilterField6.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.SqlComboBox
+        ElreVexFilterField6.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Chooser
         ElreVexFilterField6.Format = Nothing
-        ElreVexFilterField6.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.First
+        ElreVexFilterField6.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField6.NumberDecimals = 0
         ElreVexFilterField6.Visible = True
         ElreVexFilterField6.Width = 100

@@ -288,7 +288,7 @@ Partial Class frmWorkTrack
         ElreVexFilterField1.ChooserCustomPrimaryKey = Nothing
         ElreVexFilterField1.ChooserCustomQuery = Nothing
         ElreVexFilterField1.ChooserCustomTableName = Nothing
-        ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.SystemDataTable
+        ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
         ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
@@ -299,7 +299,7 @@ Partial Class frmWorkTrack
         ElreVexFilterField1.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.DateTime
         ElreVexFilterField1.Format = Nothing
         ElreVexFilterField1.LabelWidth = 100
-        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Standard
+        ElreVexFilterField1.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField1.NumberDecimals = 0
         ElreVexFilterField1.RangedValue = True
         ElreVexFilterField1.Visible = True
@@ -309,7 +309,7 @@ Partial Class frmWorkTrack
         ElreVexFilterField2.ChooserCustomPrimaryKey = "id"
         ElreVexFilterField2.ChooserCustomQuery = ""
         ElreVexFilterField2.ChooserCustomTableName = "Users"
-        ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.SystemDataTable
+        ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserFetchDataOnPopup = True
         ElreVexFilterField2.ChooserShowGridHeader = False
@@ -318,10 +318,10 @@ Partial Class frmWorkTrack
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.CustomControl = Nothing
         ElreVexFilterField2.FieldName = "wt.employee_id"
-        ElreVexFilterField2.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.CustomTextBox
+        ElreVexFilterField2.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Chooser
         ElreVexFilterField2.Format = Nothing
         ElreVexFilterField2.LabelWidth = 100
-        ElreVexFilterField2.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Standard
+        ElreVexFilterField2.Level = ObdaBex.Workspace.Enumerators.ElreVexFilterLevelType.Level0
         ElreVexFilterField2.NumberDecimals = 0
         ElreVexFilterField2.Visible = True
         ElreVexFilterField2.Width = 200

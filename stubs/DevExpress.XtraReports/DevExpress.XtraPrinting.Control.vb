@@ -1,0 +1,48 @@
+' Small stand-in for the DevExpress.XtraPrinting.Control namespace, written from the callers in this repository.
+' PrintControl is the preview surface: it draws the pages of its printing system's document one under the other.
+Namespace DevExpress.XtraPrinting.Control
+    Public Class PrintControl : Inherits ScrollableControl
+        Private ps As PrintingSystemBase, _zoom As Single = 1
+        Public Sub New()
+            AutoScroll = True : BackColor = Color.DarkGray : DoubleBuffered = True
+        End Sub
+        Public Property IsMetric As Boolean
+        Public Property PrintingSystem As PrintingSystemBase
+            Get
+                Return ps
+            End Get
+            Set(value As PrintingSystemBase)
+                ps = value : Relayout()
+            End Set
+        End Property
+        Public Property Zoom As Single
+            Get
+                Return _zoom
+            End Get
+            Set(value As Single)
+                _zoom = Math.Max(0.1F, Math.Min(5, value)) : Relayout()
+            End Set
+        End Property
+        Private Function PageSize() As Size
+            Dim b = ps.PageBounds : Return New Size(b.Width + 2 * b.X, b.Height + 2 * b.Y)
+        End Function
+        Private Sub Relayout()
+            If ps IsNot Nothing Then
+                Dim s = PageSize(), n = ps.Document.Pages(ps.PageBounds.Size).Count
+                AutoScrollMinSize = New Size(CInt(s.Width * _zoom) + 20, CInt((s.Height * _zoom + 10) * n) + 10)
+            End If
+            Invalidate()
+        End Sub
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If ps Is Nothing Then Return
+            Dim s = PageSize(), b = ps.PageBounds, g = e.Graphics
+            g.TranslateTransform(AutoScrollPosition.X + 10, AutoScrollPosition.Y + 10) : g.ScaleTransform(_zoom, _zoom)
+            For Each slice In ps.Document.Pages(b.Size)
+                g.FillRectangle(Brushes.White, 0, 0, s.Width, s.Height) : g.DrawRectangle(Pens.Black, 0, 0, s.Width, s.Height)
+                Document.Draw(g, b, slice)
+                g.TranslateTransform(0, s.Height + 10 / _zoom)
+            Next
+        End Sub
+    End Class
+End Namespace

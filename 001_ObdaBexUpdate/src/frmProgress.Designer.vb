@@ -38,12 +38,14 @@ Partial Class frmProgress
         Me.ApplicationName.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Bold)
         Me.ApplicationName.Location = New System.Drawing.Point(72, 12)
         Me.ApplicationName.Name = "ApplicationName"
+        Me.ApplicationName.UseMnemonic = False
         '
         'ApplicationDescription
         '
         Me.ApplicationDescription.Location = New System.Drawing.Point(74, 40)
         Me.ApplicationDescription.Name = "ApplicationDescription"
         Me.ApplicationDescription.Size = New System.Drawing.Size(310, 20)
+        Me.ApplicationDescription.UseMnemonic = False
         '
         'pbProgress
         '
@@ -59,6 +61,7 @@ Partial Class frmProgress
         Me.lblProgress.Name = "lblProgress"
         Me.lblProgress.Size = New System.Drawing.Size(280, 20)
         Me.lblProgress.Text = "Connecting..."
+        Me.lblProgress.UseMnemonic = False
         '
         'btnCancel
         '
@@ -70,6 +73,7 @@ Partial Class frmProgress
         'frmProgress
         '
         Me.ClientSize = New System.Drawing.Size(396, 128)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ControlBox = False
         Me.Controls.Add(Me.ApplicationImage)
         Me.Controls.Add(Me.ApplicationName)
@@ -77,7 +81,6 @@ Partial Class frmProgress
         Me.Controls.Add(Me.pbProgress)
         Me.Controls.Add(Me.lblProgress)
         Me.Controls.Add(Me.btnCancel)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Name = "frmProgress"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -109,6 +109,23 @@ Public Class UpdaterTests
         End Using
     End Sub
 
+    <Fact> Public Sub Update_CancelInTheProgressWindowStopsTheDownload()
+        Using S As New UpdateServiceFolder(Today.AddDays(30)), Timer As New Windows.Forms.Timer With {.Interval = 50}
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 30000000))
+            Dim U As ObdaBex.Update.IUpdate = S.CreateUpdater("1.0.0.0")
+            AddHandler Timer.Tick, Sub()
+                                       For Each F As ObdaBex.Update.frmProgress In Application.OpenForms.OfType(Of ObdaBex.Update.frmProgress).ToList()
+                                           Timer.Stop()
+                                           CType(F.Controls("btnCancel"), Button).PerformClick()
+                                       Next
+                                   End Sub
+            Timer.Start()
+
+            Assert.False(U.Update())
+            Assert.False(Directory.Exists(Path.Combine(S.InstallFolder, "UPDATE")))
+        End Using
+    End Sub
+
     <Fact> Public Sub Update_WithoutInstallPathRaisesOnError()
         Dim U As New ObdaBex.Update.IUpdate
         Dim Errors As New List(Of String)

@@ -33,6 +33,30 @@ Namespace DevExpress.XtraPrinting.Control
             End If
             Invalidate()
         End Sub
+        ' The preview bar's commands: print, zoom, first/last page, close, and the exports (to a file chosen here).
+        Friend Sub ExecCommand(cmd As PrintingSystemCommand)
+            If ps Is Nothing Then Return
+            Dim exports As New Dictionary(Of PrintingSystemCommand, String) From {{PrintingSystemCommand.ExportPdf, "Pdf|PDF|*.pdf"}, {PrintingSystemCommand.ExportHtm, "Html|HTML|*.htm"},
+                {PrintingSystemCommand.ExportMht, "Mht|MHT|*.mht"}, {PrintingSystemCommand.ExportRtf, "Rtf|RTF|*.rtf"}, {PrintingSystemCommand.ExportXls, "Xls|XLS|*.xls"}, {PrintingSystemCommand.ExportXlsx, "Xlsx|XLSX|*.xlsx"},
+                {PrintingSystemCommand.ExportCsv, "Csv|CSV|*.csv"}, {PrintingSystemCommand.ExportTxt, "Text|Text|*.txt"}, {PrintingSystemCommand.ExportGraphic, "Image|PNG|*.png"}}
+            Select Case cmd
+                Case PrintingSystemCommand.Print : ps.PrintDlg()
+                Case PrintingSystemCommand.PrintDirect : ps.Print()
+                Case PrintingSystemCommand.ZoomIn : Zoom *= 1.25F
+                Case PrintingSystemCommand.ZoomOut : Zoom /= 1.25F
+                Case PrintingSystemCommand.ShowFirstPage, PrintingSystemCommand.FirstPage : AutoScrollPosition = Point.Empty
+                Case PrintingSystemCommand.ShowLastPage, PrintingSystemCommand.LastPage : AutoScrollPosition = New Point(0, AutoScrollMinSize.Height)
+                Case PrintingSystemCommand.ClosePreview, PrintingSystemCommand.Exit
+                    Dim f = FindForm() : If f IsNot Nothing Then f.Close()
+                Case Else
+                    Dim spec As String = Nothing
+                    If Not exports.TryGetValue(cmd, spec) Then Return
+                    Dim parts = spec.Split("|"c)
+                    Using dlg As New SaveFileDialog With {.Filter = parts(1) & "|" & parts(2)}
+                        If dlg.ShowDialog() = DialogResult.OK Then ps.ToFile(dlg.FileName, CType([Enum].Parse(GetType(ExportKind), parts(0)), ExportKind))
+                    End Using
+            End Select
+        End Sub
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If ps Is Nothing Then Return

@@ -43,11 +43,11 @@ Namespace DevExpress.XtraPrinting
         Friend ReadOnly Parts As New List(Of DocumentPart)
         Public Property AutoFitToPagesWidth As Integer
 
-        ' What a link or report prints: a grid or tree found in the control, a picture of any other control, or the rows of a list or data source.
+        ' What a link or report prints: a grid, tree or list found in the control, a picture of any other control, or the rows of a list or data source.
         Friend Shared Function PartOf(source As Object, Optional member As String = "") As DocumentPart
             Dim p As New DocumentPart
             If TypeOf source Is System.Windows.Forms.Control Then
-                Dim c = CType(source, System.Windows.Forms.Control), grid = Find(Of DataGridView)(c), tree = Find(Of TreeView)(c)
+                Dim c = CType(source, System.Windows.Forms.Control), grid = Find(Of DataGridView)(c), tree = Find(Of TreeView)(c), lv = Find(Of ListView)(c)
                 If grid IsNot Nothing Then
                     Dim cols = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x.Visible).OrderBy(Function(x) x.DisplayIndex).ToList()
                     p.Rows.Add(cols.Select(Function(x) x.HeaderText).ToArray())
@@ -56,6 +56,9 @@ Namespace DevExpress.XtraPrinting
                     Next
                 ElseIf tree IsNot Nothing Then
                     p.Rows.Add({tree.Name}) : AddNodes(p, tree.Nodes, "")
+                ElseIf lv IsNot Nothing Then
+                    p.Rows.Add(lv.Columns.Cast(Of ColumnHeader).Select(Function(h) h.Text).ToArray())
+                    For Each i As ListViewItem In lv.Items : p.Rows.Add(i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text).ToArray()) : Next
                 ElseIf c.Width > 0 AndAlso c.Height > 0 Then
                     Dim b As New Bitmap(c.Width, c.Height) : c.DrawToBitmap(b, New Rectangle(Point.Empty, c.Size)) : p.Picture = b
                 End If
@@ -286,6 +289,10 @@ Namespace DevExpress.XtraPrinting
         Public Sub SetCommandVisibility(command As PrintingSystemCommand, value As CommandVisibility)
             visibility(command) = value
         End Sub
+        Public Function GetCommandVisibility(command As PrintingSystemCommand) As CommandVisibility
+            Dim v As CommandVisibility
+            Return If(visibility.TryGetValue(command, v), v, CommandVisibility.All)
+        End Function
 
         ' The page in hundredths of an inch: X/Y are the left/top margins, Width/Height the printable area.
         Friend ReadOnly Property PageBounds As Rectangle

@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.Reflection
 Imports System.Threading
 Imports ObdaBex.Licensing
 Imports Xunit
@@ -14,6 +15,11 @@ Public Class LicenseTests
         lic.EvaluationLicense = "EVALUATION-CODE"
         Return lic
     End Function
+
+    ' The dialogs' buttons take no focus (AllowFocus False), so PerformClick skips them; this clicks as the mouse does.
+    Private Shared Sub Click(button As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, {EventArgs.Empty})
+    End Sub
 
     <Fact> Public Sub IsValid_NoStoredLicence_InstallsSavesAndRefusesTheEvaluationCode()
         Dim lic = NewLicense("en-US")
@@ -76,7 +82,7 @@ Public Class LicenseTests
             form.LicenseText.Text = "  SOME-LICENCE-CODE  "
             Assert.True(form.pb_save.Enabled)
             closer.Start()
-            form.pb_save.PerformClick()
+            Click(form.pb_save)
 
             Assert.Equal(vbLf & "THE LICENCE IS NOT VALID (STATUS 1).", shown)
             Assert.NotEqual(DialogResult.OK, form.DialogResult)

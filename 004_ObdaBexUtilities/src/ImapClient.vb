@@ -114,12 +114,12 @@ Public Class ImapClient
         End Set
     End Property
 
-    ReadOnly Property Status() As ConnectionState
+    ReadOnly Property Status() As SocketStatus
         Get
             If _imapClient.Connected Then
-                Return ConnectionState.Open
+                Return SocketStatus.Connected
             Else
-                Return ConnectionState.Closed
+                Return SocketStatus.Disconnected
             End If
         End Get
 
@@ -129,7 +129,7 @@ Public Class ImapClient
 
     Public Sub New()
 
-        ' An unconnected client lets Status answer Closed before Login. InitializeConnection
+        ' An unconnected client lets Status answer Disconnected before Login. InitializeConnection
         ' replaces it.
         _imapClient = New TcpClient
         commandTag = Guid.NewGuid()
@@ -204,7 +204,7 @@ Public Class ImapClient
         SendCommand(commandTag.ToString() & " LOGIN " & QuoteImapString(UserName) & " " & QuoteImapString(Password))
 
         ' AndAlso skips reading a reply when the socket is already closed.
-        If (Status = ConnectionState.Open) AndAlso (Response().Contains(commandTag.ToString() & " OK")) Then
+        If (Status = SocketStatus.Connected) AndAlso (Response().Contains(commandTag.ToString() & " OK")) Then
             Return True
         Else
             Return False

@@ -124,7 +124,8 @@ Public Class SMTP
         ' Only errors raised while sending are returned as text. A malformed address or invalid
         ' Base64 content throws from the message-building code above, straight to the caller.
         Try
-            Dim smtp As SmtpClient = New SmtpClient(smtpHost, smtpPort)
+            ' Named in full: a bare SmtpClient is this project's own SMTPClient (VB ignores case).
+            Dim smtp As Net.Mail.SmtpClient = New Net.Mail.SmtpClient(smtpHost, smtpPort)
             smtp.EnableSsl = UseEncryption
             If (UseEncryption) Then
                 'Set encrypted login values

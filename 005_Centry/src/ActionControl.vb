@@ -33,7 +33,7 @@ Public Class ActionControl
                 Dim whereCondition As String = ""
                 Dim databaseLayerParameters() As ObdaBex.Database.DatabaseLayerParameter = Nothing
                 If Me.DocumentPersonId.HasValue Then
-                    AddDabaseLayerParameter(databaseLayerParameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, Me.DocumentPersonId.Value)
+                    AddDabaseLayerParameter(databaseLayerParameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, Me.DocumentPersonId.Value)
                     whereCondition &= " AND document_person_id=@document_person_id"
                 End If
             End If
@@ -82,12 +82,12 @@ Public Class ActionControl
         Dim databaseLayerParameters() As ObdaBex.Database.DatabaseLayerParameter = Nothing
 
         If Me.DocumentPersonId.HasValue Then
-            AddDabaseLayerParameter(databaseLayerParameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, Me.DocumentPersonId.Value)
+            AddDabaseLayerParameter(databaseLayerParameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, Me.DocumentPersonId.Value)
             whereCondition &= " AND document_person_id=@document_person_id"
         End If
 
         If Me.DocumentId.HasValue Then
-            AddDabaseLayerParameter(databaseLayerParameters, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, Me.DocumentId.Value)
+            AddDabaseLayerParameter(databaseLayerParameters, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, Me.DocumentId.Value)
             whereCondition &= " AND document_id=@document_id"
         End If
 

@@ -45,14 +45,14 @@ Public Class CallListControl
         If Not Common Is Nothing Then
             Dim dbLayerParams() As DatabaseLayerParameter = Nothing
             ' TopN is always sent as a database null.
-            AddDabaseLayerParameter(dbLayerParams, "TopN", DatabaseLayerDBType.Int32, DBNull.Value)
+            AddDabaseLayerParameter(dbLayerParams, "TopN", DatabaseLayerDBType.Number, DBNull.Value)
             Dim direction As String = ""
             ' The three items share GroupIndex 1, so one is checked at a time, and "all" starts
             ' checked. If none is checked, direction stays empty.
             If pb_condition_direction_all.Checked Then direction = ""
             If pb_condition_direction_in.Checked Then direction = "IN"
             If pb_condition_direction_out.Checked Then direction = "OUT"
-            AddDabaseLayerParameter(dbLayerParams, "Direction", DatabaseLayerDBType.Text, direction)
+            AddDabaseLayerParameter(dbLayerParams, "Direction", DatabaseLayerDBType.String, direction)
             Dim DT As DataTable = Common.ExecuteProc("GetCallHistory", dbLayerParams)
             ' Clearing and refreshing before the loop keeps the grid from showing old rows. If DT
             ' is Nothing, the list stays empty.

@@ -335,7 +335,7 @@ Public Class ChooserControl
         Query = "SELECT {0} FROM {1} WHERE {2}=@p1"
         Query = String.Format(Query, CurrentTextField, CurrentTable, CurrentPrimaryKey)
 
-        DbLayerPar(0) = New DatabaseLayerParameter("@p1", DatabaseLayerDBType.Int)
+        DbLayerPar(0) = New DatabaseLayerParameter("@p1", DatabaseLayerDBType.Number)
         DbLayerPar(0).Value = ID.Value
 
         oDr = mdlVariables.Common.GetDataRow(Query, DbLayerPar)

@@ -14,7 +14,7 @@ Public Class CommunicationLogControl
         ' Grid columns bind to time_stamp and message, so the query must return both.
         Dim sql As String = "SELECT * FROM communication_log WHERE communication_id=@id ORDER BY time_stamp DESC"
         Dim params() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Int, Id)
+        AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, Id)
         Dim dt As DataTable = Common.GetDataTable(sql, params)
         grid_communication_log.DataSource = dt
     End Sub

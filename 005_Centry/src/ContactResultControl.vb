@@ -51,7 +51,7 @@ Public Class ContactResultControl
 
         ' .Value throws when no person is set, so DocumentPersonId must be assigned before an
         ' enabled control is initialized or refreshed.
-        AddDabaseLayerParameter(LayerParameters, "document_person_id", DatabaseLayerDBType.Int, DocumentPersonId.Value)
+        AddDabaseLayerParameter(LayerParameters, "document_person_id", DatabaseLayerDBType.Number, DocumentPersonId.Value)
         LayerWhere &= " AND document_person_id=@document_person_id"
 
         ' Mid is 1-based, so starting at 5 drops the leading " AND" (4 characters): " AND

@@ -1305,7 +1305,7 @@ Public Class DatabaseUpdater
 
         Dim sqlGroups As String = String.Join(";", fullUpdateList)
         Dim parameters(0) As ObdaBex.Database.DatabaseLayerParameter
-        AddDabaseLayerParameter(parameters, "GroupIdList", ObdaBex.Database.Types.DatabaseLayerDBType.longstring, sqlGroups)
+        AddDabaseLayerParameter(parameters, "GroupIdList", ObdaBex.Database.Types.DatabaseLayerDBType.String, sqlGroups)
         Dim dt As DataTable = Common.ExecuteProc("DatabaseVersionCheck", parameters)
 
         If Not dt Is Nothing AndAlso dt.Rows.Count > 0 Then

@@ -56,17 +56,17 @@ Public Class DocumentCalendarControl
 
                     If DocumentId IsNot Nothing Then
                         SQLWhere &= " AND document_id=@document_id"
-                        AddDabaseLayerParameter(parameters, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.NUMERIC, DocumentId)
+                        AddDabaseLayerParameter(parameters, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, DocumentId)
                     End If
 
                     If DocumentPersonId IsNot Nothing Then
                         SQLWhere &= " AND document_person_id=@document_person_id"
-                        AddDabaseLayerParameter(parameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.NUMERIC, DocumentPersonId)
+                        AddDabaseLayerParameter(parameters, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, DocumentPersonId)
                     End If
 
                     If ParentId IsNot Nothing Then
                         SQLWhere &= " AND parent_id = @parent_id"
-                        AddDabaseLayerParameter(parameters, "parent_id", ObdaBex.Database.Types.DatabaseLayerDBType.NUMERIC, ParentId)
+                        AddDabaseLayerParameter(parameters, "parent_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, ParentId)
                     End If
 
                     ' Mid is 1-based, so position 5 drops the leading " AND" (4 characters). For

@@ -189,7 +189,7 @@ Public Class DocumentPersonControl
         Me.DocumentPersonSQL = "SELECT id, document_id, person_id, active, inactivity_reason_id, delay_date, payment_grace_period, payment_discount, currency_id, payment_deadline, settlement_amount, settlement_date, maximum_payment, payment_type, annuity_count, commission_fee, locked_debt, debtor_position_id,  name, inactivity_reason_name, case_count, person_data_check_requested, settlement_type_id, bid_rejection_reason_id, bid_rejection_strategy_id, comment  FROM vwDocumentPerson "
         strSQL = DocumentPersonSQL & " WHERE document_id=@document_id "
         dblparams = Nothing
-        AddDabaseLayerParameter(dblparams, "document_id", DatabaseLayerDBType.TYPE_INT, If(DocumentId, -1))
+        AddDabaseLayerParameter(dblparams, "document_id", DatabaseLayerDBType.Number, If(DocumentId, -1))
         DocumentPersonTB = Common.GetDataTable(strSQL, dblparams)
         ' The guid column is local only and is filled by AttachNewPerson.
         DocumentPersonTB.Columns.Add("guid", GetType(Guid))
@@ -214,7 +214,7 @@ Public Class DocumentPersonControl
         Dim strSQL As String
         strSQL = "SELECT * FROM document_person_annuity WHERE document_person_id=@document_person_id"
         dblParams = Nothing
-        AddDabaseLayerParameter(dblParams, "document_person_id", DatabaseLayerDBType.TYPE_INT, If(DocumentPersonId, 0))
+        AddDabaseLayerParameter(dblParams, "document_person_id", DatabaseLayerDBType.Number, If(DocumentPersonId, 0))
         Return Common.GetDataTable(strSQL, dblParams)
     End Function
 
@@ -257,7 +257,7 @@ Public Class DocumentPersonControl
             dblparams = Nothing
             ' The single parameter is created once and only its value is replaced for each deleted
             ' row.
-            AddDabaseLayerParameter(dblparams, "DocumentPersonId", DatabaseLayerDBType.TYPE_INT, Nothing)
+            AddDabaseLayerParameter(dblparams, "DocumentPersonId", DatabaseLayerDBType.Number, Nothing)
             ' Deleted rows are removed from the database one by one through DeleteCasePerson,
             ' before UpdateDataTable runs, and then dropped from the table so the bulk update
             ' never sees them. The id is read from the Original version because a deleted row has
@@ -361,13 +361,13 @@ Public Class DocumentPersonControl
                         "VALUES (@document_id, @person_id, @active, @locked_debt, @payment_type, @commission_fee) " +
                         "SELECT TOP 1 @param_out=id FROM @ids;"
                 dblparams = Nothing
-                AddDabaseLayerParameter(dblparams, "document_id", DatabaseLayerDBType.TYPE_INT, DBFormatNull(DocumentId))
-                AddDabaseLayerParameter(dblparams, "person_id", DatabaseLayerDBType.TYPE_INT, DBFormatNull(PersonId))
-                AddDabaseLayerParameter(dblparams, "active", DatabaseLayerDBType.TYPE_BOOLEAN, True)
-                AddDabaseLayerParameter(dblparams, "locked_debt", DatabaseLayerDBType.TYPE_BOOLEAN, False)
-                AddDabaseLayerParameter(dblparams, "payment_type", DatabaseLayerDBType.TYPE_CHAR, "O")
-                AddDabaseLayerParameter(dblparams, "commission_fee", DatabaseLayerDBType.TYPE_INT, CommissionFee)
-                AddDabaseLayerParameter(dblparams, "param_out", DatabaseLayerDBType.TYPE_INT, Nothing).Direction = ParameterDirection.Output
+                AddDabaseLayerParameter(dblparams, "document_id", DatabaseLayerDBType.Number, DBFormatNull(DocumentId))
+                AddDabaseLayerParameter(dblparams, "person_id", DatabaseLayerDBType.Number, DBFormatNull(PersonId))
+                AddDabaseLayerParameter(dblparams, "active", DatabaseLayerDBType.Boolean, True)
+                AddDabaseLayerParameter(dblparams, "locked_debt", DatabaseLayerDBType.Boolean, False)
+                AddDabaseLayerParameter(dblparams, "payment_type", DatabaseLayerDBType.Char, "O")
+                AddDabaseLayerParameter(dblparams, "commission_fee", DatabaseLayerDBType.Number, CommissionFee)
+                AddDabaseLayerParameter(dblparams, "param_out", DatabaseLayerDBType.Number, Nothing).Direction = ParameterDirection.Output
 
                 Common.ExecuteSQL(strSQL, dblparams)
 
@@ -378,7 +378,7 @@ Public Class DocumentPersonControl
                 End If
                 strSQL = Me.DocumentPersonSQL & " WHERE id=@id "
                 dblparams = Nothing
-                AddDabaseLayerParameter(dblparams, "id", DatabaseLayerDBType.TYPE_INT, IIf(document_person_id Is Nothing, Nothing, document_person_id))
+                AddDabaseLayerParameter(dblparams, "id", DatabaseLayerDBType.Number, IIf(document_person_id Is Nothing, Nothing, document_person_id))
                 dblrow = Common.GetDataRow(strSQL, dblparams)
                 Dim dr As DataRow = CopyDataRow(dblrow, Me.DocumentPersonTB)
                 DP = AttachNewPerson(dr)
@@ -700,7 +700,7 @@ Public Class DocumentPersonControl
         Dim dblParams As DatabaseLayerParameter(), strSQL As String
         '-------------payment-------------------------
         dblParams = Nothing
-        AddDabaseLayerParameter(dblParams, "id", DatabaseLayerDBType.TYPE_INT, Me.DocumentId.Value)
+        AddDabaseLayerParameter(dblParams, "id", DatabaseLayerDBType.Number, Me.DocumentId.Value)
         strSQL = "SELECT * FROM document_payment WHERE document_id=@id AND ISNULL(active,0)=1"
         ' The backing field is assigned, not the property, so loading does not call
         ' UpdateAllCalculators again from inside a calculator update.

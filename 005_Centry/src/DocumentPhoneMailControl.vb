@@ -64,7 +64,7 @@ Imports ObdaBex.Functions
         If PersonId.HasValue Then
             Dim Query As String = CurrentDataQuery & " WHERE person_id=@person_id"
             Dim params() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(params, "person_id", Types.DatabaseLayerDBType.LONG, PersonId.Value)
+            AddDabaseLayerParameter(params, "person_id", Types.DatabaseLayerDBType.Number, PersonId.Value)
             ' Rows with a null valid flag count as not valid and are hidden by this filter.
             If Me.pb_valid_only.Checked Then
                 Query &= " AND ISNULL(valid,0)=1"

@@ -53,7 +53,7 @@ Partial Public Class DocumentTariffControl
         Dim sSQL As String = CurrentQuery & " WHERE "
         Dim sWhere As String = ""
         Dim params() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(params, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, DocumentId.Value)
+        AddDabaseLayerParameter(params, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, DocumentId.Value)
         sWhere &= " AND document_id=@document_id"
         ' Each condition is appended with a leading " AND ". Mid from 5 drops the first " AND", so
         ' " AND document_id=@document_id" becomes " document_id=@document_id".
@@ -137,7 +137,7 @@ Partial Public Class DocumentTariffControl
                     CreateEventLog(DataObjectType.DocumentTariff, eActionMode.DELETE, CaseId, 0, "")
                 End If
                 Dim myParams() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(myParams, "document_tariff_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, CaseId)
+                AddDabaseLayerParameter(myParams, "document_tariff_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, CaseId)
                 ' Invoice lines that point at this item are removed before the item itself.
                 Dim strSQL As String = "DELETE FROM invoice_body WHERE document_tariff_id = @document_tariff_id"
                 Common.ExecuteSQL(strSQL, myParams)
@@ -197,7 +197,7 @@ Partial Public Class DocumentTariffControl
                 End If
             Next
             Common.UpdateDataTable(CurrentTable, dtDocumentTariff, "id",
-                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.BigInt)
+                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             TariffList()
             TariffView.ClearSelection()
             TariffView.SelectRow(FocusedRowHanle)
@@ -250,7 +250,7 @@ Partial Public Class DocumentTariffControl
                 End If
             Next
             Common.UpdateDataTable(CurrentTable, dtDocumentTariff, "id",
-                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total", "image"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.BigInt)
+                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total", "image"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             TariffList()
             TariffView.ClearSelection()
             ' Handles are reapplied after the reload as one range from the first to the last
@@ -346,8 +346,8 @@ Partial Public Class DocumentTariffControl
                     ' Unlike delete, the log takes document_id straight from the grid row.
                     CreateEventLog(DataObjectType.DocumentTariff, eActionMode.UPDATE, CaseId, CLng(selRow("document_id")), "case")
                     Dim myParams() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                    AddDabaseLayerParameter(myParams, "id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, CaseId)
-                    AddDabaseLayerParameter(myParams, "for_calculation", ObdaBex.Database.Types.DatabaseLayerDBType.Bool, ForCalculation)
+                    AddDabaseLayerParameter(myParams, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, CaseId)
+                    AddDabaseLayerParameter(myParams, "for_calculation", ObdaBex.Database.Types.DatabaseLayerDBType.Boolean, ForCalculation)
                     Dim strSQL As String = "UPDATE Document_Tariff SET for_calculation = @for_calculation WHERE id = @id"
                     Common.ExecuteSQL(strSQL, myParams)
                     ' Reloads this row from the view so the grid shows the stored flag.

@@ -49,7 +49,7 @@ Public Class DocumentationControl
         Dim DAL_param() As DatabaseLayerParameter = Nothing
 
         If DocumentId.HasValue Then
-            AddDabaseLayerParameter(DAL_param, "document_id", Types.DatabaseLayerDBType.Int32, DocumentId.Value)
+            AddDabaseLayerParameter(DAL_param, "document_id", Types.DatabaseLayerDBType.Number, DocumentId.Value)
             strWhere += " AND document_id=@document_id"
         End If
 
@@ -176,7 +176,7 @@ Public Class DocumentationControl
             ' overwrites the earlier date.
             Dim strSQL As String = "UPDATE Document_documentation SET accepted = 1, accepted_date = GETDATE() WHERE id = @id"
             Dim DAL_parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(DAL_parameters, "id", Types.DatabaseLayerDBType.Int32, DocumentationId.Value)
+            AddDabaseLayerParameter(DAL_parameters, "id", Types.DatabaseLayerDBType.Number, DocumentationId.Value)
 
             Common.ExecuteSQL(strSQL, DAL_parameters)
 

@@ -144,7 +144,7 @@ Public Class InterestClass
         ' the method returns 0 before any table is loaded.
         If Not Me.DocumentPersonId.HasValue Then
             Sql = "SELECT TOP 1 id FROM document_person WHERE document_id = @document_id"
-            AddDabaseLayerParameter(NewParameter, "document_id", DatabaseLayerDBType.Long, DocumentId)
+            AddDabaseLayerParameter(NewParameter, "document_id", DatabaseLayerDBType.Number, DocumentId)
             Me.DocumentPersonId = DBNullNothing(Common.GetSingleValue(Sql, NewParameter))
         End If
 
@@ -156,7 +156,7 @@ Public Class InterestClass
 
 
         NewParameter = Nothing
-        AddDabaseLayerParameter(NewParameter, "document_id", DatabaseLayerDBType.Long, DocumentId)
+        AddDabaseLayerParameter(NewParameter, "document_id", DatabaseLayerDBType.Number, DocumentId)
 
         ' OVDJE DOLAZI DO DOBIJANJA SVIH INFORMACIJA NEOPHODNIH ZA OBRAČUN KAMATE
         Sql = " SELECT id, transaction_date, value_date, interest_date, interest_is_calculated, amount, name, " + _
@@ -227,7 +227,7 @@ Public Class InterestClass
         Me.iInterestHead = GetInterestId(Me.DocumentPersonId)
         If Me.iInterestHead IsNot Nothing Then
             NewParameter = Nothing
-            AddDabaseLayerParameter(NewParameter, "head_id", DatabaseLayerDBType.Long, iInterestHead)
+            AddDabaseLayerParameter(NewParameter, "head_id", DatabaseLayerDBType.Number, iInterestHead)
             Sql = " SELECT id, item_date, mark, interest_type, rate, counted " +
                   " FROM interest_body " +
                   "WHERE interest_head_id = @head_id " +

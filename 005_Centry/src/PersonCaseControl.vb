@@ -61,7 +61,7 @@ Public Class PersonCaseControl
             Dim SQLCommand As String
             Dim SQLParameters() As DatabaseLayerParameter = Nothing
             SQLCommand = "SELECT DISTINCT project_id AS id, project_name AS name FROM vwDocumentPerson WHERE person_id=@person_id "
-            Call AddDabaseLayerParameter(SQLParameters, "person_id", DatabaseLayerDBType.IntVal, PersonId)
+            Call AddDabaseLayerParameter(SQLParameters, "person_id", DatabaseLayerDBType.Number, PersonId)
             Dim pt As DataTable = Common.GetDataTable(SQLCommand, SQLParameters)
             Project.Properties.DataSource = pt
 
@@ -157,12 +157,12 @@ Public Class PersonCaseControl
                                     & " inactivity_reason_name, responsible_preview, CAST(0 AS BIT) AS column_check_data " _
                                     & " FROM vwDocumentPerson WHERE person_id=@person_id"
             Dim SQLParameters() As DatabaseLayerParameter = Nothing
-            Call AddDabaseLayerParameter(SQLParameters, "person_id", DatabaseLayerDBType.IntVal, PersonId)
+            Call AddDabaseLayerParameter(SQLParameters, "person_id", DatabaseLayerDBType.Number, PersonId)
             ' The filter is added when ProjectId has a value, but the bound value is read from the
             ' lookup editor. Project_EditValueChanged keeps the two in step.
             If ProjectId.HasValue Then
                 SQLCommand += " AND project_id=@project_id"
-                Call AddDabaseLayerParameter(SQLParameters, "project_id", DatabaseLayerDBType.IntVal, GetProjectId())
+                Call AddDabaseLayerParameter(SQLParameters, "project_id", DatabaseLayerDBType.Number, GetProjectId())
             End If
             pt = Common.GetDataTable(SQLCommand, SQLParameters)
             Grid.DataSource = pt

@@ -101,9 +101,9 @@ Partial Public Class PersonControl
                 ' person. Nothing binds the control for a new insert instead.
                 If _PersonId.HasValue Then
                     TM.PrimaryKeyValue = Value.Value.ToString
-                    TM.Command(TransactionManager.CommandType.kRefreshBindings)
+                    TM.Command(TransactionManager.CommandType.Open)
                 Else
-                    TM.Command(TransactionManager.CommandType.kBindForInsert)
+                    TM.Command(TransactionManager.CommandType.[New])
                 End If
 
             End If
@@ -166,13 +166,13 @@ Partial Public Class PersonControl
 
         Dim dr As DataRow
         Dim Params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Params, "id", DatabaseLayerDBType.dbInteger, PersonType.ID)
+        AddDabaseLayerParameter(Params, "id", DatabaseLayerDBType.Number, PersonType.ID)
         dr = Common.GetDataRow("SELECT pt.mark FROM person_type pt INNER JOIN person p ON pt.id=p.person_type_id WHERE p.id=@id", Params)
 
 
         ' When no row comes back, PersonMark, visibility and heights keep their previous state.
         If Not dr Is Nothing Then
-            PersonMark = Functions.DBNullStr(dr.Item(0))
+            PersonMark = DBNullStr(dr.Item(0))
             ' Everything is hidden first. A mark other than "P" or "C" leaves all four hidden and
             ' the host heights unchanged.
             PanelAdditionalDataPerson.Visible = False
@@ -222,7 +222,7 @@ Partial Public Class PersonControl
             Return True
         Else
             ' A negative result from kSaveChanges is the failure signal.
-            If TM.Command(TransactionManager.CommandType.kSaveChanges) < 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then
                 Return False
             Else
                 Return True

@@ -16,7 +16,7 @@ Public Class PersonInformationControl
                 ' Setting Nothing leaves the previous key and loaded record in place.
                 If _PersonId.HasValue Then
                     TM.PrimaryKeyValue = value.Value.ToString
-                    TM.Command(TransactionManager.CommandType.Select)
+                    TM.Command(TransactionManager.CommandType.Open)
                 End If
             End If
         End Set

@@ -35,7 +35,7 @@ Public Class PersonRecordHistoryControl
                 ' on time_stamp.
                 sqlCommand = "SELECT * FROM vwPersonRecordHistory WHERE person_id=@person_id AND data_type='ADDRESS'"
                 Dim parameters() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(parameters, "person_id", DatabaseLayerDBType.Long, PersonId)
+                AddDabaseLayerParameter(parameters, "person_id", DatabaseLayerDBType.Number, PersonId)
                 GridHistory.DataSource = Common.GetDataTable(sqlCommand, parameters)
             Else
                 GridHistory.DataSource = Nothing

@@ -230,7 +230,7 @@ Public Class ReportFieldsControl
             Dim IsFieldActiveQuery As String = "SELECT field, caption FROM Project_extended_fields WHERE project_id=@project_id AND ISNULL(caption,'')<>''"
 
             Dim DLP As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(DLP, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.AutoIncrement, ProjectId)
+            AddDabaseLayerParameter(DLP, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, ProjectId)
 
             ' When ProjectId is Nothing the previous table is kept. IsProjectFieldActive and
             ' GetProjectFieldCaption ignore it in that case.

@@ -91,7 +91,7 @@ Partial Public Class SurveyControl
             " INNER JOIN document_person dp ON d.id=dp.document_id " &
             " WHERE dp.id = @document_person_id"
             Dim oDLP As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(oDLP, "document_person_id", Types.DatabaseLayerDBType.BigInt, Me.DocumentPersonId)
+            AddDabaseLayerParameter(oDLP, "document_person_id", Types.DatabaseLayerDBType.Number, Me.DocumentPersonId)
 
             Dim odt As DataRow = Common.GetDataRow(sqlString, oDLP)
 
@@ -1443,8 +1443,8 @@ Partial Public Class SurveyControl
     Public Sub PrepareDocumentPersonSurvey()
         Dim mDLP As DatabaseLayerParameter() = Nothing
 
-        AddDabaseLayerParameter(mDLP, "document_id", Types.DatabaseLayerDBType.BigInt, DBNull.Value)
-        AddDabaseLayerParameter(mDLP, "document_person_id", Types.DatabaseLayerDBType.BigInt, Me.DocumentPersonId.Value)
+        AddDabaseLayerParameter(mDLP, "document_id", Types.DatabaseLayerDBType.Number, DBNull.Value)
+        AddDabaseLayerParameter(mDLP, "document_person_id", Types.DatabaseLayerDBType.Number, Me.DocumentPersonId.Value)
 
         Dim dt As New DataTable
         dt = Common.ExecuteProc("GetDocumentPersonSurveyDefinition", mDLP)

@@ -58,7 +58,7 @@ Public Class VoIPCaseControl
         Me.PersonId = PersonId
         GetCases(PersonId)
         Dim _ParamArray As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(_ParamArray, "id", ObdaBex.Database.Types.DatabaseLayerDBType.dbtINT, PersonId)
+        AddDabaseLayerParameter(_ParamArray, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, PersonId)
         Dim _SelectCommand As String = "SELECT name, address, city_id FROM person WHERE id=@id"
         Dim dr As DataRow = Common.GetDataRow(_SelectCommand, _ParamArray)
         If dr IsNot Nothing Then
@@ -77,14 +77,14 @@ Public Class VoIPCaseControl
         ' dialed "1234567" matches stored "0911234567".
         Dim _SelectCommand As String = "SELECT DISTINCT p.id, p.name, p.address FROM person p INNER JOIN person_data pd ON p.id=pd.person_id WHERE pd.name like '%' + @number + '%'"
         Dim _ParamArray As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(_ParamArray, "number", ObdaBex.Database.Types.DatabaseLayerDBType.dbtSTRING, DialedNumber)
+        AddDabaseLayerParameter(_ParamArray, "number", ObdaBex.Database.Types.DatabaseLayerDBType.String, DialedNumber)
         Dim dt As DataTable = Common.GetDataTable(_SelectCommand, _ParamArray)
         If dt Is Nothing OrElse dt.Rows.Count <= 0 Then
             ' Runs only when the first pass finds nothing. It finds stored values contained in the
             ' dialed number, so stored "1234567" matches dialed "0911234567".
             _SelectCommand = "SELECT DISTINCT p.id, p.name, p.address FROM person p INNER JOIN person_data pd ON p.id=pd.person_id WHERE @number like '%' + pd.name + '%'"
             _ParamArray = Nothing
-            AddDabaseLayerParameter(_ParamArray, "number", ObdaBex.Database.Types.DatabaseLayerDBType.dbtSTRING, DialedNumber)
+            AddDabaseLayerParameter(_ParamArray, "number", ObdaBex.Database.Types.DatabaseLayerDBType.String, DialedNumber)
             dt = Common.GetDataTable(_SelectCommand, _ParamArray)
         End If
         ' Assigned even when there are no rows, so the list never keeps an earlier caller's

@@ -18,7 +18,7 @@ Module VoIPFunctions
         ' The previous connection is closed first so repeated initialization does not leave
         ' connections open.
         If VoIPCommon IsNot Nothing Then VoIPCommon.Disconnect()
-        VoIPCommon = New DatabaseLayer(DatabaseLayer.eDatabaseType.MSSQL)
+        VoIPCommon = New DatabaseLayer(DatabaseLayer.eDatabaseType.SqlServer)
         VoIPCommon.Connect(Common.ConnectionString)
     End Sub
 
@@ -105,10 +105,10 @@ Module VoIPFunctions
             If PhoneNumber = "" Then
                 If PersonId IsNot Nothing Then
                     SQL = "SELECT DISTINCT name FROM Person_data WHERE person_id=@person_id AND data_type IN ('C','P')"
-                    AddDabaseLayerParameter(Parameters, "person_id", Types.DatabaseLayerDBType.dbInteger, PersonId.Value)
+                    AddDabaseLayerParameter(Parameters, "person_id", Types.DatabaseLayerDBType.Number, PersonId.Value)
                 ElseIf DocumentId IsNot Nothing Then
                     SQL = "SELECT DISTINCT name FROM Person_data WHERE person_id IN (SELECT person_id FROM document_person WHERE document_id=@document_id) AND data_type IN ('C','P')"
-                    AddDabaseLayerParameter(Parameters, "document_id", Types.DatabaseLayerDBType.dbInteger, DocumentId.Value)
+                    AddDabaseLayerParameter(Parameters, "document_id", Types.DatabaseLayerDBType.Number, DocumentId.Value)
                 End If
 
                 Dim PhoneNumbers As New List(Of String)
@@ -216,9 +216,9 @@ Module VoIPFunctions
             Dim SQL As String = "DECLARE @ids TABLE(id BIGINT) INSERT INTO Files (file_name, file_type) " &
                                 " OUTPUT INSERTED.id INTO @ids VALUES (@file_name, @file_type) SELECT TOP 1 @param_out=id FROM @ids; "
             Dim Parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(Parameters, "file_name", Types.DatabaseLayerDBType.dbVarChar, RelativeFile)
-            AddDabaseLayerParameter(Parameters, "file_type", Types.DatabaseLayerDBType.dbVarChar, "WAV")
-            Dim OutParameter As DatabaseLayerParameter = AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.dbInteger, Nothing)
+            AddDabaseLayerParameter(Parameters, "file_name", Types.DatabaseLayerDBType.String, RelativeFile)
+            AddDabaseLayerParameter(Parameters, "file_type", Types.DatabaseLayerDBType.String, "WAV")
+            Dim OutParameter As DatabaseLayerParameter = AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.Number, Nothing)
             OutParameter.Direction = ParameterDirection.Output
             VoIPCommon.ExecuteSQL(SQL, Parameters)
 
@@ -239,24 +239,24 @@ Module VoIPFunctions
             Dim SQL As String = "DECLARE @ids TABLE(id BIGINT) INSERT INTO Communication(document_id, person_id, type, direction, send_received, from_to, subject, processed, date_processed, file_id, start_time, end_time, state, local_number, copy, user_id, parent_object_id) " &
                                 " OUTPUT INSERTED.id INTO @ids VALUES (@document_id, @person_id, @type, @direction, @send_received, @from_to, @subject, @processed, @date_processed, @file_id, @start_time, @end_time, @state, @local_number, @copy, @user_id, @parent_object_id) SELECT TOP 1 @param_out=id FROM @ids; "
             Dim Parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(Parameters, "document_id", Types.DatabaseLayerDBType.dbInteger, DBFormatNull(DocumentId))
-            AddDabaseLayerParameter(Parameters, "person_id", Types.DatabaseLayerDBType.dbInteger, DBFormatNull(PersonId))
-            AddDabaseLayerParameter(Parameters, "type", Types.DatabaseLayerDBType.dbVarChar, "CALL")
-            AddDabaseLayerParameter(Parameters, "direction", Types.DatabaseLayerDBType.dbVarChar, IIf(Incoming = True, "IN", "OUT"))
-            AddDabaseLayerParameter(Parameters, "send_received", Types.DatabaseLayerDBType.dbDatetime, StartTime)
-            AddDabaseLayerParameter(Parameters, "from_to", Types.DatabaseLayerDBType.dbVarChar, FromToNumber)
-            AddDabaseLayerParameter(Parameters, "subject", Types.DatabaseLayerDBType.dbVarChar, "PHONE CALL")
-            AddDabaseLayerParameter(Parameters, "processed", Types.DatabaseLayerDBType.dbBit, True)
-            AddDabaseLayerParameter(Parameters, "date_processed", Types.DatabaseLayerDBType.dbDatetime, StartTime)
-            AddDabaseLayerParameter(Parameters, "file_id", Types.DatabaseLayerDBType.dbInteger, DBFormatNull(FileId))
-            AddDabaseLayerParameter(Parameters, "start_time", Types.DatabaseLayerDBType.dbDatetime, StartTime)
-            AddDabaseLayerParameter(Parameters, "end_time", Types.DatabaseLayerDBType.dbDatetime, EndTime)
-            AddDabaseLayerParameter(Parameters, "state", Types.DatabaseLayerDBType.dbVarChar, State)
-            AddDabaseLayerParameter(Parameters, "local_number", Types.DatabaseLayerDBType.dbVarChar, LocalNumber)
-            AddDabaseLayerParameter(Parameters, "copy", Types.DatabaseLayerDBType.dbBit, Copy)
-            AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.dbInteger, LoggedUserID)
-            AddDabaseLayerParameter(Parameters, "parent_object_id", Types.DatabaseLayerDBType.dbInteger, DBFormatNull(ParentObjectId))
-            AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.dbInteger, Nothing).Direction = ParameterDirection.Output
+            AddDabaseLayerParameter(Parameters, "document_id", Types.DatabaseLayerDBType.Number, DBFormatNull(DocumentId))
+            AddDabaseLayerParameter(Parameters, "person_id", Types.DatabaseLayerDBType.Number, DBFormatNull(PersonId))
+            AddDabaseLayerParameter(Parameters, "type", Types.DatabaseLayerDBType.String, "CALL")
+            AddDabaseLayerParameter(Parameters, "direction", Types.DatabaseLayerDBType.String, IIf(Incoming = True, "IN", "OUT"))
+            AddDabaseLayerParameter(Parameters, "send_received", Types.DatabaseLayerDBType.DateTime, StartTime)
+            AddDabaseLayerParameter(Parameters, "from_to", Types.DatabaseLayerDBType.String, FromToNumber)
+            AddDabaseLayerParameter(Parameters, "subject", Types.DatabaseLayerDBType.String, "PHONE CALL")
+            AddDabaseLayerParameter(Parameters, "processed", Types.DatabaseLayerDBType.Boolean, True)
+            AddDabaseLayerParameter(Parameters, "date_processed", Types.DatabaseLayerDBType.DateTime, StartTime)
+            AddDabaseLayerParameter(Parameters, "file_id", Types.DatabaseLayerDBType.Number, DBFormatNull(FileId))
+            AddDabaseLayerParameter(Parameters, "start_time", Types.DatabaseLayerDBType.DateTime, StartTime)
+            AddDabaseLayerParameter(Parameters, "end_time", Types.DatabaseLayerDBType.DateTime, EndTime)
+            AddDabaseLayerParameter(Parameters, "state", Types.DatabaseLayerDBType.String, State)
+            AddDabaseLayerParameter(Parameters, "local_number", Types.DatabaseLayerDBType.String, LocalNumber)
+            AddDabaseLayerParameter(Parameters, "copy", Types.DatabaseLayerDBType.Boolean, Copy)
+            AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Number, LoggedUserID)
+            AddDabaseLayerParameter(Parameters, "parent_object_id", Types.DatabaseLayerDBType.Number, DBFormatNull(ParentObjectId))
+            AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.Number, Nothing).Direction = ParameterDirection.Output
             VoIPCommon.ExecuteSQL(SQL, Parameters)
 
             Dim param_out As Object = DBNullNothing(GetDabaseLayerParameterValue(Parameters, "param_out"))
@@ -329,17 +329,17 @@ Module VoIPFunctions
         Dim SQL As String = "DECLARE @ids TABLE(id BIGINT) INSERT INTO Call_history(direction, send_received, from_to, start_time, end_time, state, local_number, user_id, sound_file) " &
                             " OUTPUT INSERTED.id INTO @ids VALUES (@direction, @send_received, @from_to, @start_time, @end_time, @state, @local_number, @user_id, @sound_file) SELECT TOP 1 @param_out=id FROM @ids; "
         Dim Parameters() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(Parameters, "type", Types.DatabaseLayerDBType.dbVarChar, "CALL")
-        AddDabaseLayerParameter(Parameters, "direction", Types.DatabaseLayerDBType.dbVarChar, IIf(Stat.Incoming, "IN", "OUT"))
-        AddDabaseLayerParameter(Parameters, "send_received", Types.DatabaseLayerDBType.dbDatetime, Stat.StartTime)
-        AddDabaseLayerParameter(Parameters, "from_to", Types.DatabaseLayerDBType.dbVarChar, PhoneNumber)
-        AddDabaseLayerParameter(Parameters, "start_time", Types.DatabaseLayerDBType.dbDatetime, Stat.StartTime)
-        AddDabaseLayerParameter(Parameters, "end_time", Types.DatabaseLayerDBType.dbDatetime, Stat.EndTime)
-        AddDabaseLayerParameter(Parameters, "state", Types.DatabaseLayerDBType.dbVarChar, Stat.State)
-        AddDabaseLayerParameter(Parameters, "local_number", Types.DatabaseLayerDBType.dbVarChar, Stat.CallInfo.PhoneLineInfo.DisplayName)
-        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.dbInteger, LoggedUserID)
-        AddDabaseLayerParameter(Parameters, "sound_file", Types.DatabaseLayerDBType.dbVarChar, RecordingFileName)
-        AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.dbInteger, Nothing).Direction = ParameterDirection.Output
+        AddDabaseLayerParameter(Parameters, "type", Types.DatabaseLayerDBType.String, "CALL")
+        AddDabaseLayerParameter(Parameters, "direction", Types.DatabaseLayerDBType.String, IIf(Stat.Incoming, "IN", "OUT"))
+        AddDabaseLayerParameter(Parameters, "send_received", Types.DatabaseLayerDBType.DateTime, Stat.StartTime)
+        AddDabaseLayerParameter(Parameters, "from_to", Types.DatabaseLayerDBType.String, PhoneNumber)
+        AddDabaseLayerParameter(Parameters, "start_time", Types.DatabaseLayerDBType.DateTime, Stat.StartTime)
+        AddDabaseLayerParameter(Parameters, "end_time", Types.DatabaseLayerDBType.DateTime, Stat.EndTime)
+        AddDabaseLayerParameter(Parameters, "state", Types.DatabaseLayerDBType.String, Stat.State)
+        AddDabaseLayerParameter(Parameters, "local_number", Types.DatabaseLayerDBType.String, Stat.CallInfo.PhoneLineInfo.DisplayName)
+        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Number, LoggedUserID)
+        AddDabaseLayerParameter(Parameters, "sound_file", Types.DatabaseLayerDBType.String, RecordingFileName)
+        AddDabaseLayerParameter(Parameters, "param_out", Types.DatabaseLayerDBType.Number, Nothing).Direction = ParameterDirection.Output
         VoIPCommon.ExecuteSQL(SQL, Parameters)
 
         Dim param_out As Object = DBNullNothing(GetDabaseLayerParameterValue(Parameters, "param_out"))
@@ -365,8 +365,8 @@ Module VoIPFunctions
     ''' </summary>
     Private Sub MarkUserCallStatus(CallStarted As Boolean)
         Dim Parameters() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.dbInteger, LoggedUserID)
-        AddDabaseLayerParameter(Parameters, "in_call", Types.DatabaseLayerDBType.dbBit, CallStarted)
+        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Number, LoggedUserID)
+        AddDabaseLayerParameter(Parameters, "in_call", Types.DatabaseLayerDBType.Boolean, CallStarted)
         Dim DT As DataTable = VoIPCommon.ExecuteProc("ChangeUserCallStatus", Parameters)
 
         If DT IsNot Nothing Then SetPhoneDND(DBNullBool(DT.Rows(0).Item("call_dnd")))

@@ -37,7 +37,7 @@ Public Class WorkflowDocumentItem
 
     Private Sub ShowName()
         Dim params As DatabaseLayerParameter() = New DatabaseLayerParameter(0) {}
-        params(0) = New DatabaseLayerParameter("@DocumentId", DatabaseLayerDBType.Numerc)
+        params(0) = New DatabaseLayerParameter("@DocumentId", DatabaseLayerDBType.Number)
         params(0).Value = mDocumentId.Value
         Dim Dt As DataTable = Common.ExecuteProc("GetDocumentWorkflowItem", params)
         ' With no row, the previously shown name stays.
@@ -68,7 +68,7 @@ Public Class WorkflowDocumentItem
             If Not PreviousItemsLoaded Then
                 PopupMenuPrevious.ClearLinks()
                 Dim params As DatabaseLayerParameter() = Nothing
-                AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Numerc, Me.DocumentId)
+                AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Number, Me.DocumentId)
                 Dim Dt As DataTable = Common.ExecuteProc("GetDocumentWorkflowPreviousItems", params)
                 If Dt Is Nothing Then Exit Sub
                 Dim BV As DevExpress.XtraBars.BarButtonItem = Nothing
@@ -95,7 +95,7 @@ Public Class WorkflowDocumentItem
             If Not NextItemsLoaded Then
                 PopupMenuNext.ClearLinks()
                 Dim params As DatabaseLayerParameter() = Nothing
-                AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Numerc, Me.DocumentId)
+                AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Number, Me.DocumentId)
                 Dim Dt As DataTable = Common.ExecuteProc("GetDocumentWorkflowNextItems", params)
                 If Dt Is Nothing Then Exit Sub
                 Dim BV As DevExpress.XtraBars.BarButtonItem = Nothing
@@ -135,7 +135,7 @@ Public Class WorkflowDocumentItem
             End If
 
             Dim params As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(params, "id", DatabaseLayerDBType.Numerc, DocumentId.Value)
+            AddDabaseLayerParameter(params, "id", DatabaseLayerDBType.Number, DocumentId.Value)
 
             Dim SQL As String = "SELECT * FROM vwDocumentWorkflow WHERE document_id=@id"
 

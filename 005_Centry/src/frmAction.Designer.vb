@@ -113,7 +113,7 @@ Partial Class frmAction
         Me.TM.SettmBindableProperty(Me.ComboTip, "EditValue")
         Me.TM.SettmColumnName(Me.ComboTip, "priority")
         Me.TM.SettmDataFormatString(Me.ComboTip, "")
-        Me.TM.SettmDataFormatting(Me.ComboTip, ObdaBex.Database.TransactionManager.DataFormatting.Formatting)
+        Me.TM.SettmDataFormatting(Me.ComboTip, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ComboTip, "1")
         Me.TM.SettmGroupBy(Me.ComboTip, "")
         Me.TM.SettmHaving(Me.ComboTip, "")
@@ -147,7 +147,7 @@ Partial Class frmAction
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.IdType
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "action"

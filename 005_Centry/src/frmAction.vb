@@ -18,7 +18,7 @@ Public Class frmAction
         End If
 
         ' A negative result skips the log and keeps the dialog open.
-        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.SaveData) >= 0) Then
+        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0) Then
             Call CreateEventLog(DataObjectType.Action, eActionType, CLng(TM.PrimaryKeyValue), 0L, "")
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If

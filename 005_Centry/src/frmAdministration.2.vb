@@ -208,10 +208,10 @@ Partial Public Class frmAdministration
             Dim SQL As String
 
             'Izmjena vrijednosti zbog provjere novih parametara osobe
-            AddDabaseLayerParameter(Parameters, "new_person_check", Types.DatabaseLayerDBType.Text, CreatePersonCheckValue)
+            AddDabaseLayerParameter(Parameters, "new_person_check", Types.DatabaseLayerDBType.String, CreatePersonCheckValue)
 
             'Izmjena ostalih vrijednosti
-            AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Int, CInt(TM.PrimaryKeyValue))
+            AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Number, CInt(TM.PrimaryKeyValue))
 
             ' This runs after the TM save, so the list order built from NewPersonCheckL1 is the
             ' last value written to new_person_check in this transaction.
@@ -223,19 +223,19 @@ Partial Public Class frmAdministration
             Dim dat As DataTable = CType(gcTextual.DataSource, DataTable)
             ' All four grids write to person_extended_fields. Each DataSource must be a DataTable,
             ' otherwise CType throws and the whole save is rolled back.
-            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
 
             'Numerirča
             dat = CType(gcNumeric.DataSource, DataTable)
-            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
 
             'Datumska
             dat = CType(gcDate.DataSource, DataTable)
-            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
 
             'Compo
             dat = CType(gcBit.DataSource, DataTable)
-            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+            Common.UpdateDataTable("person_extended_fields", dat, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
 
             Common.CommitTransaction()
 

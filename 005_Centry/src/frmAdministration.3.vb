@@ -61,7 +61,7 @@ Partial Public Class frmAdministration
 			Next
 
 			If NewPersonCheckData_can_add Then
-				Functions.AddDataRow(NewPersonCheckData, dr("id"), dr("name"))
+				AddDataRow(NewPersonCheckData, dr("id"), dr("name"))
 			End If
 
 		Catch ex As Exception
@@ -465,7 +465,7 @@ Partial Public Class frmAdministration
 		new_dt.Columns.Add("holiday_name", GetType(String))
 
 		For Each row In dtHolidays.Rows
-			Dim dateValue = CDate(Functions.DBNullDate(row("holiday_date")))
+			Dim dateValue = CDate(DBNullDate(row("holiday_date")))
 			If dateValue.Year = year Then
 				Dim new_dr As DataRow = new_dt.NewRow()
 				new_dr("id") = row("id")

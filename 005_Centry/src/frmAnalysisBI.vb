@@ -371,7 +371,7 @@ Public Class frmAnalysisBI
 
                     ' Numbers and dates get a lower/upper bound pair, and text fields get
                     ' equality. Boolean fields and unknown type codes get no comparison set here.
-                    If field.ColumnType = DatabaseLayerDBType.Int32 Or field.ColumnType = DatabaseLayerDBType.DateTime Then
+                    If field.ColumnType = DatabaseLayerDBType.Number Or field.ColumnType = DatabaseLayerDBType.DateTime Then
                         field.Compare1 = Enumerators.ElreVexFilterCompareType.Greater
                         field.Compare2 = Enumerators.ElreVexFilterCompareType.Less
                     ElseIf field.ColumnType = DatabaseLayerDBType.String Then
@@ -525,7 +525,7 @@ Public Class frmAnalysisBI
             field.ColumnType = DatabaseLayerDBType.Boolean
         ElseIf type = "N" Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Number
-            field.ColumnType = DatabaseLayerDBType.Int32
+            field.ColumnType = DatabaseLayerDBType.Number
         ElseIf type = "T" Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.ColumnType = DatabaseLayerDBType.String
@@ -565,16 +565,16 @@ Public Class frmAnalysisBI
             params(2).Value = layoutStreamChart
             params(3) = New DatabaseLayerParameter("@splitter_orientation", DatabaseLayerDBType.String)
             params(3).Value = sSplitterOrient
-            params(4) = New DatabaseLayerParameter("@template_id", DatabaseLayerDBType.Int32)
+            params(4) = New DatabaseLayerParameter("@template_id", DatabaseLayerDBType.Number)
             ' A TemplateID of 0 is stored as NULL. LoadLayout maps NULL back to 0.
             params(4).Value = IIf(TemplateID = 0, DBNull.Value, TemplateID)
-            params(5) = New DatabaseLayerParameter("@layout_id", DatabaseLayerDBType.Int32)
+            params(5) = New DatabaseLayerParameter("@layout_id", DatabaseLayerDBType.Number)
             params(5).Value = layoutID
 
             params(6) = New DatabaseLayerParameter("@fixed", DatabaseLayerDBType.Boolean)
             params(6).Value = Fixed
 
-            params(7) = New DatabaseLayerParameter("@splitter_position", DatabaseLayerDBType.Int32)
+            params(7) = New DatabaseLayerParameter("@splitter_position", DatabaseLayerDBType.Number)
             params(7).Value = sSplitterPosition
 
             params(8) = New DatabaseLayerParameter("@description", DatabaseLayerDBType.String)
@@ -586,7 +586,7 @@ Public Class frmAnalysisBI
             params(10) = New DatabaseLayerParameter("@chart_visible", DatabaseLayerDBType.Boolean)
             params(10).Value = check_chart_visible.Checked
 
-            params(11) = New DatabaseLayerParameter("@data", DatabaseLayerDBType.Blob)
+            params(11) = New DatabaseLayerParameter("@data", DatabaseLayerDBType.Binary)
 
             params(12) = New DatabaseLayerParameter("@chart_display_selected", DatabaseLayerDBType.Boolean)
             params(12).Value = check_chart_selection.Checked

@@ -42,7 +42,7 @@ Partial Class frmAnalysisBILayout
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Type_UniqueID
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "BI_Layout"
@@ -114,7 +114,7 @@ Partial Class frmAnalysisBILayout
         Me.TM.SettmBindableProperty(Me.TemplateID, "ID")
         Me.TM.SettmColumnName(Me.TemplateID, "template_id")
         Me.TM.SettmDataFormatString(Me.TemplateID, "")
-        Me.TM.SettmDataFormatting(Me.TemplateID, ObdaBex.Database.TransactionManager.DataFormatting.[INTEGER])
+        Me.TM.SettmDataFormatting(Me.TemplateID, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.TemplateID, "")
         Me.TM.SettmGroupBy(Me.TemplateID, "")
         Me.TM.SettmHaving(Me.TemplateID, "")

@@ -54,7 +54,7 @@ Public Class frmAnalysisBILayout
             End If
 
             ' A negative result stops here, with no log entry and the dialog left open.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.COMMAND_SAVE) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
             CreateEventLog(DataObjectType.BILayout, EalMode, TM.PrimaryKeyValue, 0, "")
 

@@ -201,7 +201,7 @@ Public Class frmAnalysisBITemplate
                 End If
 
                 'try to insert/update template record
-                If TM.Command(ObdaBex.Database.TransactionManager.CommandType.SmartInsertUpdate) < 0 Then Exit Sub
+                If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
                 'begin transaction
                 Common.BeginTransaction()
@@ -210,7 +210,7 @@ Public Class frmAnalysisBITemplate
                 DialogResult = DialogResult.OK
 
                 'update fields data
-                Common.UpdateDataTable("Bi_template_field", grd_template_fields.DataSource, "id", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.keypk)
+                Common.UpdateDataTable("Bi_template_field", grd_template_fields.DataSource, "id", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
                 'reset layout (to force specific grid/chart load in template/execution filtering form)
                 Dim query As String = "UPDATE Bi_layout SET grid_layout = null, chart_layout = null WHERE template_id = " & TM.PrimaryKeyValue

@@ -213,24 +213,24 @@ Public Class frmAnalysisLayout
         parameters(3) = New DatabaseLayerParameter("@splitter_orientation", DatabaseLayerDBType.String)
         parameters(3).Value = sSplitterOrient
 
-        parameters(4) = New DatabaseLayerParameter("@pivot_panel_width", DatabaseLayerDBType.Int32)
+        parameters(4) = New DatabaseLayerParameter("@pivot_panel_width", DatabaseLayerDBType.Number)
         parameters(4).Value = iGPLeftW
 
-        parameters(5) = New DatabaseLayerParameter("@pivot_panel_height", DatabaseLayerDBType.Int32)
+        parameters(5) = New DatabaseLayerParameter("@pivot_panel_height", DatabaseLayerDBType.Number)
         parameters(5).Value = iGPLeftH
 
         If Not saveAs Then
             If BiProjectID > 0 Then
                 sql = "INSERT INTO bi_project_layout(name, layout, layout_chart, splitter_orientation, pivot_panel_width, pivot_panel_height, bi_project_id) VALUES(@name, @layout, @layout_chart, @splitter_orientation, @pivot_panel_width, @pivot_panel_height, @bi_project_id)"
 
-                parameters(6) = New DatabaseLayerParameter("@bi_project_id", DatabaseLayerDBType.Int32)
+                parameters(6) = New DatabaseLayerParameter("@bi_project_id", DatabaseLayerDBType.Number)
                 parameters(6).Value = BiProjectID
             End If
 
             If ProjectID > 0 Then
                 sql = "INSERT INTO bi_project_layout(name, layout, layout_chart,  splitter_orientation, pivot_panel_width, pivot_panel_height, project_id) VALUES(@name, @layout, @layout_chart, @splitter_orientation, @pivot_panel_width, @pivot_panel_height, @project_id)"
 
-                parameters(6) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Int32)
+                parameters(6) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Number)
                 parameters(6).Value = ProjectID
             End If
 
@@ -238,14 +238,14 @@ Public Class frmAnalysisLayout
             If BiProjectID > 0 Then
                 sql = "UPDATE bi_project_layout SET layout = @layout, layout_chart = @layout_chart, splitter_orientation = @splitter_orientation, pivot_panel_width = @pivot_panel_width, pivot_panel_height = @pivot_panel_height WHERE bi_project_id = @bi_project_id AND name = @name"
 
-                parameters(6) = New DatabaseLayerParameter("@bi_project_id", DatabaseLayerDBType.Int32)
+                parameters(6) = New DatabaseLayerParameter("@bi_project_id", DatabaseLayerDBType.Number)
                 parameters(6).Value = BiProjectID
             End If
 
             If ProjectID > 0 Then
                 sql = "UPDATE bi_project_layout SET layout = @layout, layout_chart = @layout_chart, splitter_orientation = @splitter_orientation, pivot_panel_width = @pivot_panel_width, pivot_panel_height = @pivot_panel_height WHERE project_id = @project_id AND name = @name"
 
-                parameters(6) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Int32)
+                parameters(6) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Number)
                 parameters(6).Value = ProjectID
             End If
         End If
@@ -493,23 +493,23 @@ Public Class frmAnalysisLayout
     Private Sub SetSurveyFilterField(ByRef field As ElreVexFilterField, ByVal type As String)
         If type.Equals("System.Boolean") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Boolean
-            field.ColumnType = DatabaseLayerDBType.Bit
+            field.ColumnType = DatabaseLayerDBType.Boolean
         ElseIf type.Equals("System.Int32") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Number
-            field.ColumnType = DatabaseLayerDBType.Int32
+            field.ColumnType = DatabaseLayerDBType.Number
         ElseIf type.Equals("System.Int64") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Number
-            field.ColumnType = DatabaseLayerDBType.Int32
+            field.ColumnType = DatabaseLayerDBType.Number
         ElseIf type.Equals("System.Decimal") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Number
-            field.ColumnType = DatabaseLayerDBType.Int32
+            field.ColumnType = DatabaseLayerDBType.Number
         ElseIf type.Equals("System.String") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.Compare1 = Enumerators.ElreVexFilterCompareType.XLikeX
             field.ColumnType = DatabaseLayerDBType.String
         ElseIf type.Equals("System.DateTime") Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Date
-            field.ColumnType = DatabaseLayerDBType.Date
+            field.ColumnType = DatabaseLayerDBType.DateTime
         End If
     End Sub
 

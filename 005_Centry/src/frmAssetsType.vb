@@ -16,7 +16,7 @@ Public Class frmAssetsType
 		End If
 
         ' A negative result leaves the dialog open without logging.
-        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) >= 0) Then
+        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0) Then
             CreateEventLog(DataObjectType.AssetsType, ActionMode, TM.PrimaryKeyValue, 0, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

@@ -68,7 +68,7 @@ Public Class frmBrowser
 		Me.ControlBox = True
 
 		HideDocument()
-		ContactName = Functions.DBNullStr(Common.GetSingleValue("document", "name", docID, "", ""))
+		ContactName = DBNullStr(Common.GetSingleValue("document", "name", docID, "", ""))
 	End Sub
 
 	' Open selected URL in our browser
@@ -446,8 +446,8 @@ Public Class frmBrowser
 		Dim strSql = "INSERT INTO Document_status(document_position, document_id) VALUES (@document_position, @document_id)"
 		Dim DALParams(2) As DatabaseLayerParameter
 
-		DALParams(0) = New DatabaseLayerParameter("@document_position", ObdaBex.Database.Types.DatabaseLayerDBType.Int) : DALParams(0).Value = 2
-		DALParams(1) = New DatabaseLayerParameter("@document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int) : DALParams(1).Value = Me.documentID
+		DALParams(0) = New DatabaseLayerParameter("@document_position", ObdaBex.Database.Types.DatabaseLayerDBType.Number) : DALParams(0).Value = 2
+		DALParams(1) = New DatabaseLayerParameter("@document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number) : DALParams(1).Value = Me.documentID
 
 		Common.ExecuteSQL(strSql, DALParams)
 	End Sub

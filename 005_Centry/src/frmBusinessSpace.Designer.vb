@@ -125,7 +125,7 @@ Partial Class frmBusinessSpace
         Me.TM.SettmBindableProperty(Me.check_active, "EditValue")
         Me.TM.SettmColumnName(Me.check_active, "active")
         Me.TM.SettmDataFormatString(Me.check_active, "")
-        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.Bool)
+        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.check_active, "")
         Me.TM.SettmGroupBy(Me.check_active, "")
         Me.TM.SettmHaving(Me.check_active, "")
@@ -141,7 +141,7 @@ Partial Class frmBusinessSpace
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.INT
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Business_space"

@@ -14,7 +14,7 @@ Public Class frmBusinessSpace
 
             Dim lngCommand As Long
 
-            lngCommand = TM.Command(TransactionManager.CommandType.SaveOrInsert)
+            lngCommand = TM.Command(TransactionManager.CommandType.Save)
             ' A negative result means the save failed, so the dialog stays open.
             If lngCommand < 0 Then
                 Exit Sub

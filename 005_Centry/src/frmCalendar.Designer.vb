@@ -519,7 +519,7 @@ Partial Class frmCalendar
         Me.TM.SettmBindableProperty(Me.Reminder, "Checked")
         Me.TM.SettmColumnName(Me.Reminder, "reminder")
         Me.TM.SettmDataFormatString(Me.Reminder, "")
-        Me.TM.SettmDataFormatting(Me.Reminder, ObdaBex.Database.TransactionManager.DataFormatting.bit)
+        Me.TM.SettmDataFormatting(Me.Reminder, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.Reminder, "1")
         Me.TM.SettmGroupBy(Me.Reminder, "")
         Me.TM.SettmHaving(Me.Reminder, "")

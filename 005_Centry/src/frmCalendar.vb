@@ -7,8 +7,8 @@ Public Class frmCalendar
     Private NewParentId As Long?
     Private WithEvents ChargeTB As DataTable = Nothing
     Private CalendarChargeTB As DataTable = Nothing
-    Private bUser As Byte() = Functions.ImageToByteArray(My.Resources.user_16, Imaging.ImageFormat.Png)
-    Private bGroup As Byte() = Functions.ImageToByteArray(My.Resources.group_16, Imaging.ImageFormat.Png)
+    Private bUser As Byte() = ImageToByteArray(My.Resources.user_16, Imaging.ImageFormat.Png)
+    Private bGroup As Byte() = ImageToByteArray(My.Resources.group_16, Imaging.ImageFormat.Png)
 
     Private Sub pb_spremi_Click(sender As Object, e As EventArgs) Handles pb_spremi.Click
         Try

@@ -102,7 +102,7 @@ Public Class frmCalendarScheduler
                     .TM.Common = Common
                     .TM.PrimaryKeyValue = ""
                     .TM.DefaultValues = New SortedList
-                    .TM.Command(ObdaBex.Database.TransactionManager.CommandType.Insert)
+                    .TM.Command(ObdaBex.Database.TransactionManager.CommandType.[New])
                 End With
                 e.DialogResult = Frm.ShowDialog(e.Parent)
                 ' The IsNewAppointment check stops the same appointment from being added twice.
@@ -385,7 +385,7 @@ Public Class frmCalendarScheduler
             ' CalendarSQL has a {0} slot for the subject text, and the WHERE clause is appended to
             ' its end. It must therefore contain no WHERE, GROUP BY or ORDER BY of its own.
             strSQL = String.Format(CalendarSQL, CalendarSubjectText()) & " WHERE id=@id"
-            AddDabaseLayerParameter(Parameters, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Long, ID)
+            AddDabaseLayerParameter(Parameters, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, ID)
             ' Rows(0) throws when the row no longer exists. The Catch below reports it, and the
             ' appointment keeps its old values.
             R = Common.GetDataTable(strSQL, Parameters).Rows(0)

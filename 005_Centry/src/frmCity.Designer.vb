@@ -83,7 +83,7 @@ Partial Class frmCity
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.VARCHAR
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "city"
@@ -261,7 +261,7 @@ Partial Class frmCity
         Me.TM.SettmBindableProperty(Me.ChooserControl2, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl2, "county_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl2, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl2, ObdaBex.Database.TransactionManager.DataFormatting.EditValue)
+        Me.TM.SettmDataFormatting(Me.ChooserControl2, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ChooserControl2, "")
         Me.TM.SettmGroupBy(Me.ChooserControl2, "")
         Me.TM.SettmHaving(Me.ChooserControl2, "")
@@ -289,7 +289,7 @@ Partial Class frmCity
         Me.TM.SettmBindableProperty(Me.ChooserControl1, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl1, "country_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl1, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.EditValue)
+        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ChooserControl1, "")
         Me.TM.SettmGroupBy(Me.ChooserControl1, "")
         Me.TM.SettmHaving(Me.ChooserControl1, "")

@@ -15,7 +15,7 @@ Public Class frmCity
         End If
 
         ' A negative result logs nothing and leaves the dialog open.
-        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.COMMAND_PREPAREANDEXECUTE)) >= 0 Then
+        If (TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save)) >= 0 Then
             CreateEventLog(DataObjectType.City, mode, TM.PrimaryKeyValue, 0, "")
             DialogResult = Windows.Forms.DialogResult.OK
         End If

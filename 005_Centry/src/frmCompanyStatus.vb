@@ -24,7 +24,7 @@ Public Class frmCompanyStatus
         End If
 
         ' A negative result leaves the dialog open and writes no event log entry.
-        If TM.Command(TransactionManager.CommandType.Modify) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.CompanyStatus, tmp, CLng(TM.PrimaryKeyValue), 0, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

@@ -22,7 +22,7 @@ Public Class frmContactResult
             ' New outcome rows have no parent id yet; stamp every row with the saved key. tmpTable
             ' is the same object the grid shows.
             ObdaBex.Functions.Functions.FillDataColumnWithValue(tmpTable, "contact_result_id", CInt(TM.PrimaryKeyValue))
-            Common.UpdateDataTable("contact_result_outcome", tmpTable, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Int)
+            Common.UpdateDataTable("contact_result_outcome", tmpTable, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
             DialogResult = DialogResult.OK
         End If

@@ -110,7 +110,7 @@ Partial Class frmContacting
     Me.TM.DefaultValues = Nothing
     Me.TM.PrimaryKey = "id"
     Me.TM.PrimaryKeyFunction = Nothing
-    Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.[INTEGER]
+    Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
     Me.TM.PrimaryKeyValue = Nothing
     Me.TM.Query = Nothing
     Me.TM.TableViewName = "Contacting"

@@ -115,7 +115,7 @@ Public Class frmContacting
         If TM.PrimaryKeyValue <> "" Then
 
           ' Poziv komande edita
-          TM.Command(ObdaBex.Database.TransactionManager.CommandType.EDIT)
+          TM.Command(ObdaBex.Database.TransactionManager.CommandType.Open)
 
         End If
 
@@ -258,7 +258,7 @@ Public Class frmContacting
                       "ORDER by ca.action_date DESC, ca.time_stamp DESC"
       Dim par As ObdaBex.Database.DatabaseLayerParameter() = Nothing
 
-      AddDabaseLayerParameter(par, "contacting_id", ObdaBex.Database.Types.DatabaseLayerDBType.[INTEGER], CID)
+      AddDabaseLayerParameter(par, "contacting_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, CID)
 
       dtAction = Common.GetDataTable(sb, par)
       gcAction.DataSource = dtAction

@@ -33,9 +33,9 @@ Public Class frmContactingCase
 
             Dim arlParameters() As DatabaseLayerParameter = _
             { _
-                New DatabaseLayerParameter("ContactingID", DatabaseLayerDBType.dlCurrency) With {.Value = ContactingID}, _
-                New DatabaseLayerParameter("ProjectID", DatabaseLayerDBType.dlCurrency) With {.Value = lngProjectID}, _
-                New DatabaseLayerParameter("CaseID", DatabaseLayerDBType.dlCurrency) With {.Direction = ParameterDirection.Output} _
+                New DatabaseLayerParameter("ContactingID", DatabaseLayerDBType.Number) With {.Value = ContactingID}, _
+                New DatabaseLayerParameter("ProjectID", DatabaseLayerDBType.Number) With {.Value = lngProjectID}, _
+                New DatabaseLayerParameter("CaseID", DatabaseLayerDBType.Number) With {.Direction = ParameterDirection.Output} _
             }
 
             mdlVariables.Common.ExecuteProc("Contacting2Case", arlParameters)
@@ -49,8 +49,8 @@ Public Class frmContactingCase
                 'dodano i updatanje ID-a cases u contacting tablicu ka ID-u predmeta, da mud na tab zamjeni contacting tabove
                 Dim strSQLCon As String = "UPDATE Contacting SET case_id = @case_id WHERE id = @id"
                 Dim dbParam As DatabaseLayerParameter() = Nothing
-                mdlFunctions.AddDabaseLayerParameter(dbParam, "@id", DatabaseLayerDBType.dlCurrency, ContactingID)
-                mdlFunctions.AddDabaseLayerParameter(dbParam, "@case_id", DatabaseLayerDBType.dlCurrency, CaseID)
+                mdlFunctions.AddDabaseLayerParameter(dbParam, "@id", DatabaseLayerDBType.Number, ContactingID)
+                mdlFunctions.AddDabaseLayerParameter(dbParam, "@case_id", DatabaseLayerDBType.Number, CaseID)
                 mdlVariables.Common.ExecuteSQL(strSQLCon, dbParam)
             End If
 

@@ -417,7 +417,7 @@ Partial Class frmContactingList
         ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TEXT
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.CustomControl = Nothing
@@ -437,7 +437,7 @@ Partial Class frmContactingList
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TEXT
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.CustomControl = Nothing
@@ -458,7 +458,7 @@ Partial Class frmContactingList
         ElreVexFilterField3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField3.ChooserFetchDataOnPopup = True
         ElreVexFilterField3.ChooserShowGridHeader = False
-        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TEXT
+        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.CustomControl = Nothing
@@ -478,7 +478,7 @@ Partial Class frmContactingList
         ElreVexFilterField4.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField4.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField4.ChooserShowGridHeader = False
-        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TEXT
+        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField4.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField4.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField4.CustomControl = Nothing

@@ -89,7 +89,7 @@ Public Class frmContactingList
                 iRow = GetGridViewRowIndex(gvContacting, ID, "id")
 
                 Dim parameters() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(parameters, "contacting_id", DatabaseLayerDBType.LONG, ID)
+                AddDabaseLayerParameter(parameters, "contacting_id", DatabaseLayerDBType.Number, ID)
                 ' The contact's action rows are deleted before the contact row itself.
                 Dim sQuery As String = "DELETE FROM Contacting_action WHERE contacting_id = @contacting_id"
                 Common.ExecuteSQL(sQuery, parameters)

@@ -58,7 +58,7 @@ Partial Class frmContactingStatus
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.ForeignKey)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")
@@ -209,7 +209,7 @@ Partial Class frmContactingStatus
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.LONG
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "contacting_status"

@@ -38,7 +38,7 @@ Public Class frmContactingStatus
 
             ' A negative result means the save failed, so the dialog stays open and nothing is
             ' logged.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Post) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
             Call CreateEventLog(DataObjectType.ContactingStatus, actMode, CLng(TM.PrimaryKeyValue), 0, "")
 

@@ -56,7 +56,7 @@ Partial Class frmContent
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Long
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Content"
@@ -333,7 +333,7 @@ Partial Class frmContent
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

@@ -142,7 +142,7 @@ Public Class frmContent
 
         Dim sSQL As String = "SELECT * FROM Content_type_field WHERE content_type_id = @content_type_id"
         Dim cmd As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(cmd, "content_type_id", Types.DatabaseLayerDBType.Long, ContentTypeId)
+        AddDabaseLayerParameter(cmd, "content_type_id", Types.DatabaseLayerDBType.Number, ContentTypeId)
         dt = Common.GetDataTable(sSQL, cmd)
         If Not dt Is Nothing Then
             iFieldsCount = dt.Rows.Count
@@ -183,7 +183,7 @@ Public Class frmContent
                         .Width = DBNullLong(tr.Item("field_length"))
                         .EnterMoveNextControl = True
                     End With
-                    TM.SettmDataFormatting(nTextEdit, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+                    TM.SettmDataFormatting(nTextEdit, ObdaBex.Database.TransactionManager.DataFormatting.None)
                     TM.SettmBindableProperty(nTextEdit, "EditValue")
                 Case "NUMBER"
                     Dim nCalcEdit As New ElreVexCalcEdit
@@ -200,7 +200,7 @@ Public Class frmContent
                     End If
                     nCalcEdit.Width = 150
                     nCalcEdit.EnterMoveNextControl = True
-                    TM.SettmDataFormatting(nCalcEdit, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+                    TM.SettmDataFormatting(nCalcEdit, ObdaBex.Database.TransactionManager.DataFormatting.Number)
                     TM.SettmBindableProperty(nCalcEdit, "EditValue")
                 Case "DATE"
                     Dim nDateEdit As New ElreVexDateEdit
@@ -256,7 +256,7 @@ Public Class frmContent
         txtDocumentName.Width = 0
         txtDocumentName.Height = 0
 
-        TM.SettmDataFormatting(txtDocumentPath, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        TM.SettmDataFormatting(txtDocumentPath, ObdaBex.Database.TransactionManager.DataFormatting.None)
         TM.SettmBindableProperty(txtDocumentPath, "EditValue")
         Me.Controls.Add(txtDocumentPath)
         With TM
@@ -266,7 +266,7 @@ Public Class frmContent
             .SettmUseInUpdate(txtDocumentPath, True)
         End With
 
-        TM.SettmDataFormatting(txtDocumentName, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        TM.SettmDataFormatting(txtDocumentName, ObdaBex.Database.TransactionManager.DataFormatting.None)
         TM.SettmBindableProperty(txtDocumentName, "EditValue")
         Me.Controls.Add(txtDocumentName)
         With TM
@@ -410,7 +410,7 @@ Public Class frmContent
             ' The caption is the content type name, with "Dokument" when the name is empty.
             Dim sSQL As String = "SELECT TOP 1 name FROM Content_type WHERE id = @id"
             Dim cmd As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(cmd, "id", Types.DatabaseLayerDBType.Long, ContentTypeId)
+            AddDabaseLayerParameter(cmd, "id", Types.DatabaseLayerDBType.Number, ContentTypeId)
             Dim sName As String = CStr(Common.GetSingleValue(sSQL, cmd))
             If Not String.IsNullOrEmpty(sName) Then
                 Me.Text = sName

@@ -185,7 +185,7 @@ Public Class frmContentList
                          " WHERE content_type_id = @content_type_id" &
                         " ORDER BY field_position"
             p = Nothing
-            Call AddDabaseLayerParameter(p, "content_type_id", DatabaseLayerDBType.dbtInt64, ContentType.ID.Value)
+            Call AddDabaseLayerParameter(p, "content_type_id", DatabaseLayerDBType.Number, ContentType.ID.Value)
             dt = Common.GetDataTable(query, p)
             ' A type with no defined fields leaves the grid enabled but without columns.
             If dt Is Nothing OrElse dt.Rows.Count = 0 Then
@@ -232,7 +232,7 @@ Public Class frmContentList
                 Select Case dr.Item("field_type").ToString.ToUpper
                     Case "TEXT"
                         flt.FieldName = "text" & dr.Item("field_index").ToString
-                        flt.ColumnType = DatabaseLayerDBType.dbtString
+                        flt.ColumnType = DatabaseLayerDBType.String
                         flt.FilterType = ElreVexFilterColumnType.Text
                         flt.Compare1 = ElreVexFilterCompareType.XLikeX
                         flt.Width = DBNullLong(dr.Item("field_length"))
@@ -247,7 +247,7 @@ Public Class frmContentList
 
                     Case "NUMBER"
                         flt.FieldName = "num" & dr.Item("field_index").ToString
-                        flt.ColumnType = DatabaseLayerDBType.dbtInt64
+                        flt.ColumnType = DatabaseLayerDBType.Number
                         flt.FilterType = ElreVexFilterColumnType.Number
                         flt.Compare1 = ElreVexFilterCompareType.GreaterOrEqual
                         flt.Compare2 = ElreVexFilterCompareType.LessOrEqual
@@ -272,7 +272,7 @@ Public Class frmContentList
 
                     Case "DATE"
                         flt.FieldName = "date" & dr.Item("field_index").ToString
-                        flt.ColumnType = DatabaseLayerDBType.dbtDatetime
+                        flt.ColumnType = DatabaseLayerDBType.DateTime
                         flt.FilterType = ElreVexFilterColumnType.Date
                         flt.Compare1 = ElreVexFilterCompareType.GreaterOrEqual
                         flt.Compare2 = ElreVexFilterCompareType.LessOrEqual
@@ -287,7 +287,7 @@ Public Class frmContentList
 
                     Case "BIT"
                         flt.FieldName = "bit" & dr.Item("field_index").ToString
-                        flt.ColumnType = DatabaseLayerDBType.dbtBoolean
+                        flt.ColumnType = DatabaseLayerDBType.Boolean
                         flt.FilterType = ElreVexFilterColumnType.Boolean
                         flt.Compare1 = ElreVexFilterCompareType.Equal
                         flt.Width = 100

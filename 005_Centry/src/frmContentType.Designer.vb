@@ -206,7 +206,7 @@ Partial Class frmContentType
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Int
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Content_type"
@@ -455,7 +455,7 @@ Partial Class frmContentType
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.IntAsText)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

@@ -37,7 +37,7 @@ Public Class frmContentType
                             "WHERE ctf.content_type_id = @content_type_id"
 
       Dim dblp As DatabaseLayerParameter() = Nothing
-      AddDabaseLayerParameter(dblp, "content_type_id", Types.DatabaseLayerDBType.Int, content_type_id)
+      AddDabaseLayerParameter(dblp, "content_type_id", Types.DatabaseLayerDBType.Number, content_type_id)
 
       ' Puni tablicu podacima
       dtFields = Common.GetDataTable(Query, dblp)
@@ -165,7 +165,7 @@ Public Class frmContentType
           ' stamped before UpdateDataTable writes them.
           FillDataColumnWithValue(dtFields, "content_type_id", CT_id)
           ' Spremi promijenjene vrijednosti u bazu podataka
-          Common.UpdateDataTable("content_type_field", dtFields, "id", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+          Common.UpdateDataTable("content_type_field", dtFields, "id", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
         End If
       End If
 
@@ -216,7 +216,7 @@ Public Class frmContentType
         If CT_id > 0 Then
           FillDataColumnWithValue(dtFields, "content_type_id", CT_id)
           ' Spremi promijenjene vrijednosti u bazu podataka
-          Common.UpdateDataTable("content_type_field", dtFields, "id", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+          Common.UpdateDataTable("content_type_field", dtFields, "id", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
         End If
       End If
 
@@ -224,7 +224,7 @@ Public Class frmContentType
       CreateEventLog(DataObjectType.ContentType, actionMode, TM.PrimaryKeyValue, 0, "")
 
       ' Obriši podatke u tablici za nastavak rada
-      TM.Command(TransactionManager.CommandType.Clear)
+      TM.Command(TransactionManager.CommandType.[New])
     Catch ex As Exception
       Errors.Message(ex, True)
     End Try

@@ -41,9 +41,9 @@ Public Class frmCopyProc
         Try
 
             Dim procParams(2) As ObdaBex.Database.DatabaseLayerParameter
-            procParams(0) = New ObdaBex.Database.DatabaseLayerParameter("@projectID", ObdaBex.Database.Types.DatabaseLayerDBType.Int)
+            procParams(0) = New ObdaBex.Database.DatabaseLayerParameter("@projectID", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             procParams(0).Value = ProjectID
-            procParams(1) = New ObdaBex.Database.DatabaseLayerParameter("@importDefinitionID", ObdaBex.Database.Types.DatabaseLayerDBType.Int)
+            procParams(1) = New ObdaBex.Database.DatabaseLayerParameter("@importDefinitionID", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
 
             ' Each checked definition is copied in its own transaction. A failure rolls back only

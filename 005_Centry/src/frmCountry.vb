@@ -15,7 +15,7 @@ Public Class frmCountry
         End If
 
         ' A negative result means the save failed; no log is written and the dialog stays open.
-        If TM.Command(TransactionManager.CommandType.cmdInsertOrUpdate) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             'Snimi log, akcija snimanja
             CreateEventLog(DataObjectType.Country, eActionM, TM.PrimaryKeyValue, 0, "")
 

@@ -13,7 +13,7 @@ Public Class frmCounty
             action = eActionMode.INSERT
         End If
         ' A negative result logs nothing and leaves the dialog open.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.County, action, CLng(TM.PrimaryKeyValue), 0L, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

@@ -81,7 +81,7 @@ Partial Class frmCurrency
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.PersistenceIDReferer
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "currency"
@@ -241,7 +241,7 @@ Partial Class frmCurrency
         Me.TM.SettmBindableProperty(Me.ChooserControl1, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl1, "country_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl1, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.PersistenceEntryIDItem)
+        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ChooserControl1, "")
         Me.TM.SettmGroupBy(Me.ChooserControl1, "")
         Me.TM.SettmHaving(Me.ChooserControl1, "")

@@ -329,7 +329,7 @@ Public Class frmCustomReminderForm
         Try
             Dim Par() As DatabaseLayerParameter = Nothing
 
-            Call AddDabaseLayerParameter(Par, "id", DatabaseLayerDBType.BIGINT, Id)
+            Call AddDabaseLayerParameter(Par, "id", DatabaseLayerDBType.Number, Id)
 
             ' Id is passed as a BIGINT parameter and is not concatenated into the SQL. Errors are
             ' reported here rather than rethrown, so the callers still remove the item from the

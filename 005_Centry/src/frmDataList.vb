@@ -976,7 +976,7 @@ Public Class frmDataList
                         'pouzdano brisati
                         'Project
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "partner_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "partner_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "SELECT COUNT(*) AS Broj FROM Project p WHERE p.partner_id = @partner_id"
                         Dim broj As Integer = CType(Common.GetSingleValue(sSQL, params), Integer)
                         If broj > 0 Then
@@ -1001,7 +1001,7 @@ Public Class frmDataList
 
                         'Drugo - ažuriraj sva izvješća koja imaju postavljeno ovaj predložak - zapravo stavi na null
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "template_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "template_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "UPDATE Bi_layout SET template_id = null WHERE template_id = @template_id"
                         ' Layouts that used this template keep existing with no template, instead
                         ' of pointing at a deleted id.
@@ -1013,7 +1013,7 @@ Public Class frmDataList
 
                     Case DataObjectType.Workflow
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "workflowID", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "workflowID", DatabaseLayerDBType.Number, nID)
                         ' DeleteWorkflow does the whole delete inside the procedure. This code
                         ' checks only the row it returns.
                         rResult = Common.ExecuteProc("DeleteWorkflow", params)
@@ -1029,7 +1029,7 @@ Public Class frmDataList
                             'Tek sad obriši na gridu ako je sve OK
                             View.DeleteRow(nRow)
                         Else
-                            ShowMessage(Functions.DBNullStr(rResult.Rows(0)(1)), "")
+                            ShowMessage(DBNullStr(rResult.Rows(0)(1)), "")
                             Exit Sub
                         End If
 
@@ -1039,12 +1039,12 @@ Public Class frmDataList
                         Dim params As DatabaseLayerParameter() = Nothing
                         ' Child rows in interest_body and Interest_head_exception are removed
                         ' before the head row.
-                        AddDabaseLayerParameter(params, "interest_head_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "interest_head_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "DELETE FROM interest_body WHERE interest_head_id = @interest_head_id"
                         Common.ExecuteSQL(sSQL, params)
 
                         params = Nothing
-                        AddDabaseLayerParameter(params, "interest_head_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "interest_head_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "DELETE FROM Interest_head_exception WHERE interest_head_id = @interest_head_id"
                         Common.ExecuteSQL(sSQL, params)
 
@@ -1059,13 +1059,13 @@ Public Class frmDataList
                         sSQL = "DELETE FROM Organization_user WHERE organization_id = @OrganizationID"
 
                         Dim parameters As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(parameters, "OrganizationID", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(parameters, "OrganizationID", DatabaseLayerDBType.Number, nID)
                         Common.ExecuteSQL(sSQL, parameters)
 
                         parameters = Nothing
                         sSQL = "DELETE FROM Organization WHERE id = @OrganizationID"
 
-                        AddDabaseLayerParameter(parameters, "OrganizationID", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(parameters, "OrganizationID", DatabaseLayerDBType.Number, nID)
                         Common.ExecuteSQL(sSQL, parameters)
 
                         'Tek sad obriši na gridu ako je sve OK
@@ -1074,7 +1074,7 @@ Public Class frmDataList
                     ' Body rows go first, then the head through DeleteDataRow.
                     Case DataObjectType.TariffCalculationHead
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "tariff_calculation_head_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "tariff_calculation_head_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "DELETE FROM Tariff_calculation_body WHERE tariff_calculation_head_id = @tariff_calculation_head_id"
                         Common.ExecuteSQL(sSQL, params)
                         If Common.DeleteDataRow(CurrentTable, nID.ToString, "") <= 0 Then Exit Sub
@@ -1082,7 +1082,7 @@ Public Class frmDataList
 
                     Case DataObjectType.ContactingStatus
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "contacting_status_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "contacting_status_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "SELECT count(*) FROM Contacting WHERE contacting_status_id = @contacting_status_id"
                         Dim broj As Integer = CType(Common.GetSingleValue(sSQL, params), Integer)
                         If broj > 0 Then
@@ -1099,7 +1099,7 @@ Public Class frmDataList
 
                     Case DataObjectType.ContentType
                         Dim params As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(params, "content_type_id", DatabaseLayerDBType.Int, nID)
+                        AddDabaseLayerParameter(params, "content_type_id", DatabaseLayerDBType.Number, nID)
                         sSQL = "SELECT count(*) FROM Content WHERE content_type_id = @content_type_id"
                         Dim broj As Integer = CType(Common.GetSingleValue(sSQL, params), Integer)
                         ' A type is deleted only when no Content row uses it. Its field
@@ -1107,7 +1107,7 @@ Public Class frmDataList
                         ' next id.
                         If broj = 0 Then
                             params = Nothing
-                            AddDabaseLayerParameter(params, "content_type_id", DatabaseLayerDBType.Int, nID)
+                            AddDabaseLayerParameter(params, "content_type_id", DatabaseLayerDBType.Number, nID)
                             sSQL = "DELETE FROM Content_type_field WHERE content_type_id = @content_type_id"
                             Common.ExecuteSQL(sSQL, params)
                             If Common.DeleteDataRow(CurrentTable, nID.ToString, "") <= 0 Then
@@ -1270,7 +1270,7 @@ Public Class frmDataList
             Dim ID As Integer = CInt(r("id"))
 
             'Otvori novi form sa listom iznimaka koje se odnose na odabranu kamatu
-            Dim frmInterestExceptionList As New frmInterestExceptionList With {.InterestHeadId = ID, .InterestHeadName = Functions.DBNullStr(r("name"))}
+            Dim frmInterestExceptionList As New frmInterestExceptionList With {.InterestHeadId = ID, .InterestHeadName = DBNullStr(r("name"))}
             frmInterestExceptionList.Show()
 
         Catch ex As Exception

@@ -62,7 +62,7 @@ Partial Public Class frmDatabaseUpgrade
             Dim Params As DatabaseLayerParameter() = Nothing
             ' Group.Id must parse as a Guid. If it does not, New Guid throws and the whole update
             ' rolls back.
-            AddDabaseLayerParameter(Params, "@group_id", DatabaseLayerDBType.dbGuid, New Guid(Group.Id))
+            AddDabaseLayerParameter(Params, "@group_id", DatabaseLayerDBType.Guid, New Guid(Group.Id))
             Common.ExecuteSQL(VersionCommand, Params)
 
             Progress.EditValue = CurrentIndex

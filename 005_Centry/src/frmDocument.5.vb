@@ -306,7 +306,7 @@ Partial Public Class frmDocument
             ElreVexDatabaseLayer.BeginTransaction()
 
             If Not ElreVexTransactionManager Is Nothing Then
-                ElreVexTransactionManager.Command(TransactionManager.CommandType.SaveData)
+                ElreVexTransactionManager.Command(TransactionManager.CommandType.Save)
             End If
 
             If cancel Then
@@ -414,7 +414,7 @@ Partial Public Class frmDocument
                         ' Tells the transaction manager how to convert the value and which
                         ' property to read. The check box binds Checked, the other editors bind
                         ' EditValue.
-                        ElreVexTransactionManager.SettmDataFormatting(ctrTxt, vbEditDataFormatting.vbText)
+                        ElreVexTransactionManager.SettmDataFormatting(ctrTxt, TransactionManager.DataFormatting.None)
                         ElreVexTransactionManager.SettmBindableProperty(ctrTxt, "EditValue")
                     Case "NUM"
                         Dim ctrNum As New ElreVexCalcEdit
@@ -430,7 +430,7 @@ Partial Public Class frmDocument
                         End If
                         ctrNum.Width = 150
                         ctrNum.EnterMoveNextControl = True
-                        ElreVexTransactionManager.SettmDataFormatting(ctrNum, vbEditDataFormatting.vbNumeric)
+                        ElreVexTransactionManager.SettmDataFormatting(ctrNum, TransactionManager.DataFormatting.Number)
                         ElreVexTransactionManager.SettmBindableProperty(ctrNum, "EditValue")
                     Case "DAT"
                         Dim ctrDte As New ElreVexDateEdit
@@ -446,7 +446,7 @@ Partial Public Class frmDocument
                         End If
                         ctrDte.Width = 150
                         ctrDte.EnterMoveNextControl = True
-                        ElreVexTransactionManager.SettmDataFormatting(ctrDte, vbEditDataFormatting.vbDate)
+                        ElreVexTransactionManager.SettmDataFormatting(ctrDte, TransactionManager.DataFormatting.DateTime)
                         ElreVexTransactionManager.SettmBindableProperty(ctrDte, "EditValue")
                     Case "BIT"
                         Dim ctrChk As New ElreVexCheckEdit
@@ -454,7 +454,7 @@ Partial Public Class frmDocument
                         ctrChk.Text = ""
                         ctrChk.Width = 30
                         ctrChk.EnterMoveNextControl = True
-                        ElreVexTransactionManager.SettmDataFormatting(ctrChk, vbEditDataFormatting.vbBit)
+                        ElreVexTransactionManager.SettmDataFormatting(ctrChk, TransactionManager.DataFormatting.Boolean)
                         ElreVexTransactionManager.SettmBindableProperty(ctrChk, "Checked")
                 End Select
                 ' Labels span 0 to 200 and editors start at 205, with rows 25 apart. The third

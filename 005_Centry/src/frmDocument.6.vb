@@ -282,7 +282,7 @@ Partial Public Class frmDocument
             End If
 
             Dim data As String()
-            data = Functions.GetStringArray(TM.PrimaryKeyValue)
+            data = GetStringArray(TM.PrimaryKeyValue)
 
             PrintSystem.mdlPrint.DocumentPrint(data, DocumentGrupaType.CASE, True, Nothing)
         Catch ex As Exception
@@ -333,7 +333,7 @@ Partial Public Class frmDocument
 
         If Me.DocumentId.HasValue Then
             Dim Params As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(Params, "id", DatabaseLayerDBType.Long, Me.DocumentId.Value)
+            AddDabaseLayerParameter(Params, "id", DatabaseLayerDBType.Number, Me.DocumentId.Value)
 
 
             Dim SQL As String
@@ -350,7 +350,7 @@ Partial Public Class frmDocument
             Dim DebtValue As Object = Common.GetDataRow(SQL, Params)("debt")
             dDebt = If(IsDBNull(DebtValue) OrElse DebtValue Is Nothing, 0D, CDec(DebtValue))
             Dim Params2 As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(Params2, "id", DatabaseLayerDBType.Long, Me.DocumentId.Value)
+            AddDabaseLayerParameter(Params2, "id", DatabaseLayerDBType.Number, Me.DocumentId.Value)
             ' Unlike the debt sum, no active filter is applied here, so every payment of the case
             ' is handed over.
             SQL = "SELECT * FROM document_payment WHERE document_id=@id"
@@ -370,7 +370,7 @@ Partial Public Class frmDocument
 
         ' Rows whose active flag is not true are struck out. The total counts only active=1 debts,
         ' so struck-out debts are not in it.
-        If Functions.DBNullBool(FinanceDebtView.GetDataRow(e.RowHandle).Item("active")) = True Then
+        If DBNullBool(FinanceDebtView.GetDataRow(e.RowHandle).Item("active")) = True Then
             ' The regular style is set explicitly so an active row never keeps the strikeout.
             e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Regular)
         Else
@@ -382,7 +382,7 @@ Partial Public Class frmDocument
 
     Private Sub FinancePaymentView_RowCellStyle(sender As Object, e As RowCellStyleEventArgs) Handles FinancePaymentView.RowCellStyle
 
-        If Functions.DBNullBool(FinancePaymentView.GetDataRow(e.RowHandle).Item("active")) = True Then
+        If DBNullBool(FinancePaymentView.GetDataRow(e.RowHandle).Item("active")) = True Then
             e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Regular)
         Else
             e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)

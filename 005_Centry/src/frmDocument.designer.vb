@@ -261,7 +261,7 @@ Partial Class frmDocument
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.INT
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document"
@@ -685,7 +685,7 @@ Partial Class frmDocument
         Me.TM.SettmBindableProperty(Me.TakeoverDate, "EditValue")
         Me.TM.SettmColumnName(Me.TakeoverDate, "takeover_date")
         Me.TM.SettmDataFormatString(Me.TakeoverDate, "")
-        Me.TM.SettmDataFormatting(Me.TakeoverDate, ObdaBex.Database.TransactionManager.DataFormatting.DateOnly)
+        Me.TM.SettmDataFormatting(Me.TakeoverDate, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.TakeoverDate, "")
         Me.TM.SettmGroupBy(Me.TakeoverDate, "")
         Me.TM.SettmHaving(Me.TakeoverDate, "")
@@ -1116,7 +1116,7 @@ Partial Class frmDocument
         Me.TM.SettmBindableProperty(Me.MinimumPayment, "EditValue")
         Me.TM.SettmColumnName(Me.MinimumPayment, "minimum_payment")
         Me.TM.SettmDataFormatString(Me.MinimumPayment, "")
-        Me.TM.SettmDataFormatting(Me.MinimumPayment, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyOnly2)
+        Me.TM.SettmDataFormatting(Me.MinimumPayment, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.MinimumPayment, "")
         Me.TM.SettmGroupBy(Me.MinimumPayment, "")
         Me.TM.SettmHaving(Me.MinimumPayment, "")
@@ -1983,7 +1983,7 @@ Partial Class frmDocument
         Me.TM.SettmBindableProperty(Me.Project, "ID")
         Me.TM.SettmColumnName(Me.Project, "project_id")
         Me.TM.SettmDataFormatString(Me.Project, "")
-        Me.TM.SettmDataFormatting(Me.Project, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyOnly2)
+        Me.TM.SettmDataFormatting(Me.Project, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Project, "")
         Me.TM.SettmGroupBy(Me.Project, "")
         Me.TM.SettmHaving(Me.Project, "")

@@ -74,7 +74,7 @@ Partial Class frmDocumentAccount
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.IntegerDB
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_account"
@@ -216,7 +216,7 @@ Partial Class frmDocumentAccount
         Me.TM.SettmBindableProperty(Me.Bank, "ID")
         Me.TM.SettmColumnName(Me.Bank, "bank_id")
         Me.TM.SettmDataFormatString(Me.Bank, "")
-        Me.TM.SettmDataFormatting(Me.Bank, ObdaBex.Database.TransactionManager.DataFormatting.GridMode)
+        Me.TM.SettmDataFormatting(Me.Bank, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.Bank, "")
         Me.TM.SettmGroupBy(Me.Bank, "")
         Me.TM.SettmHaving(Me.Bank, "")

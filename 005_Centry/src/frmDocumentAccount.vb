@@ -16,7 +16,7 @@ Public Class frmDocumentAccount
                 actionMode = eActionMode.INSERT
             End If
 
-            If TM.Command(TransactionManager.CommandType.Auto) >= 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
                 Dim idPerson As Long
                 ' If person_id does not parse, the entry is logged with owner 0 and no link.
                 If Long.TryParse(Common.GetSingleValue(TM.TableViewName, "person_id", TM.PrimaryKeyValue, "", "").ToString, idPerson) Then

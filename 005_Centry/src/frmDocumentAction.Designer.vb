@@ -62,7 +62,7 @@ Partial Class frmDocumentAction
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.DB_LAYER_DB_TYPE_INT
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document_action"
@@ -180,7 +180,7 @@ Partial Class frmDocumentAction
         Me.TM.SettmBindableProperty(Me.Action, "ID")
         Me.TM.SettmColumnName(Me.Action, "action_id")
         Me.TM.SettmDataFormatString(Me.Action, "")
-        Me.TM.SettmDataFormatting(Me.Action, ObdaBex.Database.TransactionManager.DataFormatting.TM_NUMERIC)
+        Me.TM.SettmDataFormatting(Me.Action, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Action, "")
         Me.TM.SettmGroupBy(Me.Action, "")
         Me.TM.SettmHaving(Me.Action, "")
@@ -205,7 +205,7 @@ Partial Class frmDocumentAction
         Me.TM.SettmBindableProperty(Me.Datum, "EditValue")
         Me.TM.SettmColumnName(Me.Datum, "action_date")
         Me.TM.SettmDataFormatString(Me.Datum, "")
-        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.TM_DATE)
+        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.Datum, "")
         Me.TM.SettmGroupBy(Me.Datum, "")
         Me.TM.SettmHaving(Me.Datum, "")
@@ -252,7 +252,7 @@ Partial Class frmDocumentAction
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.TM_NUMERIC)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

@@ -48,7 +48,7 @@ Public Class frmDocumentAction
             End If
 
             ' A negative commit result keeps the dialog open.
-            If TM.Command(TransactionManager.CommandType.TM_COMMIT) >= 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
                 'create event log
 
                 Dim iSifra As Long

@@ -19,7 +19,7 @@ Public Class frmDocumentAdEarnings
         End If
 
         ' A negative result means the save failed, so nothing is logged and the dialog stays open.
-        If TM.Command(TransactionManager.CommandType.Auto) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             Dim personID As Long
             ' If person_id does not parse, the event is logged without a person link.
             If Long.TryParse(Common.GetSingleValue(TM.TableViewName, "person_id", TM.PrimaryKeyValue, "", "").ToString, personID) Then

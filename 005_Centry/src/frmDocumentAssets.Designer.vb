@@ -62,7 +62,7 @@ Partial Class frmDocumentAssets
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.PrimaryKey
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_assets"
@@ -184,7 +184,7 @@ Partial Class frmDocumentAssets
         Me.TM.SettmBindableProperty(Me.AssetType, "ID")
         Me.TM.SettmColumnName(Me.AssetType, "assets_type_id")
         Me.TM.SettmDataFormatString(Me.AssetType, "")
-        Me.TM.SettmDataFormatting(Me.AssetType, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.AssetType, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.AssetType, "")
         Me.TM.SettmGroupBy(Me.AssetType, "")
         Me.TM.SettmHaving(Me.AssetType, "")
@@ -229,7 +229,7 @@ Partial Class frmDocumentAssets
         Me.TM.SettmBindableProperty(Me.ElreVexCalcEdit1, "Value")
         Me.TM.SettmColumnName(Me.ElreVexCalcEdit1, "value")
         Me.TM.SettmDataFormatString(Me.ElreVexCalcEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ElreVexCalcEdit1, "")
         Me.TM.SettmGroupBy(Me.ElreVexCalcEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexCalcEdit1, "")
@@ -256,7 +256,7 @@ Partial Class frmDocumentAssets
         Me.TM.SettmBindableProperty(Me.Iznos, "EditValue")
         Me.TM.SettmColumnName(Me.Iznos, "production_year")
         Me.TM.SettmDataFormatString(Me.Iznos, "")
-        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Iznos, "")
         Me.TM.SettmGroupBy(Me.Iznos, "")
         Me.TM.SettmHaving(Me.Iznos, "")
@@ -322,7 +322,7 @@ Partial Class frmDocumentAssets
         Me.TM.SettmBindableProperty(Me.Currency, "ID")
         Me.TM.SettmColumnName(Me.Currency, "currency_id")
         Me.TM.SettmDataFormatString(Me.Currency, "")
-        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Currency, "")
         Me.TM.SettmGroupBy(Me.Currency, "")
         Me.TM.SettmHaving(Me.Currency, "")

@@ -24,15 +24,15 @@ Public Class frmDocumentCommunicationSave
             If Trim(SearchPersonName.Text) <> "" Then
                 ' The typed text goes in as a parameter, not into the SQL string. The surrounding
                 ' '%' make it a substring match.
-                AddDabaseLayerParameter(Parameters, "name", Types.DatabaseLayerDBType.varcharmax, Trim(SearchPersonName.Text))
+                AddDabaseLayerParameter(Parameters, "name", Types.DatabaseLayerDBType.String, Trim(SearchPersonName.Text))
                 where = where & " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE name LIKE '%' + @name + '%')"
             End If
             If Trim(SearchCaseNumber.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "case_number", Types.DatabaseLayerDBType.varcharmax, Trim(SearchCaseNumber.Text))
+                AddDabaseLayerParameter(Parameters, "case_number", Types.DatabaseLayerDBType.String, Trim(SearchCaseNumber.Text))
                 where = where & " AND case_number LIKE '%' + @case_number + '%'"
             End If
             If Trim(SearchMidfielderNumber.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "midfielder_number", Types.DatabaseLayerDBType.varcharmax, Trim(SearchMidfielderNumber.Text))
+                AddDabaseLayerParameter(Parameters, "midfielder_number", Types.DatabaseLayerDBType.String, Trim(SearchMidfielderNumber.Text))
                 where = where & " AND midfielder_number LIKE '%' + @midfielder_number + '%'"
             End If
 
@@ -135,7 +135,7 @@ Public Class frmDocumentCommunicationSave
             Dim SQL As String = "SELECT * FROM Call_history WHERE id = @id "
             Dim DatabaseLayerParameter As DatabaseLayerParameter() = Nothing
             ' CallHistoryId must be set by the caller before Save is clicked.
-            AddDabaseLayerParameter(DatabaseLayerParameter, "id", Types.DatabaseLayerDBType.bigint, CallHistoryId.Value)
+            AddDabaseLayerParameter(DatabaseLayerParameter, "id", Types.DatabaseLayerDBType.Number, CallHistoryId.Value)
             Dim dr As DataRow = Common.GetDataRow(SQL, DatabaseLayerParameter)
             If dr Is Nothing Then
                 MsgBox("Ne postoji povijest poziva.")

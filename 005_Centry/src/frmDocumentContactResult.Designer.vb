@@ -51,7 +51,7 @@ Partial Class frmDocumentContactResult
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.DbtInteger
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document_person_contact_result"
@@ -71,7 +71,7 @@ Partial Class frmDocumentContactResult
         Me.TM.SettmBindableProperty(Me.ContactDate, "EditValue")
         Me.TM.SettmColumnName(Me.ContactDate, "contact_date")
         Me.TM.SettmDataFormatString(Me.ContactDate, "")
-        Me.TM.SettmDataFormatting(Me.ContactDate, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.ContactDate, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.ContactDate, "")
         Me.TM.SettmGroupBy(Me.ContactDate, "")
         Me.TM.SettmHaving(Me.ContactDate, "")
@@ -200,7 +200,7 @@ Partial Class frmDocumentContactResult
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Integer)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")
@@ -233,7 +233,7 @@ Partial Class frmDocumentContactResult
         Me.TM.SettmBindableProperty(Me.ContactResult, "ID")
         Me.TM.SettmColumnName(Me.ContactResult, "contact_result_id")
         Me.TM.SettmDataFormatString(Me.ContactResult, "")
-        Me.TM.SettmDataFormatting(Me.ContactResult, ObdaBex.Database.TransactionManager.DataFormatting.Integer)
+        Me.TM.SettmDataFormatting(Me.ContactResult, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ContactResult, "")
         Me.TM.SettmGroupBy(Me.ContactResult, "")
         Me.TM.SettmHaving(Me.ContactResult, "")

@@ -33,7 +33,7 @@ Public Class frmDocumentContactResult
             ' An empty key means a new row, so the action is read before the command runs.
             Dim ActionMode As eActionMode = IIf(TM.PrimaryKeyValue <> "", eActionMode.UPDATE, eActionMode.INSERT)
             ' A negative result keeps the dialog open and logs no event.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.CmdANSISQL) >= 0 Then
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
                 CreateEventLog(DataObjectType.DocumentPersonContactResult, ActionMode, TM.PrimaryKeyValue, 0, "")
             Else
                 Exit Sub
@@ -63,7 +63,7 @@ Public Class frmDocumentContactResult
         ' With no result chosen, the list is not reloaded and keeps its previous rows.
         If ContactResult.ID.HasValue Then
             Dim Parameters As ObdaBex.Database.DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(Parameters, "contact_result_id", ObdaBex.Database.Types.DatabaseLayerDBType.DbtInteger, ContactResult.ID)
+            AddDabaseLayerParameter(Parameters, "contact_result_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, ContactResult.ID)
             Dim sSQL As String = "SELECT id, name FROM contact_result_outcome WHERE contact_result_id=@contact_result_id ORDER BY NAME"
             Outcome.Properties.DataSource = Common.GetDataTable(sSQL, Parameters)
         End If

@@ -16,7 +16,7 @@ Public Class frmDocumentData
         End If
 
         ' Check e-mail address
-        Dim currentDataType As String = Functions.DBNullStr(Data_Type.EditValue)
+        Dim currentDataType As String = DBNullStr(Data_Type.EditValue)
         Dim value As String = Trim(Naziv.Text)
         ' Only e-mail values get a format check.
         If (currentDataType = "E") AndAlso (Not value.IsValidEmail()) Then
@@ -28,8 +28,8 @@ Public Class frmDocumentData
         Dim query As String = "SELECT count(*) FROM person_data WHERE person_id = @person_id AND name = @name"
         Dim dbParams() As DatabaseLayerParameter = Nothing
 
-        AddDabaseLayerParameter(dbParams, "person_id", DatabaseLayerDBType.Int, PersonId)
-        AddDabaseLayerParameter(dbParams, "name", DatabaseLayerDBType.NVarChar, Trim(Naziv.Text))
+        AddDabaseLayerParameter(dbParams, "person_id", DatabaseLayerDBType.Number, PersonId)
+        AddDabaseLayerParameter(dbParams, "name", DatabaseLayerDBType.String, Trim(Naziv.Text))
         If Common.GetSingleValue(query, dbParams) > 0 Then
             ShowMessage("Odabrani broj je već unešen za osobu.", "")
             Exit Sub

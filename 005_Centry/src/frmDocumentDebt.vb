@@ -58,7 +58,7 @@ Public Class frmDocumentDebt
         End If
 
         ' A negative result means the save failed, so no log is written and the dialog stays open.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.GUI) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             Dim lngBrojDocumenta As Long
             If Long.TryParse(mdlVariables.Common.GetSingleValue(TM.TableViewName, "document_id", TM.PrimaryKeyValue, "", "").ToString(), lngBrojDocumenta) = True Then
                 CreateEventLog(mdlEnumerators.DataObjectType.DocumentTransaction, intActionMode, CLng(TM.PrimaryKeyValue), lngBrojDocumenta, "case")

@@ -17,7 +17,7 @@ Public Class frmDocumentDocumentation
             ActionMode = eActionMode.INSERT
         End If
 
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save_NoRelations) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             ' After an insert the key now exists, so attachments become available.
             If TM.PrimaryKeyValue <> "" Then
                 Me.groupDocuments.Enabled = True
@@ -31,7 +31,7 @@ Public Class frmDocumentDocumentation
                 CreateEventLog(DataObjectType.DocumentDocumentation, ActionMode, TM.PrimaryKeyValue, 0L, "")
             End If
             If SaveAndContinue = True AndAlso Not TM Is Nothing Then
-                TM.Command(ObdaBex.Database.TransactionManager.CommandType.Clear)
+                TM.Command(ObdaBex.Database.TransactionManager.CommandType.[New])
             End If
         End If
     End Sub

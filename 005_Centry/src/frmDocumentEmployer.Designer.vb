@@ -60,7 +60,7 @@ Partial Class frmDocumentEmployer
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.[Long]
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_employer"
@@ -230,7 +230,7 @@ Partial Class frmDocumentEmployer
         Me.TM.SettmBindableProperty(Me.ElreVexDateEdit1, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexDateEdit1, "employed_from")
         Me.TM.SettmDataFormatString(Me.ElreVexDateEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.ElreVexDateEdit1, "")
         Me.TM.SettmGroupBy(Me.ElreVexDateEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexDateEdit1, "")
@@ -289,7 +289,7 @@ Partial Class frmDocumentEmployer
         Me.TM.SettmBindableProperty(Me.ElreVexDateEdit2, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexDateEdit2, "employed_to")
         Me.TM.SettmDataFormatString(Me.ElreVexDateEdit2, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit2, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit2, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.ElreVexDateEdit2, "")
         Me.TM.SettmGroupBy(Me.ElreVexDateEdit2, "")
         Me.TM.SettmHaving(Me.ElreVexDateEdit2, "")
@@ -379,7 +379,7 @@ Partial Class frmDocumentEmployer
         Me.TM.SettmBindableProperty(Me.ChooserControl2, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl2, "work_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl2, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl2, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        Me.TM.SettmDataFormatting(Me.ChooserControl2, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ChooserControl2, "")
         Me.TM.SettmGroupBy(Me.ChooserControl2, "")
         Me.TM.SettmHaving(Me.ChooserControl2, "")
@@ -408,7 +408,7 @@ Partial Class frmDocumentEmployer
         Me.TM.SettmBindableProperty(Me.ChooserControl1, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl1, "city_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl1, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ChooserControl1, "")
         Me.TM.SettmGroupBy(Me.ChooserControl1, "")
         Me.TM.SettmHaving(Me.ChooserControl1, "")

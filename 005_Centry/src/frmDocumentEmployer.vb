@@ -32,7 +32,7 @@ Public Class frmDocumentEmployer
         End If
 
         ' A negative result keeps the dialog open and writes no log entry.
-        If TM.Command(TransactionManager.CommandType.Update) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
 
             Dim personId As Long
             Dim personIdVal As Object

@@ -338,7 +338,7 @@ Partial Public Class frmDocumentExport
             ' The ids travel as one comma-separated parameter and are split by dbo.split on the
             ' server instead of being pasted into the SQL text.
             Dim sDocuments As String = String.Join(",", Documents)
-            AddDabaseLayerParameter(parameters, "document_ids", DatabaseLayerDBType.Text, sDocuments)
+            AddDabaseLayerParameter(parameters, "document_ids", DatabaseLayerDBType.String, sDocuments)
             sWherePart = " WHERE vwDocument.id in (SELECT items from dbo.split(@document_ids, ','))"
 
             ' These conditions sit in WHERE, so they also remove the NULL rows of the LEFT JOIN. A
@@ -429,12 +429,12 @@ Partial Public Class frmDocumentExport
                     sSQL = "SELECT locked_debt, settlement_amount, settlement_date, payment_discount FROM document_person WHERE id = @document_person_id"
 
                     Dim params() As DatabaseLayerParameter = Nothing
-                    AddDabaseLayerParameter(params, "document_person_id", DatabaseLayerDBType.VarChar, DocumentPersonId)
+                    AddDabaseLayerParameter(params, "document_person_id", DatabaseLayerDBType.String, DocumentPersonId)
                     Dim drPerson As DataRow = Common.GetDataRow(sSQL, params)
-                    Dim lockedDebt As Boolean = Functions.DBNullBool(drPerson("locked_debt"))
-                    Dim settlementAmount As Decimal = Functions.DBNullDec(drPerson("settlement_amount"))
-                    Dim settlementDate As Date = Functions.DBNullDate(drPerson("settlement_date"))
-                    Dim paymentDiscount As Decimal = Functions.DBNullDec(drPerson("payment_discount"))
+                    Dim lockedDebt As Boolean = DBNullBool(drPerson("locked_debt"))
+                    Dim settlementAmount As Decimal = DBNullDec(drPerson("settlement_amount"))
+                    Dim settlementDate As Date = DBNullDate(drPerson("settlement_date"))
+                    Dim paymentDiscount As Decimal = DBNullDec(drPerson("payment_discount"))
 
                     ' Interest is calculated as of the moment of export, so two exports of the
                     ' same case can differ.
@@ -505,14 +505,14 @@ Partial Public Class frmDocumentExport
         If field.FieldName = "vwDocumentAction.action_date" OrElse field.FieldName = "vwDocumentPersonContactResult.contact_date" Then
             ' Date fields filter as an inclusive range, from >= to <=.
             field.FilterType = Enumerators.ElreVexFilterColumnType.Date
-            field.ColumnType = DatabaseLayerDBType.Date
+            field.ColumnType = DatabaseLayerDBType.DateTime
             field.Compare1 = Enumerators.ElreVexFilterCompareType.GreaterOrEqual
             field.Compare2 = Enumerators.ElreVexFilterCompareType.LessOrEqual
             field.RangedValue = True
         Else
             field.FilterType = Enumerators.ElreVexFilterColumnType.Text
             field.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
-            field.ColumnType = DatabaseLayerDBType.Text
+            field.ColumnType = DatabaseLayerDBType.String
         End If
     End Sub
 

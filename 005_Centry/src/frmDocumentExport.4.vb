@@ -81,8 +81,8 @@ Partial Public Class frmDocumentExport
     Private Function GetMaxPosition(dt As DataTable) As Integer
         Dim nMax As Integer = 0
         For Each dr As DataRow In dt.Rows
-            If dr.RowState <> DataRowState.Deleted AndAlso Functions.DBNullLong(dr("position")) > nMax Then
-                nMax = CInt(Functions.DBNullLong(dr("position")))
+            If dr.RowState <> DataRowState.Deleted AndAlso DBNullLong(dr("position")) > nMax Then
+                nMax = CInt(DBNullLong(dr("position")))
             End If
         Next
         If nMax = 0 Then
@@ -236,7 +236,7 @@ Partial Public Class frmDocumentExport
             Else
                 pb_unselect_field.Enabled = True
             End If
-            Me.lblSelectedFieldsCount.Text = Functions.DBNullStr(dtActiveTemplateFields.Rows.Count)
+            Me.lblSelectedFieldsCount.Text = DBNullStr(dtActiveTemplateFields.Rows.Count)
         Catch ex As Exception
             Errors.Message(ex, True)
         End Try
@@ -266,7 +266,7 @@ Partial Public Class frmDocumentExport
             Else
                 pb_unselect_field.Enabled = True
             End If
-            Me.lblSelectedFieldsCount.Text = Functions.DBNullStr(dtActiveTemplateFields.Rows.Count)
+            Me.lblSelectedFieldsCount.Text = DBNullStr(dtActiveTemplateFields.Rows.Count)
         Catch ex As Exception
             Errors.Message(ex, True)
         End Try
@@ -288,7 +288,7 @@ Partial Public Class frmDocumentExport
             If Me.viewActiveTemplateFields.RowCount = 0 Then
                 pb_unselect_field.Enabled = False
             End If
-            Me.lblSelectedFieldsCount.Text = Functions.DBNullStr(dtActiveTemplateFields.Rows.Count)
+            Me.lblSelectedFieldsCount.Text = DBNullStr(dtActiveTemplateFields.Rows.Count)
 
 
             RemoveFilterField(sFieldName)
@@ -334,7 +334,7 @@ Partial Public Class frmDocumentExport
             Else
                 pb_unselect_field.Enabled = False
             End If
-            Me.lblSelectedFieldsCount.Text = Functions.DBNullStr(dtActiveTemplateFields.Rows.Count)
+            Me.lblSelectedFieldsCount.Text = DBNullStr(dtActiveTemplateFields.Rows.Count)
 
             GenerateFilterField(dr("field_name").ToString(), GetFilterFieldCaption(dr("field_name").ToString))
         Catch ex As Exception

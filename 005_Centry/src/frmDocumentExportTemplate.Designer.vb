@@ -72,7 +72,7 @@ Partial Class frmDocumentExportTemplate
         FilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.None
         FilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         FilterField1.ChooserShowGridHeader = False
-        FilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.VARCHAR
+        FilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         FilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         FilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         FilterField1.FieldName = "name"

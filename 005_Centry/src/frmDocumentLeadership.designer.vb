@@ -55,7 +55,7 @@ Partial Class frmDocumentLeadership
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.dlLong
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_leadership"
@@ -143,7 +143,7 @@ Partial Class frmDocumentLeadership
         Me.TM.SettmBindableProperty(Me.ChooserControl1, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl1, "city_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl1, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.dfLongToChooser)
+        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ChooserControl1, "")
         Me.TM.SettmGroupBy(Me.ChooserControl1, "")
         Me.TM.SettmHaving(Me.ChooserControl1, "")

@@ -11,7 +11,7 @@ Public Class frmDocumentLeadership
         ' the log.
         If Not TM.PrimaryKeyValue = "" Then eTmAction = eActionMode.UPDATE Else eTmAction = eActionMode.INSERT
         ' A negative result leaves the dialog open and writes no log entry.
-        If TM.Command(TransactionManager.CommandType.ctUpdate) < 0 Then Exit Sub
+        If TM.Command(TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
         Dim PID As Long
         ' If person_id does not parse as a number, the event is logged with 0 and no linked table.

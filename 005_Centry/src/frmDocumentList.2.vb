@@ -61,12 +61,12 @@ Partial Public Class frmDocumentList
                 End If
 
                 If SearchWorkflowItem.IdExists Then
-                    AddDabaseLayerParameter(listOfParams, "workflow_item_id", DatabaseLayerDBType.ID, SearchWorkflowItem.ID)
+                    AddDabaseLayerParameter(listOfParams, "workflow_item_id", DatabaseLayerDBType.Number, SearchWorkflowItem.ID)
                     WhereQuery &= " AND workflow_item_id=@workflow_item_id"
                 End If
 
                 If SearchStatus.IdExists Then
-                    AddDabaseLayerParameter(listOfParams, "status_id", DatabaseLayerDBType.ID, SearchStatus.ID)
+                    AddDabaseLayerParameter(listOfParams, "status_id", DatabaseLayerDBType.Number, SearchStatus.ID)
                     WhereQuery &= " AND status_id=@status_id"
                 End If
 
@@ -76,14 +76,14 @@ Partial Public Class frmDocumentList
                 End If
 
                 If SearchUser.IdExists Then
-                    AddDabaseLayerParameter(listOfParams, "user_id", DatabaseLayerDBType.ID, SearchUser.ID)
+                    AddDabaseLayerParameter(listOfParams, "user_id", DatabaseLayerDBType.Number, SearchUser.ID)
                     WhereQuery &= " AND id IN (SELECT document_id FROM Document_responsible WHERE user_id = @user_id AND ISNULL(active,0)=1) "
                 End If
 
 
                 'Vrsta predmeta
                 If SearchDocumentType.IdExists Then
-                    AddDabaseLayerParameter(listOfParams, "document_type_id", DatabaseLayerDBType.ID, SearchDocumentType.ID)
+                    AddDabaseLayerParameter(listOfParams, "document_type_id", DatabaseLayerDBType.Number, SearchDocumentType.ID)
                     WhereQuery &= " AND document_type_id=@document_type_id"
                 End If
 
@@ -108,12 +108,12 @@ Partial Public Class frmDocumentList
                     End If
 
                     If .WorkflowItem.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "workflow_item_id", DatabaseLayerDBType.ID, .WorkflowItem.Value)
+                        AddDabaseLayerParameter(listOfParams, "workflow_item_id", DatabaseLayerDBType.Number, .WorkflowItem.Value)
                         WhereQuery &= " AND workflow_item_id=@workflow_item_id"
                     End If
 
                     If .StatusId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "status_id", DatabaseLayerDBType.ID, .StatusId.Value)
+                        AddDabaseLayerParameter(listOfParams, "status_id", DatabaseLayerDBType.Number, .StatusId.Value)
                         WhereQuery &= " AND status_id=@status_id"
                     End If
 
@@ -123,26 +123,26 @@ Partial Public Class frmDocumentList
                     End If
 
                     If .ResponsibleUserId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "user_id", DatabaseLayerDBType.ID, .ResponsibleUserId.Value)
+                        AddDabaseLayerParameter(listOfParams, "user_id", DatabaseLayerDBType.Number, .ResponsibleUserId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM Document_responsible WHERE user_id=@user_id AND ISNULL(active,0)=1)"
                     End If
 
                     If .MyCases Then
                         ' "My cases" uses the logged-in user as the current responsible person,
                         ' independent of ResponsibleUserId.
-                        AddDabaseLayerParameter(listOfParams, "me_id", DatabaseLayerDBType.ID, LoggedUserID)
+                        AddDabaseLayerParameter(listOfParams, "me_id", DatabaseLayerDBType.Number, LoggedUserID)
                         WhereQuery &= " AND id IN (SELECT document_id FROM Document_responsible WHERE user_id=@me_id AND ISNULL(active,0)=1)"
                     End If
 
                     If .ResponsibleBeforeUserId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "before_user_id", DatabaseLayerDBType.ID, .ResponsibleBeforeUserId.Value)
+                        AddDabaseLayerParameter(listOfParams, "before_user_id", DatabaseLayerDBType.Number, .ResponsibleBeforeUserId.Value)
                         ' active=0 rows are former responsibilities. The current-responsible
                         ' filters above test active=1, with NULL counted as 0 in both cases.
                         WhereQuery &= " AND id IN (SELECT document_id FROM Document_responsible WHERE user_id=@before_user_id AND ISNULL(active,0)=0)"
                     End If
 
                     If .NonResponsible Then
-                        AddDabaseLayerParameter(listOfParams, "responsible_id", DatabaseLayerDBType.ID, LoggedUserID)
+                        AddDabaseLayerParameter(listOfParams, "responsible_id", DatabaseLayerDBType.Number, LoggedUserID)
                         WhereQuery &= " AND ISNULL(responsible_preview,'')=''"
                     End If
 
@@ -175,17 +175,17 @@ Partial Public Class frmDocumentList
                     ' This filter is added only when the flag is True. False means no filtering,
                     ' not "unfinished", so the parameter value here is always True.
                     If .SurveyFinished Then
-                        AddDabaseLayerParameter(listOfParams, "survey_finished", DatabaseLayerDBType.BOOL, .SurveyFinished)
+                        AddDabaseLayerParameter(listOfParams, "survey_finished", DatabaseLayerDBType.Boolean, .SurveyFinished)
                         WhereQuery &= " AND ISNULL(survey_finished_preview,0) = @survey_finished"
                     End If
 
                     If .SurveyCanceled Then
-                        AddDabaseLayerParameter(listOfParams, "survey_canceled", DatabaseLayerDBType.BOOL, .SurveyCanceled)
+                        AddDabaseLayerParameter(listOfParams, "survey_canceled", DatabaseLayerDBType.Boolean, .SurveyCanceled)
                         WhereQuery &= " AND ISNULL(survey_canceled_preview,0) = @survey_canceled"
                     End If
 
                     If .SurveyContactResultId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "survey_contact_result_id", DatabaseLayerDBType.ID, .SurveyContactResultId)
+                        AddDabaseLayerParameter(listOfParams, "survey_contact_result_id", DatabaseLayerDBType.Number, .SurveyContactResultId)
                         WhereQuery &= " AND survey_contact_result_preview_id = @survey_contact_result_id"
                     End If
 
@@ -193,12 +193,12 @@ Partial Public Class frmDocumentList
                     ' the "from" date and a different action of the same document can meet the
                     ' "to" date.
                     If .ActionDateFrom.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "action_date_from", DatabaseLayerDBType.DATE_, .ActionDateFrom)
+                        AddDabaseLayerParameter(listOfParams, "action_date_from", DatabaseLayerDBType.DateTime, .ActionDateFrom)
                         WhereQuery &= " AND id in (SELECT document_id FROM document_action WHERE action_date>=@action_date_from)"
                     End If
 
                     If .ActionDateTo.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "action_date_to", DatabaseLayerDBType.DATE_, .ActionDateTo)
+                        AddDabaseLayerParameter(listOfParams, "action_date_to", DatabaseLayerDBType.DateTime, .ActionDateTo)
                         WhereQuery &= " AND id in (SELECT document_id FROM document_action WHERE action_date<=@action_date_to)"
                     End If
 
@@ -227,27 +227,27 @@ Partial Public Class frmDocumentList
                     End If
 
                     If .PersonCityId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "person_city_id", DatabaseLayerDBType.ID, .PersonCityId.Value)
+                        AddDabaseLayerParameter(listOfParams, "person_city_id", DatabaseLayerDBType.Number, .PersonCityId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE city_id = @person_city_id)"
                     End If
 
                     If .PersonResidenceCityId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "person_residence_city_id", DatabaseLayerDBType.ID, .PersonResidenceCityId.Value)
+                        AddDabaseLayerParameter(listOfParams, "person_residence_city_id", DatabaseLayerDBType.Number, .PersonResidenceCityId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE residence_city_id = @person_residence_city_id)"
                     End If
 
                     If .PersonDebtorStatusId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "person_debtor_status_id", DatabaseLayerDBType.ID, .PersonDebtorStatusId.Value)
+                        AddDabaseLayerParameter(listOfParams, "person_debtor_status_id", DatabaseLayerDBType.Number, .PersonDebtorStatusId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE debtor_status_id = @person_debtor_status_id)"
                     End If
 
                     If .PersonBehaviorId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "person_behavior_id", DatabaseLayerDBType.ID, .PersonBehaviorId.Value)
+                        AddDabaseLayerParameter(listOfParams, "person_behavior_id", DatabaseLayerDBType.Number, .PersonBehaviorId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE person_behavior_id = @person_behavior_id)"
                     End If
 
                     If .PersonImportanceStatusId.HasValue Then
-                        AddDabaseLayerParameter(listOfParams, "person_importance_status_id", DatabaseLayerDBType.ID, .PersonImportanceStatusId.Value)
+                        AddDabaseLayerParameter(listOfParams, "person_importance_status_id", DatabaseLayerDBType.Number, .PersonImportanceStatusId.Value)
                         WhereQuery &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE importance_status_id = @person_importance_status_id)"
                     End If
 

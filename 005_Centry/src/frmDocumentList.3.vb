@@ -208,7 +208,7 @@ Partial Public Class frmDocumentList
                 iRow = GetGridViewRowIndex(Me.View, iCaseID, "id")
                 Try
                     DatabaseLayerParameter = Nothing
-                    AddDabaseLayerParameter(DatabaseLayerParameter, "CaseId", DatabaseLayerDBType.FieldDBTypeInt32, iCaseID)
+                    AddDabaseLayerParameter(DatabaseLayerParameter, "CaseId", DatabaseLayerDBType.Number, iCaseID)
 
                     ' The event log entry is written before the delete and is not part of the
                     ' transaction.
@@ -656,7 +656,7 @@ Partial Public Class frmDocumentList
             Dim CaseIDs() As String = GetGridViewListArray(Me.View, "id", True)
             For Each CaseID As String In CaseIDs
                 Dim DatabaseLayerParameter() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(DatabaseLayerParameter, "document_id", DatabaseLayerDBType.FieldDBTypeInt32, CInt(CaseID))
+                AddDabaseLayerParameter(DatabaseLayerParameter, "document_id", DatabaseLayerDBType.Number, CInt(CaseID))
                 ' Each case is reset by its own procedure call with no enclosing transaction. An
                 ' exception stops the loop, and cases already reset stay reset.
                 Common.ExecuteProc("ResetDocumentSurvey", DatabaseLayerParameter)

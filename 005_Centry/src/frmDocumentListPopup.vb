@@ -1,3 +1,4 @@
+Imports ObdaBex.Functions
 Public Class frmDocumentListPopup
 
     ''' <summary>
@@ -27,24 +28,24 @@ Public Class frmDocumentListPopup
                 ' Inner spaces become wildcards, so "ana horvat" matches "ana%horvat": the words
                 ' in that order with anything between them.
                 Dim Search As String = Trim(SearchPersonName.Text).Replace(" ", "%")
-                AddDabaseLayerParameter(Parameters, "name", ObdaBex.Database.Types.DatabaseLayerDBType.DBString, Search)
+                AddDabaseLayerParameter(Parameters, "name", ObdaBex.Database.Types.DatabaseLayerDBType.String, Search)
                 ' Filtering by document id lists every person linked to a matching document, not
                 ' only the person whose name matched.
                 _Where += " AND d.id IN (SELECT document_id FROM vwDocumentPerson WHERE name LIKE '%' + @name + '%')"
             End If
             If Trim(SearchCaseNumber.Text) <> "" Then
                 Dim Search As String = Trim(SearchCaseNumber.Text).Replace(" ", "%")
-                AddDabaseLayerParameter(Parameters, "case_number", ObdaBex.Database.Types.DatabaseLayerDBType.DBString, Search)
+                AddDabaseLayerParameter(Parameters, "case_number", ObdaBex.Database.Types.DatabaseLayerDBType.String, Search)
                 _Where += " AND case_number LIKE '%' + @case_number + '%'"
             End If
             If Trim(SearchMidfielderNumber.Text) <> "" Then
                 Dim Search As String = Trim(SearchMidfielderNumber.Text).Replace(" ", "%")
-                AddDabaseLayerParameter(Parameters, "midfielder_number", ObdaBex.Database.Types.DatabaseLayerDBType.DBString, Search)
+                AddDabaseLayerParameter(Parameters, "midfielder_number", ObdaBex.Database.Types.DatabaseLayerDBType.String, Search)
                 _Where += " AND midfielder_number LIKE '%' + @midfielder_number + '%'"
             End If
             If Trim(SearchContact.Text) <> "" Then
                 Dim Search As String = Trim(SearchContact.Text).Replace(" ", "%")
-                AddDabaseLayerParameter(Parameters, "contact", ObdaBex.Database.Types.DatabaseLayerDBType.DBString, Search)
+                AddDabaseLayerParameter(Parameters, "contact", ObdaBex.Database.Types.DatabaseLayerDBType.String, Search)
                 ' Each part is wrapped in isnull because one NULL would make the whole
                 ' concatenation NULL and hide the row.
                 _Where += " AND isnull(p.email_preview,'') + isnull(p.phone_preview,'') + isnull(p.cell_phone_preview,'') LIKE '%' + @contact + '%'"

@@ -87,7 +87,7 @@ Partial Class frmDocumentMovableProperty
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.eInteger
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_movable_property"
@@ -206,7 +206,7 @@ Partial Class frmDocumentMovableProperty
         Me.TM.SetTMBindableProperty(Me.Iznos, "EditValue")
         Me.TM.SetTMColumnName(Me.Iznos, "production_year")
         Me.TM.SetTMDataFormatString(Me.Iznos, "")
-        Me.TM.SetTMDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.ToInteger)
+        Me.TM.SetTMDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SetTMDefaultValue(Me.Iznos, "")
         Me.TM.SetTMGroupBy(Me.Iznos, "")
         Me.TM.SetTMHaving(Me.Iznos, "")
@@ -327,7 +327,7 @@ Partial Class frmDocumentMovableProperty
         Me.TM.SetTMBindableProperty(Me.VehicleType, "ID")
         Me.TM.SetTMColumnName(Me.VehicleType, "vehicle_type_id")
         Me.TM.SetTMDataFormatString(Me.VehicleType, "")
-        Me.TM.SetTMDataFormatting(Me.VehicleType, ObdaBex.Database.TransactionManager.DataFormatting.ToInteger)
+        Me.TM.SetTMDataFormatting(Me.VehicleType, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SetTMDefaultValue(Me.VehicleType, "")
         Me.TM.SetTMGroupBy(Me.VehicleType, "")
         Me.TM.SetTMHaving(Me.VehicleType, "")
@@ -372,7 +372,7 @@ Partial Class frmDocumentMovableProperty
         Me.TM.SetTMBindableProperty(Me.ElreVexCalcEdit1, "Value")
         Me.TM.SetTMColumnName(Me.ElreVexCalcEdit1, "value")
         Me.TM.SetTMDataFormatString(Me.ElreVexCalcEdit1, "")
-        Me.TM.SetTMDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.ToInteger)
+        Me.TM.SetTMDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SetTMDefaultValue(Me.ElreVexCalcEdit1, "")
         Me.TM.SetTMGroupBy(Me.ElreVexCalcEdit1, "")
         Me.TM.SetTMHaving(Me.ElreVexCalcEdit1, "")
@@ -401,7 +401,7 @@ Partial Class frmDocumentMovableProperty
         Me.TM.SetTMBindableProperty(Me.Currency, "ID")
         Me.TM.SetTMColumnName(Me.Currency, "currency_id")
         Me.TM.SetTMDataFormatString(Me.Currency, "")
-        Me.TM.SetTMDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.ToInteger)
+        Me.TM.SetTMDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SetTMDefaultValue(Me.Currency, "")
         Me.TM.SetTMGroupBy(Me.Currency, "")
         Me.TM.SetTMHaving(Me.Currency, "")

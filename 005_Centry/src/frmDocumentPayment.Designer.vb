@@ -57,7 +57,7 @@ Partial Class frmDocumentPayment
         Me.TM.SettmBindableProperty(Me.Datum, "EditValue")
         Me.TM.SettmColumnName(Me.Datum, "payment_date")
         Me.TM.SettmDataFormatString(Me.Datum, "")
-        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.DateFormat)
+        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.Datum, "")
         Me.TM.SettmGroupBy(Me.Datum, "")
         Me.TM.SettmHaving(Me.Datum, "")
@@ -84,7 +84,7 @@ Partial Class frmDocumentPayment
         Me.TM.SettmBindableProperty(Me.Iznos, "EditValue")
         Me.TM.SettmColumnName(Me.Iznos, "amount")
         Me.TM.SettmDataFormatString(Me.Iznos, "")
-        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Currency)
+        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Iznos, "")
         Me.TM.SettmGroupBy(Me.Iznos, "")
         Me.TM.SettmHaving(Me.Iznos, "")
@@ -116,7 +116,7 @@ Partial Class frmDocumentPayment
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Double
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document_payment"
@@ -259,7 +259,7 @@ Partial Class frmDocumentPayment
         Me.TM.SettmBindableProperty(Me.Currency, "ID")
         Me.TM.SettmColumnName(Me.Currency, "currency_id")
         Me.TM.SettmDataFormatString(Me.Currency, "")
-        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Currency)
+        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Currency, "")
         Me.TM.SettmGroupBy(Me.Currency, "")
         Me.TM.SettmHaving(Me.Currency, "")
@@ -310,7 +310,7 @@ Partial Class frmDocumentPayment
         Me.TM.SettmBindableProperty(Me.Person, "ID")
         Me.TM.SettmColumnName(Me.Person, "person_id")
         Me.TM.SettmDataFormatString(Me.Person, "")
-        Me.TM.SettmDataFormatting(Me.Person, ObdaBex.Database.TransactionManager.DataFormatting.Currency)
+        Me.TM.SettmDataFormatting(Me.Person, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Person, "")
         Me.TM.SettmGroupBy(Me.Person, "")
         Me.TM.SettmHaving(Me.Person, "")

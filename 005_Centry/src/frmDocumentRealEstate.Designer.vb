@@ -111,7 +111,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.BigInt
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person_real_estate"
@@ -230,7 +230,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.Iznos, "EditValue")
         Me.TM.SettmColumnName(Me.Iznos, "value")
         Me.TM.SettmDataFormatString(Me.Iznos, "")
-        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.Iznos, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Iznos, "")
         Me.TM.SettmGroupBy(Me.Iznos, "")
         Me.TM.SettmHaving(Me.Iznos, "")
@@ -464,7 +464,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.ElreVexCalcEdit1, "Value")
         Me.TM.SettmColumnName(Me.ElreVexCalcEdit1, "surface")
         Me.TM.SettmDataFormatString(Me.ElreVexCalcEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ElreVexCalcEdit1, "0")
         Me.TM.SettmGroupBy(Me.ElreVexCalcEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexCalcEdit1, "")
@@ -603,7 +603,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.ElreVexCalcEdit2, "Value")
         Me.TM.SettmColumnName(Me.ElreVexCalcEdit2, "ownership_nominator")
         Me.TM.SettmDataFormatString(Me.ElreVexCalcEdit2, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit2, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit2, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ElreVexCalcEdit2, "")
         Me.TM.SettmGroupBy(Me.ElreVexCalcEdit2, "")
         Me.TM.SettmHaving(Me.ElreVexCalcEdit2, "")
@@ -630,7 +630,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.ElreVexCalcEdit3, "Value")
         Me.TM.SettmColumnName(Me.ElreVexCalcEdit3, "ownership_denominator")
         Me.TM.SettmDataFormatString(Me.ElreVexCalcEdit3, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit3, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.ElreVexCalcEdit3, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ElreVexCalcEdit3, "")
         Me.TM.SettmGroupBy(Me.ElreVexCalcEdit3, "")
         Me.TM.SettmHaving(Me.ElreVexCalcEdit3, "")
@@ -709,7 +709,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.ChooserControl1, "ID")
         Me.TM.SettmColumnName(Me.ChooserControl1, "measurement_unit_id")
         Me.TM.SettmDataFormatString(Me.ChooserControl1, "")
-        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.ChooserControl1, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.ChooserControl1, "")
         Me.TM.SettmGroupBy(Me.ChooserControl1, "")
         Me.TM.SettmHaving(Me.ChooserControl1, "")
@@ -742,7 +742,7 @@ Partial Class frmDocumentRealEstate
         Me.TM.SettmBindableProperty(Me.Currency, "ID")
         Me.TM.SettmColumnName(Me.Currency, "currency_id")
         Me.TM.SettmDataFormatString(Me.Currency, "")
-        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.CurrencyFormatting)
+        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Currency, "")
         Me.TM.SettmGroupBy(Me.Currency, "")
         Me.TM.SettmHaving(Me.Currency, "")

@@ -21,7 +21,7 @@ Public Class frmDocumentRealEstate
         End If
 
         ' A negative result means the save failed, so the dialog stays open and nothing is logged.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) < 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then
             Exit Sub
         Else
             'EventLog

@@ -39,7 +39,7 @@ Partial Class frmDocumentStatus
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.KeyLong
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document_status"
@@ -138,7 +138,7 @@ Partial Class frmDocumentStatus
         Me.TM.SettmBindableProperty(Me.Datum, "EditValue")
         Me.TM.SettmColumnName(Me.Datum, "datum")
         Me.TM.SettmDataFormatString(Me.Datum, "")
-        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.Datum, "")
         Me.TM.SettmGroupBy(Me.Datum, "")
         Me.TM.SettmHaving(Me.Datum, "")
@@ -184,7 +184,7 @@ Partial Class frmDocumentStatus
         Me.TM.SettmBindableProperty(Me.Status, "ID")
         Me.TM.SettmColumnName(Me.Status, "status_id")
         Me.TM.SettmDataFormatString(Me.Status, "")
-        Me.TM.SettmDataFormatting(Me.Status, ObdaBex.Database.TransactionManager.DataFormatting.Numeric)
+        Me.TM.SettmDataFormatting(Me.Status, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Status, "")
         Me.TM.SettmGroupBy(Me.Status, "")
         Me.TM.SettmHaving(Me.Status, "")

@@ -16,7 +16,7 @@ Public Class frmDocumentStatus
             AM = eActionMode.INSERT
         End If
         Dim RowsAffected As Integer
-        RowsAffected = TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto)
+        RowsAffected = TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save)
         ' Zero rows still counts as saved; only a negative result keeps the dialog open, unlogged.
         If RowsAffected >= 0 Then
             ' If document_id does not parse as a Long, the event is logged without a document

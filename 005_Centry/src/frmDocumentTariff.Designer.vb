@@ -76,7 +76,7 @@ Partial Class frmDocumentTariff
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.[Long]
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "document_tariff"
@@ -230,7 +230,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.Datum, "EditValue")
         Me.TM.SettmColumnName(Me.Datum, "tariff_date")
         Me.TM.SettmDataFormatString(Me.Datum, "")
-        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.[Date])
+        Me.TM.SettmDataFormatting(Me.Datum, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.Datum, "")
         Me.TM.SettmGroupBy(Me.Datum, "")
         Me.TM.SettmHaving(Me.Datum, "")
@@ -293,7 +293,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.Quantity, "EditValue")
         Me.TM.SettmColumnName(Me.Quantity, "quantity")
         Me.TM.SettmDataFormatString(Me.Quantity, "")
-        Me.TM.SettmDataFormatting(Me.Quantity, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.Quantity, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Quantity, "")
         Me.TM.SettmGroupBy(Me.Quantity, "")
         Me.TM.SettmHaving(Me.Quantity, "")
@@ -356,7 +356,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.Price, "EditValue")
         Me.TM.SettmColumnName(Me.Price, "price")
         Me.TM.SettmDataFormatString(Me.Price, "")
-        Me.TM.SettmDataFormatting(Me.Price, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.Price, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Price, "")
         Me.TM.SettmGroupBy(Me.Price, "")
         Me.TM.SettmHaving(Me.Price, "")
@@ -402,7 +402,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.Amount, "EditValue")
         Me.TM.SettmColumnName(Me.Amount, "amount")
         Me.TM.SettmDataFormatString(Me.Amount, "")
-        Me.TM.SettmDataFormatting(Me.Amount, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.Amount, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Amount, "")
         Me.TM.SettmGroupBy(Me.Amount, "")
         Me.TM.SettmHaving(Me.Amount, "")
@@ -449,7 +449,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.TaxAmount, "EditValue")
         Me.TM.SettmColumnName(Me.TaxAmount, "tax_amount")
         Me.TM.SettmDataFormatString(Me.TaxAmount, "")
-        Me.TM.SettmDataFormatting(Me.TaxAmount, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.TaxAmount, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.TaxAmount, "")
         Me.TM.SettmGroupBy(Me.TaxAmount, "")
         Me.TM.SettmHaving(Me.TaxAmount, "")
@@ -478,7 +478,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.TaxRate, "EditValue")
         Me.TM.SettmColumnName(Me.TaxRate, "tax_rate")
         Me.TM.SettmDataFormatString(Me.TaxRate, "")
-        Me.TM.SettmDataFormatting(Me.TaxRate, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.TaxRate, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.TaxRate, "")
         Me.TM.SettmGroupBy(Me.TaxRate, "")
         Me.TM.SettmHaving(Me.TaxRate, "")
@@ -625,7 +625,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.ElreVexDateEdit1, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexDateEdit1, "payment_date")
         Me.TM.SettmDataFormatString(Me.ElreVexDateEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.[Date])
+        Me.TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.ElreVexDateEdit1, "")
         Me.TM.SettmGroupBy(Me.ElreVexDateEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexDateEdit1, "")
@@ -719,7 +719,7 @@ Partial Class frmDocumentTariff
         Me.TM.SettmBindableProperty(Me.Currency, "ID")
         Me.TM.SettmColumnName(Me.Currency, "currency_id")
         Me.TM.SettmDataFormatString(Me.Currency, "")
-        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Amount)
+        Me.TM.SettmDataFormatting(Me.Currency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.Currency, "")
         Me.TM.SettmGroupBy(Me.Currency, "")
         Me.TM.SettmHaving(Me.Currency, "")

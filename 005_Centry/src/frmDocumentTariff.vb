@@ -23,7 +23,7 @@ Public Class frmDocumentTariff
         Else
             EventLog = eActionMode.INSERT
         End If
-        Success = TM.Command(TransactionManager.CommandType.Auto)
+        Success = TM.Command(TransactionManager.CommandType.Save)
         If Success >= 0 Then
             Dim CaseId As Long
             ' document_id is read back after the save; if it does not parse, the log entry gets 0

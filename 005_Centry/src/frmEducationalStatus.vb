@@ -15,7 +15,7 @@ Public Class frmEducationalStatus
         End If
 
         ' A negative result means failure; then nothing is logged and the dialog stays open.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Execute) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.EducationalStatus, action, CLng(TM.PrimaryKeyValue), 0, "")
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If

@@ -20,7 +20,7 @@ Public Class frmEmploymentStatus
         End If
         ' Only a non-negative result counts as saved; otherwise nothing is logged and the dialog
         ' stays open.
-        If TM.Command(TransactionManager.CommandType.Transact) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.EmploymentStatus, ActionMode, TM.PrimaryKeyValue, 0, "")
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If

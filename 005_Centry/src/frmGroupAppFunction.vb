@@ -51,8 +51,8 @@ Public Class frmGroupAppFunction
             Common.DeleteDataRows("AppFunctionGroup", "group_id=" & GroupId.ToString)
             For Each Id In SaveNode
                 Params = Nothing
-                AddDabaseLayerParameter(Params, "group_id", DatabaseLayerDBType.Integer, GroupId)
-                AddDabaseLayerParameter(Params, "appfunction_id", DatabaseLayerDBType.Integer, Id)
+                AddDabaseLayerParameter(Params, "group_id", DatabaseLayerDBType.Number, GroupId)
+                AddDabaseLayerParameter(Params, "appfunction_id", DatabaseLayerDBType.Number, Id)
                 Common.ExecuteSQL(sSQL, Params)
             Next
             Common.CommitTransaction()

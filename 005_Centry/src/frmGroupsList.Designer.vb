@@ -263,7 +263,7 @@ Partial Class frmGroupsList
         ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.VarChar
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.LikeX
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.FieldName = "name"

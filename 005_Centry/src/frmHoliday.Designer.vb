@@ -94,7 +94,7 @@ Partial Class frmHoliday
         TM.SettmBindableProperty(Me.dpHolidayDate, "EditValue")
         TM.SettmColumnName(Me.dpHolidayDate, "holiday_date")
         TM.SettmDataFormatString(Me.dpHolidayDate, "")
-        TM.SettmDataFormatting(Me.dpHolidayDate, ObdaBex.Database.TransactionManager.DataFormatting.SqlSettings)
+        TM.SettmDataFormatting(Me.dpHolidayDate, ObdaBex.Database.TransactionManager.DataFormatting.None)
         TM.SettmDefaultValue(Me.dpHolidayDate, "")
         TM.SettmGroupBy(Me.dpHolidayDate, "")
         TM.SettmHaving(Me.dpHolidayDate, "")
@@ -110,7 +110,7 @@ Partial Class frmHoliday
         TM.DefaultValues = Nothing
         TM.PrimaryKey = "id"
         TM.PrimaryKeyFunction = Nothing
-        TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.INTEGER
+        TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         TM.PrimaryKeyValue = Nothing
         TM.Query = Nothing
         TM.TableViewName = "config_holiday"

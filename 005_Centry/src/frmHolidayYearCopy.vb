@@ -19,7 +19,7 @@ Public Class frmHolidayYearCopy
         End If
         Dim SQL As String = "SELECT * FROM Config_holiday WHERE YEAR(holiday_date) = @holiday_year"
         Dim dbParameters As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(dbParameters, "holiday_year", DatabaseLayerDBType.Int32, combo_source_year.EditValue)
+        AddDabaseLayerParameter(dbParameters, "holiday_year", DatabaseLayerDBType.Number, combo_source_year.EditValue)
         Dim dt As DataTable = Common.GetDataTable(SQL, dbParameters)
         ' Without source holidays the dialog stays open and nothing is inserted.
         If dt Is Nothing OrElse dt.Rows.Count = 0 Then

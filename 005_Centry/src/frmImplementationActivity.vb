@@ -19,7 +19,7 @@ Public Class frmImplementationActivity
         End If
 
         ' A negative result skips the log entry and leaves the dialog open.
-        If TM.Command(TransactionManager.CommandType.SqlInsertUpdate) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.ImplementationActivity, action, CLng(TM.PrimaryKeyValue), 0, "")
             DialogResult = DialogResult.OK
         End If

@@ -51,11 +51,11 @@ Partial Public Class frmImport
             ' identity created by this insert, not one created by a trigger or another scope.
             sSQL = "INSERT INTO Document_import (description, import_definition_id) VALUES (@description, @import_definition_id) SELECT @param_out=SCOPE_IDENTITY()"
             Dim parameterz(2) As ObdaBex.Database.DatabaseLayerParameter
-            parameterz(0) = New ObdaBex.Database.DatabaseLayerParameter("@description", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+            parameterz(0) = New ObdaBex.Database.DatabaseLayerParameter("@description", ObdaBex.Database.Types.DatabaseLayerDBType.String)
             parameterz(0).Value = meDescription.Text
-            parameterz(1) = New ObdaBex.Database.DatabaseLayerParameter("@import_definition_id", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+            parameterz(1) = New ObdaBex.Database.DatabaseLayerParameter("@import_definition_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             parameterz(1).Value = chooserImportProc.ID
-            parameterz(2) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+            parameterz(2) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             parameterz(2).Direction = ParameterDirection.Output
             ' The header is inserted only when the description is not Nothing. Otherwise importId
             ' stays 0, and 0 is what gets written into every row's import_id.
@@ -65,9 +65,9 @@ Partial Public Class frmImport
             End If
 
             Dim parametersIdentificator(0) As ObdaBex.Database.DatabaseLayerParameter
-            parametersIdentificator(0) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+            parametersIdentificator(0) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.String)
             Dim parametersPersonData(0) As ObdaBex.Database.DatabaseLayerParameter
-            parametersPersonData(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+            parametersPersonData(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
 
             ' newID is a 1-based row number, so three rows get 1, 2 and 3. It is the only key that
             ' ties a row in a filtered or de-duplicated copy back to its row in dtImportData. It
@@ -80,8 +80,8 @@ Partial Public Class frmImport
             Next
             ' Every row carries the import id and the chosen project id, so each copy made below
             ' inherits them.
-            Functions.FillDataColumnWithValue(dtImportData, "import_id", importId)
-            Functions.FillDataColumnWithValue(dtImportData, "project_id", chooserProjects.ID)
+            FillDataColumnWithValue(dtImportData, "import_id", importId)
+            FillDataColumnWithValue(dtImportData, "project_id", chooserProjects.ID)
 
 
             'dokumenti
@@ -160,7 +160,7 @@ Partial Public Class frmImport
                 SetExistingRowsId(dtUpdate, "document", identificatorDocument, identificatorDocumentType)
                 ' The id values this call leaves in the table are the ones read back as document
                 ' ids below.
-                Common.UpdateDataTable("document", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                Common.UpdateDataTable("document", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
                 For Each row As DataRow In dtUpdate.Rows
                     importedDocuments.Add(row.Item("id").ToString())
@@ -243,8 +243,8 @@ Partial Public Class frmImport
                 ' switched to Output only when a missing status is inserted, and it stays Output
                 ' for every later row.
                 Dim parameterStatus(1) As ObdaBex.Database.DatabaseLayerParameter
-                parameterStatus(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parameterStatus(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                parameterStatus(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parameterStatus(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 parameterStatus(1).Direction = ParameterDirection.ReturnValue
 
                 If dtUpdate.Columns.Contains("status_id") Then
@@ -291,7 +291,7 @@ Partial Public Class frmImport
                 ' inserted.
                 If dtUpdate.Columns.Count > 2 Then
                     dtUpdate.Columns.Add("id", GetType(Long))
-                    Common.UpdateDataTable("document_status", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_status", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
 
@@ -342,7 +342,7 @@ Partial Public Class frmImport
                     ' import_id, document_id and payment_date are always present, so more than
                     ' three columns means at least one other payment field is mapped.
                     dtUpdate.Columns.Add("id", GetType(Long))
-                    Common.UpdateDataTable("document_payment", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_payment", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
                 'dokument dug
@@ -418,7 +418,7 @@ Partial Public Class frmImport
                 ' Every debt row gets transaction type G. The column is added after the date step
                 ' and is counted in the threshold below.
                 dtUpdate.Columns.Add("transaction_type")
-                Functions.FillDataColumnWithValue(dtUpdate, "transaction_type", "G")
+                FillDataColumnWithValue(dtUpdate, "transaction_type", "G")
 
                 'Updating or inserting only if there are columns to insert other than "id" (dont count the "transaction_type" column)
                 If dtUpdate.Columns.Count > 6 Then
@@ -426,7 +426,7 @@ Partial Public Class frmImport
                     ' transaction_type. More than six means at least one other debt field is
                     ' mapped.
                     dtUpdate.Columns.Add("id", GetType(Long))
-                    Common.UpdateDataTable("document_transaction", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_transaction", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
                 'osoba
@@ -466,10 +466,10 @@ Partial Public Class frmImport
                 'with the "person.city_id" and "person.zipcode" columns
 
                 Dim parametersCity(2) As ObdaBex.Database.DatabaseLayerParameter
-                parametersCity(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parametersCity(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                parametersCity(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parametersCity(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
-                parametersCity(2) = New ObdaBex.Database.DatabaseLayerParameter("@zipcode", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                parametersCity(2) = New ObdaBex.Database.DatabaseLayerParameter("@zipcode", ObdaBex.Database.Types.DatabaseLayerDBType.String)
 
                 ' City handling depends on which address fields are mapped. With zip only, a
                 ' city_id column is added and filled from City by zip; an unknown zip is inserted
@@ -650,9 +650,9 @@ Partial Public Class frmImport
                 'person.person_type_id column
                 Dim iMark As Long
                 Dim parametersPT(2) As ObdaBex.Database.DatabaseLayerParameter
-                parametersPT(0) = New ObdaBex.Database.DatabaseLayerParameter("@mark", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parametersPT(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
-                parametersPT(2) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                parametersPT(0) = New ObdaBex.Database.DatabaseLayerParameter("@mark", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parametersPT(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+                parametersPT(2) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
 
                 ' The person type with mark P is the default. Rows with an empty type get it, and
                 ' when no type column is mapped at all, a person_type_id column filled with it is
@@ -698,7 +698,7 @@ Partial Public Class frmImport
                 Else
                     If iMark <> 0 Then
                         dtUpdate.Columns.Add("person_type_id", GetType(Long))
-                        Functions.FillDataColumnWithValue(dtUpdate, "person_type_id", iMark)
+                        FillDataColumnWithValue(dtUpdate, "person_type_id", iMark)
                     End If
                 End If
 
@@ -708,7 +708,7 @@ Partial Public Class frmImport
                 ' UpdateDataTable is not called, and person_id comes from the id column as left by
                 ' SetExistingRowsId and from the identificator lookup below.
                 If dtUpdate.Columns.Contains("name") Then
-                    Common.UpdateDataTable("person", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("person", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
                 ' Renamed so it can be copied into dtImportData by newID, the same way as
                 ' document_id.
@@ -836,7 +836,7 @@ Partial Public Class frmImport
 
                     ' Only the collected contact rows are written, never the renamed sheet
                     ' columns.
-                    Common.UpdateDataTable("person_data", dtPDSQL, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("person_data", dtPDSQL, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
                 End If
 
@@ -875,8 +875,8 @@ Partial Public Class frmImport
                 Dim hashTableDocumentPerson As Hashtable = New Hashtable
                 Dim duplicateDocumentPersonRowsCollection As ArrayList = New ArrayList
                 Dim parametersDebtorPosition(1) As ObdaBex.Database.DatabaseLayerParameter
-                parametersDebtorPosition(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parametersDebtorPosition(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                parametersDebtorPosition(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parametersDebtorPosition(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
                 ' debtor_position_id holds the position name from the sheet. It is replaced by the
                 ' id of the debtor_position entry, which is created when missing.
@@ -946,7 +946,7 @@ Partial Public Class frmImport
 
                 End If
 
-                Common.UpdateDataTable("document_person", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                Common.UpdateDataTable("document_person", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             End If
 
             'kontakti
@@ -997,9 +997,9 @@ Partial Public Class frmImport
                 'with the "person.city_id" and "person.zipcode" columns
 
                 Dim parametersCity(2) As ObdaBex.Database.DatabaseLayerParameter
-                parametersCity(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parametersCity(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
-                parametersCity(2) = New ObdaBex.Database.DatabaseLayerParameter("@zipcode", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                parametersCity(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parametersCity(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+                parametersCity(2) = New ObdaBex.Database.DatabaseLayerParameter("@zipcode", ObdaBex.Database.Types.DatabaseLayerDBType.String)
 
                 ' Same city rules as in the case import: zip only, city name only, or both.
                 If dtUpdate.Columns.Contains("zipcode") And Not dtUpdate.Columns.Contains("city_id") Then
@@ -1171,9 +1171,9 @@ Partial Public Class frmImport
 
                 Dim iMark As Long
                 Dim parametersPT(2) As ObdaBex.Database.DatabaseLayerParameter
-                parametersPT(0) = New ObdaBex.Database.DatabaseLayerParameter("@mark", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                parametersPT(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
-                parametersPT(2) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                parametersPT(0) = New ObdaBex.Database.DatabaseLayerParameter("@mark", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                parametersPT(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+                parametersPT(2) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
 
                 ' Same default person type rule as in the case import.
                 sSQL = "SELECT TOP 1 id FROM Person_type WHERE mark = 'P'"
@@ -1213,7 +1213,7 @@ Partial Public Class frmImport
                 Else
                     If iMark <> 0 Then
                         dtUpdate.Columns.Add("person_type_id", GetType(Long))
-                        Functions.FillDataColumnWithValue(dtUpdate, "person_type_id", iMark)
+                        FillDataColumnWithValue(dtUpdate, "person_type_id", iMark)
                     End If
                 End If
 
@@ -1222,7 +1222,7 @@ Partial Public Class frmImport
                 ' Same as in the case import: persons are written only when a name column is
                 ' mapped.
                 If dtUpdate.Columns.Contains("name") Then
-                    Common.UpdateDataTable("person", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("person", dtUpdate, "id", New String() {"newID"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
                 dtUpdate.Columns("id").ColumnName = "person_id"
                 dtImportData.Columns.Add("person_id")
@@ -1332,7 +1332,7 @@ Partial Public Class frmImport
                         Next
                     Next
 
-                    Common.UpdateDataTable("person_data", dtPDSQL, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("person_data", dtPDSQL, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
                 Dim columnName1 As String
@@ -1376,8 +1376,8 @@ Partial Public Class frmImport
                     Dim hashTableDocumentPerson As Hashtable = New Hashtable
                     Dim duplicateDocumentPersonRowsCollection As ArrayList = New ArrayList
                     Dim parametersDebtorPosition(1) As ObdaBex.Database.DatabaseLayerParameter
-                    parametersDebtorPosition(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
-                    parametersDebtorPosition(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    parametersDebtorPosition(0) = New ObdaBex.Database.DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+                    parametersDebtorPosition(1) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
 
                     ' Debtor position names are resolved to ids, and unknown names are created,
                     ' before the duplicate check uses them.
@@ -1452,7 +1452,7 @@ Partial Public Class frmImport
                         importedDocuments.Add(row.Item("document_id").ToString())
                     Next
 
-                    Common.UpdateDataTable("document_person", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_person", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
             End If
@@ -1474,9 +1474,9 @@ Partial Public Class frmImport
                 ' The lookup searches all projects chosen in the chooser through ProjectsFilter,
                 ' not only the single selected id.
                 For Each row As Object In dtUpdate.Rows
-                    parametersD(0) = New ObdaBex.Database.DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                    parametersD(0) = New ObdaBex.Database.DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.String)
                     parametersD(0).Value = chooserProjects.SQLParameter.Value
-                    parametersD(1) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                    parametersD(1) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.String)
                     ' Text and date identificators are passed as text. Any other type is converted
                     ' to a decimal and then to a string before the comparison.
                     If identificatorDocumentType Is GetType(String) Or identificatorDocumentType Is GetType(Date) Then
@@ -1530,14 +1530,14 @@ Partial Public Class frmImport
 
                 ' import_id is filled again after the rename, so every payment row carries this
                 ' import's id.
-                Functions.FillDataColumnWithValue(dtUpdate, "import_id", importId)
+                FillDataColumnWithValue(dtUpdate, "import_id", importId)
 
                 'Updating or inserting only if there are columns to insert other than "id"
                 If dtUpdate.Columns.Count > 3 Then
                     ' import_id, document_id and payment_date are always present, so more than
                     ' three columns means at least one other payment field is mapped.
                     dtUpdate.Columns.Add("id", GetType(Long))
-                    Common.UpdateDataTable("document_payment", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_payment", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
 
@@ -1564,9 +1564,9 @@ Partial Public Class frmImport
                 Dim parametersD(1) As ObdaBex.Database.DatabaseLayerParameter
 
                 For Each row As Object In dtUpdate.Rows
-                    parametersD(0) = New ObdaBex.Database.DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                    parametersD(0) = New ObdaBex.Database.DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.String)
                     parametersD(0).Value = chooserProjects.SQLParameter.Value
-                    parametersD(1) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.varchar)
+                    parametersD(1) = New ObdaBex.Database.DatabaseLayerParameter("@identificator", ObdaBex.Database.Types.DatabaseLayerDBType.String)
                     If identificatorDocumentType Is GetType(String) Or identificatorDocumentType Is GetType(Date) Then
                         parametersD(1).Value = DBNullStr(row.Item(columnName))
                     Else
@@ -1670,15 +1670,15 @@ Partial Public Class frmImport
                 ' Every debt row gets transaction type G. import_id is filled again after the
                 ' rename.
                 dtUpdate.Columns.Add("transaction_type")
-                Functions.FillDataColumnWithValue(dtUpdate, "transaction_type", "G")
-                Functions.FillDataColumnWithValue(dtUpdate, "import_id", importId)
+                FillDataColumnWithValue(dtUpdate, "transaction_type", "G")
+                FillDataColumnWithValue(dtUpdate, "import_id", importId)
 
                 'Updating or inserting only if there are columns to insert other than "id" (dont count the "transaction_type")
                 If dtUpdate.Columns.Count > 6 Then
                     ' Six fixed columns, so more than six means at least one other debt field is
                     ' mapped.
                     dtUpdate.Columns.Add("id", GetType(Long))
-                    Common.UpdateDataTable("document_transaction", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.int)
+                    Common.UpdateDataTable("document_transaction", dtUpdate, "", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
                 End If
 
                 ' Every debt row adds its document id, so duplicates are possible in the list.

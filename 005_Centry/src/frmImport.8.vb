@@ -138,7 +138,7 @@ Partial Public Class frmImport
                 projectWhereSql = chooserProjects.GetSQLWhere("project_id")
             End If
             Dim params(0) As DatabaseLayerParameter
-            params(0) = New DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt)
+            params(0) = New DatabaseLayerParameter("@project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             params(0).Value = chooserProjects.SQLParameter.Value
 
             For T = dt_new.Rows.Count - 1 To 0 Step -1
@@ -180,9 +180,9 @@ Partial Public Class frmImport
         Dim query As String = "INSERT INTO Document_status(document_position, document_id) VALUES (@document_position, @document_id)"
         Dim params(2) As DatabaseLayerParameter
 
-        params(0) = New DatabaseLayerParameter("@document_position", Types.DatabaseLayerDBType.Int)
+        params(0) = New DatabaseLayerParameter("@document_position", Types.DatabaseLayerDBType.Number)
         params(0).Value = iDocPosition
-        params(1) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Int)
+        params(1) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         params(1).Value = documentID
 
         Common.ExecuteSQL(query, params)

@@ -37,7 +37,7 @@ Public Class frmImportLegalProfessional
             ' Spaces become % wildcards, so "ana kov" becomes '%ana%kov%' and matches both words
             ' in that order with anything between. An empty name gives '%%', which matches every
             ' non-null name.
-            AddDabaseLayerParameter(parameters, "name", ObdaBex.Database.Types.DatabaseLayerDBType.VarChar, name.Replace(" ", "%"))
+            AddDabaseLayerParameter(parameters, "name", ObdaBex.Database.Types.DatabaseLayerDBType.String, name.Replace(" ", "%"))
             where &= " AND name LIKE '%' + @name + '%'"
 
             ' Every condition starts with " AND ", so Mid from character 5 drops the leading "

@@ -127,7 +127,7 @@ Partial Class frmImportLegalProfessionalEdit
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "external_import_head"
@@ -328,7 +328,7 @@ Partial Class frmImportLegalProfessionalEdit
         Me.TM.SetTMBindableProperty(Me.LabelImportDate, "")
         Me.TM.SetTMColumnName(Me.LabelImportDate, "")
         Me.TM.SetTMDataFormatString(Me.LabelImportDate, "")
-        Me.TM.SetTMDataFormatting(Me.LabelImportDate, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SetTMDataFormatting(Me.LabelImportDate, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SetTMDefaultValue(Me.LabelImportDate, "")
         Me.TM.SetTMGroupBy(Me.LabelImportDate, "")
         Me.TM.SetTMHaving(Me.LabelImportDate, "")
@@ -434,7 +434,7 @@ Partial Class frmImportLegalProfessionalEdit
         Me.TM.SetTMBindableProperty(Me.ImportProject, "ID")
         Me.TM.SetTMColumnName(Me.ImportProject, "import_project_id")
         Me.TM.SetTMDataFormatString(Me.ImportProject, "")
-        Me.TM.SetTMDataFormatting(Me.ImportProject, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SetTMDataFormatting(Me.ImportProject, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SetTMDefaultValue(Me.ImportProject, "")
         Me.TM.SetTMGroupBy(Me.ImportProject, "")
         Me.TM.SetTMHaving(Me.ImportProject, "")

@@ -16,7 +16,7 @@ Public Class frmImportLegalProfessionalEdit
         Try
             Dim params() As DatabaseLayerParameter = Nothing
             Dim sql As String = ""
-            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Integer, CLng(TM.PrimaryKeyValue))
+            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, CLng(TM.PrimaryKeyValue))
             sql = "SELECT * FROM vwExternalImport WHERE id=@id"
 
             Dim dr As DataRow = Common.GetDataRow(sql, params)
@@ -75,7 +75,7 @@ Public Class frmImportLegalProfessionalEdit
             If XtraMessageBox.Show("Obrisati importni predložak?", "Brisanje", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Return
 
             Dim params() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Integer, CLng(TM.PrimaryKeyValue))
+            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, CLng(TM.PrimaryKeyValue))
             ' Deactivates the template instead of deleting the row.
             Dim sql As String = "UPDATE External_import_head SET active=0 WHERE id=@id"
             Common.ExecuteSQL(sql, params)
@@ -99,8 +99,8 @@ Public Class frmImportLegalProfessionalEdit
             If (Not id.HasValue OrElse Not ImportProject.ID.HasValue) Then Return False
 
             Dim params() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Integer, id)
-            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Integer, ImportProject.ID)
+            AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, id)
+            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, ImportProject.ID)
 
             ' The procedure runs inside one transaction, so a failure rolls back all of its work.
             Common.BeginTransaction()

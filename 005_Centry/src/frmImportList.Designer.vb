@@ -99,7 +99,7 @@ Partial Class frmImportList
         ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBTypeString
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.FieldName = "di.description"
@@ -117,7 +117,7 @@ Partial Class frmImportList
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBTypeDate
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Greater
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Less
         ElreVexFilterField2.FieldName = "di.time_stamp"
@@ -136,7 +136,7 @@ Partial Class frmImportList
         ElreVexFilterField3.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField3.ChooserShowGridHeader = False
-        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBTypeString
+        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.FieldName = "id.name"
@@ -154,7 +154,7 @@ Partial Class frmImportList
         ElreVexFilterField4.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField4.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField4.ChooserShowGridHeader = False
-        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DBTypeString
+        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField4.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         ElreVexFilterField4.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField4.FieldName = "us.display_name"

@@ -218,7 +218,7 @@ Partial Class frmImportRollback
         ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TypeInteger
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.FieldName = "description"
@@ -236,7 +236,7 @@ Partial Class frmImportRollback
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.TypeInteger
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.FieldName = "name"

@@ -18,7 +18,7 @@ Public Class frmImportanceStatus
         End If
 
         ' A negative result keeps the dialog open and writes no log.
-        If TM.Command(TransactionManager.CommandType.SAVE_EDIT) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
 
             CreateEventLog(DataObjectType.ImportanceStatus, eAction, CLng(TM.PrimaryKeyValue), 0L, "")
 

@@ -63,31 +63,31 @@ Public Class frmIncomingCommunication
                 ' between them. "ana horvat" becomes "ana%horvat".
                 Dim mys As String = Trim(SearchFromTo.Text).Replace(" ", "%")
                 MyWhere &= " AND from_to LIKE '%' + @from_to + '%'"
-                AddDabaseLayerParameter(MyParams, "from_to", DatabaseLayerDBType.SQLNVarChar, mys)
+                AddDabaseLayerParameter(MyParams, "from_to", DatabaseLayerDBType.String, mys)
             End If
 
             If Trim(SearchCase.Text) <> "" Then
                 Dim mys As String = Trim(SearchCase.Text).Replace(" ", "%")
                 MyWhere &= " AND document_id in (SELECT id from document where case_number LIKE '%' + @case_number + '%')"
-                AddDabaseLayerParameter(MyParams, "case_number", DatabaseLayerDBType.SQLNVarChar, mys)
+                AddDabaseLayerParameter(MyParams, "case_number", DatabaseLayerDBType.String, mys)
             End If
 
             If Trim(SearchMessage.Text) <> "" Then
                 Dim mys As String = Trim(SearchMessage.Text).Replace(" ", "%")
                 MyWhere &= " AND subject + ' ' + body LIKE '%' + @message + '%'"
-                AddDabaseLayerParameter(MyParams, "message", DatabaseLayerDBType.SQLNVarChar, mys)
+                AddDabaseLayerParameter(MyParams, "message", DatabaseLayerDBType.String, mys)
             End If
 
             If SearchDateFrom.HasValue Then
                 MyWhere &= " AND send_received>=@date_from"
-                AddDabaseLayerParameter(MyParams, "date_from", DatabaseLayerDBType.SQLDateTime, SearchDateFrom.DateTime)
+                AddDabaseLayerParameter(MyParams, "date_from", DatabaseLayerDBType.DateTime, SearchDateFrom.DateTime)
             End If
 
             If SearchDateTo.HasValue Then
                 ' The comparison uses the full date-time, so the time part of the editor value is
                 ' the cutoff.
                 MyWhere &= " AND send_received<=@date_to"
-                AddDabaseLayerParameter(MyParams, "date_to", DatabaseLayerDBType.SQLDateTime, SearchDateTo.DateTime)
+                AddDabaseLayerParameter(MyParams, "date_to", DatabaseLayerDBType.DateTime, SearchDateTo.DateTime)
             End If
 
             ' Only incoming messages are ever listed.
@@ -201,7 +201,7 @@ Public Class frmIncomingCommunication
             Dim q As String
 
             Dim MyParams As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(MyParams, "id", DatabaseLayerDBType.SQLInteger, MyId)
+            AddDabaseLayerParameter(MyParams, "id", DatabaseLayerDBType.Number, MyId)
 
             ' The unread flag is read back from the database instead of being set in the row, so
             ' the grid shows the stored state.
@@ -229,7 +229,7 @@ Public Class frmIncomingCommunication
             If View.SelectedRowsCount <= 0 Then Return
 
             ' One parameter is created once and its value is replaced for each row.
-            AddDabaseLayerParameter(p, "id", DatabaseLayerDBType.SQLInteger, Nothing)
+            AddDabaseLayerParameter(p, "id", DatabaseLayerDBType.Number, Nothing)
             For Each MyRow As Integer In View.GetSelectedRows()
 
                 ' Uzmi parametre retka
@@ -271,7 +271,7 @@ Public Class frmIncomingCommunication
 
             If View.SelectedRowsCount <= 0 Then Return
 
-            AddDabaseLayerParameter(p, "id", DatabaseLayerDBType.SQLInteger, Nothing)
+            AddDabaseLayerParameter(p, "id", DatabaseLayerDBType.Number, Nothing)
             For Each MyRow As Integer In View.GetSelectedRows()
 
                 ' Uzmi parametre retka
@@ -359,10 +359,10 @@ Public Class frmIncomingCommunication
                 document_person_id = person("document_person_id")
 
                 Dim p As DatabaseLayerParameter() = Nothing
-                AddDabaseLayerParameter(p, "document_id", DatabaseLayerDBType.SQLInteger, document_id)
-                AddDabaseLayerParameter(p, "person_id", DatabaseLayerDBType.SQLInteger, person_id)
-                AddDabaseLayerParameter(p, "document_person_id", DatabaseLayerDBType.SQLInteger, document_person_id)
-                AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.SQLNVarChar, ids)
+                AddDabaseLayerParameter(p, "document_id", DatabaseLayerDBType.Number, document_id)
+                AddDabaseLayerParameter(p, "person_id", DatabaseLayerDBType.Number, person_id)
+                AddDabaseLayerParameter(p, "document_person_id", DatabaseLayerDBType.Number, document_person_id)
+                AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.String, ids)
 
                 ' All selected messages get the same case and person, even those that were linked
                 ' elsewhere before.
@@ -392,11 +392,11 @@ Public Class frmIncomingCommunication
                         End If
 
                         Dim pc As DatabaseLayerParameter() = Nothing
-                        AddDabaseLayerParameter(pc, "person_id", DatabaseLayerDBType.SQLInteger, person_id)
+                        AddDabaseLayerParameter(pc, "person_id", DatabaseLayerDBType.Number, person_id)
                         ' The address goes into person_data.name and the display name into
                         ' contact. A contact row is added only when this person has no entry
                         ' matching the address yet.
-                        AddDabaseLayerParameter(pc, "name", DatabaseLayerDBType.SQLNVarChar, cn_contact)
+                        AddDabaseLayerParameter(pc, "name", DatabaseLayerDBType.String, cn_contact)
 
                         q = "SELECT top 1 id FROM person_data WHERE person_id = @person_id AND name LIKE @name"
 
@@ -409,8 +409,8 @@ Public Class frmIncomingCommunication
                                     cn_type = "C"
                             End Select
 
-                            AddDabaseLayerParameter(pc, "data_type", DatabaseLayerDBType.SQLNVarChar, cn_type)
-                            AddDabaseLayerParameter(pc, "contact", DatabaseLayerDBType.SQLNVarChar, cn_name)
+                            AddDabaseLayerParameter(pc, "data_type", DatabaseLayerDBType.String, cn_type)
+                            AddDabaseLayerParameter(pc, "contact", DatabaseLayerDBType.String, cn_name)
 
                             q = "INSERT INTO person_data (person_id, data_type, name, checked, valid, contact) VALUES(@person_id, @data_type, @name, 1, 1, @contact)"
                             Common.ExecuteSQL(q, pc)
@@ -455,7 +455,7 @@ Public Class frmIncomingCommunication
             If ids <> "" Then ids = ids.Substring(0, ids.Length - 1)
 
             Dim p As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.SQLNVarChar, ids)
+            AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.String, ids)
 
             q = "UPDATE Communication SET document_id = NULL, document_person_id =NULL, person_id = NULL WHERE id IN (SELECT items from dbo.split(@communication_ids, ','))"
             Common.ExecuteSQL(q, p)
@@ -521,7 +521,7 @@ Public Class frmIncomingCommunication
             Dim dt As DataTable = Nothing
             Dim p As DatabaseLayerParameter() = Nothing
 
-            AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.SQLNVarChar, ids)
+            AddDabaseLayerParameter(p, "communication_ids", DatabaseLayerDBType.String, ids)
 
             ' File names are read before any message is deleted because the query joins through
             ' Communication. The join is inner, so only messages with a row in files appear in dt.

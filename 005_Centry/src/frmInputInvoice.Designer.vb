@@ -99,7 +99,7 @@ Partial Class frmInputInvoice
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.bigint
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "input_invoice_head"
@@ -332,7 +332,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceDate, "EditValue")
         Me.TM.SettmColumnName(Me.InvoiceDate, "invoice_date")
         Me.TM.SettmDataFormatString(Me.InvoiceDate, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceDate, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.InvoiceDate, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.InvoiceDate, "")
         Me.TM.SettmGroupBy(Me.InvoiceDate, "")
         Me.TM.SettmHaving(Me.InvoiceDate, "")
@@ -374,7 +374,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceDueDate, "EditValue")
         Me.TM.SettmColumnName(Me.InvoiceDueDate, "due_date")
         Me.TM.SettmDataFormatString(Me.InvoiceDueDate, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceDueDate, ObdaBex.Database.TransactionManager.DataFormatting.Date)
+        Me.TM.SettmDataFormatting(Me.InvoiceDueDate, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.InvoiceDueDate, "")
         Me.TM.SettmGroupBy(Me.InvoiceDueDate, "")
         Me.TM.SettmHaving(Me.InvoiceDueDate, "")
@@ -833,7 +833,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceCurrency, "ID")
         Me.TM.SettmColumnName(Me.InvoiceCurrency, "currency_id")
         Me.TM.SettmDataFormatString(Me.InvoiceCurrency, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceCurrency, ObdaBex.Database.TransactionManager.DataFormatting.Int)
+        Me.TM.SettmDataFormatting(Me.InvoiceCurrency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoiceCurrency, "")
         Me.TM.SettmGroupBy(Me.InvoiceCurrency, "")
         Me.TM.SettmHaving(Me.InvoiceCurrency, "")
@@ -866,7 +866,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.InvoicePerson, "ID")
         Me.TM.SettmColumnName(Me.InvoicePerson, "person_id")
         Me.TM.SettmDataFormatString(Me.InvoicePerson, "")
-        Me.TM.SettmDataFormatting(Me.InvoicePerson, ObdaBex.Database.TransactionManager.DataFormatting.Int)
+        Me.TM.SettmDataFormatting(Me.InvoicePerson, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoicePerson, "")
         Me.TM.SettmGroupBy(Me.InvoicePerson, "")
         Me.TM.SettmHaving(Me.InvoicePerson, "")
@@ -899,7 +899,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceType, "ID")
         Me.TM.SettmColumnName(Me.InvoiceType, "invoice_type_id")
         Me.TM.SettmDataFormatString(Me.InvoiceType, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceType, ObdaBex.Database.TransactionManager.DataFormatting.Int)
+        Me.TM.SettmDataFormatting(Me.InvoiceType, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoiceType, "")
         Me.TM.SettmGroupBy(Me.InvoiceType, "")
         Me.TM.SettmHaving(Me.InvoiceType, "")
@@ -991,7 +991,7 @@ Partial Class frmInputInvoice
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Int)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

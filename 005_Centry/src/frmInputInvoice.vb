@@ -29,7 +29,7 @@ Public Class frmInputInvoice
             End If
 
             'Pokusat ćemo s update-(insert) podataka
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Commandtype_UPDATE_INSERT) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
             'Ako je prošlo update-insert slobodno možemo unjeti detalje
             groupPayments.Enabled = True
@@ -55,7 +55,7 @@ Public Class frmInputInvoice
             If ActionMode = eActionMode.INSERT Then
                 If Not TM Is Nothing Then
                     'Ažurirali smo Update-Insertom stavku, ako TM nije nothing puštamo ga na rad 
-                    TM.Command(ObdaBex.Database.TransactionManager.CommandType.Commandtype_BIND)
+                    TM.Command(ObdaBex.Database.TransactionManager.CommandType.Open)
                 End If
             Else
                 DialogResult = Windows.Forms.DialogResult.OK
@@ -76,7 +76,7 @@ Public Class frmInputInvoice
             ' columns NewRow needs.
             Dim queryString As String = "SELECT id, payment_date, amount, input_invoice_id, user_id FROM input_invoice_payment WHERE input_invoice_id = @input_invoice_id ORDER by payment_date"
             Dim fParam As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(fParam, "input_invoice_id", ObdaBex.Database.Types.DatabaseLayerDBType.bigint, invoiceId)
+            AddDabaseLayerParameter(fParam, "input_invoice_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, invoiceId)
             dtPayments = Common.GetDataTable(queryString, fParam)
             GridPayments.DataSource = dtPayments
         Catch ex As Exception

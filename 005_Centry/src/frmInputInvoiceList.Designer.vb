@@ -220,7 +220,7 @@ Partial Class frmInputInvoiceList
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Int
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.CustomControl = Nothing
@@ -241,7 +241,7 @@ Partial Class frmInputInvoiceList
         ElreVexFilterField3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField3.ChooserFetchDataOnPopup = True
         ElreVexFilterField3.ChooserShowGridHeader = False
-        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Int
+        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.CustomControl = Nothing

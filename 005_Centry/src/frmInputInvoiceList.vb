@@ -94,7 +94,7 @@ Public Class frmInputInvoiceList
                 iRowIndex = GetGridViewRowIndex(gvInputInvoice, iID, "id")
 
                 Dim dParams() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(dParams, "input_invoice_id", DatabaseLayerDBType.BigInt, iID)
+                AddDabaseLayerParameter(dParams, "input_invoice_id", DatabaseLayerDBType.Number, iID)
                 ' Payments are removed before the head row so no payment is left for a deleted
                 ' invoice.
                 Dim sSql As String = "DELETE FROM input_invoice_payment WHERE input_invoice_id = @input_invoice_id"

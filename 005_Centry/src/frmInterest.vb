@@ -37,7 +37,7 @@ Public Class frmInterest
         End If
 
         ' A negative result stops here: no log, no rate rows written, and the dialog stays open.
-        If TM.Command(TransactionManager.CommandType.SelectInsertUpdate) < 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) < 0 Then
             Exit Sub
         End If
 

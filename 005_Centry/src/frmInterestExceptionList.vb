@@ -101,7 +101,7 @@ Public Class frmInterestExceptionList
             lbl_interest_name.Text = InterestHeadName
             Dim sqlstring As String = sQuery & " WHERE interest_head_id = @interest_head_id"
             Dim parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(parameters, "interest_head_id", Types.DatabaseLayerDBType.INTEGER, InterestHeadId)
+            AddDabaseLayerParameter(parameters, "interest_head_id", Types.DatabaseLayerDBType.Number, InterestHeadId)
             Dim dt As DataTable = Common.GetDataTable(sqlstring, parameters)
             gcInterestExceptions.DataSource = dt
         Catch ex As Exception

@@ -80,7 +80,7 @@ Partial Public Class frmInvoice
 
           ' The listed names are the columns LoadItems derives from joins or arithmetic rather
           ' than reading from invoice_body.
-          Common.UpdateDataTable("invoice_body", dtItems, "id", New String() {"original_amount", "total_amount", "tax_name", "username", "user_display_name", "document_id", "case_number"}, Nothing, False, DatabaseLayerDBType.Integer4Byte)
+          Common.UpdateDataTable("invoice_body", dtItems, "id", New String() {"original_amount", "total_amount", "tax_name", "username", "user_display_name", "document_id", "case_number"}, Nothing, False, DatabaseLayerDBType.Number)
         End If
       End If
 
@@ -134,14 +134,14 @@ Partial Public Class frmInvoice
 
           FillDataColumnWithValue(dtItems, "invoice_head_id", InvoiceID)
 
-          Common.UpdateDataTable("invoice_body", dtItems, "id", New String() {"original_amount", "total_amount", "tax_name", "username", "user_display_name", "document_id", "case_number"}, Nothing, False, DatabaseLayerDBType.Integer4Byte)
+          Common.UpdateDataTable("invoice_body", dtItems, "id", New String() {"original_amount", "total_amount", "tax_name", "username", "user_display_name", "document_id", "case_number"}, Nothing, False, DatabaseLayerDBType.Number)
         End If
       End If
 
       CreateEventLog(DataObjectType.InvoiceHead, Action, CLng(TM.PrimaryKeyValue), 0, "")
       ' The header, lines and log entry are committed together, and the window stays open for
       ' further edits.
-      TM.Command(TransactionManager.CommandType.Commit)
+      TM.Command(TransactionManager.CommandType.Save)
 
       Text = "Račun " & InvoiceNumber.Text
 
@@ -169,7 +169,7 @@ Partial Public Class frmInvoice
         "ORDER by payment_date"
 
         Dim dbparam() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(dbparam, "invoice_head_id", DatabaseLayerDBType.Integer4Byte, InvoiceID)
+        AddDabaseLayerParameter(dbparam, "invoice_head_id", DatabaseLayerDBType.Number, InvoiceID)
         dtPayments = Common.GetDataTable(sql, dbparam)
 
         gcPayments.DataSource = dtPayments
@@ -262,7 +262,7 @@ Partial Public Class frmInvoice
             "left join Document d on d.id = dt.document_id " &
             "where ib.invoice_head_id = @invoice_head_id"
       Dim dbParam() As DatabaseLayerParameter = Nothing
-      AddDabaseLayerParameter(dbParam, "invoice_head_id", DatabaseLayerDBType.Integer4Byte, InvoiceID)
+      AddDabaseLayerParameter(dbParam, "invoice_head_id", DatabaseLayerDBType.Number, InvoiceID)
       dtItems = Common.GetDataTable(sql, dbParam)
 
       gcItems.DataSource = dtItems
@@ -347,7 +347,7 @@ Partial Public Class frmInvoice
                                         "from Invoice_body ib where ib.invoice_head_id = ih.id) ib " &
                           "where ih.id = @invoice_head_id"
       Dim DBParam() As DatabaseLayerParameter = Nothing
-      AddDabaseLayerParameter(DBParam, "invoice_head_id", DatabaseLayerDBType.Integer4Byte, InvoiceID)
+      AddDabaseLayerParameter(DBParam, "invoice_head_id", DatabaseLayerDBType.Number, InvoiceID)
 
       Dim R As DataRow = Common.GetDataRow(sql, DBParam)
 

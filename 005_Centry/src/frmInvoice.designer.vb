@@ -355,7 +355,7 @@ Partial Class frmInvoice
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.LongInteger
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "invoice_head"
@@ -431,7 +431,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoicePerson, "ID")
         Me.TM.SettmColumnName(Me.InvoicePerson, "person_id")
         Me.TM.SettmDataFormatString(Me.InvoicePerson, "")
-        Me.TM.SettmDataFormatting(Me.InvoicePerson, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoicePerson, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoicePerson, "")
         Me.TM.SettmGroupBy(Me.InvoicePerson, "")
         Me.TM.SettmHaving(Me.InvoicePerson, "")
@@ -487,7 +487,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceCurrency, "ID")
         Me.TM.SettmColumnName(Me.InvoiceCurrency, "currency_id")
         Me.TM.SettmDataFormatString(Me.InvoiceCurrency, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceCurrency, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoiceCurrency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoiceCurrency, "")
         Me.TM.SettmGroupBy(Me.InvoiceCurrency, "")
         Me.TM.SettmHaving(Me.InvoiceCurrency, "")
@@ -520,7 +520,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceOrganization, "ID")
         Me.TM.SettmColumnName(Me.InvoiceOrganization, "organization_id")
         Me.TM.SettmDataFormatString(Me.InvoiceOrganization, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceOrganization, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoiceOrganization, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoiceOrganization, "")
         Me.TM.SettmGroupBy(Me.InvoiceOrganization, "")
         Me.TM.SettmHaving(Me.InvoiceOrganization, "")
@@ -1261,7 +1261,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")
@@ -1391,7 +1391,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoicePaymentDevice, "ID")
         Me.TM.SettmColumnName(Me.InvoicePaymentDevice, "payment_device_id")
         Me.TM.SettmDataFormatString(Me.InvoicePaymentDevice, "")
-        Me.TM.SettmDataFormatting(Me.InvoicePaymentDevice, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoicePaymentDevice, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoicePaymentDevice, "")
         Me.TM.SettmGroupBy(Me.InvoicePaymentDevice, "")
         Me.TM.SettmHaving(Me.InvoicePaymentDevice, "")
@@ -1424,7 +1424,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoiceBusinessSpace, "ID")
         Me.TM.SettmColumnName(Me.InvoiceBusinessSpace, "business_space_id")
         Me.TM.SettmDataFormatString(Me.InvoiceBusinessSpace, "")
-        Me.TM.SettmDataFormatting(Me.InvoiceBusinessSpace, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoiceBusinessSpace, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoiceBusinessSpace, "")
         Me.TM.SettmGroupBy(Me.InvoiceBusinessSpace, "")
         Me.TM.SettmHaving(Me.InvoiceBusinessSpace, "")
@@ -1457,7 +1457,7 @@ Partial Class frmInvoice
         Me.TM.SettmBindableProperty(Me.InvoicePaymentType, "ID")
         Me.TM.SettmColumnName(Me.InvoicePaymentType, "payment_type_id")
         Me.TM.SettmDataFormatString(Me.InvoicePaymentType, "")
-        Me.TM.SettmDataFormatting(Me.InvoicePaymentType, ObdaBex.Database.TransactionManager.DataFormatting.Long)
+        Me.TM.SettmDataFormatting(Me.InvoicePaymentType, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.InvoicePaymentType, "")
         Me.TM.SettmGroupBy(Me.InvoicePaymentType, "")
         Me.TM.SettmHaving(Me.InvoicePaymentType, "")

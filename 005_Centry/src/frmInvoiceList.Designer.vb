@@ -491,7 +491,7 @@ Partial Class frmInvoiceList
         ElreVexFilterField1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DB_DATETIME
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Less
         ElreVexFilterField1.CustomControl = Nothing
@@ -512,7 +512,7 @@ Partial Class frmInvoiceList
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DB_STRING
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Like
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.CustomControl = Nothing
@@ -533,7 +533,7 @@ Partial Class frmInvoiceList
         ElreVexFilterField3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField3.ChooserFetchDataOnPopup = True
         ElreVexFilterField3.ChooserShowGridHeader = False
-        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DB_STRING
+        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Like
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.CustomControl = Nothing

@@ -310,18 +310,18 @@ Public Class frmInvoiceList
 
                     'CISTI PLACANJA
 
-                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.DB_NUMBER, lngIHDeleteID)
+                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.Number, lngIHDeleteID)
                     Dim sDM As String = "DELETE FROM invoice_payment WHERE invoice_head_id = @invoice_head_id"
                     Common.ExecuteSQL(sDM, DLPs)
 
                     'CISTI TROSKOVE... NA DOKUMENTE ... 
                     DLPs = Nothing
-                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.DB_NUMBER, lngIHDeleteID)
+                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.Number, lngIHDeleteID)
                     sDM = "DELETE FROM invoice_body WHERE invoice_head_id = @invoice_head_id"
                     Common.ExecuteSQL(sDM, DLPs)
 
                     DLPs = Nothing
-                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.DB_NUMBER, lngIHDeleteID)
+                    AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.Number, lngIHDeleteID)
                     sDM = "UPDATE Document_tariff SET invoice_head_id = NULL WHERE invoice_head_id = @invoice_head_id"
                     Common.ExecuteSQL(sDM, DLPs)
 

@@ -1,3 +1,4 @@
+Imports ObdaBex.Functions
 Imports ObdaBex.Workspace
 Imports ObdaBex.Database
 Imports DevExpress.XtraEditors.Controls
@@ -44,10 +45,10 @@ Public Class frmInvoicePayment
                         ' Each insert gets a new parameter array, because AddDabaseLayerParameter
                         ' appends to the one passed in.
                         par = Nothing
-                        AddDabaseLayerParameter(par, "user_id", Types.DatabaseLayerDBType.Int64, LoggedUserID)
-                        AddDabaseLayerParameter(par, "invoice_head_id", Types.DatabaseLayerDBType.Int64, r("invoice_head_id"))
-                        AddDabaseLayerParameter(par, "payment_date", Types.DatabaseLayerDBType.Date, r("payment_date"))
-                        AddDabaseLayerParameter(par, "amount", Types.DatabaseLayerDBType.Int64, r("payment_amount"))
+                        AddDabaseLayerParameter(par, "user_id", Types.DatabaseLayerDBType.Number, LoggedUserID)
+                        AddDabaseLayerParameter(par, "invoice_head_id", Types.DatabaseLayerDBType.Number, r("invoice_head_id"))
+                        AddDabaseLayerParameter(par, "payment_date", Types.DatabaseLayerDBType.DateTime, r("payment_date"))
+                        AddDabaseLayerParameter(par, "amount", Types.DatabaseLayerDBType.Number, r("payment_amount"))
 
                         Common.ExecuteSQL(sql, par)
 
@@ -94,11 +95,11 @@ Public Class frmInvoicePayment
             ' A selected invoice takes priority over the payer filter.
             If InvoiceID <> 0 Then
                 sql_where = "where ih.id = @invoice_head_id"
-                AddDabaseLayerParameter(par, "invoice_head_id", Types.DatabaseLayerDBType.Int64, InvoiceID)
+                AddDabaseLayerParameter(par, "invoice_head_id", Types.DatabaseLayerDBType.Number, InvoiceID)
             Else
                 If InvoiceID = 0 AndAlso InvoicePayer.ID.HasValue Then
                     sql_where = "where ih.person_id = @person_id"
-                    AddDabaseLayerParameter(par, "person_id", Types.DatabaseLayerDBType.Int64, InvoicePayer.ID)
+                    AddDabaseLayerParameter(par, "person_id", Types.DatabaseLayerDBType.Number, InvoicePayer.ID)
                 Else
                     Exit Sub
                 End If
@@ -186,7 +187,7 @@ Public Class frmInvoicePayment
             Dim par() As DatabaseLayerParameter = Nothing
             If InvoicePayer.ID.HasValue Then
                 sql = sql & "WHERE person_id = @person_id "
-                AddDabaseLayerParameter(par, "person_id", Types.DatabaseLayerDBType.Int64, InvoicePayer.ID)
+                AddDabaseLayerParameter(par, "person_id", Types.DatabaseLayerDBType.Number, InvoicePayer.ID)
             End If
 
             sql = sql & "order by invoice_date"

@@ -13,7 +13,7 @@ Public Class frmInvoiceType
             End If
             ' A negative result means the save failed, so nothing is logged and the dialog stays
             ' open.
-            If TM.Command(TransactionManager.CommandType.SaveData) < 0 Then Return
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then Return
 
             CreateEventLog(DataObjectType.InvoiceType, action, CLng(TM.PrimaryKeyValue), 0L, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK

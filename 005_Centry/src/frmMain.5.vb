@@ -107,14 +107,14 @@ Partial Public Class frmMain
         Dim userStatusId As Long = CInt(e.Item.Name)
         Dim Parameters As DatabaseLayerParameter() = Nothing
 
-        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Long, LoggedUserID)
-        AddDabaseLayerParameter(Parameters, "user_status_id", Types.DatabaseLayerDBType.Long, userStatusId)
+        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Number, LoggedUserID)
+        AddDabaseLayerParameter(Parameters, "user_status_id", Types.DatabaseLayerDBType.Number, userStatusId)
 
         CMD = "INSERT INTO UserStatusHistory(user_id, user_status_id) VALUES(@user_id, @user_status_id)"
         ' The insert runs on its own cloned database layer, which is closed right after.
         Dim DBQ As DatabaseLayer = CloneDatabaseLayer()
         DBQ.ExecuteSQL(CMD, Parameters)
-        DBQ.Close()
+        DBQ.Disconnect()
 
         ' The caption changes only after the insert returns, so a failed insert leaves the old
         ' status shown.

@@ -119,7 +119,7 @@ Partial Class frmMeasurementUnit
         TM.DefaultValues = Nothing
         TM.PrimaryKey = "id"
         TM.PrimaryKeyFunction = Nothing
-        TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.BigInt
+        TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         TM.PrimaryKeyValue = Nothing
         TM.Query = Nothing
         TM.TableViewName = "measurement_unit"

@@ -22,7 +22,7 @@ Public Class frmMeasurementUnit
             action = eActionMode.INSERT
         End If
 
-        Dim msg As Integer = TM.Command(TransactionManager.CommandType.InsertUpdate)
+        Dim msg As Integer = TM.Command(TransactionManager.CommandType.Save)
         Select Case msg
             ' A negative result logs nothing and leaves the dialog open.
             Case Is >= 0

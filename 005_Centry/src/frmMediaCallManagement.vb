@@ -462,7 +462,7 @@ Public Class frmMediaCallManagement
         GetCases(PersonId)
 
         Dim QueryParameters As DatabaseLayerParameter() = Nothing
-        mdlFunctions.AddDabaseLayerParameter(QueryParameters, "id", Types.DatabaseLayerDBType.Int, PersonId)
+        mdlFunctions.AddDabaseLayerParameter(QueryParameters, "id", Types.DatabaseLayerDBType.Number, PersonId)
         Dim Query As String = "SELECT p.name, p.address, p.city_id, c.name AS city_name FROM person p LEFT JOIN city c ON p.city_id=c.id WHERE p.id=@id"
         Dim RowPerson As DataRow = CallCommon.GetDataRow(Query, QueryParameters)
         If RowPerson IsNot Nothing Then
@@ -483,7 +483,7 @@ Public Class frmMediaCallManagement
                         End Sub)
         If CallCommon IsNot Nothing Then
             Dim QueryParameters As DatabaseLayerParameter() = Nothing
-            mdlFunctions.AddDabaseLayerParameter(QueryParameters, "PhoneNumber", Types.DatabaseLayerDBType.NVarChar, Me.PhoneNumber)
+            mdlFunctions.AddDabaseLayerParameter(QueryParameters, "PhoneNumber", Types.DatabaseLayerDBType.String, Me.PhoneNumber)
             Dim RowPerson As DataTable = Nothing
             RowPerson = CallCommon.ExecuteProc("FindPersonByNumber", QueryParameters)
             Dim NumberOfRows As Integer = RowPerson.Rows.Count
@@ -760,7 +760,7 @@ Public Class frmMediaCallManagement
 
         If Not String.IsNullOrEmpty(UserName) Then
             Dim QueryParameters As DatabaseLayerParameter() = Nothing
-            mdlFunctions.AddDabaseLayerParameter(QueryParameters, "username", Types.DatabaseLayerDBType.NVarChar, UserName)
+            mdlFunctions.AddDabaseLayerParameter(QueryParameters, "username", Types.DatabaseLayerDBType.String, UserName)
             ' Only active accounts are listed, and the agent's own account is excluded.
             Dim Query As String = "SELECT id, display_name, username FROM vwSIPAccount " &
                 " WHERE ISNULL(active,0)=1 AND username!=@username ORDER BY display_name "
@@ -828,15 +828,15 @@ Public Class frmMediaCallManagement
             Dim Where As String = ""
             Dim QueryParameters As DatabaseLayerParameter() = Nothing
             If Trim(SearchPersonName.Text) <> "" Then
-                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "name", Types.DatabaseLayerDBType.NVarChar, Trim(SearchPersonName.Text))
+                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "name", Types.DatabaseLayerDBType.String, Trim(SearchPersonName.Text))
                 Where &= " AND id IN (SELECT document_id FROM vwDocumentPerson WHERE name LIKE '%' + @name + '%')"
             End If
             If Trim(SearchCaseNumber.Text) <> "" Then
-                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "case_number", Types.DatabaseLayerDBType.NVarChar, Trim(SearchCaseNumber.Text))
+                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "case_number", Types.DatabaseLayerDBType.String, Trim(SearchCaseNumber.Text))
                 Where &= " AND case_number LIKE '%' + @case_number + '%'"
             End If
             If Trim(SearchMidfielderNumber.Text) <> "" Then
-                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "midfielder_number", Types.DatabaseLayerDBType.NVarChar, Trim(SearchMidfielderNumber.Text))
+                mdlFunctions.AddDabaseLayerParameter(QueryParameters, "midfielder_number", Types.DatabaseLayerDBType.String, Trim(SearchMidfielderNumber.Text))
                 Where &= " AND midfielder_number LIKE '%' + @midfielder_number + '%'"
             End If
             Where &= mdlCase.GetOrganizationSQL("AND", "organization_id", "", Centry.mdlEnumerators.ProgramItemType.CASE)

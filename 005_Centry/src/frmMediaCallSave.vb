@@ -78,7 +78,7 @@ Public Class frmMediaCallSave
 
             'Parametri
             Dim sqlDparam As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(sqlDParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Long, PersonId)
+            AddDabaseLayerParameter(sqlDParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, PersonId)
 
             'Osoba
             Dim dr As DataRow = Common.GetDataRow(strSQL, sqlDParam)

@@ -445,7 +445,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField1.ChooserFetchDataOnPopup = True
         ElreVexFilterField1.ChooserShowGridHeader = False
-        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField1.FieldName = "project_id"
@@ -463,7 +463,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterField2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField2.ChooserShowGridHeader = False
-        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Like
         ElreVexFilterField2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField2.FieldName = "name"
@@ -483,7 +483,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField3.ChooserFetchDataOnPopup = True
         ElreVexFilterField3.ChooserShowGridHeader = False
         ElreVexFilterField3.ChooserShowInactive = True
-        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.FieldName = "action_id"
@@ -502,7 +502,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField4.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField4.ChooserFetchDataOnPopup = True
         ElreVexFilterField4.ChooserShowGridHeader = False
-        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField4.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField4.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField4.FieldName = "status_id"
@@ -521,7 +521,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField5.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField5.ChooserFetchDataOnPopup = True
         ElreVexFilterField5.ChooserShowGridHeader = False
-        ElreVexFilterField5.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField5.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField5.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField5.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField5.FieldName = "document_position"
@@ -540,7 +540,7 @@ Partial Class frmMediaCommunication
         ElreVexFilterField6.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterField6.ChooserFetchDataOnPopup = True
         ElreVexFilterField6.ChooserShowGridHeader = False
-        ElreVexFilterField6.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        ElreVexFilterField6.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         ElreVexFilterField6.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField6.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField6.FieldName = "partner_id"

@@ -280,7 +280,7 @@ Partial Public Class frmMediaMail
             If (PersonId IsNot Nothing And Direction = "OUT") Then
                 Dim parameters As DatabaseLayerParameter() = Nothing
 
-                AddDabaseLayerParameter(parameters, "person_id", DatabaseLayerDBType.Int, PersonId)
+                AddDabaseLayerParameter(parameters, "person_id", DatabaseLayerDBType.Number, PersonId)
                 sql = "SELECT name FROM person_data WHERE data_type='E' AND checked = 1 AND valid = 1 AND person_id=@person_id"
 
                 Dim p As DataTable = Common.GetDataTable(sql, parameters)
@@ -359,7 +359,7 @@ Partial Public Class frmMediaMail
     Private Sub SetTitle()
         Try
             Dim parameters As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(parameters, "id", DatabaseLayerDBType.Int, PersonId)
+            AddDabaseLayerParameter(parameters, "id", DatabaseLayerDBType.Number, PersonId)
             Dim sql As String = "SELECT name FROM person WHERE id=@id"
             Dim name As String = DBNullStr(Common.GetSingleValue(sql, parameters))
 

@@ -146,7 +146,7 @@ Public Class frmMediaSMS
             End If
 
             Dim DbLayerParam() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(DbLayerParam, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, PersonId)
+            AddDabaseLayerParameter(DbLayerParam, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, PersonId)
             Dim QueryDataLike As String = "SELECT id, name FROM person_data WHERE data_type IN ('C','P') AND person_id=@person_id"
             Dim pDs As DataTable = Common.GetDataTable(QueryDataLike, DbLayerParam)
 
@@ -200,7 +200,7 @@ Public Class frmMediaSMS
         Try
 
             Dim DbLayerParam() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(DbLayerParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, PersonId)
+            AddDabaseLayerParameter(DbLayerParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, PersonId)
             Dim Q As String = "SELECT name FROM person WHERE id=@id"
             Me.Title.Text = CStr(ObdaBex.Functions.Functions.DBNullStr(Common.GetSingleValue(Q, DbLayerParam)))
 
@@ -276,7 +276,7 @@ Public Class frmMediaSMS
         Q = "SELECT id, name FROM Project_communication_definition WHERE project_id=@project_id AND active=1 AND data_type='S'"
 
         Dim DbLayerParam() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(DbLayerParam, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, ProjectId)
+        AddDabaseLayerParameter(DbLayerParam, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, ProjectId)
         Dim dt As DataTable = Common.GetDataTable(Q, DbLayerParam)
 
         Me.Template.Properties.DataSource = dt
@@ -297,7 +297,7 @@ Public Class frmMediaSMS
             Dim Q As String = "SELECT body FROM Project_communication_definition WHERE id=@id"
 
             Dim DbLayerParam() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(DbLayerParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, Me.Template.EditValue)
+            AddDabaseLayerParameter(DbLayerParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, Me.Template.EditValue)
             Dim dr As DataRow = Common.GetDataRow(Q, DbLayerParam)
 
             If dr Is Nothing Then

@@ -174,7 +174,7 @@ Public Class frmMediaSMSMulti
             If Me.Template.EditValue Is Nothing Then Exit Sub
             Dim sql As String = "SELECT body FROM Project_communication_definition WHERE id=@id"
             Dim a As DatabaseLayerParameter() = Nothing
-            AddDabaseLayerParameter(a, "id", DatabaseLayerDBType.LONG, Me.Template.EditValue)
+            AddDabaseLayerParameter(a, "id", DatabaseLayerDBType.Number, Me.Template.EditValue)
 
             Dim dr As DataRow = Common.GetDataRow(sql, a)
             If dr Is Nothing Then Exit Sub
@@ -194,13 +194,13 @@ Public Class frmMediaSMSMulti
             Dim a As DatabaseLayerParameter() = Nothing
 
             ' A missing document or document-person id is stored as NULL.
-            AddDabaseLayerParameter(a, "DocumentId", DatabaseLayerDBType.LONG, IIf(item.DocumentId.HasValue, item.DocumentId, DBNull.Value))
-            AddDabaseLayerParameter(a, "ActionId", DatabaseLayerDBType.LONG, Me.Action.ID)
-            AddDabaseLayerParameter(a, "Priority", DatabaseLayerDBType.LONG, 1)
+            AddDabaseLayerParameter(a, "DocumentId", DatabaseLayerDBType.Number, IIf(item.DocumentId.HasValue, item.DocumentId, DBNull.Value))
+            AddDabaseLayerParameter(a, "ActionId", DatabaseLayerDBType.Number, Me.Action.ID)
+            AddDabaseLayerParameter(a, "Priority", DatabaseLayerDBType.Number, 1)
             AddDabaseLayerParameter(a, "ActionDate", DatabaseLayerDBType.DATETIME, Now)
-            AddDabaseLayerParameter(a, "UserId", DatabaseLayerDBType.LONG, LoggedUserID)
+            AddDabaseLayerParameter(a, "UserId", DatabaseLayerDBType.Number, LoggedUserID)
             AddDabaseLayerParameter(a, "Description", DatabaseLayerDBType.STRING, Me.Description.Text)
-            AddDabaseLayerParameter(a, "DocumentPersonId", DatabaseLayerDBType.LONG, IIf(item.DocumentPersonId.HasValue, item.DocumentPersonId, DBNull.Value))
+            AddDabaseLayerParameter(a, "DocumentPersonId", DatabaseLayerDBType.Number, IIf(item.DocumentPersonId.HasValue, item.DocumentPersonId, DBNull.Value))
 
             sql = "INSERT INTO Document_action (document_id, action_id, priority, action_date, user_id, description, document_person_id) VALUES (@DocumentId, @ActionId, @Priority, @ActionDate, @UserId, @Description, @DocumentPersonId)"
 

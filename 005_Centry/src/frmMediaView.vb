@@ -16,7 +16,7 @@ Public Class frmMediaView
     Public Sub Initialize()
         Dim SQL As String = "SELECT * FROM vwCommunication WHERE id=@id"
         Dim prms As ObdaBex.Database.DatabaseLayerParameter()
-        mdlFunctions.AddDabaseLayerParameter(prms, "id", ObdaBex.Database.Types.DatabaseLayerDBType.BigInt, Id)
+        mdlFunctions.AddDabaseLayerParameter(prms, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, Id)
 
         Dim dgd As DataRow = mdlVariables.Common.GetDataRow(SQL, prms)
 

@@ -32,7 +32,7 @@ Public Class frmObjectProperty
             Dim params() As ObdaBex.Database.DatabaseLayerParameter = Nothing
             mdlFunctions.AddDabaseLayerParameter(params, "object_guid", ObdaBex.Database.Types.DatabaseLayerDBType.Guid, Me.ObjectGuid)
             ' The type's enum name, upper-cased, is matched against object_code.
-            mdlFunctions.AddDabaseLayerParameter(params, "object_code", ObdaBex.Database.Types.DatabaseLayerDBType.TChar, Me.ObjectType.ToString.ToUpper)
+            mdlFunctions.AddDabaseLayerParameter(params, "object_code", ObdaBex.Database.Types.DatabaseLayerDBType.Char, Me.ObjectType.ToString.ToUpper)
 
             Dim dtData As DataTable = mdlVariables.Common.GetDataTable(sQuery, params)
             ' With no active definitions, the tables and grid sources stay unset, and the move
@@ -94,7 +94,7 @@ Public Class frmObjectProperty
             If Me.dtObjectProperty IsNot Nothing Then
                 ' Rows created by moves never set object_guid, so it is filled on every row just
                 ' before the update.
-                mdlFunctions.FillDataColumnWithValue(Me.dtObjectProperty, "object_guid", Me.ObjectGuid)
+                ObdaBex.Functions.FillDataColumnWithValue(Me.dtObjectProperty, "object_guid", Me.ObjectGuid)
                 If Not mdlVariables.Common.UpdateDataTable("Object_property", Me.dtObjectProperty, "id", {"name", "code"}) Then
                     ' On a failed update the dialog stays open with the user's moves still in
                     ' place.

@@ -29,7 +29,7 @@ Public Class frmOrganization
 
         ' Members are written and the action logged only when the save returns zero or more;
         ' otherwise the dialog stays open.
-        If (TM.Command(TransactionManager.CommandType.SaveData) >= 0) Then
+        If (TM.Command(TransactionManager.CommandType.Save) >= 0) Then
             Dim organizationId As Integer
             If dtSelectedUsers IsNot Nothing Then
                 ' The key is read again after the save, so a newly inserted unit gives its new id
@@ -43,7 +43,7 @@ Public Class frmOrganization
                         Functions.FillDataColumnWithValue(dtSelectedUsers, "organization_id", organizationId)
                         ' user_name comes from the join with Users and has no column in
                         ' Organization_user.
-                        Common.UpdateDataTable("Organization_user", dtSelectedUsers, "id", New String() {"user_name"}, Nothing, False, DB_TYPE_INT32)
+                        Common.UpdateDataTable("Organization_user", dtSelectedUsers, "id", New String() {"user_name"}, Nothing, False, Number)
 
                     End If
                 End If
@@ -255,7 +255,7 @@ Public Class frmOrganization
                     "ORDER BY u.name, u.surname"
 
             Dim parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(parameters, "organization_id", DB_TYPE_INT32, organizationId)
+            AddDabaseLayerParameter(parameters, "organization_id", Number, organizationId)
 
             dtSelectedUsers = Common.GetDataTable(sSQL, parameters)
 

@@ -44,7 +44,7 @@ Partial Class frmPaymentDevice
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.TMpkDefault
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Payment_device"
@@ -111,7 +111,7 @@ Partial Class frmPaymentDevice
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.TMformattingID)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")
@@ -133,7 +133,7 @@ Partial Class frmPaymentDevice
         Me.TM.SettmBindableProperty(Me.check_active, "EditValue")
         Me.TM.SettmColumnName(Me.check_active, "active")
         Me.TM.SettmDataFormatString(Me.check_active, "")
-        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.TMformattingCheckbox)
+        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.check_active, "")
         Me.TM.SettmGroupBy(Me.check_active, "")
         Me.TM.SettmHaving(Me.check_active, "")

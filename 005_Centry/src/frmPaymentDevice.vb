@@ -10,7 +10,7 @@ Public Class frmPaymentDevice
             End If
 
             ' A negative result means the save failed, so the dialog stays open.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.TMcommandAuto) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
             Errors.Message(ex, True)

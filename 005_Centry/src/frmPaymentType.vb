@@ -22,7 +22,7 @@ Public Class frmPaymentType
         End If
 
         ' A negative result leaves the dialog open; setting DialogResult closes it.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.PERSIST) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
 
             CreateEventLog(DataObjectType.PaymentType, actionMode, CLng(TM.PrimaryKeyValue), 0L, "")
 

@@ -473,7 +473,7 @@ Partial Class frmPerson
         TM.SettmBindableProperty(Me.ElreVexDateEdit1, "EditValue")
         TM.SettmColumnName(Me.ElreVexDateEdit1, "birthday")
         TM.SettmDataFormatString(Me.ElreVexDateEdit1, "")
-        TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        TM.SettmDataFormatting(Me.ElreVexDateEdit1, ObdaBex.Database.TransactionManager.DataFormatting.None)
         TM.SettmDefaultValue(Me.ElreVexDateEdit1, "")
         TM.SettmGroupBy(Me.ElreVexDateEdit1, "")
         TM.SettmHaving(Me.ElreVexDateEdit1, "")

@@ -181,7 +181,7 @@ Partial Public Class frmPerson
             Dim sPersonTypeMark As String
 
             sSQL = "SELECT mark FROM person_type WHERE id=@id"
-            params(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.INT)
+            params(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             params(0).Value = nPersonTypeId.Value
             dRow = Common.GetDataRow(sSQL, params)
 
@@ -430,7 +430,7 @@ Partial Public Class frmPerson
 
         If (Not Me.Parameters Is Nothing) AndAlso (Not Me.Parameters.GetItemByKey("phone_book_id") Is Nothing) Then
             mdlFunctions.AddDabaseLayerParameter(params, "id", _
-                ObdaBex.Database.Types.DatabaseLayerDBType.INT, _
+                ObdaBex.Database.Types.DatabaseLayerDBType.Number, _
                 Me.Parameters.GetItemByKey("phone_book_id").Value)
 
             sSQL = "SELECT * FROM phone_book WHERE id=@id"
@@ -657,7 +657,7 @@ Partial Public Class frmPerson
                             .Properties.MaxLength = 100
                             .Width = 150
                             .EnterMoveNextControl = True
-                            ElreVexTransactionManager.SettmDataFormatting(txt, ObdaBex.Database.TransactionManager.DataFormatting.TEXT)
+                            ElreVexTransactionManager.SettmDataFormatting(txt, ObdaBex.Database.TransactionManager.DataFormatting.None)
                             ElreVexTransactionManager.SettmBindableProperty(txt, "EditValue")
                         End With
                     Case "NUM"
@@ -676,7 +676,7 @@ Partial Public Class frmPerson
                         With calc
                             .Width = 150
                             .EnterMoveNextControl = True
-                            ElreVexTransactionManager.SettmDataFormatting(calc, ObdaBex.Database.TransactionManager.DataFormatting.DECIMAL)
+                            ElreVexTransactionManager.SettmDataFormatting(calc, ObdaBex.Database.TransactionManager.DataFormatting.Number)
                             ElreVexTransactionManager.SettmBindableProperty(calc, "EditValue")
                         End With
                     Case "DAT"
@@ -694,7 +694,7 @@ Partial Public Class frmPerson
                         With date_
                             .Width = 150
                             .EnterMoveNextControl = True
-                            ElreVexTransactionManager.SettmDataFormatting(date_, ObdaBex.Database.TransactionManager.DataFormatting.DATE_)
+                            ElreVexTransactionManager.SettmDataFormatting(date_, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
                             ElreVexTransactionManager.SettmBindableProperty(date_, "EditValue")
                         End With
                     Case "BIT"
@@ -704,7 +704,7 @@ Partial Public Class frmPerson
                             .Text = ""
                             .Width = 30
                             .EnterMoveNextControl = True
-                            ElreVexTransactionManager.SettmDataFormatting(chk, ObdaBex.Database.TransactionManager.DataFormatting.CHECK)
+                            ElreVexTransactionManager.SettmDataFormatting(chk, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
                             ElreVexTransactionManager.SettmBindableProperty(chk, "Checked")
                         End With
                 End Select

@@ -25,7 +25,7 @@ Public Class frmPersonDeactivate
             ' When no matching row is found, Active and the captions keep their previous values.
             If Value IsNot Nothing Then
                 Dim dt As DataRow = Common.GetDataRow("SELECT name, active FROM vwDocumentPerson WHERE person_id = @person_id",
-                                     New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.BigInt) With {.Value = Value.Value})
+                                     New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.Number) With {.Value = Value.Value})
                 If Not dt Is Nothing Then
                     Active = DBNullBool(dt("active"))
                     Me.Text = IIf(Active, "Deaktivacija osobe", "Aktivacija osobe")
@@ -47,14 +47,14 @@ Public Class frmPersonDeactivate
                 ' nothing is written.
                 If Reason.IdExists = False Then ShowMessage("Potrebno je odrediti razlog neaktivnosti.", "") : Exit Sub
                 Common.ExecuteSQL("UPDATE document_person SET active=@active, inactivity_reason_id=@inactivity_reason_id WHERE person_id = @person_id",
-                            New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.BigInt) With {.Value = _PersonId.Value},
-                            New DatabaseLayerParameter("@active", DatabaseLayerDBType.Bit) With {.Value = Not Active},
-                            New DatabaseLayerParameter("@inactivity_reason_id", DatabaseLayerDBType.BigInt) With {.Value = Reason.ID})
+                            New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.Number) With {.Value = _PersonId.Value},
+                            New DatabaseLayerParameter("@active", DatabaseLayerDBType.Boolean) With {.Value = Not Active},
+                            New DatabaseLayerParameter("@inactivity_reason_id", DatabaseLayerDBType.Number) With {.Value = Reason.ID})
             Else 'Aktivacija osobe
                 ' Activation leaves inactivity_reason_id as it is.
                 Common.ExecuteSQL("UPDATE document_person SET active=@active WHERE person_id = @person_id",
-                            New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.BigInt) With {.Value = _PersonId.Value},
-                            New DatabaseLayerParameter("@active", DatabaseLayerDBType.Bit) With {.Value = Not Active})
+                            New DatabaseLayerParameter("@person_id", DatabaseLayerDBType.Number) With {.Value = _PersonId.Value},
+                            New DatabaseLayerParameter("@active", DatabaseLayerDBType.Boolean) With {.Value = Not Active})
             End If
 
 

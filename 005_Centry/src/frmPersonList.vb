@@ -38,14 +38,14 @@ Public Class frmPersonList
             Dim cPar As DatabaseLayerParameter() = Nothing
 
             If DataCheckRequested.Checked Then
-                AddDabaseLayerParameter(cPar, "data_check_requested", DatabaseLayerDBType.DLTYPE_BOOL, True)
+                AddDabaseLayerParameter(cPar, "data_check_requested", DatabaseLayerDBType.Boolean, True)
                 sWhere &= " AND data_check_requested=@data_check_requested "
             End If
 
 
             ' Spaces become %, so "ana kos" gives @name "ana%kos": the words in that order with
             ' anything between. Only the SearchAll clause uses @name.
-            AddDabaseLayerParameter(cPar, "name", DatabaseLayerDBType.DLTYPE_TEXT, sName.Replace(" ", "%"))
+            AddDabaseLayerParameter(cPar, "name", DatabaseLayerDBType.String, sName.Replace(" ", "%"))
 
             Dim iWp As Integer = 0
             ' Each word gets its own parameter (p1, p2, ...) and must appear somewhere in the
@@ -53,7 +53,7 @@ Public Class frmPersonList
             ' clause keeps sWhere non-empty.
             For Each sW As String In sName.Split(" "c)
                 iWp += 1
-                AddDabaseLayerParameter(cPar, "p" & Trim(iWp.ToString), DatabaseLayerDBType.DLTYPE_TEXT, Trim(sW))
+                AddDabaseLayerParameter(cPar, "p" & Trim(iWp.ToString), DatabaseLayerDBType.String, Trim(sW))
 
                 sWhere &= " AND name LIKE '%' + @p" & Trim(iWp.ToString) & " + '%'"
             Next
@@ -70,51 +70,51 @@ Public Class frmPersonList
             End If
 
             If Trim(SearchCase.Text) <> "" Then
-                AddDabaseLayerParameter(cPar, "case", DatabaseLayerDBType.DLTYPE_TEXT, Trim(SearchCase.Text))
+                AddDabaseLayerParameter(cPar, "case", DatabaseLayerDBType.String, Trim(SearchCase.Text))
                 ' Keeps people linked through document_person to any document whose case number
                 ' contains the text.
                 sWhere &= " AND id IN (SELECT person_id FROM document_person dp INNER JOIN document d ON dp.document_id=d.id AND d.case_number LIKE '%' + @case + '%')"
             End If
 
             If Trim(SearchMBG.Text) <> "" Then
-                AddDabaseLayerParameter(cPar, "mbg", DatabaseLayerDBType.DLTYPE_TEXT, Trim(SearchMBG.Text))
+                AddDabaseLayerParameter(cPar, "mbg", DatabaseLayerDBType.String, Trim(SearchMBG.Text))
                 sWhere &= " AND id_number2 LIKE '%' + @mbg + '%'"
             End If
 
             If Trim(SearchOIB.Text) <> "" Then
-                AddDabaseLayerParameter(cPar, "oib", DatabaseLayerDBType.DLTYPE_TEXT, Trim(SearchOIB.Text))
+                AddDabaseLayerParameter(cPar, "oib", DatabaseLayerDBType.String, Trim(SearchOIB.Text))
                 sWhere &= " AND id_number LIKE '%' + @oib + '%'"
             End If
 
             If Trim(SearchContact.Text) <> "" Then
-                AddDabaseLayerParameter(cPar, "contact", DatabaseLayerDBType.DLTYPE_TEXT, Trim(SearchContact.Text))
+                AddDabaseLayerParameter(cPar, "contact", DatabaseLayerDBType.String, Trim(SearchContact.Text))
                 ' Each field is wrapped in isnull so one missing field does not turn the whole
                 ' concatenation into NULL. A match can also span the join of two fields.
                 sWhere &= " AND isnull(email_preview,'') + isnull(phone_preview,'') + isnull(cell_phone_preview,'') LIKE '%' + @contact + '%'"
             End If
 
             If SearchCity.IdExists Then
-                AddDabaseLayerParameter(cPar, "city_id", DatabaseLayerDBType.DLTYPE_INT, Trim(SearchCity.ID))
+                AddDabaseLayerParameter(cPar, "city_id", DatabaseLayerDBType.Number, Trim(SearchCity.ID))
                 sWhere &= " AND city_id = @city_id"
             End If
 
             If SearchResidenceCity.IdExists Then
-                AddDabaseLayerParameter(cPar, "residence_city_id", DatabaseLayerDBType.DLTYPE_INT, Trim(SearchResidenceCity.ID))
+                AddDabaseLayerParameter(cPar, "residence_city_id", DatabaseLayerDBType.Number, Trim(SearchResidenceCity.ID))
                 sWhere &= " AND residence_city_id = @residence_city_id"
             End If
 
             If SearchPersonBehavior.IdExists Then
-                AddDabaseLayerParameter(cPar, "person_behavior_id", DatabaseLayerDBType.DLTYPE_INT, Trim(SearchPersonBehavior.ID))
+                AddDabaseLayerParameter(cPar, "person_behavior_id", DatabaseLayerDBType.Number, Trim(SearchPersonBehavior.ID))
                 sWhere &= " AND person_behavior_id = @person_behavior_id"
             End If
 
             If SearchImportanceStatus.IdExists Then
-                AddDabaseLayerParameter(cPar, "importance_status_id", DatabaseLayerDBType.DLTYPE_INT, Trim(SearchImportanceStatus.ID))
+                AddDabaseLayerParameter(cPar, "importance_status_id", DatabaseLayerDBType.Number, Trim(SearchImportanceStatus.ID))
                 sWhere &= " AND importance_status_id = @importance_status_id"
             End If
 
             If SearchDebtorStatus.IdExists Then
-                AddDabaseLayerParameter(cPar, "debtor_status_id", DatabaseLayerDBType.DLTYPE_INT, Trim(SearchDebtorStatus.ID))
+                AddDabaseLayerParameter(cPar, "debtor_status_id", DatabaseLayerDBType.Number, Trim(SearchDebtorStatus.ID))
                 sWhere &= " AND debtor_status_id = @debtor_status_id"
             End If
 
@@ -225,7 +225,7 @@ Public Class frmPersonList
 
                 Try
                     qPar = Nothing
-                    AddDabaseLayerParameter(qPar, "PersonId", DatabaseLayerDBType.DLTYPE_INT, ID)
+                    AddDabaseLayerParameter(qPar, "PersonId", DatabaseLayerDBType.Number, ID)
                     Call CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode.DELETE, ID, 0L, "")
 
                     ' Each person is deleted in a separate transaction. On the first failure that

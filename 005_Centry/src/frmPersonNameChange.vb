@@ -20,7 +20,7 @@ Public Class frmPersonNameChange
                     ' null id leaves it off and loads nothing.
                     pb_spremi.Enabled = True
                     TM.PrimaryKeyValue = _PersonId.Value.ToString
-                    TM.Command(Database.TransactionManager.CommandType.tmRecordSelect)
+                    TM.Command(Database.TransactionManager.CommandType.Open)
                 End If
             End If
         End Set
@@ -44,10 +44,10 @@ Public Class frmPersonNameChange
     Private Function SetData() As Boolean
         Try
             Dim DBParameters() As Database.DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(DBParameters, "person_id", Database.Types.DatabaseLayerDBType.tmBigInt, PersonId)
-            AddDabaseLayerParameter(DBParameters, "name", Database.Types.DatabaseLayerDBType.tmVarChar, PersonName.Text.ToDBParameterValue(200))
-            AddDabaseLayerParameter(DBParameters, "id_number", Database.Types.DatabaseLayerDBType.tmVarChar, IdNumber.Text.ToDBParameterValue(50))
-            AddDabaseLayerParameter(DBParameters, "id_number2", Database.Types.DatabaseLayerDBType.tmVarChar, IdNumber2.Text.ToDBParameterValue(50))
+            AddDabaseLayerParameter(DBParameters, "person_id", Database.Types.DatabaseLayerDBType.Number, PersonId)
+            AddDabaseLayerParameter(DBParameters, "name", Database.Types.DatabaseLayerDBType.String, PersonName.Text.ToDBParameterValue(200))
+            AddDabaseLayerParameter(DBParameters, "id_number", Database.Types.DatabaseLayerDBType.String, IdNumber.Text.ToDBParameterValue(50))
+            AddDabaseLayerParameter(DBParameters, "id_number2", Database.Types.DatabaseLayerDBType.String, IdNumber2.Text.ToDBParameterValue(50))
 
             Common.ExecuteProc("ChangePersonRecordName", DBParameters)
 

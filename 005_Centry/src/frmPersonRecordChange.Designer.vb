@@ -200,7 +200,7 @@ Partial Class frmPersonRecordChange
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.BigInt
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "person"
@@ -225,7 +225,7 @@ Partial Class frmPersonRecordChange
         Me.TM.SettmBindableProperty(Me.City, "ID")
         Me.TM.SettmColumnName(Me.City, "city_id")
         Me.TM.SettmDataFormatString(Me.City, "")
-        Me.TM.SettmDataFormatting(Me.City, ObdaBex.Database.TransactionManager.DataFormatting.Descriptor)
+        Me.TM.SettmDataFormatting(Me.City, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.City, "")
         Me.TM.SettmGroupBy(Me.City, "")
         Me.TM.SettmHaving(Me.City, "")
@@ -255,7 +255,7 @@ Partial Class frmPersonRecordChange
         Me.TM.SettmBindableProperty(Me.ResidenceCity, "ID")
         Me.TM.SettmColumnName(Me.ResidenceCity, "residence_city_id")
         Me.TM.SettmDataFormatString(Me.ResidenceCity, "")
-        Me.TM.SettmDataFormatting(Me.ResidenceCity, ObdaBex.Database.TransactionManager.DataFormatting.Descriptor)
+        Me.TM.SettmDataFormatting(Me.ResidenceCity, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.ResidenceCity, "")
         Me.TM.SettmGroupBy(Me.ResidenceCity, "")
         Me.TM.SettmHaving(Me.ResidenceCity, "")

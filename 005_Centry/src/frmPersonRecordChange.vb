@@ -24,7 +24,7 @@ Public Property PersonId() As Long?
 
                     ' The key is set before Command so it acts on this person's row.
                     TM.PrimaryKeyValue = _PersonId.Value.ToString
-                    TM.Command(TransactionManager.CommandType.Update)
+                    TM.Command(TransactionManager.CommandType.Open)
 
                 End If
             End If
@@ -49,12 +49,12 @@ Public Property PersonId() As Long?
 
             Dim params As DatabaseLayerParameter() = Nothing
 
-            AddDabaseLayerParameter(params, "person_id", Types.DatabaseLayerDBType.BigInt, PersonId)
+            AddDabaseLayerParameter(params, "person_id", Types.DatabaseLayerDBType.Number, PersonId)
             ' 150 matches the editors' MaxLength.
-            AddDabaseLayerParameter(params, "address", Types.DatabaseLayerDBType.Nvarchar, Address.Text.ToDBParameterValue(150))
-            AddDabaseLayerParameter(params, "city_id", Types.DatabaseLayerDBType.BigInt, City.ID)
-            AddDabaseLayerParameter(params, "residence_address", Types.DatabaseLayerDBType.Nvarchar, ResidenceAddress.Text.ToDBParameterValue(150))
-            AddDabaseLayerParameter(params, "residence_city_id", Types.DatabaseLayerDBType.BigInt, ResidenceCity.ID)
+            AddDabaseLayerParameter(params, "address", Types.DatabaseLayerDBType.String, Address.Text.ToDBParameterValue(150))
+            AddDabaseLayerParameter(params, "city_id", Types.DatabaseLayerDBType.Number, City.ID)
+            AddDabaseLayerParameter(params, "residence_address", Types.DatabaseLayerDBType.String, ResidenceAddress.Text.ToDBParameterValue(150))
+            AddDabaseLayerParameter(params, "residence_city_id", Types.DatabaseLayerDBType.Number, ResidenceCity.ID)
 
             Common.ExecuteProc("ChangePersonRecordData", params)
 

@@ -33,13 +33,13 @@ Public Class frmPersonSearch
             Dim searchTerm As String = Trim(SearchName.Text)
             Dim dbParameters As DatabaseLayerParameter() = Nothing
             ' @name is the whole term with spaces as wildcards, e.g. "ana ko" becomes "ana%ko".
-            AddDabaseLayerParameter(dbParameters, "name", Types.DatabaseLayerDBType.VARCHAR, searchTerm.Replace(" ", "%"))
+            AddDabaseLayerParameter(dbParameters, "name", Types.DatabaseLayerDBType.String, searchTerm.Replace(" ", "%"))
             Dim counter As Integer = 0
             ' Each word must appear somewhere in the name, in any order, e.g. "horvat ivan" gives
             ' @p1 and @p2.
             For Each word As String In searchTerm.Split(" ")
                 counter += 1
-                AddDabaseLayerParameter(dbParameters, "p" & Trim(counter.ToString), Types.DatabaseLayerDBType.VARCHAR, Trim(word))
+                AddDabaseLayerParameter(dbParameters, "p" & Trim(counter.ToString), Types.DatabaseLayerDBType.String, Trim(word))
                 search &= " AND a.name LIKE '%' + @p" & Trim(counter.ToString) & " + '%'"
             Next
             If search <> "" Then search = " OR (" & Mid(search, 5) & ")"
@@ -49,7 +49,7 @@ Public Class frmPersonSearch
             End If
 
             If Trim(SearchCase.Text) <> "" Then
-                AddDabaseLayerParameter(dbParameters, "case", Types.DatabaseLayerDBType.VARCHAR, Trim(SearchCase.Text))
+                AddDabaseLayerParameter(dbParameters, "case", Types.DatabaseLayerDBType.String, Trim(SearchCase.Text))
                 ' person=1 keeps phone-book rows out, since their ids are not person ids.
                 search &= " AND person=1 AND a.id IN (SELECT person_id FROM document_person dp INNER JOIN document d ON dp.document_id=d.id AND d.case_number LIKE '%' + @case + '%')"
             End If

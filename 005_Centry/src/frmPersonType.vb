@@ -16,7 +16,7 @@ Public Class frmPersonType
         Else
             aAzione = eActionMode.INSERT
         End If
-        nRet = TM.Command(ObdaBex.Database.TransactionManager.CommandType.tmSAVE)
+        nRet = TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save)
         ' On a failed save the dialog stays open.
         If nRet >= 0 Then
             CreateEventLog(DataObjectType.PersonType, aAzione, CLng(TM.PrimaryKeyValue), 0, "")

@@ -15,7 +15,7 @@ Public Class frmPhoneBook
             mode = eActionMode.INSERT
         End If
         ' A negative result leaves the dialog open and logs nothing.
-        If TM.Command(TransactionManager.CommandType.AUTO) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.PhoneBook, mode, CLng(TM.PrimaryKeyValue), 0, "")
             Me.DialogResult = DialogResult.OK
         End If

@@ -36,7 +36,7 @@ Friend Class frmPhoneEntry
                 sSQL += " AND ISNULL(p.active,0)=1"
             End If
             Dim Parameters(0) As ObdaBex.Database.DatabaseLayerParameter
-            Parameters(0) = New ObdaBex.Database.DatabaseLayerParameter("@phone", ObdaBex.Database.Types.DatabaseLayerDBType.VarChar)
+            Parameters(0) = New ObdaBex.Database.DatabaseLayerParameter("@phone", ObdaBex.Database.Types.DatabaseLayerDBType.String)
             Parameters(0).Value = Trim(PhoneSearch.Text)
             Dim Dt As DataTable = Common.GetDataTable(sSQL, Parameters)
             Grid.DataSource = Common.GetDataTable(sSQL, Parameters)

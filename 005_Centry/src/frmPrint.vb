@@ -376,7 +376,7 @@ Public Class frmPrint
             ' rows already updated.
             For Each d As String In DocumentList
                 Dim Params(1) As ObdaBex.Database.DatabaseLayerParameter
-                Params(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", DatabaseLayerDBType.Int32)
+                Params(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", DatabaseLayerDBType.Number)
                 Params(0).Value = CInt(d)
 
                 Params(1) = New ObdaBex.Database.DatabaseLayerParameter("@date", DatabaseLayerDBType.DateTime)

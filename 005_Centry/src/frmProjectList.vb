@@ -101,8 +101,8 @@ Public Class frmProjectList
     ''' Both bullet images are converted to PNG bytes once per form and the same arrays are shared
     ''' by all rows.
     ''' </summary>
-    Dim bBulletGreen As Byte() = Functions.ImageToByteArray(My.Resources.bullet_green_16, Imaging.ImageFormat.Png)
-    Dim bBulletRed As Byte() = Functions.ImageToByteArray(My.Resources.bullet_red_16, Imaging.ImageFormat.Png)
+    Dim bBulletGreen As Byte() = ImageToByteArray(My.Resources.bullet_green_16, Imaging.ImageFormat.Png)
+    Dim bBulletRed As Byte() = ImageToByteArray(My.Resources.bullet_red_16, Imaging.ImageFormat.Png)
 
 #End Region
 
@@ -118,24 +118,24 @@ Public Class frmProjectList
             Dim Parameters As DatabaseLayerParameter() = Nothing
 
             If Trim(SearchName.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "name", DatabaseLayerDBType.VarChar, Trim(SearchName.Text))
+                AddDabaseLayerParameter(Parameters, "name", DatabaseLayerDBType.String, Trim(SearchName.Text))
                 ' The typed text goes only into @name; the % wildcards are added in SQL around the
                 ' parameter.
                 StrWhere &= " AND name LIKE '%' + @name + '%'"
             End If
 
             If Trim(SearchPartner.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "partner_name", DatabaseLayerDBType.VarChar, Trim(SearchPartner.Text))
+                AddDabaseLayerParameter(Parameters, "partner_name", DatabaseLayerDBType.String, Trim(SearchPartner.Text))
                 StrWhere &= " AND partner_name LIKE '%' + @partner_name + '%'"
             End If
 
             If Trim(SearchOrganization.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "organization_name", DatabaseLayerDBType.VarChar, Trim(SearchOrganization.Text))
+                AddDabaseLayerParameter(Parameters, "organization_name", DatabaseLayerDBType.String, Trim(SearchOrganization.Text))
                 StrWhere &= " AND organization_name LIKE '%' + @organization_name + '%'"
             End If
 
             If Trim(SearchActive.Text) <> "" Then
-                AddDabaseLayerParameter(Parameters, "active", DatabaseLayerDBType.VarChar, Trim(SearchPartner.Text))
+                AddDabaseLayerParameter(Parameters, "active", DatabaseLayerDBType.String, Trim(SearchPartner.Text))
                 ' "Svi" still adds a filter, so rows whose active is NULL are left out even when
                 ' all projects are asked for.
                 If SearchActive.Text = "Svi" Then
@@ -336,9 +336,9 @@ Public Class frmProjectList
                 tmpId = CType(tmpRow("id"), Integer)
 
                 Dim args(1) As DatabaseLayerParameter
-                args(0) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Int)
+                args(0) = New DatabaseLayerParameter("@project_id", DatabaseLayerDBType.Number)
                 args(0).Value = tmpId
-                args(1) = New DatabaseLayerParameter("@active", DatabaseLayerDBType.Bit)
+                args(1) = New DatabaseLayerParameter("@active", DatabaseLayerDBType.Boolean)
                 args(1).Value = Activate
 
                 Common.ExecuteProc("ActivateProject", args)
@@ -435,7 +435,7 @@ Public Class frmProjectList
             Dim projectIDParam As DatabaseLayerParameter() = Nothing
             ' One parameter is built once with no value and only its Value is changed for each
             ' project before the query runs.
-            AddDabaseLayerParameter(projectIDParam, "project_id", DatabaseLayerDBType.Int, Nothing)
+            AddDabaseLayerParameter(projectIDParam, "project_id", DatabaseLayerDBType.Number, Nothing)
             For Each ProjectID As String In SelectedProjects
                 Dim lProjectID As Long = DBNullLong(ProjectID)
                 Dim DocsList As DataTable = Nothing

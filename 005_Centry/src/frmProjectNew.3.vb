@@ -324,9 +324,9 @@ Partial Public Class frmProjectNew
         ' For an unsaved project, 0 is passed so the permission query still runs and returns the
         ' rows for the current user or group.
         If TM.PrimaryKeyValue = "" Then
-            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, 0)
+            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, 0)
         Else
-            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+            AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
         End If
 
         Dim sql As String = "SELECT * FROM getCurrentUserOrGroup(@project_id)"
@@ -344,7 +344,7 @@ Partial Public Class frmProjectNew
     Private Sub LoadTextFields()
         Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'text%' "
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         Dim dt As New DataTable
         dt = Common.GetDataTable(sql, params)
@@ -376,7 +376,7 @@ Partial Public Class frmProjectNew
     Private Sub LoadNumericFields()
         Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'num%' "
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         Dim dt As New DataTable
         dt = Common.GetDataTable(sql, params)
@@ -400,7 +400,7 @@ Partial Public Class frmProjectNew
     Private Sub LoadDateFields()
         Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'date%' "
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         Dim dt As New DataTable
         dt = Common.GetDataTable(sql, params)
@@ -425,7 +425,7 @@ Partial Public Class frmProjectNew
     Private Sub LoadBitFields()
         Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'bit%' "
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         Dim dt As New DataTable
         dt = Common.GetDataTable(sql, params)
@@ -453,7 +453,7 @@ Partial Public Class frmProjectNew
         'prikazi se i neaktivni status ukoliko je postavljen na projektu
         sql = "SELECT id, name, status_type FROM status WHERE ISNULL(active,0)=1 OR (ISNULL(active,0)!=1 AND id IN (SELECT status_id FROM project_status WHERE project_id=@project_id)) ORDER BY name"
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         repStatusItemLookUp.DataSource = Common.GetDataTable(sql, params)
 
@@ -485,7 +485,7 @@ Partial Public Class frmProjectNew
         'prikazi se i neaktivna radnja ukoliko je postavljena na projektu
         sql = "SELECT id, name, priority FROM action WHERE ISNULL(active,0)=1 OR (ISNULL(active,0)!=1 AND id IN (SELECT action_id FROM project_action WHERE project_id=@project_id)) ORDER BY name"
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.BigInt, CType(TM.PrimaryKeyValue, Long))
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
         repActionItemLookUp.DataSource = Common.GetDataTable(sql, params)
 

@@ -462,7 +462,7 @@ Partial Class frmProjectNew
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Int
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "project"
@@ -621,7 +621,7 @@ Partial Class frmProjectNew
         Me.TM.SettmBindableProperty(Me.PhoneCallRecording, "EditValue")
         Me.TM.SettmColumnName(Me.PhoneCallRecording, "phone_call_recording")
         Me.TM.SettmDataFormatString(Me.PhoneCallRecording, "")
-        Me.TM.SettmDataFormatting(Me.PhoneCallRecording, ObdaBex.Database.TransactionManager.DataFormatting.Text)
+        Me.TM.SettmDataFormatting(Me.PhoneCallRecording, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.PhoneCallRecording, "1")
         Me.TM.SettmGroupBy(Me.PhoneCallRecording, "")
         Me.TM.SettmHaving(Me.PhoneCallRecording, "")

@@ -146,7 +146,7 @@ Public Class frmProjectSecurity
 
         If txtSearchTerm.Text.Trim() <> "" Then
             Dim ParList(0) As DatabaseLayerParameter
-            ParList(0) = New DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.Text)
+            ParList(0) = New DatabaseLayerParameter("@name", ObdaBex.Database.Types.DatabaseLayerDBType.String)
             ' Spaces become wildcards, so "ab cd" matches LIKE '%ab%cd%'.
             ParList(0).Value = txtSearchTerm.Text.Trim().Replace(" ", "%")
 

@@ -16,7 +16,7 @@ Public Class frmRealEstateType
         End If
 
         ' On a negative result nothing is logged and the dialog stays open.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.RealEstateType, ACTION, TM.PrimaryKeyValue, 0, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

@@ -388,7 +388,7 @@ Partial Class frmSIPAccount
         Me.TM.SettmBindableProperty(Me.ElreVexCheckEdit1, "Checked")
         Me.TM.SettmColumnName(Me.ElreVexCheckEdit1, "active")
         Me.TM.SettmDataFormatString(Me.ElreVexCheckEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCheckEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Bool)
+        Me.TM.SettmDataFormatting(Me.ElreVexCheckEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.ElreVexCheckEdit1, "1")
         Me.TM.SettmGroupBy(Me.ElreVexCheckEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexCheckEdit1, "")
@@ -404,7 +404,7 @@ Partial Class frmSIPAccount
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Int
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "sip_account"

@@ -58,7 +58,7 @@ Public Class frmSIPAccount
             End If
 
             ' A negative result stops here, with no log entry and the dialog left open.
-            If TM.Command(TransactionManager.CommandType.Replace) < 0 Then Exit Sub
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
             CreateEventLog(DataObjectType.SIPAccount, actionMode, CLng(TM.PrimaryKeyValue), 0, "")
 

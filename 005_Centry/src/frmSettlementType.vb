@@ -16,7 +16,7 @@ Public Class frmSettlementType
             action = eActionMode.INSERT
         End If
         ' A negative result skips the log and leaves the dialog open.
-        If TM.Command(TransactionManager.CommandType.CommitChanges) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.SettlementType, action, CLng(TM.PrimaryKeyValue), 0, "")
             DialogResult = DialogResult.OK
         End If

@@ -87,12 +87,12 @@ Public Class frmStatisticsCommunication
 
             If SearchDateFrom.HasValue Then
                 Where += " AND send_received>=@date_from"
-                Call AddDabaseLayerParameter(SqlParams, "date_from", ObdaBex.Database.Types.DatabaseLayerDBType.Date, SearchDateFrom.DateTime)
+                Call AddDabaseLayerParameter(SqlParams, "date_from", ObdaBex.Database.Types.DatabaseLayerDBType.DateTime, SearchDateFrom.DateTime)
             End If
 
             If SearchDateTo.HasValue Then
                 Where += " AND send_received<=@date_to"
-                Call AddDabaseLayerParameter(SqlParams, "date_to", ObdaBex.Database.Types.DatabaseLayerDBType.Date, SearchDateTo.DateTime)
+                Call AddDabaseLayerParameter(SqlParams, "date_to", ObdaBex.Database.Types.DatabaseLayerDBType.DateTime, SearchDateTo.DateTime)
             End If
 
             ' Only "P" and "U" add a condition. "A" ("Bez uvjeta") and an empty value leave the
@@ -115,7 +115,7 @@ Public Class frmStatisticsCommunication
             ' never match once a project is chosen.
             If SearchProject.IdExists Then
                 Where += " AND document_id IN (SELECT id FROM document WHERE project_id=@project_id)"
-                Call AddDabaseLayerParameter(SqlParams, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, SearchProject.ID)
+                Call AddDabaseLayerParameter(SqlParams, "project_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, SearchProject.ID)
             End If
 
             If SearchUser.IdExists Then
@@ -477,9 +477,9 @@ Public Class frmStatisticsCommunication
 
                 Dim Params() As ObdaBex.Database.DatabaseLayerParameter = Nothing
 
-                Call AddDabaseLayerParameter(Params, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, IDDocument)
-                Call AddDabaseLayerParameter(Params, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, IDPerson)
-                Call AddDabaseLayerParameter(Params, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, IDDocumentPerson)
+                Call AddDabaseLayerParameter(Params, "document_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, IDDocument)
+                Call AddDabaseLayerParameter(Params, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, IDPerson)
+                Call AddDabaseLayerParameter(Params, "document_person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, IDDocumentPerson)
                 Call AddDabaseLayerParameter(Params, "communication_ids", ObdaBex.Database.Types.DatabaseLayerDBType.String, Ids)
 
                 ' The document, person and document-person links are written together for all
@@ -514,7 +514,7 @@ Public Class frmStatisticsCommunication
                         ' A fresh parameter list for each row, so the data_type and contact
                         ' parameters added below never pile up across rows.
                         Dim RowParams() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                        Call AddDabaseLayerParameter(RowParams, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Int64, IDPerson)
+                        Call AddDabaseLayerParameter(RowParams, "person_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, IDPerson)
                         Call AddDabaseLayerParameter(RowParams, "name", ObdaBex.Database.Types.DatabaseLayerDBType.String, Name_)
 
                         SQL = "SELECT top 1 id FROM person_data WHERE person_id = @person_id AND name LIKE @name"

@@ -88,26 +88,26 @@ Public Class frmStatisticsSurvey
         Select Case type
             Case "CheckBox"
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Boolean
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeBoolean
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.Boolean
             Case "Odabir"
 
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.String
                 filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
             Case "TextBox"
 
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
                 filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.String
             Case "Numeric"
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Number
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeDecimal
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.Number
             Case "Date"
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Date
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeDateTime
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.DateTime
             Case "" 'if not added in cms
                 filter.FilterType = Enumerators.ElreVexFilterColumnType.Text
-                filter.ColumnType = Database.Types.DatabaseLayerDBType.TypeString
+                filter.ColumnType = Database.Types.DatabaseLayerDBType.String
                 filter.Compare1 = Enumerators.ElreVexFilterCompareType.Equal
         End Select
 

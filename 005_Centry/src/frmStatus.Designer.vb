@@ -172,7 +172,7 @@ Partial Class frmStatus
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.dbInteger
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "status"
@@ -217,7 +217,7 @@ Partial Class frmStatus
         Me.TM.SettmBindableProperty(Me.TimeOption, "EditValue")
         Me.TM.SettmColumnName(Me.TimeOption, "time_option")
         Me.TM.SettmDataFormatString(Me.TimeOption, "")
-        Me.TM.SettmDataFormatting(Me.TimeOption, ObdaBex.Database.TransactionManager.DataFormatting.Textbox)
+        Me.TM.SettmDataFormatting(Me.TimeOption, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.TimeOption, "1")
         Me.TM.SettmGroupBy(Me.TimeOption, "")
         Me.TM.SettmHaving(Me.TimeOption, "")
@@ -280,7 +280,7 @@ Partial Class frmStatus
         Me.TM.SettmBindableProperty(Me.TimeDelayHour, "EditValue")
         Me.TM.SettmColumnName(Me.TimeDelayHour, "time_delay_hour")
         Me.TM.SettmDataFormatString(Me.TimeDelayHour, "")
-        Me.TM.SettmDataFormatting(Me.TimeDelayHour, ObdaBex.Database.TransactionManager.DataFormatting.Textbox)
+        Me.TM.SettmDataFormatting(Me.TimeDelayHour, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.TimeDelayHour, "")
         Me.TM.SettmGroupBy(Me.TimeDelayHour, "")
         Me.TM.SettmHaving(Me.TimeDelayHour, "")
@@ -307,7 +307,7 @@ Partial Class frmStatus
         Me.TM.SettmBindableProperty(Me.TimeDelayMinutes, "EditValue")
         Me.TM.SettmColumnName(Me.TimeDelayMinutes, "time_delay_minutes")
         Me.TM.SettmDataFormatString(Me.TimeDelayMinutes, "")
-        Me.TM.SettmDataFormatting(Me.TimeDelayMinutes, ObdaBex.Database.TransactionManager.DataFormatting.Textbox)
+        Me.TM.SettmDataFormatting(Me.TimeDelayMinutes, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.TimeDelayMinutes, "")
         Me.TM.SettmGroupBy(Me.TimeDelayMinutes, "")
         Me.TM.SettmHaving(Me.TimeDelayMinutes, "")

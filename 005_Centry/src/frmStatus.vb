@@ -47,7 +47,7 @@ Public Class frmStatus
         End If
 
         ' A negative result keeps the dialog open and writes no log entry.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Transact) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             Call CreateEventLog(DataObjectType.Status, action_mode, CType(TM.PrimaryKeyValue, Long), 0, "")
 
             Me.DialogResult = System.Windows.Forms.DialogResult.OK

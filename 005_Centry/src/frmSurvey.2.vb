@@ -197,8 +197,8 @@ Partial Public Class frmSurvey
         Dim oVal As Object = row("default_value")
         ' A null default becomes an empty string.
         ddlDefault.Text = CStr(IIf(Not IsDBNull(oVal), oVal, ""))
-        chkAddEmptyRow.Checked = Functions.DBNullBool(row("add_empty_row"))
-        chkRadioGroup.Checked = Functions.DBNullBool(row("radio_group"))
+        chkAddEmptyRow.Checked = DBNullBool(row("add_empty_row"))
+        chkRadioGroup.Checked = DBNullBool(row("radio_group"))
     End Sub
 
     Private Sub GetCalcDefaultValue(id As Integer)

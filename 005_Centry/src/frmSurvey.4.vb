@@ -72,10 +72,10 @@ Partial Public Class frmSurvey
                 ' the default values.
                 sSqlUpdate = "UPDATE Project_survey SET project_id = @project_id, object_type = @object_type WHERE id = @id"
                 ReDim arrStaticParameters(3)
-                arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(0).Value = TM.PrimaryKeyValue
 
-                arrStaticParameters(1) = New DatabaseLayerParameter("@project_id", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(1) = New DatabaseLayerParameter("@project_id", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(1).Value = iProjectId
 
                 arrStaticParameters(2) = New DatabaseLayerParameter("@object_type", Types.DatabaseLayerDBType.Char)
@@ -90,10 +90,10 @@ Partial Public Class frmSurvey
                 ' question keeps whatever the save stored.
                 sSqlUpdate = "UPDATE Project_survey SET parent_object_id = @parent_object_id WHERE id = @id"
                 ReDim arrStaticParameters(2)
-                arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(0).Value = TM.PrimaryKeyValue
 
-                arrStaticParameters(1) = New DatabaseLayerParameter("@parent_object_id", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(1) = New DatabaseLayerParameter("@parent_object_id", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(1).Value = iParentId
 
                 Common.ExecuteSQL(sSqlUpdate, arrStaticParameters)
@@ -108,10 +108,10 @@ Partial Public Class frmSurvey
                 arrStaticParameters(0) = New DatabaseLayerParameter("@unformated_text", Types.DatabaseLayerDBType.Char)
                 arrStaticParameters(0).Value = recLabel.Text
 
-                arrStaticParameters(1) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(1) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(1).Value = TM.PrimaryKeyValue
 
-                arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Int)
+                arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Number)
                 arrStaticParameters(2).Value = iPosition
 
                 Common.ExecuteSQL(sSqlUpdate, arrStaticParameters)
@@ -124,22 +124,22 @@ Partial Public Class frmSurvey
 
             ReDim arrStaticParameters(6)
 
-            arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+            arrStaticParameters(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
             arrStaticParameters(0).Value = TM.PrimaryKeyValue
 
             arrStaticParameters(1) = New DatabaseLayerParameter("@default_value", Types.DatabaseLayerDBType.Char)
 
-            arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Int)
+            arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Number)
 
             arrStaticParameters(3) = New DatabaseLayerParameter("@font_name", Types.DatabaseLayerDBType.Char)
 
-            arrStaticParameters(4) = New DatabaseLayerParameter("@font_size", Types.DatabaseLayerDBType.Int)
+            arrStaticParameters(4) = New DatabaseLayerParameter("@font_size", Types.DatabaseLayerDBType.Number)
 
             ' Add-empty-row and radio-group stay NULL unless the type is Odabir.
-            arrStaticParameters(5) = New DatabaseLayerParameter("@add_empty_row", Types.DatabaseLayerDBType.Bit)
+            arrStaticParameters(5) = New DatabaseLayerParameter("@add_empty_row", Types.DatabaseLayerDBType.Boolean)
             arrStaticParameters(5).Value = DBNull.Value
 
-            arrStaticParameters(6) = New DatabaseLayerParameter("@radio_group", Types.DatabaseLayerDBType.Bit)
+            arrStaticParameters(6) = New DatabaseLayerParameter("@radio_group", Types.DatabaseLayerDBType.Boolean)
             arrStaticParameters(6).Value = DBNull.Value
 
             ' A position of zero or less is stored as NULL.
@@ -172,7 +172,7 @@ Partial Public Class frmSurvey
                 ' Each choice row is stamped with this question's id before the table is written.
                 ' This must follow the save because a new question has no id until then.
                 FillDataColumnWithValue(dtChooseItems, "project_survey_id", TM.PrimaryKeyValue)
-                Common.UpdateDataTable("project_survey_list", dtChooseItems, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Int)
+                Common.UpdateDataTable("project_survey_list", dtChooseItems, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
             End If
 
             If sControl = "CheckBox" Then
@@ -220,10 +220,10 @@ Partial Public Class frmSurvey
                     End If
 
 
-                    arrStaticParameters(1) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+                    arrStaticParameters(1) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
                     arrStaticParameters(1).Value = TM.PrimaryKeyValue
 
-                    arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Int)
+                    arrStaticParameters(2) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Number)
                     ' Unlike the general UPDATE, the group position is written as is, without the
                     ' zero check.
                     arrStaticParameters(2).Value = iPosition

@@ -305,7 +305,7 @@ Partial Class frmSystemActivity
         ElreVexFilterFieldDate.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterFieldDate.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterFieldDate.ChooserShowGridHeader = False
-        ElreVexFilterFieldDate.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Date1
+        ElreVexFilterFieldDate.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         ElreVexFilterFieldDate.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
         ElreVexFilterFieldDate.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.LessOrEqual
         ElreVexFilterFieldDate.CustomControl = Nothing
@@ -570,7 +570,7 @@ Partial Class frmSystemActivity
         ElreVexFilterFieldDate3.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterFieldDate3.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterFieldDate3.ChooserShowGridHeader = False
-        ElreVexFilterFieldDate3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Date1
+        ElreVexFilterFieldDate3.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         ElreVexFilterFieldDate3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
         ElreVexFilterFieldDate3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.LessOrEqual
         ElreVexFilterFieldDate3.CustomControl = Nothing
@@ -590,7 +590,7 @@ Partial Class frmSystemActivity
         ElreVexFilterFieldString.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterFieldString.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterFieldString.ChooserShowGridHeader = False
-        ElreVexFilterFieldString.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Varchar
+        ElreVexFilterFieldString.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterFieldString.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterFieldString.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterFieldString.CustomControl = Nothing
@@ -609,7 +609,7 @@ Partial Class frmSystemActivity
         ElreVexFilterFieldString1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         ElreVexFilterFieldString1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         ElreVexFilterFieldString1.ChooserShowGridHeader = False
-        ElreVexFilterFieldString1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Varchar
+        ElreVexFilterFieldString1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         ElreVexFilterFieldString1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterFieldString1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterFieldString1.CustomControl = Nothing
@@ -871,7 +871,7 @@ Partial Class frmSystemActivity
         filterfielddate1.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         filterfielddate1.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         filterfielddate1.ChooserShowGridHeader = False
-        filterfielddate1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Date1
+        filterfielddate1.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         filterfielddate1.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
         filterfielddate1.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.LessOrEqual
         filterfielddate1.CustomControl = Nothing
@@ -1018,7 +1018,7 @@ Partial Class frmSystemActivity
         filterfielddate2.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         filterfielddate2.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         filterfielddate2.ChooserShowGridHeader = False
-        filterfielddate2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Date1
+        filterfielddate2.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.DateTime
         filterfielddate2.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.GreaterOrEqual
         filterfielddate2.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.LessOrEqual
         filterfielddate2.CustomControl = Nothing
@@ -1038,7 +1038,7 @@ Partial Class frmSystemActivity
         filterfieldstring4.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         filterfieldstring4.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         filterfieldstring4.ChooserShowGridHeader = False
-        filterfieldstring4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Varchar
+        filterfieldstring4.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         filterfieldstring4.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         filterfieldstring4.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         filterfieldstring4.CustomControl = Nothing
@@ -1057,7 +1057,7 @@ Partial Class frmSystemActivity
         filterfieldstring5.ChooserDataTable = ObdaBex.Workspace.Enumerators.ElreVexDataTableType.Custom
         filterfieldstring5.ChooserDropDownSize = New System.Drawing.Size(0, 0)
         filterfieldstring5.ChooserShowGridHeader = False
-        filterfieldstring5.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.Varchar
+        filterfieldstring5.ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String
         filterfieldstring5.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.XLikeX
         filterfieldstring5.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         filterfieldstring5.CustomControl = Nothing

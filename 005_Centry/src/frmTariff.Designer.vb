@@ -99,7 +99,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.check_active, "EditValue")
         Me.TM.SettmColumnName(Me.check_active, "active")
         Me.TM.SettmDataFormatString(Me.check_active, "")
-        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.ToBoolean)
+        Me.TM.SettmDataFormatting(Me.check_active, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.check_active, "")
         Me.TM.SettmGroupBy(Me.check_active, "")
         Me.TM.SettmHaving(Me.check_active, "")
@@ -331,7 +331,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.spinTariffAmount, "EditValue")
         Me.TM.SettmColumnName(Me.spinTariffAmount, "amount")
         Me.TM.SettmDataFormatString(Me.spinTariffAmount, "")
-        Me.TM.SettmDataFormatting(Me.spinTariffAmount, ObdaBex.Database.TransactionManager.DataFormatting.ToNumeric)
+        Me.TM.SettmDataFormatting(Me.spinTariffAmount, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.spinTariffAmount, "")
         Me.TM.SettmGroupBy(Me.spinTariffAmount, "")
         Me.TM.SettmHaving(Me.spinTariffAmount, "")
@@ -408,7 +408,7 @@ Partial Class frmTariff
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.DBLong
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Tariff"
@@ -436,7 +436,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.ToNumeric)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")
@@ -470,7 +470,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.chooserTariffCalculationType, "ID")
         Me.TM.SettmColumnName(Me.chooserTariffCalculationType, "tariff_calculation_type_id")
         Me.TM.SettmDataFormatString(Me.chooserTariffCalculationType, "")
-        Me.TM.SettmDataFormatting(Me.chooserTariffCalculationType, ObdaBex.Database.TransactionManager.DataFormatting.ToNumeric)
+        Me.TM.SettmDataFormatting(Me.chooserTariffCalculationType, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.chooserTariffCalculationType, "")
         Me.TM.SettmGroupBy(Me.chooserTariffCalculationType, "")
         Me.TM.SettmHaving(Me.chooserTariffCalculationType, "")
@@ -503,7 +503,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.chooserCurrency, "ID")
         Me.TM.SettmColumnName(Me.chooserCurrency, "currency_id")
         Me.TM.SettmDataFormatString(Me.chooserCurrency, "")
-        Me.TM.SettmDataFormatting(Me.chooserCurrency, ObdaBex.Database.TransactionManager.DataFormatting.ToNumeric)
+        Me.TM.SettmDataFormatting(Me.chooserCurrency, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.chooserCurrency, "")
         Me.TM.SettmGroupBy(Me.chooserCurrency, "")
         Me.TM.SettmHaving(Me.chooserCurrency, "")
@@ -536,7 +536,7 @@ Partial Class frmTariff
         Me.TM.SettmBindableProperty(Me.chooserTax, "ID")
         Me.TM.SettmColumnName(Me.chooserTax, "tax_id")
         Me.TM.SettmDataFormatString(Me.chooserTax, "")
-        Me.TM.SettmDataFormatting(Me.chooserTax, ObdaBex.Database.TransactionManager.DataFormatting.ToNumeric)
+        Me.TM.SettmDataFormatting(Me.chooserTax, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.chooserTax, "")
         Me.TM.SettmGroupBy(Me.chooserTax, "")
         Me.TM.SettmHaving(Me.chooserTax, "")

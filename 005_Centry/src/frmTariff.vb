@@ -42,7 +42,7 @@ Public Class frmTariff
 
             ' Only a non-negative result from the write sets DialogResult OK, which closes the
             ' dialog; any other result leaves it open for correction.
-            If TM.Command(TransactionManager.CommandType.Write) >= 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
 
                 DialogResult = Windows.Forms.DialogResult.OK
 

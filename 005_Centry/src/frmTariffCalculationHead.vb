@@ -134,7 +134,7 @@ Public Class frmTariffCalculationHead
 			End If
 			' The header is saved first so PrimaryKeyValue holds its id before the rows are
 			' stamped. A negative result stops here, leaving the rows and the event log untouched.
-			If TM.Command(TransactionManager.CommandType.SaveData) < 0 Then Exit Sub
+			If TM.Command(TransactionManager.CommandType.Save) < 0 Then Exit Sub
 			If Not dtItems Is Nothing Then
 				Dim headID As Integer = CInt(TM.PrimaryKeyValue)
 				If headID > 0 Then

@@ -7,7 +7,7 @@ Public Class frmTariffCalculationType
             End If
 
             ' A negative result leaves the dialog open without OK.
-            If Me.TM.Command(ObdaBex.Database.TransactionManager.CommandType.InsertOrUpdate) < 0 Then Exit Sub
+            If Me.TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
             Errors.Message(ex, True)

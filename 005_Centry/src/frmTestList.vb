@@ -704,7 +704,7 @@ Public Class frmTestList
                         End If
                     Case mdlEnumerators.DataObjectType.Organization
                         Dim prms() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                        AddDabaseLayerParameter(prms, "OrganizationID", ObdaBex.Database.Types.DatabaseLayerDBType.Int32, nCurrentID)
+                        AddDabaseLayerParameter(prms, "OrganizationID", ObdaBex.Database.Types.DatabaseLayerDBType.Number, nCurrentID)
                         ' Organization rows are deleted with a parameterized statement instead of
                         ' DeleteDataRow, and the row count is not checked. Continue For skips the
                         ' generic delete below.
@@ -714,7 +714,7 @@ Public Class frmTestList
                         Continue For
                     Case mdlEnumerators.DataObjectType.Workflow
                         Dim prms() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                        AddDabaseLayerParameter(prms, "workflowID", ObdaBex.Database.Types.DatabaseLayerDBType.Int32, nCurrentID)
+                        AddDabaseLayerParameter(prms, "workflowID", ObdaBex.Database.Types.DatabaseLayerDBType.Number, nCurrentID)
                         ' DeleteWorkflow must return a row: the first column greater than 0 means
                         ' success, and otherwise the second column holds the message shown to the
                         ' user.

@@ -151,7 +151,7 @@ Public Class frmUserList
                     ' parameter array serves both statements.
                     Dim SQL As String = "DELETE FROM UsersGroups WHERE user_id = @user_id"
                     Dim Params(1) As DatabaseLayerParameter
-                    Params(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.DBLong)
+                    Params(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
                     Params(0).Value = AdminID
                     Common.ExecuteSQL(SQL, Params)
 

@@ -169,7 +169,7 @@ Public Class frmUserStatusHistory
                 Dim sWhere As String = SearchUsers.GetSQLWhere("u.id")
                 If sWhere <> "" Then
                     sSql &= " AND " & sWhere
-                    AddDabaseLayerParameter(p, SearchUsers.SQLParameter.ParameterName, DatabaseLayerDBType.RecordIDArray, SearchUsers.SQLParameter.Value)
+                    AddDabaseLayerParameter(p, SearchUsers.SQLParameter.ParameterName, DatabaseLayerDBType.String, SearchUsers.SQLParameter.Value)
                 End If
             End If
 

@@ -20,7 +20,7 @@ Public Class frmVehicleType
         End If
 
         ' A negative result skips the log entry and leaves the dialog open.
-        If TM.Command(TransactionManager.CommandType.REPLACE_RECORD) >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(DataObjectType.VehicleType, ACT, CLng(TM.PrimaryKeyValue), 0L, "")
 
             Me.DialogResult = Windows.Forms.DialogResult.OK

@@ -21,7 +21,7 @@ Public Class frmWork
             Action = eActionMode.INSERT
         End If
 
-        lr = TM.Command(TransactionManager.CommandType.Auto)
+        lr = TM.Command(TransactionManager.CommandType.Save)
         ' A negative result leaves the dialog open and writes no event log.
         If lr >= 0 Then
             CreateEventLog(DataObjectType.Work, Action, TM.PrimaryKeyValue, 0, "")

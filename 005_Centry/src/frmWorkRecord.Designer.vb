@@ -51,7 +51,7 @@ Partial Class frmWorkRecord
         Me.TM.SettmBindableProperty(Me.date_work_date, "EditValue")
         Me.TM.SettmColumnName(Me.date_work_date, "work_date")
         Me.TM.SettmDataFormatString(Me.date_work_date, "")
-        Me.TM.SettmDataFormatting(Me.date_work_date, ObdaBex.Database.TransactionManager.DataFormatting.TextEdit)
+        Me.TM.SettmDataFormatting(Me.date_work_date, ObdaBex.Database.TransactionManager.DataFormatting.None)
         Me.TM.SettmDefaultValue(Me.date_work_date, "")
         Me.TM.SettmGroupBy(Me.date_work_date, "")
         Me.TM.SettmHaving(Me.date_work_date, "")
@@ -127,7 +127,7 @@ Partial Class frmWorkRecord
         Me.TM.SettmBindableProperty(Me.spin_work_hour, "EditValue")
         Me.TM.SettmColumnName(Me.spin_work_hour, "work_hour")
         Me.TM.SettmDataFormatString(Me.spin_work_hour, "")
-        Me.TM.SettmDataFormatting(Me.spin_work_hour, ObdaBex.Database.TransactionManager.DataFormatting.SpinEdit)
+        Me.TM.SettmDataFormatting(Me.spin_work_hour, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.spin_work_hour, "")
         Me.TM.SettmGroupBy(Me.spin_work_hour, "")
         Me.TM.SettmHaving(Me.spin_work_hour, "")
@@ -143,7 +143,7 @@ Partial Class frmWorkRecord
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.OPAQUE_KEY
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "work_track"
@@ -208,7 +208,7 @@ Partial Class frmWorkRecord
         Me.TM.SettmBindableProperty(Me.chooser_employee, "ID")
         Me.TM.SettmColumnName(Me.chooser_employee, "employee_id")
         Me.TM.SettmDataFormatString(Me.chooser_employee, "")
-        Me.TM.SettmDataFormatting(Me.chooser_employee, ObdaBex.Database.TransactionManager.DataFormatting.SpinEdit)
+        Me.TM.SettmDataFormatting(Me.chooser_employee, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.chooser_employee, "")
         Me.TM.SettmGroupBy(Me.chooser_employee, "")
         Me.TM.SettmHaving(Me.chooser_employee, "")
@@ -241,7 +241,7 @@ Partial Class frmWorkRecord
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.SpinEdit)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

@@ -28,7 +28,7 @@ Public Class frmWorkRecord
 
             ' A negative result means the insert failed; DialogResult is then left unset, so the
             ' dialog stays open.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Insert) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
             Me.DialogResult = DialogResult.OK
 
         Catch ex As Exception

@@ -288,18 +288,18 @@ Public Class frmWorkflow
             ' workflowItemParams(10) by position.
             Dim workflowItemParams() As DatabaseLayerParameter =
                 {
-                    New DatabaseLayerParameter("@workflow_id", Types.DatabaseLayerDBType.Int) With {.Value = CInt(TM.PrimaryKeyValue)},
+                    New DatabaseLayerParameter("@workflow_id", Types.DatabaseLayerDBType.Number) With {.Value = CInt(TM.PrimaryKeyValue)},
                     New DatabaseLayerParameter("@name", Types.DatabaseLayerDBType.String) With {.Value = item.Name.ToDBParameterValue},
                     New DatabaseLayerParameter("@description", Types.DatabaseLayerDBType.String) With {.Value = item.Description.ToDBParameterValue},
                     New DatabaseLayerParameter("@active", Types.DatabaseLayerDBType.Boolean) With {.Value = item.Active},
                     New DatabaseLayerParameter("@start_end", Types.DatabaseLayerDBType.String) With {.Value = item.StartEnd.ToDBParameterValue},
-                    New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Int) With {.Value = item.Position},
-                    New DatabaseLayerParameter("@x", Types.DatabaseLayerDBType.Int) With {.Value = item.X},
-                    New DatabaseLayerParameter("@y", Types.DatabaseLayerDBType.Int) With {.Value = item.Y},
-                    New DatabaseLayerParameter("@width", Types.DatabaseLayerDBType.Int) With {.Value = item.Width},
-                    New DatabaseLayerParameter("@height", Types.DatabaseLayerDBType.Int) With {.Value = item.Height},
-                    New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int),
-                    New DatabaseLayerParameter("@status_id", Types.DatabaseLayerDBType.Int) With {.Value = If(item.StatusId.HasValue, CObj(item.StatusId), DBNull.Value)},
+                    New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Number) With {.Value = item.Position},
+                    New DatabaseLayerParameter("@x", Types.DatabaseLayerDBType.Number) With {.Value = item.X},
+                    New DatabaseLayerParameter("@y", Types.DatabaseLayerDBType.Number) With {.Value = item.Y},
+                    New DatabaseLayerParameter("@width", Types.DatabaseLayerDBType.Number) With {.Value = item.Width},
+                    New DatabaseLayerParameter("@height", Types.DatabaseLayerDBType.Number) With {.Value = item.Height},
+                    New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number),
+                    New DatabaseLayerParameter("@status_id", Types.DatabaseLayerDBType.Number) With {.Value = If(item.StatusId.HasValue, CObj(item.StatusId), DBNull.Value)},
                     New DatabaseLayerParameter("@item_type", Types.DatabaseLayerDBType.String) With {.Value = WorkflowItemType2Code(item.ItemType)}
                 }
             If item.Id > 0 Then
@@ -323,12 +323,12 @@ Public Class frmWorkflow
             For Each trig As Classes.WorkflowItemTrigger In item.Triggers
                 If Not trig.Deleted Then
                     Dim workflowItemTriggerParams(7) As DatabaseLayerParameter
-                    workflowItemTriggerParams(0) = New DatabaseLayerParameter("@workflow_item_id", Types.DatabaseLayerDBType.Int) With {.Value = item.Id}
+                    workflowItemTriggerParams(0) = New DatabaseLayerParameter("@workflow_item_id", Types.DatabaseLayerDBType.Number) With {.Value = item.Id}
                     workflowItemTriggerParams(1) = New DatabaseLayerParameter("@name", Types.DatabaseLayerDBType.String) With {.Value = trig.Name.ToDBParameterValue}
                     workflowItemTriggerParams(2) = New DatabaseLayerParameter("@description", Types.DatabaseLayerDBType.String) With {.Value = trig.Description.ToDBParameterValue}
                     workflowItemTriggerParams(3) = New DatabaseLayerParameter("@active", Types.DatabaseLayerDBType.Boolean) With {.Value = trig.Active}
-                    workflowItemTriggerParams(4) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Int) With {.Value = trig.Position}
-                    workflowItemTriggerParams(5) = New DatabaseLayerParameter("@linked_item_id", Types.DatabaseLayerDBType.Int)
+                    workflowItemTriggerParams(4) = New DatabaseLayerParameter("@position", Types.DatabaseLayerDBType.Number) With {.Value = trig.Position}
+                    workflowItemTriggerParams(5) = New DatabaseLayerParameter("@linked_item_id", Types.DatabaseLayerDBType.Number)
                     ' The linked target is resolved by Guid, not by id. A trigger with no link, or
                     ' a link to an item that is no longer in the list, is stored as NULL.
                     TargetItemId = GetItemIdFromGuid(trig.LinkedItemGuid)
@@ -337,7 +337,7 @@ Public Class frmWorkflow
                     Else
                         workflowItemTriggerParams(5).Value = DBNull.Value
                     End If
-                    workflowItemTriggerParams(6) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int)
+                    workflowItemTriggerParams(6) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
                     If trig.Id > 0 Then
                         workflowItemTriggerParams(6).Value = trig.Id
                     Else
@@ -354,7 +354,7 @@ Public Class frmWorkflow
                     If trig.Id IsNot Nothing Then
                         Dim workflowItemTriggerParams() As DatabaseLayerParameter =
                         {
-                        New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Int) With {.Value = trig.Id}
+                        New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number) With {.Value = trig.Id}
                         }
                         Common.ExecuteSQL(delWorkflowItemTrigger, workflowItemTriggerParams)
                     End If
@@ -426,7 +426,7 @@ Public Class frmWorkflow
         Dim qStringWorkflowItem As String = "SELECT * FROM vwWorkflowItem WHERE workflow_id=@workflow_id"
         Dim qStringWorkflowItemTrigger As String = "SELECT * FROM Workflow_item_trigger WHERE workflow_item_id IN (SELECT id FROM workflow_item WHERE workflow_id=@workflow_id)"
         Dim pars(0) As DatabaseLayerParameter
-        pars(0) = New DatabaseLayerParameter("@workflow_id", Types.DatabaseLayerDBType.Int)
+        pars(0) = New DatabaseLayerParameter("@workflow_id", Types.DatabaseLayerDBType.Number)
         If CopyFromId IsNot Nothing Then
             pars(0).Value = CopyFromId.Value
         Else

@@ -97,7 +97,7 @@ Module mdlCalendar
             Dim parameters() As DatabaseLayerParameter = Nothing
             AddDabaseLayerParameter(parameters, "id", DatabaseLayerDBType.NUMBER, Id)
             AddDabaseLayerParameter(parameters, "reminder", DatabaseLayerDBType.BOOLEAN, True)
-            AddDabaseLayerParameter(parameters, "reminder_date", DatabaseLayerDBType.TIME, dateReminder)
+            AddDabaseLayerParameter(parameters, "reminder_date", DatabaseLayerDBType.DateTime, dateReminder)
 
             Dim strSQL = "UPDATE Calendar SET reminder=@reminder, reminder_date=@reminder_date WHERE id=@id"
             Common.ExecuteSQL(strSQL, parameters)
@@ -181,7 +181,7 @@ Module mdlCalendar
         AddDabaseLayerParameter(parameters, "user_id", DatabaseLayerDBType.NUMBER, LoggedUserID)
         CalendarDataTable = dbLayer.GetDataTable(sqlCalendar, parameters)
 
-        dbLayer.Close()
+        dbLayer.Disconnect()
         CalendarRefreshed = True
     End Sub
 
@@ -227,7 +227,7 @@ Module mdlCalendar
         AddDabaseLayerParameter(parameters, "user_id", DatabaseLayerDBType.NUMBER, LoggedUserID)
         ReminderDataTable = dbLayer.GetDataTable(sqlCalendarReminder, parameters)
 
-        dbLayer.Close()
+        dbLayer.Disconnect()
         ReminderRefreshed = True
     End Sub
 

@@ -19,7 +19,7 @@ Module mdlCase
     ''' </summary>
     Public Function CaseDelete(ByVal Id As Long) As Boolean
         Dim params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(params, "CaseId", Types.DatabaseLayerDBType.TYPE_INTEGER, Id)
+        AddDabaseLayerParameter(params, "CaseId", Types.DatabaseLayerDBType.Number, Id)
         Common.ExecuteProc("DeleteCase", params)
         Return True
     End Function
@@ -38,15 +38,15 @@ Module mdlCase
         ' All four delay fields start as DBNull, so the procedure receives only the fields of the
         ' chosen delay type. Any other delay type sends nulls for all of them.
         Dim params(4) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
-        params(1) = New DatabaseLayerParameter("@delay_date", Types.DatabaseLayerDBType.TYPE_DATE)
+        params(1) = New DatabaseLayerParameter("@delay_date", Types.DatabaseLayerDBType.DateTime)
         params(1).Value = DBNull.Value
-        params(2) = New DatabaseLayerParameter("@delay_min", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(2) = New DatabaseLayerParameter("@delay_min", Types.DatabaseLayerDBType.Number)
         params(2).Value = DBNull.Value
-        params(3) = New DatabaseLayerParameter("@delay_hour", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(3) = New DatabaseLayerParameter("@delay_hour", Types.DatabaseLayerDBType.Number)
         params(3).Value = DBNull.Value
-        params(4) = New DatabaseLayerParameter("@delay_day", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(4) = New DatabaseLayerParameter("@delay_day", Types.DatabaseLayerDBType.Number)
         params(4).Value = DBNull.Value
 
         ' A time delay fills the minute, hour and day parameters and leaves the date null. A date
@@ -73,9 +73,9 @@ Module mdlCase
     ''' </summary>
     Public Function SetCaseWorkflowItem(ByVal DocumentId As Long, ByVal WorkflowItemId As Long) As Boolean
         Dim params(1) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
-        params(1) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(1) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.Number)
         params(1).Value = WorkflowItemId
 
         Try
@@ -130,7 +130,7 @@ Module mdlCase
 
         Dim CurrentWorkflowItem As Long? = GetCaseWorkflowItemId(Documents(0))
         Dim params(1) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.Number)
         ' Exactly one of @WorkflowItemId and @ProjectId is set. With a current item, its
         ' neighbours are looked up by that item; without one, by the first case's project.
         If CurrentWorkflowItem.HasValue Then
@@ -138,7 +138,7 @@ Module mdlCase
         Else
             params(0).Value = DBNull.Value
         End If
-        params(1) = New DatabaseLayerParameter("@ProjectId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(1) = New DatabaseLayerParameter("@ProjectId", Types.DatabaseLayerDBType.Number)
         If CurrentWorkflowItem.HasValue Then
             params(1).Value = DBNull.Value
         Else
@@ -172,9 +172,9 @@ Module mdlCase
 
 
                 Dim params1(1) As DatabaseLayerParameter
-                params1(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+                params1(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.Number)
                 params1(0).Value = Item
-                params1(1) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+                params1(1) = New DatabaseLayerParameter("@WorkflowItemId", Types.DatabaseLayerDBType.Number)
                 params1(1).Value = MoveToItemId
                 Common.ExecuteProc("SetDocumentWorkflowItem", params1)
                 CreateEventLog(DataObjectType.DocumentWorkflow, eActionMode.INSERT, MoveToItemId, Item, "case")
@@ -203,7 +203,7 @@ Module mdlCase
     Public Function GetCaseWorkflowItemId(ByVal DocumentId As Long) As Long?
         Dim params() As DatabaseLayerParameter
         ReDim Preserve params(0)
-        params(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@DocumentId", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
         Dim tbl As DataTable = Common.ExecuteProc("GetDocumentWorkflowItem", params)
         If tbl Is Nothing OrElse tbl.Rows.Count <= 0 Then Return Nothing
@@ -238,7 +238,7 @@ Module mdlCase
             Dim params() As DatabaseLayerParameter
             params = Nothing
             ReDim Preserve params(0)
-            params(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+            params(0) = New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number)
             params(0).Value = Id.Value
             tblAction = Common.GetDataTable("SELECT * FROM document_action WHERE id=@id", params)
             If tblAction Is Nothing Then
@@ -274,7 +274,7 @@ Module mdlCase
             dr("document_id") = fDDA.DocumentId
             dr("user_id") = LoggedUserID
         End If
-        Common.UpdateDataTable("document_action", tblAction, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.TYPE_INTEGER)
+        Common.UpdateDataTable("document_action", tblAction, "", Nothing, Nothing, False, Types.DatabaseLayerDBType.Number)
         Return dr("id")
     End Function
 
@@ -314,16 +314,16 @@ Module mdlCase
     ''' </summary>
     Public Function ChangeCaseResponsibility(ByVal DocumentId As Long, ByVal UserId As Long?, ByVal GroupId As Long?) As Boolean
         Dim params() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(params, "@document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
+        AddDabaseLayerParameter(params, "@document_id", Types.DatabaseLayerDBType.Number, DocumentId)
         If UserId.HasValue Then
-            AddDabaseLayerParameter(params, "user_id", Types.DatabaseLayerDBType.TYPE_INTEGER, UserId.Value)
+            AddDabaseLayerParameter(params, "user_id", Types.DatabaseLayerDBType.Number, UserId.Value)
         Else
-            AddDabaseLayerParameter(params, "user_id", Types.DatabaseLayerDBType.TYPE_INTEGER, Nothing)
+            AddDabaseLayerParameter(params, "user_id", Types.DatabaseLayerDBType.Number, Nothing)
         End If
         If GroupId.HasValue Then
-            AddDabaseLayerParameter(params, "group_id", Types.DatabaseLayerDBType.TYPE_INTEGER, GroupId.Value)
+            AddDabaseLayerParameter(params, "group_id", Types.DatabaseLayerDBType.Number, GroupId.Value)
         Else
-            AddDabaseLayerParameter(params, "group_id", Types.DatabaseLayerDBType.TYPE_INTEGER, Nothing)
+            AddDabaseLayerParameter(params, "group_id", Types.DatabaseLayerDBType.Number, Nothing)
         End If
 
         Common.ExecuteProc("SetDocumentResponsibility", params)
@@ -336,9 +336,9 @@ Module mdlCase
     ''' </summary>
     Public Function ChangeCaseTakeoverDate(ByVal DocumentId As Long, ByVal TakeoverDate As Date) As Boolean
         Dim params(1) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
-        params(1) = New DatabaseLayerParameter("@takeover_date", Types.DatabaseLayerDBType.TYPE_DATE)
+        params(1) = New DatabaseLayerParameter("@takeover_date", Types.DatabaseLayerDBType.DateTime)
         params(1).Value = TakeoverDate
 
         Dim sql As String = "UPDATE document SET takeover_date =  @takeover_date WHERE id = @document_id"
@@ -350,9 +350,9 @@ Module mdlCase
         ' An empty case number is refused with False and nothing is written.
         If CaseNumber = "" Then Return False
         Dim params(1) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
-        params(1) = New DatabaseLayerParameter("@case_number", Types.DatabaseLayerDBType.TYPE_STRING)
+        params(1) = New DatabaseLayerParameter("@case_number", Types.DatabaseLayerDBType.String)
         params(1).Value = CaseNumber
 
         Dim sql As String = "UPDATE document SET case_number =  @case_number WHERE id = @document_id"
@@ -390,9 +390,9 @@ Module mdlCase
     Public Function ChangeDocumentStatus(ByVal DocumentId As Long, ByVal StatusId As Long) As Boolean
 
         Dim params(1) As DatabaseLayerParameter
-        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         params(0).Value = DocumentId
-        params(1) = New DatabaseLayerParameter("@status_id", Types.DatabaseLayerDBType.TYPE_INTEGER)
+        params(1) = New DatabaseLayerParameter("@status_id", Types.DatabaseLayerDBType.Number)
         params(1).Value = StatusId
 
         Common.ExecuteProc("AddDocumentStatus", params)
@@ -454,11 +454,11 @@ Module mdlCase
     Public Function ChangeDocumentAction(ByVal DocumentId As Long, ByVal ActionDate As Date, ByVal ActionId As Long?, ByVal ActionDescription As String) As Boolean
         Dim params() As DatabaseLayerParameter
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
-        AddDabaseLayerParameter(params, "document_person_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DBNull.Value)
-        AddDabaseLayerParameter(params, "date", Types.DatabaseLayerDBType.TYPE_DATE, ActionDate)
-        AddDabaseLayerParameter(params, "action_id", Types.DatabaseLayerDBType.TYPE_INTEGER, ActionId)
-        AddDabaseLayerParameter(params, "description", Types.DatabaseLayerDBType.TYPE_STRING, ActionDescription)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(params, "document_person_id", Types.DatabaseLayerDBType.Number, DBNull.Value)
+        AddDabaseLayerParameter(params, "date", Types.DatabaseLayerDBType.DateTime, ActionDate)
+        AddDabaseLayerParameter(params, "action_id", Types.DatabaseLayerDBType.Number, ActionId)
+        AddDabaseLayerParameter(params, "description", Types.DatabaseLayerDBType.String, ActionDescription)
         Common.ExecuteProc("AddDocumentAction", params)
         Return True
     End Function
@@ -470,12 +470,12 @@ Module mdlCase
     Public Function ChangeDocumentContactResult(ByVal DocumentId As Long, ByVal ContactDate As Date, ByVal ContactResultId As Long?, ByVal Outcome As String, ByVal Comment As String) As Boolean
         Dim params() As DatabaseLayerParameter
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
-        AddDabaseLayerParameter(params, "document_person_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DBNull.Value)
-        AddDabaseLayerParameter(params, "date", Types.DatabaseLayerDBType.TYPE_DATE, ContactDate)
-        AddDabaseLayerParameter(params, "contact_result_id", Types.DatabaseLayerDBType.TYPE_INTEGER, ContactResultId)
-        AddDabaseLayerParameter(params, "outcome", Types.DatabaseLayerDBType.TYPE_STRING, Outcome)
-        AddDabaseLayerParameter(params, "comment", Types.DatabaseLayerDBType.TYPE_STRING, Comment)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(params, "document_person_id", Types.DatabaseLayerDBType.Number, DBNull.Value)
+        AddDabaseLayerParameter(params, "date", Types.DatabaseLayerDBType.DateTime, ContactDate)
+        AddDabaseLayerParameter(params, "contact_result_id", Types.DatabaseLayerDBType.Number, ContactResultId)
+        AddDabaseLayerParameter(params, "outcome", Types.DatabaseLayerDBType.String, Outcome)
+        AddDabaseLayerParameter(params, "comment", Types.DatabaseLayerDBType.String, Comment)
         Common.ExecuteProc("AddDocumentContactResult", params)
         Return True
     End Function
@@ -486,10 +486,10 @@ Module mdlCase
     Public Function ChangeDocumentProject(ByVal DocumentId As Long, ByVal ProjectId As Long, ByVal StatusId As Long?, ByVal WorkflowItemId As Long?) As Boolean
         Dim params() As DatabaseLayerParameter
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
-        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.TYPE_INTEGER, ProjectId)
-        AddDabaseLayerParameter(params, "status_id", Types.DatabaseLayerDBType.TYPE_INTEGER, StatusId)
-        AddDabaseLayerParameter(params, "workflow_item_id", Types.DatabaseLayerDBType.TYPE_INTEGER, WorkflowItemId)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, ProjectId)
+        AddDabaseLayerParameter(params, "status_id", Types.DatabaseLayerDBType.Number, StatusId)
+        AddDabaseLayerParameter(params, "workflow_item_id", Types.DatabaseLayerDBType.Number, WorkflowItemId)
         Common.ExecuteProc("ChangeDocumentProject", params)
 
         CreateEventLog(DataObjectType.Document, eActionMode.UPDATE, DocumentId, 0, "")
@@ -500,8 +500,8 @@ Module mdlCase
     Public Function ChangeDocumentImplementationActivity(ByVal DocumentId As Long, ByVal ImplementationActivityId As Long?) As Boolean
         Dim params() As DatabaseLayerParameter
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
-        AddDabaseLayerParameter(params, "implementation_activity_id", Types.DatabaseLayerDBType.TYPE_INTEGER, ImplementationActivityId)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(params, "implementation_activity_id", Types.DatabaseLayerDBType.Number, ImplementationActivityId)
         Common.ExecuteProc("SetDocumentImplementationActivity", params)
 
         CreateEventLog(DataObjectType.Document, eActionMode.UPDATE, DocumentId, 0, "")
@@ -513,8 +513,8 @@ Module mdlCase
     Public Function ChangeDocumentContactStrategy(ByVal DocumentId As Long, ByVal ContactStrategyId As Long?) As Boolean
         Dim params() As DatabaseLayerParameter
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
-        AddDabaseLayerParameter(params, "contact_strategy_id", Types.DatabaseLayerDBType.TYPE_INTEGER, ContactStrategyId)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(params, "contact_strategy_id", Types.DatabaseLayerDBType.Number, ContactStrategyId)
         Common.ExecuteProc("SetDocumentContactStrategy", params)
 
         CreateEventLog(DataObjectType.Document, eActionMode.UPDATE, DocumentId, 0, "")
@@ -563,7 +563,7 @@ Module mdlCase
 
     Public Function GetCaseProjectId(ByVal DocumentId As Long) As Long?
         Dim params() As DatabaseLayerParameter = Nothing
-        AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
+        AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, DocumentId)
         Dim sql As String = "SELECT project_id FROM document WHERE id=@id"
         Return CLng(Common.GetSingleValue(sql, params))
     End Function
@@ -661,7 +661,7 @@ Module mdlCase
         Dim suma As Decimal = 0
 
         params = Nothing
-        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.TYPE_INTEGER, DocumentId)
+        AddDabaseLayerParameter(params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
         SQL = " SELECT id, transaction_date, value_date, interest_date, interest_is_calculated, amount, name, transaction_type, document_transaction_id, dug_pot, position " &
                 " FROM Document_transaction WHERE dug_pot=0 AND active=1 AND document_id=@document_id"
         rdata = Common.GetDataTable(SQL, params)
@@ -683,7 +683,7 @@ Module mdlCase
         Dim sql As String = "SELECT TOP 1 payment_entity_id FROM document_transaction WHERE payment_iban = @payment_iban"
         Dim params() As DatabaseLayerParameter = Nothing
         params = Nothing
-        AddDabaseLayerParameter(params, "payment_iban", Types.DatabaseLayerDBType.TYPE_STRING, IBAN)
+        AddDabaseLayerParameter(params, "payment_iban", Types.DatabaseLayerDBType.String, IBAN)
         Return Common.GetSingleValue(sql, params)
     End Function
 

@@ -30,7 +30,7 @@ Module mdlFinancial
                 ' Reset so each query carries only this entry's id.
                 LayerParameterList = Nothing
 
-                AddDabaseLayerParameter(LayerParameterList, "id", DatabaseLayerDBType.BigInt, DT.Id)
+                AddDabaseLayerParameter(LayerParameterList, "id", DatabaseLayerDBType.Number, DT.Id)
                 Dim DbRow As DataRow = Common.GetDataRow(SQL, LayerParameterList)
 
                 If DbRow IsNot Nothing Then

@@ -142,7 +142,7 @@ Module mdlFunctions
         Try
             ' Common is replaced before Connect, so a failed connection leaves no earlier layer in
             ' place. LastDatabaseProperties is updated only after Connect returns.
-            Common = New DatabaseLayer(DatabaseLayer.eDatabaseType.SQLClient)
+            Common = New DatabaseLayer(DatabaseLayer.eDatabaseType.SqlServer)
             Dim cProperties As New DatabaseLayer.SQLClientConnectionProperties
             With cProperties
                 .Catalog = LocalCatalog
@@ -164,9 +164,9 @@ Module mdlFunctions
             Dim SqlString As String = "SELECT id, name, surname FROM users " &
                 " WHERE username=@username AND password=@password AND ISNULL(active,0)=1"
             Dim Parameters(1) As DatabaseLayerParameter
-            Parameters(0) = New DatabaseLayerParameter("@username", Types.DatabaseLayerDBType.VarChar)
+            Parameters(0) = New DatabaseLayerParameter("@username", Types.DatabaseLayerDBType.String)
             Parameters(0).Value = Username
-            Parameters(1) = New DatabaseLayerParameter("@password", Types.DatabaseLayerDBType.VarChar)
+            Parameters(1) = New DatabaseLayerParameter("@password", Types.DatabaseLayerDBType.String)
             Parameters(1).Value = Password
 
             Dim UserData As DataRow = Common.GetDataRow(SqlString, Parameters)
@@ -200,7 +200,7 @@ Module mdlFunctions
     Private Sub SetUsersLogin(sender As Object, e As EventArgs)
         Dim Parameters(0) As DatabaseLayerParameter
 
-        Parameters(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Int)
+        Parameters(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
         Parameters(0).Value = LoggedUserID
 
         Call Common.ExecuteProc("SetUsersLogin", Parameters)
@@ -357,7 +357,7 @@ Module mdlFunctions
             ' A Nothing ID makes this test Nothing, which If treats as False, so a new record is
             ' added.
             If ID > 0 Then
-                .TM.Command(TransactionManager.CommandType.Edit)
+                .TM.Command(TransactionManager.CommandType.Open)
             Else
                 Dim defVals As New SortedList
                 ' tObject holds pairs of field name and value, so it needs an even length, for
@@ -367,7 +367,7 @@ Module mdlFunctions
                     defVals.Add(tObject(Ind).ToString, tObject(Ind + 1))
                 Next
                 .TM.DefaultValues = defVals
-                .TM.Command(TransactionManager.CommandType.Add)
+                .TM.Command(TransactionManager.CommandType.[New])
             End If
         End With
 
@@ -395,14 +395,14 @@ Module mdlFunctions
             .TM.PrimaryKeyValue = IIf(ID <= 0, "", ID.ToString)
 
             If ID > 0 Then
-                .TM.Command(TransactionManager.CommandType.Edit)
+                .TM.Command(TransactionManager.CommandType.Open)
             Else
                 Dim defVals As New SortedList
                 For Ind As Integer = 0 To tObject.Length - 1 Step 2
                     defVals.Add(tObject(Ind).ToString, tObject(Ind + 1))
                 Next
                 .TM.DefaultValues = defVals
-                .TM.Command(TransactionManager.CommandType.Add)
+                .TM.Command(TransactionManager.CommandType.[New])
             End If
         End With
     End Sub
@@ -655,14 +655,14 @@ Module mdlFunctions
         Select Case ItemType
             Case ProgramItemType.PROJECT
                 Dim Parameters() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(Parameters, "projectId", Types.DatabaseLayerDBType.Int, Id)
+                AddDabaseLayerParameter(Parameters, "projectId", Types.DatabaseLayerDBType.Number, Id)
                 Call Common.ExecuteProc("DeleteProject", Parameters)
 
                 Return True
 
             Case ProgramItemType.CASE
                 Dim Parameters() As DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(Parameters, "CaseId", Types.DatabaseLayerDBType.Int, Id)
+                AddDabaseLayerParameter(Parameters, "CaseId", Types.DatabaseLayerDBType.Number, Id)
                 Call Common.ExecuteProc("DeleteCase", Parameters)
 
                 Return True
@@ -1063,9 +1063,9 @@ Module mdlFunctions
 
                 Dim sqlString As String = "INSERT INTO document_survey(survey_content, document_id) VALUES (@survey_content, @document_id)"
                 Dim Parameters(2) As DatabaseLayerParameter
-                Parameters(0) = New DatabaseLayerParameter("@survey_content", Types.DatabaseLayerDBType.VarChar)
+                Parameters(0) = New DatabaseLayerParameter("@survey_content", Types.DatabaseLayerDBType.String)
                 Parameters(0).Value = xmlDocument.InnerXml
-                Parameters(1) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Int)
+                Parameters(1) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
                 Parameters(1).Value = documentId
 
                 Common.ExecuteSQL(sqlString, Parameters)
@@ -1545,7 +1545,7 @@ Module mdlFunctions
     Public Function GetDocumentCurrency(ByVal DocumentId As Integer) As Integer?
         Dim Parameters(0) As DatabaseLayerParameter
 
-        Parameters(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Int)
+        Parameters(0) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         Parameters(0).Value = DocumentId
 
         Dim SqlString As String = "SELECT dbo.GetDocumentCurrency(@document_id)"
@@ -1590,9 +1590,9 @@ Module mdlFunctions
     Public Sub AddUserAction(ByVal UserAction As UserActionType, ByVal ActionName As String, Optional ByVal DocumentId As Long? = Nothing, Optional ByVal DocumentPersonId As Long? = Nothing, Optional ByVal ParentId As Long? = Nothing)
         Dim Parameters(3) As DatabaseLayerParameter
 
-        Parameters(0) = New DatabaseLayerParameter("@action_type", Types.DatabaseLayerDBType.VarChar)
+        Parameters(0) = New DatabaseLayerParameter("@action_type", Types.DatabaseLayerDBType.String)
         Parameters(0).Value = UserAction.ToString
-        Parameters(1) = New DatabaseLayerParameter("@action_name", Types.DatabaseLayerDBType.VarChar)
+        Parameters(1) = New DatabaseLayerParameter("@action_name", Types.DatabaseLayerDBType.String)
         Parameters(1).Value = ActionName
 
         ' A DocumentPersonId overrides any DocumentId with the document of that link.
@@ -1600,14 +1600,14 @@ Module mdlFunctions
             DocumentId = Common.GetSingleValue("document_person", "document_id", DocumentPersonId.ToString)
         End If
 
-        Parameters(2) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Int)
+        Parameters(2) = New DatabaseLayerParameter("@document_id", Types.DatabaseLayerDBType.Number)
         If Not DocumentId Is Nothing Then
             Parameters(2).Value = DocumentId
         Else
             Parameters(2).Value = DBNull.Value
         End If
 
-        Parameters(3) = New DatabaseLayerParameter("@parent_id", Types.DatabaseLayerDBType.Int)
+        Parameters(3) = New DatabaseLayerParameter("@parent_id", Types.DatabaseLayerDBType.Number)
         If Not ParentId Is Nothing Then
             Parameters(3).Value = ParentId
         Else
@@ -1769,7 +1769,7 @@ Module mdlFunctions
 
             If Id Is Nothing Then Return False
 
-            AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Int, Id.Value)
+            AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Number, Id.Value)
             Call Common.ExecuteProc("DeleteCommunication", Parameters)
 
             Common.CommitTransaction()
@@ -1802,7 +1802,7 @@ Module mdlFunctions
              " CROSS JOIN config c " + _
              " WHERE dp.id=@DocumentPersonId "
         Dim Parameters As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Parameters, "DocumentPersonId", Types.DatabaseLayerDBType.Int, DocumentPersonId)
+        AddDabaseLayerParameter(Parameters, "DocumentPersonId", Types.DatabaseLayerDBType.Number, DocumentPersonId)
         Dim dr As DataRow = Common.GetDataRow(Sql, Parameters)
 
         If dr Is Nothing Then Return Nothing
@@ -1861,7 +1861,7 @@ Module mdlFunctions
 
             ' Output parameter that receives the XML snapshot built by the statement below.
             Dim dataParameters(0) As DatabaseLayerParameter
-            dataParameters(0) = New DatabaseLayerParameter("@xmlData", Types.DatabaseLayerDBType.VarChar, -1)
+            dataParameters(0) = New DatabaseLayerParameter("@xmlData", Types.DatabaseLayerDBType.String, -1)
             dataParameters(0).Direction = System.Data.ParameterDirection.Output
 
             'SQL XML DATA
@@ -2188,32 +2188,32 @@ Module mdlFunctions
 
             'SQL Command
             Dim Parameters(10) As DatabaseLayerParameter
-            Parameters(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Int)
+            Parameters(0) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
             Parameters(0).Value = LoggedUserID
 
             Parameters(1) = New DatabaseLayerParameter("@time_stamp", Types.DatabaseLayerDBType.DateTime)
             Parameters(1).Value = Date.Now
 
-            Parameters(2) = New DatabaseLayerParameter("@event_object", Types.DatabaseLayerDBType.VarChar)
+            Parameters(2) = New DatabaseLayerParameter("@event_object", Types.DatabaseLayerDBType.String)
             Parameters(2).Value = EventObject.ToString
 
-            Parameters(3) = New DatabaseLayerParameter("@event_type", Types.DatabaseLayerDBType.VarChar)
+            Parameters(3) = New DatabaseLayerParameter("@event_type", Types.DatabaseLayerDBType.String)
             Parameters(3).Value = EventType.ToString
 
-            Parameters(4) = New DatabaseLayerParameter("@event_text", Types.DatabaseLayerDBType.VarChar)
+            Parameters(4) = New DatabaseLayerParameter("@event_text", Types.DatabaseLayerDBType.String)
             Parameters(4).Value = EventText
 
-            Parameters(5) = New DatabaseLayerParameter("@event_object_id", Types.DatabaseLayerDBType.Int)
+            Parameters(5) = New DatabaseLayerParameter("@event_object_id", Types.DatabaseLayerDBType.Number)
             Parameters(5).Value = ObjectID
 
-            Parameters(6) = New DatabaseLayerParameter("@event_parent_id", Types.DatabaseLayerDBType.Int)
+            Parameters(6) = New DatabaseLayerParameter("@event_parent_id", Types.DatabaseLayerDBType.Number)
             ' A zero ParentID and an empty ParentType are both stored as NULL.
             Parameters(6).Value = IIf(ParentID <> 0, ParentID, DBNull.Value)
 
-            Parameters(7) = New DatabaseLayerParameter("@event_parent_type", Types.DatabaseLayerDBType.VarChar)
+            Parameters(7) = New DatabaseLayerParameter("@event_parent_type", Types.DatabaseLayerDBType.String)
             Parameters(7).Value = IIf(Not ParentType = "", ParentType, DBNull.Value)
 
-            Parameters(8) = New DatabaseLayerParameter("@source", Types.DatabaseLayerDBType.VarChar)
+            Parameters(8) = New DatabaseLayerParameter("@source", Types.DatabaseLayerDBType.String)
             Parameters(8).Value = SourceWindow
 
             ' The snapshot is always queried, but it is stored in source only when the matching
@@ -2497,7 +2497,7 @@ Module mdlFunctions
         Dim ResultDict As Dictionary(Of String, List(Of Long)) = New Dictionary(Of String, List(Of Long))
 
         Dim IncMessages As DataTable
-        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Int, userId)
+        AddDabaseLayerParameter(Parameters, "user_id", Types.DatabaseLayerDBType.Number, userId)
 
         If IsAdministrator() Then
             SqlString = "select id from communication c where c.unread = 1"
@@ -2521,9 +2521,9 @@ Module mdlFunctions
     Public Sub CreateCommunicationLog(ByVal Type As String, ByVal LogMessage As String, ByVal CommunicationId As Long?)
         Dim SqlString As String = ""
         Dim Parameters As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Parameters, "CommunicationId", Types.DatabaseLayerDBType.Int, CommunicationId)
-        AddDabaseLayerParameter(Parameters, "Message", Types.DatabaseLayerDBType.VarChar, LogMessage)
-        AddDabaseLayerParameter(Parameters, "Type", Types.DatabaseLayerDBType.VarChar, Type)
+        AddDabaseLayerParameter(Parameters, "CommunicationId", Types.DatabaseLayerDBType.Number, CommunicationId)
+        AddDabaseLayerParameter(Parameters, "Message", Types.DatabaseLayerDBType.String, LogMessage)
+        AddDabaseLayerParameter(Parameters, "Type", Types.DatabaseLayerDBType.String, Type)
 
         SqlString = "INSERT INTO Communication_log (communication_id, message, type) VALUES (@CommunicationId, @Message, @Type)"
 
@@ -2535,14 +2535,14 @@ Module mdlFunctions
     ''' </summary>
     Public Sub UnlockCommunication(ByVal Id As Long)
         Dim Parameters As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Parameters, "Id", Types.DatabaseLayerDBType.Int, Id)
+        AddDabaseLayerParameter(Parameters, "Id", Types.DatabaseLayerDBType.Number, Id)
         Dim SqlString As String = "UPDATE Communication SET attempt_locked = 0, attempt_next_date = NULL WHERE id = @Id"
         Common.ExecuteSQL(SqlString, Parameters)
     End Sub
 
     Public Sub LockCommunication(ByVal Id As Long)
         Dim Parameters As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Parameters, "Id", Types.DatabaseLayerDBType.Int, Id)
+        AddDabaseLayerParameter(Parameters, "Id", Types.DatabaseLayerDBType.Number, Id)
         Dim SqlString As String = "UPDATE Communication SET attempt_locked = 1, attempt_next_date = NULL WHERE id = @Id"
         Common.ExecuteSQL(SqlString, Parameters)
     End Sub
@@ -2573,7 +2573,7 @@ Module mdlFunctions
     Public Function GetTariffDefinition(ByVal TariffId As Integer, ByVal TariffDate As Date, ByVal DebtAmount As Decimal) As TariffViewModel
         Dim Parameters() As DatabaseLayerParameter = Nothing
         Dim SQLString As String
-        AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Int, TariffId)
+        AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Number, TariffId)
 
         SQLString = "SELECT * FROM Tariff WHERE id = @id"
         Dim dr As DataRow = Common.GetDataRow(SQLString, Parameters)
@@ -2608,7 +2608,7 @@ Module mdlFunctions
                 Result.Amount = 0
 
                 Parameters = Nothing
-                AddDabaseLayerParameter(Parameters, "type_id", Types.DatabaseLayerDBType.Int, Result.CalculationTypeId.Value)
+                AddDabaseLayerParameter(Parameters, "type_id", Types.DatabaseLayerDBType.Number, Result.CalculationTypeId.Value)
                 AddDabaseLayerParameter(Parameters, "start_date", Types.DatabaseLayerDBType.DateTime, TariffDate)
                 ' Picks the newest calculation head starting on or before TariffDate; heads that
                 ' start later are not yet valid.
@@ -2617,8 +2617,8 @@ Module mdlFunctions
 
                 If CalcHeadId > 0 Then
                     Parameters = Nothing
-                    AddDabaseLayerParameter(Parameters, "tariff_calculation_head_id", Types.DatabaseLayerDBType.Int, CalcHeadId)
-                    AddDabaseLayerParameter(Parameters, "value", Types.DatabaseLayerDBType.Int, DebtAmount)
+                    AddDabaseLayerParameter(Parameters, "tariff_calculation_head_id", Types.DatabaseLayerDBType.Number, CalcHeadId)
+                    AddDabaseLayerParameter(Parameters, "value", Types.DatabaseLayerDBType.Number, DebtAmount)
                     ' Band limits are inclusive at both ends. With bands 0-1000 and 1001-5000, a
                     ' debt of 1000 falls in the first band and 1500 in the second.
                     SQLString = "SELECT amount FROM Tariff_calculation_body WHERE tariff_calculation_head_id=@tariff_calculation_head_id AND value_from<=@value AND value_to>=@value"
@@ -2638,7 +2638,7 @@ Module mdlFunctions
 
         Dim Parameters() As DatabaseLayerParameter = Nothing
         Dim SQLString As String
-        AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Int, TaxId)
+        AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Number, TaxId)
 
         SQLString = "SELECT * FROM Tax WHERE id = @id"
         Dim dr As DataRow = Common.GetDataRow(SQLString, Parameters)
@@ -2653,7 +2653,7 @@ Module mdlFunctions
         End With
 
         Parameters = Nothing
-        AddDabaseLayerParameter(Parameters, "tax_id", Types.DatabaseLayerDBType.Int, TaxId)
+        AddDabaseLayerParameter(Parameters, "tax_id", Types.DatabaseLayerDBType.Number, TaxId)
         AddDabaseLayerParameter(Parameters, "tax_date", Types.DatabaseLayerDBType.DateTime, TaxDate)
         ' An open-ended rate (date_to NULL) counts as valid only up to 1000 days past the server's
         ' current date. A TaxDate further ahead therefore finds no open-ended rate. With no

@@ -42,7 +42,7 @@ Module mdlPerson
 
             If Trim(FieldValue) <> "" Then
 
-                AddDabaseLayerParameter(Params, "p", Types.DatabaseLayerDBType.Varchar, FieldValue)
+                AddDabaseLayerParameter(Params, "p", Types.DatabaseLayerDBType.String, FieldValue)
 
                 ' The column name is built from the config entry as written. The query is reached
                 ' only for NAME, ID_NUMBER or ID_NUMBER2, because any other entry has an empty
@@ -200,7 +200,7 @@ Module mdlPerson
         If FieldName Is Nothing OrElse Not Regex.IsMatch(FieldName, "^[A-Za-z_][A-Za-z0-9_]*$") Then Return Nothing
 
         Dim Params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Bigint, PersonId)
+        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, PersonId)
 
 
         Dim sql As String = $"SELECT {FieldName} FROm person WHERE id=@id"
@@ -216,8 +216,8 @@ Module mdlPerson
 
         Dim Params As DatabaseLayerParameter() = Nothing
 
-        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Bigint, PersonDataId)
-        AddDabaseLayerParameter(Params, "checked", Types.DatabaseLayerDBType.Bool, Checked)
+        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, PersonDataId)
+        AddDabaseLayerParameter(Params, "checked", Types.DatabaseLayerDBType.Boolean, Checked)
 
         Dim sql As String = ("UPDATE person_data SET checked=@checked WHERE id=@id ")
         Common.ExecuteSQL(sql, Params)
@@ -235,8 +235,8 @@ Module mdlPerson
 
         Dim Params As DatabaseLayerParameter() = Nothing
 
-        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Bigint, PersonDataId)
-        AddDabaseLayerParameter(Params, "valid", Types.DatabaseLayerDBType.Bool, Valid)
+        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, PersonDataId)
+        AddDabaseLayerParameter(Params, "valid", Types.DatabaseLayerDBType.Boolean, Valid)
 
         Dim sql As String = ("UPDATE person_data SET valid=@valid WHERE id=@id ")
         Common.ExecuteSQL(sql, Params)
@@ -252,8 +252,8 @@ Module mdlPerson
         Dim Params As DatabaseLayerParameter() = Nothing
 
         ' PersonId may be Nothing and is passed to the procedure as it is.
-        AddDabaseLayerParameter(Params, "PersonId", Types.DatabaseLayerDBType.Bigint, PersonId)
-        AddDabaseLayerParameter(Params, "DataCheck", Types.DatabaseLayerDBType.Bool, MarkCheck)
+        AddDabaseLayerParameter(Params, "PersonId", Types.DatabaseLayerDBType.Number, PersonId)
+        AddDabaseLayerParameter(Params, "DataCheck", Types.DatabaseLayerDBType.Boolean, MarkCheck)
 
         Common.ExecuteProc("SetPersonDataCheck", Params)
         Return True

@@ -46,7 +46,7 @@ Module mdlWorkflow
         Dim Sql As String
         Dim p(0) As ObdaBex.Database.DatabaseLayerParameter
         Sql = "SELECT COUNT(*) FROM document WHERE workflow_item_id=@id"
-        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Long) : p(0).Value = WorkflowItemId
+        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Number) : p(0).Value = WorkflowItemId
         Return ObdaBex.Functions.Functions.DBNullLong(mdlVariables.Common.GetSingleValue(Sql, p))
     End Function
 
@@ -60,7 +60,7 @@ Module mdlWorkflow
         Dim r As DataRow
         Dim p(0) As ObdaBex.Database.DatabaseLayerParameter
         Sql = "SELECT * FROM vwWorkflowItem WHERE id=@id"
-        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Long) : p(0).Value = WorkflowItemId
+        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Number) : p(0).Value = WorkflowItemId
         Rows = mdlVariables.Common.GetDataTable(Sql, p)
         If Rows Is Nothing Then Return Nothing
         If Rows.Rows.Count <= 0 Then Return Nothing
@@ -101,7 +101,7 @@ Module mdlWorkflow
         Dim r As DataRow
         Dim p(0) As ObdaBex.Database.DatabaseLayerParameter
         Sql = "SELECT workflow_item_id FROM document WHERE id=@id"
-        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Long) : p(0).Value = DocumentId
+        p(0) = New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Number) : p(0).Value = DocumentId
         Rows = mdlVariables.Common.GetDataTable(Sql, p)
         If Rows Is Nothing Then Return Nothing
         If Rows.Rows.Count <= 0 Then Return Nothing

@@ -415,7 +415,7 @@ Public Module Classes
         ''' </summary>
         <Category("Database")>
         <Description("Type of database field.")>
-        Public Property ColumnType As Database.Types.DatabaseLayerDBType = Database.Types.DatabaseLayerDBType.dbtVarChar
+        Public Property ColumnType As Database.Types.DatabaseLayerDBType = Database.Types.DatabaseLayerDBType.String
 
         <Category("Field")>
         <Description("Level of filter field.")>

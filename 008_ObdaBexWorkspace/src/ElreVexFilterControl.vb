@@ -779,7 +779,7 @@ Partial Public Class ElreVexFilterControl
                         ' the same order. When no field is filled, it stays Nothing rather than
                         ' becoming an empty array.
                         ReDim Preserve newParameters(parCounter)
-                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.StringType)
+                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.String)
                         newParameters(parCounter).Value = DirectCast(filterFieldControl, ElreVexTextEdit).Text
                     End If
 
@@ -791,7 +791,7 @@ Partial Public Class ElreVexFilterControl
 
                         parCounter += 1
                         ReDim Preserve newParameters(parCounter)
-                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.NumberType)
+                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Number)
                         newParameters(parCounter).Value = DirectCast(filterFieldControl, ElreVexCalcEdit).Value
                     End If
 
@@ -800,7 +800,7 @@ Partial Public Class ElreVexFilterControl
                         filterQuery = filterQuery + " AND " + filterField.FieldName + GetFilterComparePrefix(filterField.ColumnType, fieldControl.Compare) + varName + GetFilterCompareSufix(filterField.ColumnType, fieldControl.Compare)
                         parCounter += 1
                         ReDim Preserve newParameters(parCounter)
-                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.DateTimeType)
+                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.DateTime)
                         newParameters(parCounter).Value = DirectCast(filterFieldControl, ElreVexDateEdit).DateTime
                     End If
 
@@ -812,7 +812,7 @@ Partial Public Class ElreVexFilterControl
                         filterQuery = filterQuery + " AND " + filterField.FieldName + GetFilterComparePrefix(filterField.ColumnType, fieldControl.Compare) + varName + GetFilterCompareSufix(filterField.ColumnType, fieldControl.Compare)
                         parCounter += 1
                         ReDim Preserve newParameters(parCounter)
-                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.BoolType)
+                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Boolean)
                         newParameters(parCounter).Value = checkBox.Checked
                     End If
 
@@ -821,7 +821,7 @@ Partial Public Class ElreVexFilterControl
                         filterQuery += " AND " + filterField.FieldName + GetFilterComparePrefix(filterField.ColumnType, fieldControl.Compare) + varName + GetFilterCompareSufix(filterField.ColumnType, fieldControl.Compare)
                         parCounter += 1
                         ReDim Preserve newParameters(parCounter)
-                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.NumberType)
+                        newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Number)
                         newParameters(parCounter).Value = DirectCast(filterFieldControl, ElreVexChooserControl).ID
                     End If
 
@@ -853,42 +853,42 @@ Partial Public Class ElreVexFilterControl
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.BinaryType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Binary)
                             newParameters(parCounter).Value = parameterValueRes
 
                         ElseIf (pValueType.Equals(GetType(Boolean))) Then
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.BoolType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Boolean)
                             newParameters(parCounter).Value = parameterValueRes
 
                         ElseIf (pValueType.Equals(GetType(Date))) Then
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.DateTimeType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.DateTime)
                             newParameters(parCounter).Value = parameterValueRes
 
                         ElseIf (pValueType.Equals(GetType(Guid))) Then
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.GuidType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Guid)
                             newParameters(parCounter).Value = parameterValueRes
 
                         ElseIf (pValueType.Equals(GetType(Long)) Or pValueType.Equals(GetType(Integer)) Or pValueType.Equals(GetType(Short)) Or pValueType.Equals(GetType(Double)) Or pValueType.Equals(GetType(Decimal)) Or pValueType.Equals(GetType(Single))) Then
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.NumberType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.Number)
                             newParameters(parCounter).Value = parameterValueRes
 
                         ElseIf (pValueType.Equals(GetType(String))) Then
 
                             parCounter += 1
                             ReDim Preserve newParameters(parCounter)
-                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.StringType)
+                            newParameters(parCounter) = New DatabaseLayerParameter(varName, Types.DatabaseLayerDBType.String)
                             newParameters(parCounter).Value = parameterValueRes
 
                         Else
@@ -954,7 +954,7 @@ Partial Public Class ElreVexFilterControl
 
         Select Case ColumnType
 
-            Case Types.DatabaseLayerDBType.StringType, Types.DatabaseLayerDBType.CharType, Types.DatabaseLayerDBType.GuidType, Types.DatabaseLayerDBType.DateTimeType, Types.DatabaseLayerDBType.BinaryType
+            Case Types.DatabaseLayerDBType.String, Types.DatabaseLayerDBType.Char, Types.DatabaseLayerDBType.Guid, Types.DatabaseLayerDBType.DateTime, Types.DatabaseLayerDBType.Binary
 
                 Select Case Compare
                     Case Enumerators.ElreVexFilterCompareType.Equal : Return "="
@@ -970,7 +970,7 @@ Partial Public Class ElreVexFilterControl
 
             ' Bool and number columns get plain LIKE for every LIKE variant, with no wildcards
             ' added.
-            Case Types.DatabaseLayerDBType.BoolType, Types.DatabaseLayerDBType.NumberType
+            Case Types.DatabaseLayerDBType.Boolean, Types.DatabaseLayerDBType.Number
 
                 Select Case Compare
                     Case Enumerators.ElreVexFilterCompareType.Equal : Return "="
@@ -995,7 +995,7 @@ Partial Public Class ElreVexFilterControl
     Public Function GetFilterCompareSufix(ByVal ColumnType As Types.DatabaseLayerDBType, ByVal Compare As Enumerators.ElreVexFilterCompareType) As String
 
         Select Case ColumnType
-            Case Types.DatabaseLayerDBType.StringType, Types.DatabaseLayerDBType.CharType, Types.DatabaseLayerDBType.GuidType, Types.DatabaseLayerDBType.DateTimeType, Types.DatabaseLayerDBType.BinaryType
+            Case Types.DatabaseLayerDBType.String, Types.DatabaseLayerDBType.Char, Types.DatabaseLayerDBType.Guid, Types.DatabaseLayerDBType.DateTime, Types.DatabaseLayerDBType.Binary
 
                 Select Case Compare
                     Case Enumerators.ElreVexFilterCompareType.LikeX : Return " + '%'"

@@ -113,13 +113,13 @@ Public Class ReportClass
         ' are used.
         Dim Parameters(2) As DatabaseLayerParameter
 
-        Parameters(0) = New DatabaseLayerParameter("@transaction_id", DatabaseLayerDBType.Int)
+        Parameters(0) = New DatabaseLayerParameter("@transaction_id", DatabaseLayerDBType.Number)
         Parameters(0).Value = TransactionID
 
-        Parameters(1) = New DatabaseLayerParameter("@document_id", DatabaseLayerDBType.Int)
+        Parameters(1) = New DatabaseLayerParameter("@document_id", DatabaseLayerDBType.Number)
         Parameters(1).Value = DocumentID
 
-        Parameters(2) = New DatabaseLayerParameter("@entity_id", DatabaseLayerDBType.Int)
+        Parameters(2) = New DatabaseLayerParameter("@entity_id", DatabaseLayerDBType.Number)
         Parameters(2).Value = EntityID
 
         ' A report group takes precedence, and the transaction, document and entity filters are

@@ -1091,7 +1091,7 @@ Public Module mdlFileSystem
                 Case DocumentGrupaType.CASE
                     ' CaseId.Value throws when CaseId is Nothing for a CASE group; the catch
                     ' reports it and the function returns an empty string.
-                    strPath = ObdaBex.Functions.Functions.DBNullStr(Common.GetSingleValue("SELECT file_path FROM document WHERE id=@id", New ObdaBex.Database.DatabaseLayerParameter() {New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.INTEGER) With {.Value = CaseId.Value}}))
+                    strPath = ObdaBex.Functions.Functions.DBNullStr(Common.GetSingleValue("SELECT file_path FROM document WHERE id=@id", New ObdaBex.Database.DatabaseLayerParameter() {New ObdaBex.Database.DatabaseLayerParameter("@id", ObdaBex.Database.Types.DatabaseLayerDBType.Number) With {.Value = CaseId.Value}}))
                     strPath = "CASE\" & Trim(strPath)
                     strCaseId = False
             End Select
@@ -1191,9 +1191,9 @@ Public Module mdlFileSystem
             Dim cParams As DatabaseLayerParameter() = Nothing
             ' The stored name is relative to the document root, for example "EMAIL\<guid>.XML",
             ' not a full path.
-            AddDabaseLayerParameter(cParams, "file_name", DatabaseLayerDBType.VARCHAR, Path.Combine(DefaultPath, newFileName))
-            AddDabaseLayerParameter(cParams, "file_type", DatabaseLayerDBType.VARCHAR, DefaultExt)
-            Dim p = AddDabaseLayerParameter(cParams, "param_out", DatabaseLayerDBType.INTEGER, Nothing)
+            AddDabaseLayerParameter(cParams, "file_name", DatabaseLayerDBType.String, Path.Combine(DefaultPath, newFileName))
+            AddDabaseLayerParameter(cParams, "file_type", DatabaseLayerDBType.String, DefaultExt)
+            Dim p = AddDabaseLayerParameter(cParams, "param_out", DatabaseLayerDBType.Number, Nothing)
             p.Direction = ParameterDirection.Output
             Common.ExecuteSQL(sSql, cParams)
             Dim FileId As Long = p.Value

@@ -46,7 +46,7 @@ Module mdlSettings
 
         Dim Params As DatabaseLayerParameter() = Nothing
 
-        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Bigint, DocumentId)
+        AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, DocumentId)
         Dim sql As String = "SELECT project_id FROM document WHERE id=@id"
 
         Return DBNullLong(Common.GetSingleValue(sql, Params))

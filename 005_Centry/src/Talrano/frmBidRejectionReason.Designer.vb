@@ -156,7 +156,7 @@ Partial Class frmBidRejectionReason
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.DataTypeNumber
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "BidRejectionReason"

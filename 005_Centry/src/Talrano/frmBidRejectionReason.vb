@@ -12,7 +12,7 @@ Public Class frmBidRejectionReason
         If TM.PrimaryKeyValue <> "" Then dao = mdlEnumerators.eActionMode.UPDATE Else dao = mdlEnumerators.eActionMode.INSERT
 
         ' On a negative result nothing is logged and the dialog stays open.
-        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
             CreateEventLog(mdlEnumerators.DataObjectType.BidRejectionReason, dao, CLng(TM.PrimaryKeyValue), 0, "")
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If

@@ -201,12 +201,12 @@ Partial Public Class frmDocumentExport
             Dim encoding As Integer = lookUpEncoding.EditValue
 
             Dim Args(5) As DatabaseLayerParameter
-            Args(0) = New DatabaseLayerParameter("@id", DatabaseLayerDBType.Int)
+            Args(0) = New DatabaseLayerParameter("@id", DatabaseLayerDBType.Number)
             Args(1) = New DatabaseLayerParameter("@timestamp", DatabaseLayerDBType.DateTime)
-            Args(2) = New DatabaseLayerParameter("@encoding", DatabaseLayerDBType.Int)
+            Args(2) = New DatabaseLayerParameter("@encoding", DatabaseLayerDBType.Number)
             Args(3) = New DatabaseLayerParameter("@separator", DatabaseLayerDBType.String)
             Args(4) = New DatabaseLayerParameter("@name", DatabaseLayerDBType.String)
-            Args(5) = New DatabaseLayerParameter("@param_out", DatabaseLayerDBType.Int)
+            Args(5) = New DatabaseLayerParameter("@param_out", DatabaseLayerDBType.Number)
 
             Args(0).Value = TemplateID
             Args(1).Value = Date.Now
@@ -217,13 +217,13 @@ Partial Public Class frmDocumentExport
             Args(5).Direction = ParameterDirection.Output
 
             Dim i_args(6) As DatabaseLayerParameter
-            i_args(0) = New DatabaseLayerParameter("@id", DatabaseLayerDBType.Int)
+            i_args(0) = New DatabaseLayerParameter("@id", DatabaseLayerDBType.Number)
             i_args(1) = New DatabaseLayerParameter("@timestamp", DatabaseLayerDBType.DateTime)
             i_args(2) = New DatabaseLayerParameter("@fieldname", DatabaseLayerDBType.String)
             i_args(3) = New DatabaseLayerParameter("@caption", DatabaseLayerDBType.String)
-            i_args(4) = New DatabaseLayerParameter("@position", DatabaseLayerDBType.Int)
-            i_args(5) = New DatabaseLayerParameter("@export_template_id", DatabaseLayerDBType.Int)
-            i_args(6) = New DatabaseLayerParameter("@param_out", DatabaseLayerDBType.Int)
+            i_args(4) = New DatabaseLayerParameter("@position", DatabaseLayerDBType.Number)
+            i_args(5) = New DatabaseLayerParameter("@export_template_id", DatabaseLayerDBType.Number)
+            i_args(6) = New DatabaseLayerParameter("@param_out", DatabaseLayerDBType.Number)
             i_args(6).Direction = ParameterDirection.Output
 
             ' Nothing compares as 0 for a Long, so this path needs a loaded template. Save As

@@ -178,7 +178,7 @@ Partial Class frmDocumentationType
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Integer
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "documentation_type"
@@ -206,7 +206,7 @@ Partial Class frmDocumentationType
         Me.TM.SettmBindableProperty(Me.UserId, "ID")
         Me.TM.SettmColumnName(Me.UserId, "user_id")
         Me.TM.SettmDataFormatString(Me.UserId, "")
-        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.ID)
+        Me.TM.SettmDataFormatting(Me.UserId, ObdaBex.Database.TransactionManager.DataFormatting.Number)
         Me.TM.SettmDefaultValue(Me.UserId, "")
         Me.TM.SettmGroupBy(Me.UserId, "")
         Me.TM.SettmHaving(Me.UserId, "")

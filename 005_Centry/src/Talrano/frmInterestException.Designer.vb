@@ -88,7 +88,7 @@ Partial Class frmInterestException
         Me.TM.SettmBindableProperty(Me.DateFrom, "EditValue")
         Me.TM.SettmColumnName(Me.DateFrom, "date_from")
         Me.TM.SettmDataFormatString(Me.DateFrom, "")
-        Me.TM.SettmDataFormatting(Me.DateFrom, ObdaBex.Database.TransactionManager.DataFormatting.ShortDate)
+        Me.TM.SettmDataFormatting(Me.DateFrom, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.DateFrom, "")
         Me.TM.SettmGroupBy(Me.DateFrom, "")
         Me.TM.SettmHaving(Me.DateFrom, "")
@@ -110,7 +110,7 @@ Partial Class frmInterestException
         Me.TM.SettmBindableProperty(Me.DateTo, "EditValue")
         Me.TM.SettmColumnName(Me.DateTo, "date_to")
         Me.TM.SettmDataFormatString(Me.DateTo, "")
-        Me.TM.SettmDataFormatting(Me.DateTo, ObdaBex.Database.TransactionManager.DataFormatting.ShortDate)
+        Me.TM.SettmDataFormatting(Me.DateTo, ObdaBex.Database.TransactionManager.DataFormatting.DateTime)
         Me.TM.SettmDefaultValue(Me.DateTo, "")
         Me.TM.SettmGroupBy(Me.DateTo, "")
         Me.TM.SettmHaving(Me.DateTo, "")
@@ -162,7 +162,7 @@ Partial Class frmInterestException
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.AutoNumber
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "Interest_head_exception"

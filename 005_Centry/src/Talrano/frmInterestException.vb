@@ -23,7 +23,7 @@ Public Class frmInterestException
 
             ' A negative result means the save failed, so nothing is logged and the dialog stays
             ' open.
-            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Auto) < 0 Then Exit Sub
+            If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
             CreateEventLog(DataObjectType.InterestException, action, CLng(TM.PrimaryKeyValue), 0, "")
 

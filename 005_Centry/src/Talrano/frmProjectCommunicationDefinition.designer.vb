@@ -75,7 +75,7 @@ Partial Class frmProjectCommunicationDefinition
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.[Long]
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "project_communication_definition"

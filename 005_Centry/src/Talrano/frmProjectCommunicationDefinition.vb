@@ -1,3 +1,4 @@
+Imports ObdaBex.Functions
 Imports Centry
 Namespace Global.Talrano
 Public Class frmProjectCommunicationDefinition

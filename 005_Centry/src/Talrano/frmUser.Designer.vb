@@ -283,7 +283,7 @@ Partial Class frmUser
         Me.TM.SettmBindableProperty(Me.ElreVexCheckEdit1, "Checked")
         Me.TM.SettmColumnName(Me.ElreVexCheckEdit1, "active")
         Me.TM.SettmDataFormatString(Me.ElreVexCheckEdit1, "")
-        Me.TM.SettmDataFormatting(Me.ElreVexCheckEdit1, ObdaBex.Database.TransactionManager.DataFormatting.ntBoolean)
+        Me.TM.SettmDataFormatting(Me.ElreVexCheckEdit1, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.ElreVexCheckEdit1, "1")
         Me.TM.SettmGroupBy(Me.ElreVexCheckEdit1, "")
         Me.TM.SettmHaving(Me.ElreVexCheckEdit1, "")
@@ -336,7 +336,7 @@ Partial Class frmUser
         Me.TM.DefaultValues = Nothing
         Me.TM.PrimaryKey = "id"
         Me.TM.PrimaryKeyFunction = Nothing
-        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.ElreVexInt
+        Me.TM.PrimaryKeyType = ObdaBex.Database.Types.DatabaseLayerDBType.Number
         Me.TM.PrimaryKeyValue = Nothing
         Me.TM.Query = Nothing
         Me.TM.TableViewName = "users"
@@ -693,7 +693,7 @@ Partial Class frmUser
         Me.TM.SettmBindableProperty(Me.WindowsAuth, "Checked")
         Me.TM.SettmColumnName(Me.WindowsAuth, "windows_auth")
         Me.TM.SettmDataFormatString(Me.WindowsAuth, "")
-        Me.TM.SettmDataFormatting(Me.WindowsAuth, ObdaBex.Database.TransactionManager.DataFormatting.ntBoolean)
+        Me.TM.SettmDataFormatting(Me.WindowsAuth, ObdaBex.Database.TransactionManager.DataFormatting.Boolean)
         Me.TM.SettmDefaultValue(Me.WindowsAuth, "0")
         Me.TM.SettmGroupBy(Me.WindowsAuth, "")
         Me.TM.SettmHaving(Me.WindowsAuth, "")

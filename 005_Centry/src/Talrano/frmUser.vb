@@ -27,7 +27,7 @@ Public Class frmUser
 
             Common.BeginTransaction()
 
-            If TM.Command(TransactionManager.CommandType.ctPost) < 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then
                 Common.RollbackTransaction()
                 Exit Sub
             End If
@@ -43,10 +43,10 @@ Public Class frmUser
                     whereId = "name = '" & Replace(CStr(checkedItemData.Value), "'", "''") & "'"
                     groupId = CInt(Common.GetSingleValue("groups", "id", Nothing, whereId, Nothing))
 
-                    parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.ElreVexInt)
+                    parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
                     parameters(zaIndeks).Value = TM.PrimaryKeyValue
                     zaIndeks += 1
-                    parameters(zaIndeks) = New DatabaseLayerParameter("@groups_id", Types.DatabaseLayerDBType.ElreVexInt)
+                    parameters(zaIndeks) = New DatabaseLayerParameter("@groups_id", Types.DatabaseLayerDBType.Number)
                     parameters(zaIndeks).Value = groupId
                     Common.ExecuteSQL(query, parameters)
                     zaIndeks = 0
@@ -54,7 +54,7 @@ Public Class frmUser
             Else
 
                 query = "DELETE FROM [UsersGroups] WHERE user_id = @user_id"
-                parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.ElreVexInt)
+                parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
                 parameters(zaIndeks).Value = TM.PrimaryKeyValue
                 Common.ExecuteSQL(query, parameters)
                 zaIndeks = 0
@@ -65,10 +65,10 @@ Public Class frmUser
                     whereId = "name = '" & Replace(CStr(checkedItemData.Value), "'", "''") & "'"
                     groupId = CInt(Common.GetSingleValue("groups", "id", Nothing, whereId, Nothing))
 
-                    parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.ElreVexInt)
+                    parameters(zaIndeks) = New DatabaseLayerParameter("@user_id", Types.DatabaseLayerDBType.Number)
                     parameters(zaIndeks).Value = TM.PrimaryKeyValue
                     zaIndeks += 1
-                    parameters(zaIndeks) = New DatabaseLayerParameter("@groups_id", Types.DatabaseLayerDBType.ElreVexInt)
+                    parameters(zaIndeks) = New DatabaseLayerParameter("@groups_id", Types.DatabaseLayerDBType.Number)
                     parameters(zaIndeks).Value = groupId
                     Common.ExecuteSQL(query, parameters)
                     zaIndeks = 0

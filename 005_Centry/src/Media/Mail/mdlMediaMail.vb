@@ -189,7 +189,7 @@ Module mdlMediaMail
             AddDabaseLayerParameter(dbpar, "message", Types.DatabaseLayerDBType.String, Body)
             AddDabaseLayerParameter(dbpar, "message_html", Types.DatabaseLayerDBType.String, BodyHTML)
             AddDabaseLayerParameter(dbpar, "parent_id", Types.DatabaseLayerDBType.Number, If(ParentId.HasValue, ParentId.Value, DBNull.Value))
-            AddDabaseLayerParameter(dbpar, "send_receive_date", Types.DatabaseLayerDBType.Date, thisEmail.Date)
+            AddDabaseLayerParameter(dbpar, "send_receive_date", Types.DatabaseLayerDBType.DateTime, thisEmail.Date)
             AddDabaseLayerParameter(dbpar, "parent_object_id", Types.DatabaseLayerDBType.Number, If(ParentObjectId.HasValue, ParentObjectId.Value, DBNull.Value))
 
 

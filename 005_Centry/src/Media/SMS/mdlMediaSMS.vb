@@ -54,14 +54,14 @@ Namespace Media.SMS
 
                 Dim dp() As DatabaseLayerParameter = Nothing
                 ' Absent optional ids go to the procedure as DBNull, not zero.
-                AddDabaseLayerParameter(dp, "person_id", DatabaseLayerDBType.Integer, If(Person.HasValue, Person.Value, DBNull.Value))
-                AddDabaseLayerParameter(dp, "document_id", DatabaseLayerDBType.Integer, If(DocumentId.HasValue, DocumentId.Value, DBNull.Value))
+                AddDabaseLayerParameter(dp, "person_id", DatabaseLayerDBType.Number, If(Person.HasValue, Person.Value, DBNull.Value))
+                AddDabaseLayerParameter(dp, "document_id", DatabaseLayerDBType.Number, If(DocumentId.HasValue, DocumentId.Value, DBNull.Value))
                 AddDabaseLayerParameter(dp, "to", DatabaseLayerDBType.String, PhoneNumber)
                 AddDabaseLayerParameter(dp, "subject", DatabaseLayerDBType.String, "SMS")
                 AddDabaseLayerParameter(dp, "message", DatabaseLayerDBType.String, Message)
-                AddDabaseLayerParameter(dp, "parent_id", DatabaseLayerDBType.Integer, If(ParentId.HasValue, ParentId.Value, DBNull.Value))
+                AddDabaseLayerParameter(dp, "parent_id", DatabaseLayerDBType.Number, If(ParentId.HasValue, ParentId.Value, DBNull.Value))
                 AddDabaseLayerParameter(dp, "attempt_next_date", DatabaseLayerDBType.DateTime, If(SendDateTime.HasValue, SendDateTime.Value, DBNull.Value))
-                AddDabaseLayerParameter(dp, "parent_object_id", DatabaseLayerDBType.Integer, If(ParentObjectId.HasValue, ParentObjectId.Value, DBNull.Value))
+                AddDabaseLayerParameter(dp, "parent_object_id", DatabaseLayerDBType.Number, If(ParentObjectId.HasValue, ParentObjectId.Value, DBNull.Value))
 
                 smsId = GetIdFromTable(Common.ExecuteProc("SMSAdd", dp))
 
@@ -87,7 +87,7 @@ Namespace Media.SMS
                     Common.BeginTransaction()
                     Dim dp() As DatabaseLayerParameter = Nothing
                     dp = Nothing
-                    AddDabaseLayerParameter(dp, "id", DatabaseLayerDBType.Integer, SMSId)
+                    AddDabaseLayerParameter(dp, "id", DatabaseLayerDBType.Number, SMSId)
                     SMSSend = GetIdFromTable(Common.ExecuteProc("SMSResend", dp))
                     Common.CommitTransaction()
                 Catch ex As Exception
@@ -103,7 +103,7 @@ Namespace Media.SMS
 
             Dim dp2() As DatabaseLayerParameter = Nothing
             dp2 = Nothing
-            AddDabaseLayerParameter(dp2, "id", DatabaseLayerDBType.Integer, SMSSend)
+            AddDabaseLayerParameter(dp2, "id", DatabaseLayerDBType.Number, SMSSend)
             ' The destination ("from_to") and text ("body") are read back from the stored row, not
             ' taken from the caller.
             Dim Sql = "SELECT * FROM Communication WHERE id=@id"
@@ -115,7 +115,7 @@ Namespace Media.SMS
             ' stays unprocessed, and Send has already logged an error entry.
             If SMSComposeAndSend(Sett, DBNullStr(Row("from_to")), DBNullStr(Row("body")), SMSSend) Then
                 dp2 = Nothing
-                AddDabaseLayerParameter(dp2, "id", DatabaseLayerDBType.Integer, SMSSend)
+                AddDabaseLayerParameter(dp2, "id", DatabaseLayerDBType.Number, SMSSend)
                 Common.ExecuteProc("CommunicationProcessed", dp2)
             End If
         End Function

@@ -78,7 +78,7 @@ Module mdlMediaUtils
         For Each Id In CommunicationArray
             ' Cleared for each id so every query starts with an empty parameter list.
             Params = Nothing
-            mdlFunctions.AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.DBTypeLong, Id)
+            mdlFunctions.AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, Id)
             DT = mdlVariables.Common.GetDataTable(QueryStr, Params)
             If DT Is Nothing OrElse DT.Rows.Count <= 0 Then
                 Continue For
@@ -129,7 +129,7 @@ Module mdlMediaUtils
             Dim Communicator As New EMailCommunicator()
 
             Params = Nothing
-            AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.DBTypeLong, Id)
+            AddDabaseLayerParameter(Params, "id", Types.DatabaseLayerDBType.Number, Id)
 
             Dim CommunicationQuery As String = "SELECT * FROM Files f inner join Communication c on c.file_id = f.id WHERE c.id=@id"
             Dim CommunicationDr As DataRow = mdlVariables.Common.GetDataRow(CommunicationQuery, Params)
@@ -338,8 +338,8 @@ Module mdlMediaUtils
         Dim Query As String = " SELECT " & fields & " FROM vwDocument INNER JOIN vwDocumentPerson ON vwDocument.id = vwDocumentPerson.document_id INNER JOIN vwPerson ON vwDocumentPerson.person_id = vwPerson.id  WHERE vwDocument.id = @document_id AND vwPerson.id = @person_id"
 
         Dim Params As DatabaseLayerParameter() = Nothing
-        AddDabaseLayerParameter(Params, "document_id", Types.DatabaseLayerDBType.DBTypeLong, DocumentId)
-        AddDabaseLayerParameter(Params, "person_id", Types.DatabaseLayerDBType.DBTypeLong, PersonId)
+        AddDabaseLayerParameter(Params, "document_id", Types.DatabaseLayerDBType.Number, DocumentId)
+        AddDabaseLayerParameter(Params, "person_id", Types.DatabaseLayerDBType.Number, PersonId)
 
         Dim Dr As DataRow = mdlVariables.Common.GetDataRow(Query, Params)
 

@@ -302,6 +302,15 @@ Namespace DevExpress.Utils
         Public Sub AddImage(ByVal image As Image, ByVal name As String)
             _list.Images.Add(name, image)
         End Sub
+        ''' Puts a named image at a place of the list (resource type is where the designer found it).
+        Public Sub InsertImage(ByVal image As Image, ByVal name As String, ByVal resourceType As Type, ByVal index As Integer)
+            Dim all = _list.Images.Cast(Of Image)().ToList()
+            Dim keys = _list.Images.Keys.Cast(Of String)().ToList()
+            index = Math.Max(0, Math.Min(index, all.Count))
+            all.Insert(index, image) : keys.Insert(index, name)
+            _list.Images.Clear()
+            For i As Integer = 0 To all.Count - 1 : _list.Images.Add(If(keys(i), ""), all(i)) : Next
+        End Sub
         Public Shared Function ImageFromFile(ByVal fileName As String) As Image
             Using s As New IO.FileStream(fileName, IO.FileMode.Open, IO.FileAccess.Read)
                 Return New Bitmap(Image.FromStream(s))
@@ -542,6 +551,64 @@ Namespace DevExpress.Utils.Drawing
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
+    ''' What a painter draws: the bounds, the cache to draw with and the state.
+    Public Class ObjectInfoArgs
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal cache As GraphicsCache)
+            Me.Cache = cache
+        End Sub
+        Public Property Cache As GraphicsCache
+        Public Property Bounds As Rectangle
+        Public Property State As ObjectState
+        Public ReadOnly Property Graphics As Graphics
+            Get
+                Return If(Cache Is Nothing, Nothing, Cache.Graphics)
+            End Get
+        End Property
+    End Class
+    Public Class StyleObjectInfoArgs
+        Inherits ObjectInfoArgs
+        Public Property Appearance As New AppearanceObject
+    End Class
+    Public Class DrawElementInfo
+        Public Property ElementPainter As ObjectPainter
+        Public Property ElementInfo As ObjectInfoArgs
+        Public Property Visible As Boolean = True
+    End Class
+    Public Class DrawElementInfoCollection
+        Inherits System.Collections.ObjectModel.Collection(Of DrawElementInfo)
+    End Class
+    Public Class HeaderObjectInfoArgs
+        Inherits StyleObjectInfoArgs
+        Public Property Caption As String
+        Public Property CaptionRect As Rectangle
+        Public ReadOnly Property InnerElements As New DrawElementInfoCollection
+    End Class
+    ''' Draws an object's background and, for headers, its caption and inner elements.
+    Public Class ObjectPainter
+        Public Overridable Sub DrawObject(ByVal e As ObjectInfoArgs)
+            If e Is Nothing OrElse e.Cache Is Nothing Then Return
+            Dim s = TryCast(e, StyleObjectInfoArgs)
+            If s IsNot Nothing Then s.Appearance.DrawBackground(e.Cache, e.Bounds)
+            Dim h = TryCast(e, HeaderObjectInfoArgs)
+            If h Is Nothing Then Return
+            e.Cache.Graphics.DrawRectangle(SystemPens.ControlDark, New Rectangle(e.Bounds.X, e.Bounds.Y, e.Bounds.Width - 1, e.Bounds.Height - 1))
+            If Not String.IsNullOrEmpty(h.Caption) Then h.Appearance.DrawString(e.Cache, h.Caption, If(h.CaptionRect.IsEmpty, e.Bounds, h.CaptionRect))
+            For Each i As DrawElementInfo In h.InnerElements
+                If i.Visible AndAlso i.ElementPainter IsNot Nothing Then
+                    i.ElementInfo.Cache = e.Cache : i.ElementPainter.DrawObject(i.ElementInfo)
+                End If
+            Next
+        End Sub
+        Public Overridable Function CalcObjectMinBounds(ByVal e As ObjectInfoArgs) As Rectangle
+            Return e.Bounds
+        End Function
+    End Class
+    Public Class HeaderObjectPainter
+        Inherits ObjectPainter
+    End Class
+
     Public Enum ObjectState
         Normal = 0
         Hot = 1

@@ -157,6 +157,12 @@ Namespace DevExpress.XtraEditors.Repository
         Protected Overridable Function CreateOwnEditor() As BaseEdit
             Return New TextEdit
         End Function
+        Public Overridable Function CreateViewInfo() As DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo
+            Return New DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo(Me)
+        End Function
+        Public Overridable Function CreatePainter() As DevExpress.XtraEditors.Drawing.BaseEditPainter
+            Return New DevExpress.XtraEditors.Drawing.BaseEditPainter
+        End Function
         Public Overridable Sub Assign(ByVal item As RepositoryItem)
             If item Is Nothing Then Return
             BeginUpdate()
@@ -224,6 +230,22 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
         Public Property UseSystemPasswordChar As Boolean
+        Public Property EditMask As String
+            Get
+                Return Mask.EditMask
+            End Get
+            Set(value As String)
+                Mask.EditMask = value
+            End Set
+        End Property
+        Public Property MaskType As DevExpress.XtraEditors.Mask.MaskType
+            Get
+                Return Mask.MaskType
+            End Get
+            Set(value As DevExpress.XtraEditors.Mask.MaskType)
+                Mask.MaskType = value
+            End Set
+        End Property
         Public Property HideSelection As Boolean = True
         Public Property NullValuePrompt As String
         Public Property NullValuePromptShowForEmptyValue As Boolean
@@ -665,6 +687,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property SortColumnIndex As Integer
         Public Property HighlightedItemStyle As HighlightStyle
         Public Property UseDropDownRowsAsMaxCount As Boolean
+        Public Property ThrowExceptionOnInvalidLookUpEditValueType As Boolean
         Public Sub PopulateColumns()
             Columns.Clear()
             For Each n As String In ListSource.FieldNames(DataSource) : Columns.Add(n) : Next
@@ -990,6 +1013,12 @@ Namespace DevExpress.XtraEditors.Repository
         Protected Overrides Function CreateOwnEditor() As BaseEdit
             Return New CheckEdit
         End Function
+        Public Overrides Function CreateViewInfo() As DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo
+            Return New DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo(Me)
+        End Function
+        Public Overrides Function CreatePainter() As DevExpress.XtraEditors.Drawing.BaseEditPainter
+            Return New DevExpress.XtraEditors.Drawing.CheckEditPainter
+        End Function
         Public Overrides Sub Assign(ByVal item As RepositoryItem)
             MyBase.Assign(item)
             Dim c = TryCast(item, RepositoryItemCheckEdit)
@@ -1216,6 +1245,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Alignment As HorzAlignment
         Public Property Middle As Integer
         Public Property HighlightSelectedRange As Boolean
+        Public Property AutoSize As Boolean = True
         Public Event ValueChanged As EventHandler
         Public Sub RaiseValueChanged(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent ValueChanged(sender, e)
@@ -1276,6 +1306,38 @@ Namespace DevExpress.XtraEditors.Repository
         Protected Overrides Function CreateOwnEditor() As BaseEdit
             Return New ColorPickEdit
         End Function
+    End Class
+
+    Public Class RepositoryItemSparklineEdit
+        Inherits RepositoryItem
+        Public Property View As DevExpress.Sparkline.SparklineViewBase = New DevExpress.Sparkline.LineSparklineView
+        Public Property PointValueToolTipEnabled As Boolean
+        Public Overrides ReadOnly Property EditorTypeName As String
+            Get
+                Return "SparklineEdit"
+            End Get
+        End Property
+        Protected Overrides Function CreateOwnEditor() As BaseEdit
+            Return New SparklineEdit
+        End Function
+        Protected Overrides Function FormatValue(ByVal format As FormatInfo, ByVal editValue As Object) As String
+            Return ""
+        End Function
+        ''' Draws the numbers of the value as a line scaled to the bounds.
+        Public Sub Draw(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal editValue As Object)
+            Dim values As New List(Of Double)
+            If TypeOf editValue Is IEnumerable AndAlso Not TypeOf editValue Is String Then
+                For Each v In DirectCast(editValue, IEnumerable)
+                    If v IsNot Nothing AndAlso Not IsDBNull(v) AndAlso IsNumeric(v) Then values.Add(CDbl(v))
+                Next
+            End If
+            If values.Count < 2 OrElse bounds.Width < 2 OrElse bounds.Height < 2 Then Return
+            Dim min = values.Min(), max = values.Max(), span = If(max = min, 1.0, max - min)
+            Dim pts = values.Select(Function(v, i) New PointF(bounds.X + CSng(i * (bounds.Width - 1) / (values.Count - 1)), bounds.Bottom - 1 - CSng((v - min) / span * (bounds.Height - 2)))).ToArray()
+            Using p As New Pen(If(View Is Nothing OrElse View.Color.IsEmpty, SystemColors.Highlight, View.Color))
+                g.DrawLines(p, pts)
+            End Using
+        End Sub
     End Class
 
     ''' The repository items of a grid or a bar manager.

@@ -1545,6 +1545,11 @@ Namespace DevExpress.XtraEditors
             Dim tb = TryCast(InnerControl, TextBox)
             If tb IsNot Nothing AndAlso Properties.Appearance.TextOptions.HAlignment = HorzAlignment.Default Then tb.TextAlign = HorizontalAlignment.Right
         End Sub
+        Public Event ValueChanged As EventHandler
+        Protected Overrides Sub OnEditValueChanged(ByVal e As EventArgs)
+            MyBase.OnEditValueChanged(e)
+            RaiseEvent ValueChanged(Me, e)
+        End Sub
     End Class
 
     ''' Shows the control set in Properties.PopupControl as its drop-down.
@@ -1640,7 +1645,7 @@ Namespace DevExpress.XtraEditors
     Public Class HyperLinkEdit
         Inherits ButtonEdit
         Public Sub New()
-            AddHandler Link.LinkClicked, Sub() OpenLink()
+            AddHandler Link.LinkClicked, Sub() DoOpenLink()
         End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemHyperLinkEdit
@@ -1667,9 +1672,9 @@ Namespace DevExpress.XtraEditors
             Return FormattedText(EditValue)
         End Function
         Public Sub ShowBrowser()
-            OpenLink()
+            DoOpenLink()
         End Sub
-        Private Sub OpenLink()
+        Private Sub DoOpenLink()
             Dim e As New OpenLinkEventArgs(EditValue)
             Properties.RaiseOpenLink(Me, e)
             If e.Handled OrElse e.EditValue Is Nothing OrElse IsDBNull(e.EditValue) OrElse Convert.ToString(e.EditValue) = "" Then Return
@@ -1679,7 +1684,7 @@ Namespace DevExpress.XtraEditors
                 XtraMessageBox.Show(ex.Message)
             End Try
         End Sub
-        Public Custom Event OpenLink2 As OpenLinkEventHandler
+        Public Custom Event OpenLink As OpenLinkEventHandler
             AddHandler(value As OpenLinkEventHandler)
                 AddHandler Properties.OpenLink, value
             End AddHandler
@@ -1839,6 +1844,10 @@ Namespace DevExpress.XtraEditors
             MyBase.OnEditValueChanged(e)
             If Properties.Items.GetItemIndexByValue(OldEditValue) <> SelectedIndex Then Properties.RaiseSelectedIndexChanged(Me, e)
         End Sub
+        Public Function GetItemRectangle(ByVal index As Integer) As Rectangle
+            Dim rb = Table.Controls.OfType(Of RadioButton)().FirstOrDefault(Function(r) r.Tag Is If(index >= 0 AndAlso index < Properties.Items.Count, Properties.Items(index), Nothing))
+            Return If(rb Is Nothing, Rectangle.Empty, rb.Bounds)
+        End Function
         Public Property SelectedIndex As Integer
             Get
                 Return Properties.Items.GetItemIndexByValue(EditValue)
@@ -2316,14 +2325,21 @@ Namespace DevExpress.XtraEditors
                 ImageOptions.ImageToTextAlignment = value
             End Set
         End Property
-        Public Property ImageIndex2 As Integer
+        Public Overridable Shadows Property Image As Image
+            Get
+                Return MyBase.Image
+            End Get
+            Set(value As Image)
+                MyBase.Image = value
+            End Set
+        End Property
         Private Sub ApplyImage()
-            If ImageOptions.Image IsNot Nothing Then Image = ImageOptions.Image
+            If ImageOptions.Image IsNot Nothing Then MyBase.Image = ImageOptions.Image
             If ImageOptions.ImageList IsNot Nothing AndAlso ImageOptions.ImageIndex >= 0 Then
                 Dim il = TryCast(ImageOptions.ImageList, ImageList)
                 Dim ic = TryCast(ImageOptions.ImageList, ImageCollection)
                 If ic IsNot Nothing Then il = ic.ImageList
-                If il IsNot Nothing AndAlso ImageOptions.ImageIndex < il.Images.Count Then Image = il.Images(ImageOptions.ImageIndex)
+                If il IsNot Nothing AndAlso ImageOptions.ImageIndex < il.Images.Count Then MyBase.Image = il.Images(ImageOptions.ImageIndex)
             End If
             ImageAlign = Align.FromImageLocation(If(ImageOptions.Location = ImageLocation.Default, ImageLocation.MiddleLeft, ImageOptions.Location))
             Select Case ImageOptions.ImageToTextAlignment
@@ -2458,6 +2474,60 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' A button that stays pressed: a click toggles Checked; buttons of one GroupIndex (not -1) check one at a time.
+    Public Class CheckButton
+        Inherits SimpleButton
+        Private _checked As Boolean
+        Public Property GroupIndex As Integer = -1
+        Public Property AllowAllUnchecked As Boolean
+        Public Event CheckedChanged As EventHandler
+        Public Property Checked As Boolean
+            Get
+                Return _checked
+            End Get
+            Set(value As Boolean)
+                If _checked = value Then Return
+                _checked = value
+                FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
+                If value Then FlatAppearance.BorderColor = SystemColors.Highlight : FlatAppearance.BorderSize = 2
+                If value AndAlso GroupIndex >= 0 AndAlso Parent IsNot Nothing Then
+                    For Each b In Parent.Controls.OfType(Of CheckButton)()
+                        If b IsNot Me AndAlso b.GroupIndex = GroupIndex Then b.Checked = False
+                    Next
+                End If
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+                Invalidate()
+            End Set
+        End Property
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            If Not (Checked AndAlso GroupIndex >= 0 AndAlso Not AllowAllUnchecked) Then Checked = Not Checked
+            MyBase.OnClick(e)
+        End Sub
+    End Class
+
+    ''' A line drawn from the numbers of its edit value.
+    Public Class SparklineEdit
+        Inherits BaseEdit
+        Public Sub New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.UserPaint Or ControlStyles.OptimizedDoubleBuffer, True)
+        End Sub
+        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
+            Return New RepositoryItemSparklineEdit
+        End Function
+        Public Shadows ReadOnly Property Properties As RepositoryItemSparklineEdit
+            Get
+                Return DirectCast(MyBase.Properties, RepositoryItemSparklineEdit)
+            End Get
+        End Property
+        Protected Overrides Sub UpdateInner()
+            Invalidate()
+        End Sub
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Properties.Draw(e.Graphics, ClientRectangle, EditValue)
+        End Sub
+    End Class
+
     ''' A panel over a Windows Forms Panel, with the DevExpress border styles.
     Public Class PanelControl
         Inherits Panel
@@ -2560,9 +2630,25 @@ Namespace DevExpress.XtraEditors
     ''' One side of a SplitContainerControl.
     Public Class SplitGroupPanel
         Inherits GroupControl
+        Private _min As Integer = 10
         Public Sub New()
             ShowCaption = False : BorderStyle = BorderStyles.NoBorder : Dock = DockStyle.Fill
         End Sub
+        ''' The smallest width (or height) the splitter leaves this side.
+        Public Property MinSize As Integer
+            Get
+                Return _min
+            End Get
+            Set(value As Integer)
+                _min = value
+                Dim sp = TryCast(If(Parent Is Nothing, Nothing, Parent.Parent), SplitContainer)
+                If sp Is Nothing Then Return
+                Try
+                    If Parent Is sp.Panel1 Then sp.Panel1MinSize = value Else sp.Panel2MinSize = value
+                Catch ex As InvalidOperationException
+                End Try
+            End Set
+        End Property
     End Class
 
     ''' Two panels with a splitter, over a Windows Forms SplitContainer. Horizontal puts the panels side by side.

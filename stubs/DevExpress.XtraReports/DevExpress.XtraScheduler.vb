@@ -5,6 +5,7 @@
 Imports System.ComponentModel
 Imports DevExpress.Utils
 Imports DevExpress.Utils.Menu
+Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraScheduler.Localization
 
 Namespace DevExpress.XtraScheduler
@@ -341,6 +342,33 @@ Namespace DevExpress.XtraScheduler
         Public Sub DisableMenuItem(id As SchedulerMenuItemId)
             Dim i = GetMenuItemById(id) : If i IsNot Nothing Then i.Enabled = False
         End Sub
+    End Class
+
+    ' A month calendar that moves its scheduler to the day picked on it.
+    Public Class DateNavigator : Inherits MonthCalendar : Implements ISupportInitialize
+        Private _firstDay As DayOfWeek
+        Public Sub New()
+            AddHandler DateSelected, Sub(s, e) If SchedulerControl IsNot Nothing Then SchedulerControl.Start = e.Start
+        End Sub
+        Public Property SchedulerControl As SchedulerControl
+        Public ReadOnly Property CalendarAppearance As New CalendarAppearance
+        Public ReadOnly Property CalendarTimeProperties As New RepositoryItemTimeEdit
+        Public Property CellPadding As Padding
+        Public Shadows Property FirstDayOfWeek As DayOfWeek
+            Get
+                Return _firstDay
+            End Get
+            Set(value As DayOfWeek)
+                _firstDay = value : MyBase.FirstDayOfWeek = CType((CInt(value) + 6) Mod 7, Day)
+            End Set
+        End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+    Public Class CalendarAppearance
+        Public ReadOnly Property DayCellSpecial As New AppearanceObject
     End Class
 
     Public Class SchedulerControl : Inherits System.Windows.Forms.Control

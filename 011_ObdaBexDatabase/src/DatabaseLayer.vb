@@ -2,6 +2,8 @@ Imports System.Data.SqlClient
 Imports System.Globalization
 Imports ObdaBex.Database.Types
 
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("ObdaBex.Database.Tests")>
+
 ''' <summary>
 ''' Access to Centry's SQL Server database over System.Data.SqlClient: one open connection, an
 ''' optional open transaction that every statement joins, queries and statements with

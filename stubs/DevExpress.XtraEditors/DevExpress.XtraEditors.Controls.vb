@@ -35,6 +35,8 @@ Namespace DevExpress.XtraEditors.Controls
         Search = 19
         Clear = 20
         Separator = 21
+        Forward = 22
+        Back = 23
     End Enum
     Public Enum TextEditStyles
         Standard = 0

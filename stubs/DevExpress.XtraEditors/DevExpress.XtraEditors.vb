@@ -22,6 +22,8 @@ Namespace DevExpress.XtraEditors
         Left = 3
         Right = 4
         Center = 5
+        Near = 6
+        Far = 7
     End Enum
     Public Enum LabelLineOrientation
         [Default] = 0
@@ -312,6 +314,7 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
             _props.RaiseEditValueChanged(Me, e)
         End Sub
+        Public Event InvalidValue As InvalidValueExceptionEventHandler
         Public Custom Event EditValueChanged As EventHandler
             AddHandler(value As EventHandler)
                 AddHandler _props.EditValueChanged, value
@@ -457,8 +460,20 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             MyBase.OnLeave(e) : _props.RaiseLeave(Me, e)
         End Sub
+        ''' A Validating handler that cancels makes the value invalid: InvalidValue decides what follows.
         Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
             MyBase.OnValidating(e) : _props.RaiseValidating(Me, e)
+            If Not e.Cancel Then
+                If _errors IsNot Nothing Then ErrorText = ""
+                Return
+            End If
+            Dim iv As New InvalidValueExceptionEventArgs("Invalid Value", _value) With {.ExceptionMode = ExceptionMode.DisplayError}
+            RaiseEvent InvalidValue(Me, iv)
+            Select Case iv.ExceptionMode
+                Case ExceptionMode.DisplayError : ErrorText = iv.ErrorText
+                Case ExceptionMode.ThrowException : Throw New InvalidOperationException(iv.ErrorText)
+                Case ExceptionMode.Ignore : e.Cancel = False : EditValue = OldEditValue
+            End Select
         End Sub
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e) : _props.RaiseKeyDown(Me, e)
@@ -2264,9 +2279,9 @@ Namespace DevExpress.XtraEditors
                 Dim tw As Integer = TextRenderer.MeasureText(Text, Font).Width
                 If LineOrientation = LabelLineOrientation.Vertical Then
                     e.Graphics.DrawLine(p, Width \ 2, 0, Width \ 2, Height)
-                ElseIf LineLocation = LineLocation.Bottom Then
+                ElseIf LineLocation = LineLocation.Bottom OrElse LineLocation = LineLocation.Far Then
                     e.Graphics.DrawLine(p, 0, Height - 1, Width, Height - 1)
-                ElseIf LineLocation = LineLocation.Top Then
+                ElseIf LineLocation = LineLocation.Top OrElse LineLocation = LineLocation.Near Then
                     e.Graphics.DrawLine(p, 0, 0, Width, 0)
                 Else
                     e.Graphics.DrawLine(p, Math.Min(Width, tw + 4), Height \ 2, Width, Height \ 2)

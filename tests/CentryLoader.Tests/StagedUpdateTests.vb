@@ -9,7 +9,7 @@ Public Class StagedUpdateTests
     ''' </summary>
     <Fact>
     Public Sub StartCopiesStagedFilesIntoPlaceAndRemovesThem()
-        Dim Bin As String = Path.GetDirectoryName(GetType(StagedUpdateTests).Assembly.Location)
+        Dim Bin As String = Path.GetDirectoryName(New Uri(GetType(StagedUpdateTests).Assembly.CodeBase).LocalPath)
         Dim Install As String = Path.Combine(Path.GetTempPath(), "centry-loader-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Path.Combine(Install, "UPDATE"))
         For Each F As String In Directory.GetFiles(Bin, "*.dll").Concat(Directory.GetFiles(Bin, "CentryLoader.exe*"))

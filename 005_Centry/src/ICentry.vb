@@ -67,11 +67,11 @@ Public Class ICentry
 
     End Sub
 
-    Public Sub SetDataService(DataServiceURL As String)
+    Public Sub SetDataService(DataServiceURL As String) Implements CentryInterface.ICentry.SetDataService
 
     End Sub
 
-    Public Sub SetNotification(NotificationText As String)
+    Public Sub SetNotification(NotificationText As String) Implements CentryInterface.ICentry.SetNotification
         ' Always throws, with the notification text as the exception message.
         Throw New Exception(NotificationText)
     End Sub
@@ -80,7 +80,7 @@ Public Class ICentry
         SetApplicationSubscriptionInfo(IsSubscripted, SubscriptionDate, SubscriptionDays)
     End Sub
 
-    Public Sub UpdateAvailable(Version As String, DateFrom As String, Description As String)
+    Public Sub UpdateAvailable(Version As String, DateFrom As String, Description As String) Implements CentryInterface.ICentry.UpdateAvailable
         AppMainForm.InvokeGUIThread(Sub() AppMainForm.ShowUpdateForm(Version, DateFrom, Description))
     End Sub
 

@@ -127,7 +127,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Inherits BaseView
         Private Const InvalidHandle As Integer = Integer.MinValue, NewItemHandle As Integer = Integer.MinValue + 1
         Private _list As IList, _props As PropertyDescriptorCollection, _focused As Integer = InvalidHandle
-        Private _sel As New List(Of Integer), _newRow As Object, _busy As Boolean, _lastCount As Integer, _filter As String = ""
+        Private _sel As New List(Of Integer), _newRow As Object, _busy As Boolean, _selPending As Boolean, _lastCount As Integer, _filter As String = ""
         Private _criteria As DevExpress.Data.Filtering.CriteriaOperator, _filterEnabled As Boolean = True
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property SortInfo As GridColumnSortInfoCollection
@@ -495,7 +495,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return _focused
             End Get
             Set(value As Integer)
-                Dim old = _focused, g = GridControl
+                Dim old = _focused, g = GridControl, oldSel = GetSelectedRows()
                 _focused = value : _sel = If(IsValidRowHandle(value), New List(Of Integer) From {value}, New List(Of Integer))
                 If g IsNot Nothing AndAlso IsMain AndAlso value >= 0 AndAlso value < g.Rows.Count Then
                     _busy = True
@@ -509,12 +509,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                     End Try
                 End If
                 If old <> value Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(old, value))
+                If MultiSelect AndAlso Not oldSel.SequenceEqual(GetSelectedRows()) Then RaiseSelection()
             End Set
         End Property
         Friend Overrides Sub GridFocusChanged()
             Dim g = GridControl
             If _busy Then Return
             Dim r = If(g.CurrentCell Is Nothing, InvalidHandle, g.CurrentCell.RowIndex)
+            If r >= RowCount AndAlso Not g.AllowUserToAddRows Then Return
             If r >= RowCount Then r = NewItemHandle
             If r = InvalidHandle AndAlso RowCount > 0 Then Return
             If r = _focused Then Return
@@ -593,11 +595,16 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
             RaiseSelection()
         End Sub
+        ' The DataGridView clears and sets its selection as it rebinds; the view compares once the grid is idle.
         Friend Overrides Sub GridSelectionChanged()
-            If _busy Then Return
-            Dim g = GridControl
-            _sel = g.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).Where(Function(h) IsDataRow(h)).ToList()
-            RaiseSelection()
+            If _busy OrElse _selPending OrElse Not GridControl.IsHandleCreated Then Return
+            _selPending = True : GridControl.BeginInvoke(New Action(AddressOf SyncSelection))
+        End Sub
+        Private Sub SyncSelection()
+            _selPending = False
+            Dim sel = GridControl.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) r.Index).Where(Function(h) IsDataRow(h)).OrderBy(Function(h) h).ToList()
+            If sel.SequenceEqual(_sel.OrderBy(Function(h) h)) Then Return
+            _sel = sel : RaiseSelection()
         End Sub
         Private Sub RaiseSelection()
             RaiseEvent SelectionChanged(Me, New DevExpress.Data.SelectionChangedEventArgs())
@@ -685,11 +692,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             RestoreLayout(XElement.Load(stream))
         End Sub
         Private Function LayoutXml() As XElement
-            Return New XElement("Layout", Columns.Select(Function(c) New XElement("Column", New XAttribute("Name", c.Name), New XAttribute("VisibleIndex", c.VisibleIndex), New XAttribute("Width", c.Width), New XAttribute("SortOrder", CInt(c.SortOrder)))))
+            Return New XElement("Layout", Columns.Select(Function(c) New XElement("Column", New XAttribute("Name", c.Name), New XAttribute("FieldName", c.FieldName), New XAttribute("VisibleIndex", c.VisibleIndex), New XAttribute("Width", c.Width), New XAttribute("SortOrder", CInt(c.SortOrder)))))
         End Function
         Private Sub RestoreLayout(ByVal x As XElement)
             For Each e In x.Elements("Column")
-                Dim c = Columns.ColumnByName(CStr(e.@Name))
+                Dim c = If(CStr(e.@Name) <> "", Columns.ColumnByName(CStr(e.@Name)), Columns.ColumnByFieldName(CStr(e.@FieldName)))
                 If c Is Nothing Then Continue For
                 c.VisibleIndex = CInt(e.@VisibleIndex) : c.Width = CInt(e.@Width) : c.SortOrder = CType(CInt(e.@SortOrder), ColumnSortOrder)
             Next

@@ -575,7 +575,9 @@ Public Class ImapClient
             sslStream.Write(byteCommand)
             sslStream.Flush()
         Else
-            _imapSw.WriteLine(command & vbCr & vbLf)
+            ' Write, not WriteLine: the command already ends in CRLF, and the empty line WriteLine
+            ' added counts on the server as an invalid command (Dovecot hangs up after ten).
+            _imapSw.Write(command & vbCr & vbLf)
             _imapSw.Flush()
         End If
 

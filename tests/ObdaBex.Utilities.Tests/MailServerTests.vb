@@ -1,0 +1,144 @@
+Imports System.IO
+Imports System.Net.Mail
+Imports ObdaBex.Utilities
+Imports Xunit
+
+''' <summary>
+''' The mail jobs of Centry's mail module (005 Media/Mail) against Postfix and Dovecot on loopback
+''' (services.sh), called the way the module calls them.
+''' </summary>
+Public Class MailServerTests
+
+    Private Shared Function Incoming(Type As EMailType, User As String, Optional Pass As String = MailServer.Password) As EMailCommunicator
+        Dim Communicator As New EMailCommunicator(Type)
+        Communicator.SetIncomingProperties(Host, User, Pass, If(Type = EMailType.IMAP, ImapPort, Pop3Port), EncryptedConnectionType.None)
+        Return Communicator
+    End Function
+
+    ''' <summary>
+    ''' MailCommit stores the mail as XMLMail and MailSend sends the stored stream.
+    ''' </summary>
+    <Fact> Public Sub SendEMail_SendsTheStoredHtmlMailWithItsAttachment()
+        Dim User As String = NewUser()
+        Dim FilePath As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N"), "offer.pdf")
+        Directory.CreateDirectory(Path.GetDirectoryName(FilePath))
+        Dim Bytes As Byte() = Enumerable.Range(0, 3000).Select(Function(i) CByte(i Mod 256)).ToArray
+        File.WriteAllBytes(FilePath, Bytes)
+        Dim Attachment As New MailAttachment With {.FilePath = FilePath}
+        Attachment.GenerateBase64ContentFromFile()
+        Dim Html As String = "<p>Dear <b>debtor</b></p>"
+        Dim View As AlternateView = AlternateView.CreateAlternateViewFromString(Html, Text.Encoding.UTF8, "text/html")
+        Dim Mail As EMail = Helpers.PrepareMail("desk@centry.test", Address(User), "", "", "Payment reminder", "Dear debtor", Html,
+                                                New List(Of MailAttachment) From {Attachment}, View, "desk@centry.test", "")
+        Mail.ContentType = EMail.MailContentType.html
+        Dim Stored As New MemoryStream
+        Helpers.SerializeMailMessage(Mail, Stored)
+
+        Dim Communicator As New EMailCommunicator()
+        Communicator.SetOutgoingProperties(Host, "desk", MailServer.Password, SmtpPort, EncryptedConnectionType.None)
+        Dim Result As MailSendInformation = Communicator.SendEMail(Stored)
+
+        Assert.True(Result.Sent, Result.ErrorText)
+        Dim Source As String = WaitForMails(User, 1)(0)
+        Assert.Contains("Subject: Payment reminder", Source)
+        Assert.Contains("offer.pdf", Source)
+        Assert.Contains(Html, Source)
+        Assert.Contains(Convert.ToBase64String(Bytes), Source.Replace(vbCrLf, "").Replace(vbLf, ""))
+    End Sub
+
+    <Fact> Public Sub SimpleSenders_SendPlainMails()
+        Dim User As String = NewUser()
+        Dim Sender As New SMTP()
+
+        Sender.BrainDeadSimpleEmailSend("desk@centry.test", Address(User), "First", "Body one", Host)
+        Assert.True(Sender.QuickiEMail("desk@centry.test", Address(User), "Second", "Body two", Host, SmtpPort))
+
+        Dim Sources As List(Of String) = WaitForMails(User, 2)
+        Assert.Single(Sources, Function(s) s.Contains("Subject: First"))
+        Assert.Single(Sources, Function(s) s.Contains("Subject: Second"))
+    End Sub
+
+    <Theory>
+    <InlineData(MailServer.Password, True)>
+    <InlineData("wrong", False)>
+    Public Sub TestOutgoingCredentials_SignsInThroughSMTPClient(Pass As String, Expected As Boolean)
+        Dim Communicator As New EMailCommunicator()
+        Communicator.SetOutgoingProperties(Host, NewUser(), Pass, SmtpPort, EncryptedConnectionType.None)
+
+        Dim Info As MailServerConnectionInformation = Communicator.TestOutgoingCredentials()
+
+        Assert.Equal(Expected, Info.Connected)
+    End Sub
+
+    <Theory>
+    <InlineData(EMailType.POP3)>
+    <InlineData(EMailType.IMAP)>
+    Public Sub IncomingMail_IsListedFetchedAndDeleted(Type As EMailType)
+        Dim User As String = NewUser()
+        Deliver(User, PlainMail(User, "First", "Body one"))
+        Deliver(User, PlainMail(User, "Second", "Body two"))
+        Dim Communicator As EMailCommunicator = Incoming(Type, User)
+
+        Assert.True(Communicator.TestIncomingCredentials().Connected)
+        Dim Ids As List(Of MailReceiveInformation) = Communicator.ReceiveEmailIDs()
+        Assert.Equal(2, Ids.Count)
+        Dim One As MailReceiveInformation = Communicator.ReceiveEmail(Ids(0).Id)
+        Assert.Equal(Ids(0).Id, One.Id)
+        Assert.Equal("First", One.Mail.Subject)
+        Assert.Equal("Body one" & vbCrLf, One.Mail.Body)
+        Dim Many As List(Of MailReceiveInformation) = Communicator.ReceiveEmails(Ids)
+        Assert.Equal({"First", "Second"}, Many.Select(Function(m) m.Mail.Subject))
+        Assert.True(Communicator.RemoveEmail(Ids(0).Id))
+        Assert.True(Communicator.RemoveEmails(New List(Of MailReceiveInformation) From {Ids(1)}))
+
+        Assert.Empty(Incoming(Type, User).ReceiveEmailIDs())
+    End Sub
+
+    <Theory>
+    <InlineData(EMailType.POP3)>
+    <InlineData(EMailType.IMAP)>
+    Public Sub TestIncomingCredentials_FailsWithAWrongPassword(Type As EMailType)
+        Dim Info As MailServerConnectionInformation = Incoming(Type, NewUser(), "wrong").TestIncomingCredentials()
+
+        Assert.False(Info.Connected)
+        Assert.Equal("Login failed", Info.ErrorText)
+    End Sub
+
+    <Fact> Public Sub RemoveOldEmails_DeletesTheMailsOlderThanThePreservationDays()
+        Dim User As String = NewUser()
+        Deliver(User, PlainMail(User, "Old", "a", Now.AddDays(-8)))
+        Deliver(User, PlainMail(User, "Recent", "b", Now.AddDays(-6)))
+        Dim Communicator As EMailCommunicator = Incoming(EMailType.POP3, User)
+        Communicator.EMailPreservationDays = 7
+
+        Dim Removed As List(Of MailReceiveInformation) = Communicator.RemoveOldEmails()
+
+        Assert.Equal({"Old"}, Removed.Select(Function(m) m.Mail.Subject))
+        Assert.Equal({"Recent"}, Incoming(EMailType.POP3, User).ReceiveEmailHeaders().Select(Function(m) m.Mail.Subject))
+    End Sub
+
+    ''' <summary>
+    ''' A mail made by EncodeMail and read back by the POP3 client keeps the attachment's bytes,
+    ''' name and Content-ID and the non-ASCII subject.
+    ''' </summary>
+    <Fact> Public Sub EncodeMail_AttachmentsComeBackByteForByte()
+        Dim User As String = NewUser()
+        Dim Bytes As Byte() = Enumerable.Range(0, 1001).Select(Function(i) CByte((i * 7) Mod 256)).ToArray
+        Dim Mail As New EMail With {.From = "Desk <desk@centry.test>", .To = Address(User), .Subject = "Račun č. 5", .Body = "Prilog"}
+        Mail.Attachments.Add(New MailAttachment With {.FileName = "račun.pdf", .Content = Convert.ToBase64String(Bytes), .ContentID = "inv5"})
+        Mail.EncodeMail()
+        Deliver(User, Mail.SourceCode)
+
+        Dim Communicator As EMailCommunicator = Incoming(EMailType.POP3, User)
+        Dim Received As EMail = Communicator.ReceiveEmail(Communicator.ReceiveEmailIDs()(0).Id).Mail
+
+        Assert.Equal("Račun č. 5", Received.Subject)
+        Assert.Equal("Prilog", Received.Body)
+        Dim Attachment As MailAttachment = Assert.Single(Received.Attachments)
+        Assert.Equal("račun.pdf", Attachment.FileName)
+        Assert.Equal("inv5", Attachment.ContentID)
+        Assert.Equal(Bytes, Convert.FromBase64String(Attachment.Content))
+        Assert.Equal("application/pdf", Mail.ConvertContentTypeToString(Attachment.FileName))
+    End Sub
+
+End Class

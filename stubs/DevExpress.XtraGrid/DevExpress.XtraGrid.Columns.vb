@@ -73,6 +73,31 @@ Namespace DevExpress.XtraGrid.Columns
                 Return Caption
             End Get
         End Property
+        ' The editor named here is looked up in the grid's repository when the column is shown.
+        Public Property ColumnEditName As String
+            Get
+                Return If(ColumnEdit Is Nothing, "", ColumnEdit.Name)
+            End Get
+            Set(value As String)
+                Dim g = If(View Is Nothing, Nothing, View.GridControl)
+                If g IsNot Nothing Then ColumnEdit = g.RepositoryItems.Cast(Of DevExpress.XtraEditors.Repository.RepositoryItem)().FirstOrDefault(Function(r) r.Name = value)
+            End Set
+        End Property
+        Public ReadOnly Property ColumnType As Type
+            Get
+                Return If(View Is Nothing, GetType(Object), If(View.FieldType(FieldName), GetType(Object)))
+            End Get
+        End Property
+        Public Property AbsoluteIndex As Integer
+            Get
+                Return If(View Is Nothing, -1, View.Columns.IndexOf(Me))
+            End Get
+            Set(value As Integer)
+                If View Is Nothing OrElse value = AbsoluteIndex Then Return
+                Dim v = View
+                v.Columns.Remove(Me) : v.Columns.Insert(Math.Min(value, v.Columns.Count), Me)
+            End Set
+        End Property
         Public ReadOnly Property RealColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
             Get
                 Return ColumnEdit

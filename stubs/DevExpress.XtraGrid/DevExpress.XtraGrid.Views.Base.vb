@@ -62,6 +62,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public MustOverride Sub LayoutChanged()
         Friend Overridable Sub FormatCell(ByVal e As DataGridViewCellFormattingEventArgs)
         End Sub
+        Friend Overridable Sub PaintHeader(ByVal e As DataGridViewCellPaintingEventArgs)
+        End Sub
         Friend Overridable Sub SyncOptions()
         End Sub
         Friend Overridable Sub GridFocusChanged()
@@ -253,7 +255,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Shared Function Align(ByVal h As HorzAlignment) As DataGridViewContentAlignment
             Return If(h = HorzAlignment.Far, DataGridViewContentAlignment.MiddleRight, If(h = HorzAlignment.Center, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.MiddleLeft))
         End Function
-        Private Function FieldType(ByVal fieldName As String) As Type
+        Friend Function FieldType(ByVal fieldName As String) As Type
             Dim p = Prop(fieldName)
             Return If(p Is Nothing, Nothing, p.PropertyType)
         End Function
@@ -266,7 +268,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 #End Region
 
 #Region "Sort and filter"
+        Private _sortLock As Integer
+        Public Sub BeginSort()
+            _sortLock += 1
+        End Sub
+        Public Sub EndSort()
+            _sortLock = Math.Max(0, _sortLock - 1) : ApplySort()
+        End Sub
         Friend Sub ApplySort()
+            If _sortLock > 0 Then Return
             Dim dv = TryCast(_list, DataView)
             Dim keys = SortInfo.Where(Function(s) Prop(s.Column.FieldName) IsNot Nothing).ToList()
             If dv IsNot Nothing Then
@@ -534,6 +544,19 @@ Namespace DevExpress.XtraGrid.Views.Base
                 If gc IsNot Nothing AndAlso IsDataRow(_focused) AndAlso _focused < GridControl.Rows.Count Then GridControl.CurrentCell = GridControl.Rows(_focused).Cells(gc.Index)
             End Set
         End Property
+        Public Property TopRowIndex As Integer
+            Get
+                Return If(GridControl Is Nothing, 0, Math.Max(0, GridControl.FirstDisplayedScrollingRowIndex))
+            End Get
+            Set(value As Integer)
+                If GridControl IsNot Nothing AndAlso value >= 0 AndAlso value < GridControl.Rows.Count Then GridControl.FirstDisplayedScrollingRowIndex = value
+            End Set
+        End Property
+        Public Sub MakeRowVisible(ByVal rowHandle As Integer, Optional ByVal invalidate As Boolean = False)
+            Dim g = GridControl
+            If g Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= g.Rows.Count OrElse g.Rows(rowHandle).Displayed Then Return
+            g.FirstDisplayedScrollingRowIndex = rowHandle
+        End Sub
         Public Sub MoveFirst()
             If RowCount > 0 Then FocusedRowHandle = 0
         End Sub

@@ -96,6 +96,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event PopupMenuShowing(ByVal sender As Object, ByVal e As PopupMenuShowingEventArgs)
         Public Event InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
         Public Event CustomRowCellEdit(ByVal sender As Object, ByVal e As CustomRowCellEditEventArgs)
+        Public Event CustomDrawColumnHeader(ByVal sender As Object, ByVal e As ColumnHeaderCustomDrawEventArgs)
         Public Event CustomRowCellEditForEditing(ByVal sender As Object, ByVal e As CustomRowCellEditEventArgs)
 
         Public Sub New()
@@ -171,6 +172,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(rowHandle))
         End Sub
 
+        ' A header drawn by a handler replaces the DataGridView's own; its painter draws the plain header.
+        Friend Overrides Sub PaintHeader(ByVal e As DataGridViewCellPaintingEventArgs)
+            Dim info As New DevExpress.Utils.Drawing.HeaderObjectInfoArgs With {.Cache = New DevExpress.Utils.Drawing.GraphicsCache(e.Graphics), .Bounds = e.CellBounds, .Caption = Convert.ToString(e.FormattedValue)}
+            info.Appearance.BackColor = GridControl.ColumnHeadersDefaultCellStyle.BackColor
+            Dim a As New ColumnHeaderCustomDrawEventArgs(ColumnOf(GridControl.Columns(e.ColumnIndex)), info, New DevExpress.Utils.Drawing.HeaderObjectPainter)
+            RaiseEvent CustomDrawColumnHeader(Me, a)
+            e.Handled = a.Handled
+        End Sub
         Friend Overrides Sub GridCellClick(ByVal e As DataGridViewCellMouseEventArgs)
             Dim g = GridControl, c = If(e.ColumnIndex >= 0, ColumnOf(g.Columns(e.ColumnIndex)), Nothing)
             Dim loc = g.PointToClient(Control.MousePosition)
@@ -270,6 +279,32 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
         Public Property RepositoryItem As DevExpress.XtraEditors.Repository.RepositoryItem
+    End Class
+
+    Public Class ColumnHeaderCustomDrawEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal column As GridColumn, ByVal info As DevExpress.Utils.Drawing.HeaderObjectInfoArgs, ByVal painter As DevExpress.Utils.Drawing.ObjectPainter)
+            Me.Column = column : Me.Info = info : Me.Painter = painter
+        End Sub
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Info As DevExpress.Utils.Drawing.HeaderObjectInfoArgs
+        Public ReadOnly Property Painter As DevExpress.Utils.Drawing.ObjectPainter
+        Public ReadOnly Property Cache As DevExpress.Utils.Drawing.GraphicsCache
+            Get
+                Return Info.Cache
+            End Get
+        End Property
+        Public ReadOnly Property Graphics As Graphics
+            Get
+                Return Info.Cache.Graphics
+            End Get
+        End Property
+        Public ReadOnly Property Bounds As Rectangle
+            Get
+                Return Info.Bounds
+            End Get
+        End Property
+        Public Property Handled As Boolean
     End Class
 
     Public Class PopupMenuShowingEventArgs

@@ -117,6 +117,10 @@ Namespace DevExpress.XtraGrid
             MyBase.OnCellFormatting(e)
             If _main IsNot Nothing AndAlso e.RowIndex >= 0 Then _main.FormatCell(e)
         End Sub
+        Protected Overrides Sub OnCellPainting(e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If _main IsNot Nothing AndAlso e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso Not e.Handled Then _main.PaintHeader(e)
+        End Sub
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If _main IsNot Nothing Then _main.SyncOptions()
             MyBase.OnPaint(e)

@@ -91,6 +91,10 @@ Namespace DevExpress.XtraTreeList.Columns
         Public Sub AddRange(ByVal columns As IEnumerable(Of TreeListColumn))
             For Each c In columns : Add(c) : Next
         End Sub
+        Public Overloads Function Add() As TreeListColumn
+            Dim c As New TreeListColumn
+            Add(c) : Return c
+        End Function
         Public Function AddField(ByVal fieldName As String) As TreeListColumn
             Dim c As New TreeListColumn With {.FieldName = fieldName, .Caption = fieldName}
             Add(c) : Return c

@@ -22,20 +22,29 @@ Namespace DevExpress.XtraTreeList.Nodes
             If TypeOf data Is Object() Then Values = DirectCast(data, Object()) Else Record = data
         End Sub
 
+        Friend Parent As TreeListNode
         Public ReadOnly Property ParentNode As TreeListNode
             Get
-                Return If(TN.Parent Is Nothing, Nothing, TryCast(TN.Parent.Tag, TreeListNode))
+                Return Parent
             End Get
         End Property
         Public ReadOnly Property Level As Integer
             Get
-                Return TN.Level
+                Return If(ParentNode Is Nothing, 0, ParentNode.Level + 1)
             End Get
         End Property
-        Public ReadOnly Property Visible As Boolean
+        ' A hidden node keeps its place among its siblings but leaves the TreeView.
+        Private _visible As Boolean = True
+        Public Property Visible As Boolean
             Get
-                Return TN.TreeView IsNot Nothing
+                Return _visible
             End Get
+            Set(value As Boolean)
+                If value = _visible Then Return
+                _visible = value
+                Dim ns = If(ParentNode Is Nothing, TreeList.Nodes, ParentNode.Nodes)
+                ns.Reorder(ns.ToList(), True)
+            End Set
         End Property
         Public Property Checked As Boolean
             Get
@@ -196,7 +205,7 @@ Namespace DevExpress.XtraTreeList.Nodes
         End Function
         Friend Sub AddNode(ByVal node As TreeListNode)
             If _items.Count = 0 Then Host.Clear()
-            _items.Add(node) : Host.Add(node.TN) : TreeList.RefreshNode(node)
+            _items.Add(node) : node.Parent = _parent : Host.Add(node.TN) : TreeList.RefreshNode(node)
             If _parent IsNot Nothing Then TreeList.RefreshNode(_parent)
         End Sub
         Friend Sub RemoveNode(ByVal node As TreeListNode)
@@ -215,11 +224,11 @@ Namespace DevExpress.XtraTreeList.Nodes
             For Each n In _items.ToList() : RemoveNode(n) : Next
             Host.Clear()
         End Sub
-        Friend Sub Reorder(ByVal order As List(Of TreeListNode))
-            If order.SequenceEqual(_items) Then Return
+        Friend Sub Reorder(ByVal order As List(Of TreeListNode), Optional ByVal always As Boolean = False)
+            If order.SequenceEqual(_items) AndAlso Not always Then Return
             _items.Clear() : _items.AddRange(order)
             For Each n In order : n.TN.Remove() : Next
-            For Each n In order : Host.Add(n.TN) : Next
+            For Each n In order.Where(Function(x) x.Visible) : Host.Add(n.TN) : Next
         End Sub
         Public Function GetEnumerator() As IEnumerator(Of TreeListNode) Implements IEnumerable(Of TreeListNode).GetEnumerator
             Return _items.ToList().GetEnumerator()

@@ -359,11 +359,26 @@ Namespace DevExpress.XtraTreeList
             End Select
             Return New TreeListHitInfo(n, t, pt)
         End Function
+        Public Function GetNodeList() As List(Of TreeListNode)
+            Return NodesIterator.All()
+        End Function
+        Public Sub SetNodeIndex(ByVal node As TreeListNode, ByVal index As Integer)
+            Dim ns = If(node.ParentNode Is Nothing, Nodes, node.ParentNode.Nodes), l = ns.ToList()
+            l.Remove(node) : l.Insert(Math.Max(0, Math.Min(index, l.Count)), node) : ns.Reorder(l)
+            If _focused Is node Then SelectedNode = node.TN
+        End Sub
+        Private _sortLock As Integer
+        Public Sub BeginSort()
+            _sortLock += 1
+        End Sub
+        Public Sub EndSort()
+            _sortLock = Math.Max(0, _sortLock - 1) : SortNodes()
+        End Sub
         Public Sub BestFitColumns(Optional ByVal applyAutoWidth As Boolean = False)
         End Sub
 
         ' A node shows the display text of the visible columns; its images and colours come from the events.
-        Friend Sub RefreshNode(ByVal n As TreeListNode)
+        Public Sub RefreshNode(ByVal n As TreeListNode)
             If n.TN.TreeView IsNot Nothing AndAlso n.TN.TreeView IsNot Me Then Return
             Dim shown = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
             Dim text = String.Join(" | ", shown.Select(Function(c) n.GetDisplayText(c)).Where(Function(s) s <> ""))
@@ -403,7 +418,7 @@ Namespace DevExpress.XtraTreeList
         ' Sorting by the first column with a sort order; CompareNodeValues may decide each comparison.
         Friend Sub SortNodes()
             Dim c = Columns.FirstOrDefault(Function(x) x.SortOrder <> SortOrder.None)
-            If c Is Nothing Then Return
+            If c Is Nothing OrElse _sortLock > 0 Then Return
             SortLevel(Nodes, c)
         End Sub
         Private Sub SortLevel(ByVal ns As TreeListNodes, ByVal c As TreeListColumn)

@@ -188,7 +188,13 @@ Namespace DevExpress.Utils
         Friend Sub ApplyTo(ByVal c As Control)
             If c Is Nothing Then Return
             If Options.UseFont AndAlso _font IsNot Nothing Then c.Font = _font
-            If Options.UseBackColor AndAlso Not _back.IsEmpty Then c.BackColor = _back
+            If Options.UseBackColor AndAlso Not _back.IsEmpty Then
+                Try
+                    c.BackColor = _back
+                Catch ex As ArgumentException
+                    c.BackColor = If(c.Parent IsNot Nothing, c.Parent.BackColor, SystemColors.Control)
+                End Try
+            End If
             If Options.UseForeColor AndAlso Not _fore.IsEmpty Then c.ForeColor = _fore
         End Sub
     End Class

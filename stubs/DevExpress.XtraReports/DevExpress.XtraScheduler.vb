@@ -143,7 +143,8 @@ Namespace DevExpress.XtraScheduler
     End Class
 
     Public Class AppointmentStorage : Inherits AppointmentBaseCollection
-        Private ReadOnly owner As SchedulerStorage, _dataSource As Object
+        Private ReadOnly owner As SchedulerStorage
+        Private _dataSource As Object
         Friend Sub New(owner As SchedulerStorage)
             Me.owner = owner
         End Sub

@@ -5,6 +5,8 @@ Imports System.ComponentModel
 Imports System.IO
 Imports DevExpress.Data
 Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Columns
 
 Namespace DevExpress.XtraGrid.Views.Base
@@ -67,6 +69,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Overridable Sub SyncOptions()
         End Sub
         Friend Overridable Sub GridFocusChanged()
+        End Sub
+        Friend Overridable Sub GridContentClick(ByVal row As Integer, ByVal col As DataGridViewColumn)
         End Sub
         Friend Overridable Sub GridSelectionChanged()
         End Sub
@@ -231,10 +235,25 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Private Function MakeColumn(ByVal c As GridColumn) As DataGridViewColumn
             Dim t = FieldType(c.FieldName), ed = c.ColumnEdit, col As DataGridViewColumn
-            If TypeOf ed Is DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit OrElse (ed Is Nothing AndAlso t Is GetType(Boolean)) Then
+            Dim canEdit = Editable AndAlso c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly
+            If ed IsNot Nothing Then
+                RemoveHandler ed.PropertiesChanged, AddressOf EditChanged : AddHandler ed.PropertiesChanged, AddressOf EditChanged
+            End If
+            If TypeOf ed Is RepositoryItemCheckEdit Then
+                col = New DataGridViewCheckBoxColumn With {.TrueValue = DirectCast(ed, RepositoryItemCheckEdit).ValueChecked, .FalseValue = DirectCast(ed, RepositoryItemCheckEdit).ValueUnchecked}
+            ElseIf ed Is Nothing AndAlso t Is GetType(Boolean) Then
                 col = New DataGridViewCheckBoxColumn
-            ElseIf TypeOf ed Is DevExpress.XtraEditors.Repository.RepositoryItemPictureEdit OrElse t Is GetType(Byte()) OrElse (t IsNot Nothing AndAlso GetType(Image).IsAssignableFrom(t)) Then
+            ElseIf TypeOf ed Is RepositoryItemPictureEdit OrElse t Is GetType(Byte()) OrElse (t IsNot Nothing AndAlso GetType(Image).IsAssignableFrom(t)) Then
                 col = New DataGridViewImageColumn With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
+            ElseIf TypeOf ed Is RepositoryItemButtonEdit AndAlso DirectCast(ed, RepositoryItemButtonEdit).TextEditStyle = TextEditStyles.HideTextEditor Then
+                col = New DataGridViewButtonColumn
+            ElseIf canEdit AndAlso TypeOf ed Is RepositoryItemLookUpEditBase AndAlso DirectCast(ed, RepositoryItemLookUpEditBase).DataSource IsNot Nothing Then
+                Dim lk = DirectCast(ed, RepositoryItemLookUpEditBase)
+                col = New DataGridViewComboBoxColumn With {.DataSource = ListBindingHelper.GetList(lk.DataSource), .ValueMember = lk.ValueMember, .DisplayMember = lk.DisplayMember, .DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+            ElseIf canEdit AndAlso TypeOf ed Is RepositoryItemComboBox Then
+                Dim cb As New DataGridViewComboBoxColumn With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+                For Each i In DirectCast(ed, RepositoryItemComboBox).Items : cb.Items.Add(i) : Next
+                col = cb
             Else
                 col = New DataGridViewTextBoxColumn
             End If
@@ -252,6 +271,9 @@ Namespace DevExpress.XtraGrid.Views.Base
             If c.AppearanceCell.Options.UseForeColor Then col.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor
             Return col
         End Function
+        Private Sub EditChanged(ByVal sender As Object, ByVal e As EventArgs)
+            LayoutChanged()
+        End Sub
         Private Shared Function Align(ByVal h As HorzAlignment) As DataGridViewContentAlignment
             Return If(h = HorzAlignment.Far, DataGridViewContentAlignment.MiddleRight, If(h = HorzAlignment.Center, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.MiddleLeft))
         End Function
@@ -406,7 +428,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(FocusedRowHandle, fieldName)
         End Function
         Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
-            Return DisplayText(column, GetRowCellValue(rowHandle, column))
+            Return DisplayText(column, GetRowCellValue(rowHandle, column), rowHandle)
         End Function
         Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal fieldName As String) As String
             Return GetRowCellDisplayText(rowHandle, Columns.ColumnByFieldName(fieldName))
@@ -417,11 +439,30 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetFocusedRowCellDisplayText(ByVal fieldName As String) As String
             Return GetRowCellDisplayText(FocusedRowHandle, fieldName)
         End Function
-        Protected Function DisplayText(ByVal column As GridColumn, ByVal value As Object) As String
+        Protected Function DisplayText(ByVal column As GridColumn, ByVal value As Object, ByVal rowHandle As Integer) As String
             If column Is Nothing Then Return ""
-            If column.ColumnEdit IsNot Nothing Then Return column.ColumnEdit.GetDisplayText(column.DisplayFormat, value)
+            Dim ed = CellEdit(rowHandle, column)
+            If ed IsNot Nothing Then Return ed.GetDisplayText(column.DisplayFormat, value)
             Return column.DisplayFormat.GetDisplayText(value)
         End Function
+        Friend Overridable Function CellEdit(ByVal rowHandle As Integer, ByVal column As GridColumn) As RepositoryItem
+            Return column.ColumnEdit
+        End Function
+
+        ' A click on a check box or button cell reaches the column's repository item, as its editor would.
+        Friend Overrides Sub GridContentClick(ByVal row As Integer, ByVal col As DataGridViewColumn)
+            Dim c = ColumnOf(col)
+            If c Is Nothing OrElse Not IsDataRow(row) Then Return
+            Dim ed = CellEdit(row, c)
+            If TypeOf ed Is RepositoryItemCheckEdit AndAlso Not col.ReadOnly Then
+                GridControl.CommitEdit(DataGridViewDataErrorContexts.Commit)
+                DirectCast(ed, RepositoryItemCheckEdit).RaiseCheckedChanged(GridControl, EventArgs.Empty)
+            ElseIf TypeOf ed Is RepositoryItemButtonEdit Then
+                Dim b = DirectCast(ed, RepositoryItemButtonEdit)
+                If b.Buttons.Count > 0 Then b.RaiseButtonPressed(GridControl, New ButtonPressedEventArgs(b.Buttons(0))) : b.RaiseButtonClick(GridControl, New ButtonPressedEventArgs(b.Buttons(0)))
+                b.RaiseClick(GridControl, EventArgs.Empty)
+            End If
+        End Sub
 
         Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
             If column Is Nothing Then Return
@@ -684,8 +725,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim app As New AppearanceObject
             app.Assign(c.AppearanceCell)
             StyleCell(h, c, value, app)
-            If TypeOf g.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then
-                Dim d As New RowCellCustomDrawEventArgs(h, c, value, DisplayText(c, value), app)
+            If TypeOf g.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then
+                Dim b = TryCast(CellEdit(h, c), RepositoryItemButtonEdit)
+                e.Value = If(b IsNot Nothing AndAlso b.Buttons.Count > 0 AndAlso b.Buttons(0).Caption <> "", b.Buttons(0).Caption, DisplayText(c, value, h)) : e.FormattingApplied = True
+            ElseIf TypeOf g.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn OrElse TypeOf g.Columns(e.ColumnIndex) Is DataGridViewComboBoxColumn Then
+                Dim d As New RowCellCustomDrawEventArgs(h, c, value, DisplayText(c, value, h), app)
                 RaiseEvent CustomDrawCell(Me, d)
                 e.Value = d.DisplayText : e.FormattingApplied = True
             ElseIf g.Columns(e.ColumnIndex).DataPropertyName = "" Then

@@ -163,6 +163,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
         End Function
+        Friend Overrides Function CellEdit(ByVal rowHandle As Integer, ByVal column As GridColumn) As DevExpress.XtraEditors.Repository.RepositoryItem
+            Return GetRowCellEdit(rowHandle, column)
+        End Function
         Friend Overrides Function GridBeginEdit(ByVal col As DataGridViewColumn) As Boolean
             Dim c = ColumnOf(col)
             If c IsNot Nothing Then RaiseEvent CustomRowCellEditForEditing(Me, New CustomRowCellEditEventArgs(FocusedRowHandle, c, c.ColumnEdit))

@@ -141,6 +141,10 @@ Namespace DevExpress.XtraGrid
             MyBase.OnColumnHeaderMouseClick(e)
             If _main IsNot Nothing Then _main.GridSortChanged()
         End Sub
+        Protected Overrides Sub OnCellContentClick(e As DataGridViewCellEventArgs)
+            MyBase.OnCellContentClick(e)
+            If _main IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then _main.GridContentClick(e.RowIndex, Columns(e.ColumnIndex))
+        End Sub
         Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
             If _main IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then _main.GridCellValueChanged(e.RowIndex, Columns(e.ColumnIndex))

@@ -3,6 +3,7 @@
 ' which go to the command handlers) and a property grid of the report. Nothing is drawn or laid out.
 Imports System.ComponentModel
 Imports System.ComponentModel.Design
+Imports DevExpress.XtraBars.Docking
 Imports DevExpress.XtraReports.UI
 
 Namespace DevExpress.XtraReports.UserDesigner
@@ -22,11 +23,20 @@ Namespace DevExpress.XtraReports.UserDesigner
 
     Public Class XRDesignMdiController : Inherits Component
         Private ReadOnly handlers As New List(Of ICommandHandler), panels As New List(Of XRDesignPanel)
-        Private count As Integer
+        Private count As Integer, active As XRDesignPanel
         Public Event DesignPanelLoaded As DesignerLoadedEventHandler
         ' The window the report windows open in (as MDI children when it is an MDI container).
         Public Property Form As Form
+        Public Property DesignDockManager As XRDesignDockManager
         Public Property ActiveDesignPanel As XRDesignPanel
+            Get
+                Return active
+            End Get
+            Set(value As XRDesignPanel)
+                active = value
+                If DesignDockManager IsNot Nothing Then DesignDockManager.ShowReport(If(value Is Nothing, Nothing, value.Report))
+            End Set
+        End Property
         Public Sub AddCommandHandler(handler As ICommandHandler)
             handlers.Add(handler)
         End Sub
@@ -139,6 +149,36 @@ Namespace DevExpress.XtraReports.UserDesigner
         Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
             Return panel.GetService(serviceType)
         End Function
+    End Class
+
+    ' The designer's dock manager: it shows the active report in its report explorer panels.
+    Public Class XRDesignDockManager : Inherits DockManager
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            MyBase.New(container)
+        End Sub
+        Friend Sub ShowReport(report As XtraReport)
+            For Each p In Panels.OfType(Of ReportExplorerDockPanel)() : p.ShowReport(report) : Next
+        End Sub
+    End Class
+    ' Lists the active report with the tables and fields of its data source.
+    Public Class ReportExplorerDockPanel : Inherits DockPanel
+        Private ReadOnly tree As New TreeView With {.Dock = DockStyle.Fill}
+        Public Sub New()
+            Dim c As New ControlContainer With {.Dock = DockStyle.Fill} : c.Controls.Add(tree) : Controls.Add(c)
+        End Sub
+        Friend Sub ShowReport(report As XtraReport)
+            tree.Nodes.Clear()
+            If report Is Nothing Then Return
+            Dim root = tree.Nodes.Add(report.Name), ds = report.DataSource
+            Dim tables = If(TypeOf ds Is DataSet, CType(ds, DataSet).Tables.Cast(Of DataTable)(), If(TypeOf ds Is DataTable, {CType(ds, DataTable)}, Enumerable.Empty(Of DataTable)()))
+            For Each t In tables
+                Dim n = root.Nodes.Add(t.TableName)
+                For Each c As DataColumn In t.Columns : n.Nodes.Add(c.ColumnName) : Next
+            Next
+            root.Expand()
+        End Sub
     End Class
 
     Public Class XRDesignPanelForm : Inherits Form

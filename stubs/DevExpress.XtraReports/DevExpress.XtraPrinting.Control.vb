@@ -12,7 +12,9 @@ Namespace DevExpress.XtraPrinting.Control
                 Return ps
             End Get
             Set(value As PrintingSystemBase)
+                If ps IsNot Nothing Then RemoveHandler ps.Changed, AddressOf PrintingSystemChanged
                 ps = value : Relayout()
+                If ps IsNot Nothing Then AddHandler ps.Changed, AddressOf PrintingSystemChanged
             End Set
         End Property
         Public Property Zoom As Single
@@ -23,6 +25,9 @@ Namespace DevExpress.XtraPrinting.Control
                 _zoom = Math.Max(0.1F, Math.Min(5, value)) : Relayout()
             End Set
         End Property
+        Private Sub PrintingSystemChanged(sender As Object, e As EventArgs)
+            Relayout()
+        End Sub
         Private Function PageSize() As Size
             Dim b = ps.PageBounds : Return New Size(b.Width + 2 * b.X, b.Height + 2 * b.Y)
         End Function

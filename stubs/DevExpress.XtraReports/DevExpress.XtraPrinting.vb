@@ -283,8 +283,13 @@ Namespace DevExpress.XtraPrinting
         Friend Landscape As Boolean, PaperKind As PaperKind = PaperKind.A4, Margins As New Margins(100, 100, 100, 100)
         Private ReadOnly visibility As New Dictionary(Of PrintingSystemCommand, CommandVisibility)
         Public Event StartPrint As PrintDocumentEventHandler
+        Friend Event Changed As EventHandler
         Public Sub New()
-            Links = New LinkCollection(Me)
+            Links = New LinkCollection(Me) : PageSettings = New XtraPageSettings(Me)
+        End Sub
+        Public ReadOnly Property PageSettings As XtraPageSettings
+        Friend Sub OnChanged()
+            RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
         Public Sub SetCommandVisibility(command As PrintingSystemCommand, value As CommandVisibility)
             visibility(command) = value
@@ -372,7 +377,7 @@ Namespace DevExpress.XtraPrinting
 
         ' The printer named (or the default one) prints the pages; StartPrint lets the caller set up the print document first.
         Public Sub Print(Optional printerName As String = "")
-            Using pd = MakePrintDocument(printerName) : pd.Print() : End Using
+            Using pd = MakePrintDocument(If(printerName = "", PageSettings.PrinterName, printerName)) : pd.Print() : End Using
         End Sub
         Public Sub PrintDlg()
             Using pd = MakePrintDocument(""), dlg As New PrintDialog With {.Document = pd, .UseEXDialog = True}
@@ -404,6 +409,21 @@ Namespace DevExpress.XtraPrinting
             f.Controls.Add(New Control.PrintControl With {.Dock = DockStyle.Fill, .PrintingSystem = Me})
             Return f
         End Function
+    End Class
+    Public Class XtraPageSettings
+        Private ReadOnly ps As PrintingSystemBase
+        Friend Sub New(ps As PrintingSystemBase)
+            Me.ps = ps
+        End Sub
+        Public Property PrinterName As String = ""
+        Public Property Landscape As Boolean
+            Get
+                Return ps.Landscape
+            End Get
+            Set(value As Boolean)
+                ps.Landscape = value : ps.OnChanged()
+            End Set
+        End Property
     End Class
     Public Class PrintingSystem : Inherits PrintingSystemBase
         Public Sub New() : End Sub
@@ -444,7 +464,7 @@ Namespace DevExpress.XtraPrinting
         Public Sub CreateDocument(Optional buildPagesInBackground As Boolean = False)
             If PrintingSystem Is Nothing Then PrintingSystem = New PrintingSystem
             PrintingSystem.Landscape = Landscape : PrintingSystem.PaperKind = PaperKind : PrintingSystem.Margins = Margins
-            PrintingSystem.Document.Parts.Clear() : AddParts(PrintingSystem.Document.Parts)
+            PrintingSystem.Document.Parts.Clear() : AddParts(PrintingSystem.Document.Parts) : PrintingSystem.OnChanged()
         End Sub
         Public Sub ClearDocument()
             If PrintingSystem IsNot Nothing Then PrintingSystem.Document.Parts.Clear()

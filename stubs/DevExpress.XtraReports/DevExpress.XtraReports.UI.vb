@@ -33,7 +33,7 @@ Namespace DevExpress.XtraReports.UI
         <Browsable(False)> Public ReadOnly Property PrintingSystem As New PrintingSystem
 
         Public Sub CreateDocument(Optional buildPagesInBackground As Boolean = False)
-            PrintingSystem.Document.Parts.Clear() : PrintingSystem.Document.Parts.Add(Document.PartOf(DataSource, DataMember))
+            PrintingSystem.Document.Parts.Clear() : PrintingSystem.Document.Parts.Add(Document.PartOf(DataSource, DataMember)) : PrintingSystem.OnChanged()
         End Sub
         Private Function Built() As PrintingSystem
             If PrintingSystem.Document.Parts.Count = 0 Then CreateDocument()

@@ -76,6 +76,7 @@ Namespace DevExpress.XtraRichEdit.API.Native
                 Select Case m.Groups(2).Value.ToLowerInvariant()
                     Case "br" : sb.Append(vbLf)
                     Case "p", "div", "tr", "li", "table", "h1", "h2", "h3", "h4", "h5", "h6", "hr"
+                        If sb.Length > 0 AndAlso sb(sb.Length - 1) = vbTab Then sb.Length -= 1
                         If sb.Length > 0 AndAlso sb(sb.Length - 1) <> vbLf Then sb.Append(vbLf)
                     Case "td", "th"
                         If m.Groups(1).Value = "/" Then sb.Append(vbTab)

@@ -188,7 +188,7 @@ Namespace DevExpress.XtraBars.Docking
         ''' proportion to their original sizes.
         Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
             MyBase.OnLayout(e)
-            Dim kids = ChildPanels.Where(Function(k) k.Visible).OrderByDescending(Function(k) Controls.GetChildIndex(k)).ToList
+            Dim kids = ChildPanels.Where(Function(k) k.Visible).OrderBy(Function(k) Controls.GetChildIndex(k)).ToList
             If kids.Count = 0 Then Return
             Dim across = _dock = DockingStyle.Top OrElse _dock = DockingStyle.Bottom
             Dim r = ClientRectangle

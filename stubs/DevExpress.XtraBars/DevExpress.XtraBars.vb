@@ -229,6 +229,9 @@ Namespace DevExpress.XtraBars
         Friend ReadOnly Links As New List(Of BarItemLink)
         Public Sub New()
             ImageOptions.Owner = Me
+            For Each a In {Appearance, ItemAppearance.Normal, ItemInMenuAppearance.Normal}
+                AddHandler a.Changed, Sub() RefreshViews()
+            Next
         End Sub
         Public Sub New(ByVal manager As BarManager, ByVal caption As String)
             Me.New() : _caption = caption : Me.Manager = manager
@@ -300,6 +303,7 @@ Namespace DevExpress.XtraBars
         Public Property AllowRightClickInMenu As Boolean = True
         Public Property ItemShortcut As Object
         Public ReadOnly Property ItemAppearance As New BarItemAppearances
+        Public ReadOnly Property ItemInMenuAppearance As New BarItemAppearances
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property Manager As BarManager
             Get
@@ -361,11 +365,16 @@ Namespace DevExpress.XtraBars
             Else
                 v.DisplayStyle = ToolStripItemDisplayStyle.Image
             End If
-            v.ToolTipText = If(_hint <> "", _hint, If(SuperTip IsNot Nothing, SuperTip.ToString(), lv.Link.Caption))
+            v.ToolTipText = If(_hint <> "", _hint, If(SuperTip IsNot Nothing, SuperTip.ToString(), If(v.DisplayStyle = ToolStripItemDisplayStyle.Image, lv.Link.Caption, Nothing)))
             v.Alignment = If(Alignment = BarItemLinkAlignment.Right, ToolStripItemAlignment.Right, ToolStripItemAlignment.Left)
             v.Enabled = _enabled
             v.Available = IsVisible AndAlso lv.Link.Visible
             v.Name = Name
+            Dim ap = If(inMenu, ItemInMenuAppearance.Normal, ItemAppearance.Normal)
+            Dim fore = If(ap.ForeColor.IsEmpty, Appearance.ForeColor, ap.ForeColor)
+            Dim back = If(ap.BackColor.IsEmpty OrElse ap.BackColor.A = 0, Appearance.BackColor, ap.BackColor)
+            If fore.IsEmpty Then v.ResetForeColor() Else v.ForeColor = fore
+            If back.IsEmpty OrElse back.A = 0 Then v.ResetBackColor() Else v.BackColor = back
         End Sub
     End Class
 
@@ -1066,6 +1075,7 @@ Namespace DevExpress.XtraBars
         Friend Sub PlaceAll()
             If Not IsReady Then Return
             For Each b As Bar In Bars.ToArray : b.Place() : Next
+            For Each d In DockControls : d.Arrange() : Next
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _init += 1

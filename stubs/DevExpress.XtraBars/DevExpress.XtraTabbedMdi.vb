@@ -132,10 +132,8 @@ Namespace DevExpress.XtraTabbedMdi
                 For Each f In client.Controls.OfType(Of Form) : AddPage(f) : Next
             End If
             If _bar.Parent IsNot _parent Then _parent.Controls.Add(_bar)
-            ' The strip docks right before the MDI area, so it sits between the bars and the children.
-            Dim k = _parent.Controls.GetChildIndex(client)
-            _parent.Controls.SetChildIndex(_bar, k)
-            _parent.Controls.SetChildIndex(client, k)
+            ' The strip docks last of the form's docked controls, so it sits between the bars and the children.
+            _bar.BringToFront()
         End Sub
         Private Sub ChildAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
             Dim f = TryCast(e.Control, Form)
@@ -154,6 +152,7 @@ Namespace DevExpress.XtraTabbedMdi
             Pages.Add(p)
             f.FormBorderStyle = FormBorderStyle.None
             f.WindowState = FormWindowState.Maximized
+            AddHandler f.Load, Sub() f.WindowState = FormWindowState.Maximized
             AddHandler f.TextChanged, Sub() p.Text = f.Text
             AddHandler f.FormClosing, Sub(s, e)
                                           Dim c As New MdiTabPageCancelEventArgs(p)

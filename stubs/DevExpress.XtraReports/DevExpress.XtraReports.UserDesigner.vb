@@ -54,7 +54,7 @@ Namespace DevExpress.XtraReports.UserDesigner
             f.DesignPanel.OpenReport(report)
             ActiveDesignPanel = f.DesignPanel
             If Form IsNot Nothing AndAlso Form.IsMdiContainer Then f.MdiParent = Form
-            If Form Is Nothing OrElse Form.Visible OrElse f.MdiParent Is Nothing Then f.Show()
+            f.Show()
             RaiseEvent DesignPanelLoaded(f.DesignPanel, New DesignerLoadedEventArgs(Nothing))
         End Sub
         ' The newest handler that takes the command runs it; NewReport with no handler opens an empty report.
@@ -82,8 +82,9 @@ Namespace DevExpress.XtraReports.UserDesigner
         Public Property ReportState As ReportState
         Public Sub New()
             Dim bar As New ToolStrip
-            For Each c In {ReportCommand.NewReport, ReportCommand.OpenFile, ReportCommand.SaveFile, ReportCommand.SaveFileAs, ReportCommand.SaveAll}
-                Dim cmd = c : bar.Items.Add(cmd.ToString(), Nothing, Sub() ExecCommand(cmd))
+            Dim captions = {"New", "Open", "Save", "Save As", "Save All"}, commands = {ReportCommand.NewReport, ReportCommand.OpenFile, ReportCommand.SaveFile, ReportCommand.SaveFileAs, ReportCommand.SaveAll}
+            For i = 0 To commands.Length - 1
+                Dim cmd = commands(i) : bar.Items.Add(captions(i), Nothing, Sub() ExecCommand(cmd))
             Next
             Controls.Add(grid) : Controls.Add(bar)
             AddHandler grid.PropertyValueChanged, Sub(s, e) OnComponentChanged(Report, Nothing, e.OldValue, e.ChangedItem.Value)

@@ -1,6 +1,6 @@
 ' Stand-in for the LogicNP.CryptoLicensing library (licence check and licence service), which cannot be had here.
 ' It holds no key and verifies nothing, so it ALWAYS refuses: every code, stored or entered, gets the status
-' Invalid, no trial runs, no feature is present and the licence service is never reached. It only keeps the
+' Invalid, no trial runs, no time is left, no feature is present and the licence service is never reached. It only keeps the
 ' entered code in a file of its own (Save/Load/Remove), so a stored code is found again - and refused again.
 Imports System.IO
 Imports System.Security.Cryptography

@@ -150,24 +150,42 @@ Namespace DevExpress.XtraEditors.Controls
                 Return If(Collection Is Nothing, -1, Collection.IndexOf(Me))
             End Get
         End Property
-        ''' The caption a Windows Forms button shows for this kind.
+        ''' The caption a Windows Forms button shows; the kind's glyph is drawn where it is empty.
         Friend Function DisplayCaption() As String
-            If Not String.IsNullOrEmpty(Caption) Then Return Caption
-            If Image IsNot Nothing OrElse ImageOptions.Image IsNot Nothing Then Return ""
-            Select Case Kind
-                Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down, ButtonPredefines.SpinDown : Return "▾"
-                Case ButtonPredefines.Up, ButtonPredefines.SpinUp : Return "▴"
-                Case ButtonPredefines.Left, ButtonPredefines.SpinLeft : Return "◂"
-                Case ButtonPredefines.Right, ButtonPredefines.SpinRight : Return "▸"
-                Case ButtonPredefines.Close, ButtonPredefines.Delete, ButtonPredefines.Clear : Return "×"
-                Case ButtonPredefines.Plus : Return "+"
-                Case ButtonPredefines.Minus : Return "−"
-                Case ButtonPredefines.OK : Return "✓"
-                Case ButtonPredefines.Search : Return "⌕"
-                Case ButtonPredefines.Glyph : Return ""
-                Case Else : Return "…"
-            End Select
+            Return If(Caption, "")
         End Function
+        ''' Draws the glyph of the kind in a button's bounds.
+        Friend Sub DrawGlyph(ByVal g As Graphics, ByVal r As Rectangle, ByVal enabled As Boolean)
+            Dim c As Color = If(enabled, SystemColors.ControlText, SystemColors.GrayText)
+            Dim cx As Integer = r.X + r.Width \ 2, cy As Integer = r.Y + r.Height \ 2
+            Using p As New Pen(c, 1.6F), b As New SolidBrush(c)
+                Select Case Kind
+                    Case ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.Down, ButtonPredefines.SpinDown
+                        g.FillPolygon(b, {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
+                    Case ButtonPredefines.Up, ButtonPredefines.SpinUp
+                        g.FillPolygon(b, {New Point(cx - 4, cy + 2), New Point(cx + 4, cy + 2), New Point(cx, cy - 2)})
+                    Case ButtonPredefines.Left, ButtonPredefines.SpinLeft, ButtonPredefines.Back
+                        g.FillPolygon(b, {New Point(cx + 2, cy - 4), New Point(cx + 2, cy + 4), New Point(cx - 2, cy)})
+                    Case ButtonPredefines.Right, ButtonPredefines.SpinRight, ButtonPredefines.Forward
+                        g.FillPolygon(b, {New Point(cx - 2, cy - 4), New Point(cx - 2, cy + 4), New Point(cx + 2, cy)})
+                    Case ButtonPredefines.Close, ButtonPredefines.Delete, ButtonPredefines.Clear
+                        g.DrawLine(p, cx - 3, cy - 3, cx + 3, cy + 3) : g.DrawLine(p, cx - 3, cy + 3, cx + 3, cy - 3)
+                    Case ButtonPredefines.Plus
+                        g.DrawLine(p, cx - 4, cy, cx + 4, cy) : g.DrawLine(p, cx, cy - 4, cx, cy + 4)
+                    Case ButtonPredefines.Minus
+                        g.DrawLine(p, cx - 4, cy, cx + 4, cy)
+                    Case ButtonPredefines.OK
+                        g.DrawLines(p, {New Point(cx - 4, cy), New Point(cx - 1, cy + 3), New Point(cx + 4, cy - 3)})
+                    Case ButtonPredefines.Search
+                        g.DrawEllipse(p, cx - 4, cy - 4, 6, 6) : g.DrawLine(p, cx + 1, cy + 1, cx + 4, cy + 4)
+                    Case ButtonPredefines.Undo, ButtonPredefines.Redo
+                        g.DrawArc(p, cx - 4, cy - 3, 8, 7, If(Kind = ButtonPredefines.Undo, 180, 270), 270)
+                    Case ButtonPredefines.Glyph, ButtonPredefines.Separator
+                    Case Else
+                        For k As Integer = -1 To 1 : g.FillRectangle(b, cx + k * 4 - 1, cy + 1, 2, 2) : Next
+                End Select
+            End Using
+        End Sub
     End Class
 
     Public Class EditorButtonCollection

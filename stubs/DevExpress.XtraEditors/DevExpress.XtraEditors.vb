@@ -665,11 +665,15 @@ Namespace DevExpress.XtraEditors
 
     Public Class MemoEdit
         Inherits TextEdit
+        Public Sub New()
+            ' Mono shrinks a docked multi-line TextBox to one line once its window exists; laying out again restores it.
+            AddHandler InnerControl.SizeChanged, Sub() If IsHandleCreated AndAlso InnerControl.Height < ClientSize.Height - 2 Then BeginInvoke(New MethodInvoker(AddressOf PerformLayout))
+        End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemMemoEdit
         End Function
         Protected Overrides Function CreateInner() As Control
-            Return New TextBox With {.Multiline = True, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical, .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
+            Return New TextBox With {.Multiline = True, .AutoSize = False, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical, .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
             Get
@@ -729,9 +733,9 @@ Namespace DevExpress.XtraEditors
                 If Not b.Visible Then Continue For
                 If InnerHasDropDown AndAlso {ButtonPredefines.Combo, ButtonPredefines.DropDown, ButtonPredefines.SpinUp, ButtonPredefines.SpinDown, ButtonPredefines.Up, ButtonPredefines.Down}.Contains(b.Kind) Then Continue For
                 Dim eb As EditorButton = b
-                Dim btn As New Button With {.Text = b.DisplayCaption(), .Image = If(b.Image, b.ImageOptions.Image), .Enabled = b.Enabled AndAlso Not (Properties.ReadOnly AndAlso b.Kind = ButtonPredefines.Combo), .Tag = b, .Margin = Padding.Empty, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Font = Font}
+                Dim btn As New EditorButtonControl With {.Text = b.DisplayCaption(), .Image = If(b.Image, b.ImageOptions.Image), .Enabled = b.Enabled AndAlso Not (Properties.ReadOnly AndAlso b.Kind = ButtonPredefines.Combo), .Tag = b, .Margin = Padding.Empty, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Font = Font}
                 btn.FlatAppearance.BorderColor = SystemColors.ControlDark
-                btn.Size = New Size(If(b.Width > 0, b.Width, Math.Max(18, TextRenderer.MeasureText(btn.Text, btn.Font).Width + 8)), Math.Max(16, Height))
+                btn.Size = New Size(If(b.Width > 0, b.Width, Math.Max(18, If(btn.Text = "", 0, TextRenderer.MeasureText(btn.Text, btn.Font).Width + 8) + If(btn.Image Is Nothing, 0, btn.Image.Width + 4))), Math.Max(16, Height))
                 If b.ToolTip <> "" Then ToolTipController.DefaultController.SetToolTip(btn, b.ToolTip)
                 AddHandler btn.MouseDown, Sub(s, e) If e.Button = MouseButtons.Left Then OnButtonPressed(New ButtonPressedEventArgs(eb))
                 AddHandler btn.Click, Sub() OnClickButton(New ButtonPressedEventArgs(eb))
@@ -781,6 +785,16 @@ Namespace DevExpress.XtraEditors
         End Event
     End Class
 
+    ''' The Windows Forms button of an editor button; draws the glyph of its kind.
+    Friend Class EditorButtonControl
+        Inherits Button
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim b = TryCast(Tag, EditorButton)
+            If b IsNot Nothing AndAlso Text = "" AndAlso Image Is Nothing Then b.DrawGlyph(e.Graphics, ClientRectangle, Enabled)
+        End Sub
+    End Class
+
     ''' An editor with a drop-down: ShowPopup asks QueryPopUp, shows the popup and raises Popup; ClosePopup raises CloseUp and Closed.
     Public Class PopupBaseEdit
         Inherits ButtonEdit
@@ -818,8 +832,11 @@ Namespace DevExpress.XtraEditors
             If content IsNot Nothing Then
                 OnPopupShowing()
                 _drop = New ToolStripDropDown With {.AutoClose = Properties.CloseOnOuterMouseClick, .Padding = Padding.Empty}
-                Dim host As New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False}
-                host.Size = content.Size
+                Dim wrap As New Panel With {.Size = content.Size, .Margin = Padding.Empty}
+                content.Dock = DockStyle.Fill
+                wrap.Controls.Add(content)
+                Dim host As New ToolStripControlHost(wrap) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False}
+                host.Size = wrap.Size
                 _drop.Items.Add(host)
                 AddHandler _drop.Closed, Sub(s, e) OnPopupClosed(e.CloseReason <> ToolStripDropDownCloseReason.Keyboard)
                 _drop.Show(Me, New Point(0, Height))
@@ -836,12 +853,17 @@ Namespace DevExpress.XtraEditors
             If d IsNot Nothing Then
                 For Each i As ToolStripItem In d.Items
                     Dim h = TryCast(i, ToolStripControlHost)
-                    If h IsNot Nothing Then ReleasePopupContent(h.Control)
+                    If h IsNot Nothing AndAlso h.Control.Controls.Count > 0 Then ReleasePopupContent(h.Control.Controls(0))
+                    ' Mono's host disposes its control from the finalizer thread; it is disposed on this thread instead.
+                    GC.SuppressFinalize(i)
                 Next
+                BeginInvoke(New MethodInvoker(AddressOf d.Dispose))
             End If
             FinishPopup(accept, If(accept, PopupCloseMode.Normal, PopupCloseMode.Cancel))
         End Sub
+        ''' Takes the content out of the closed drop-down, which is then disposed without it.
         Protected Overridable Sub ReleasePopupContent(ByVal content As Control)
+            If content.Parent IsNot Nothing Then content.Parent.Controls.Remove(content)
         End Sub
         ''' Raises CloseUp (whose handler may change or refuse the value) and Closed.
         Protected Sub FinishPopup(ByVal accept As Boolean, ByVal mode As PopupCloseMode)
@@ -1464,7 +1486,7 @@ Namespace DevExpress.XtraEditors
             Return New RepositoryItemSpinEdit
         End Function
         Protected Overrides Function CreateInner() As Control
-            Return New NumericUpDown With {.Minimum = Decimal.MinValue, .Maximum = Decimal.MaxValue, .TextAlign = HorizontalAlignment.Right}
+            Return New NumericUpDown With {.Minimum = Decimal.MinValue, .Maximum = Decimal.MaxValue}
         End Function
         Public Shadows ReadOnly Property Properties As RepositoryItemSpinEdit
             Get
@@ -1496,8 +1518,7 @@ Namespace DevExpress.XtraEditors
                 Spin.Text = ""
             Else
                 Dim d As Decimal = Clamp(CDec(v))
-                If Spin.Value <> d Then Spin.Value = d
-                Spin.Text = Spin.Value.ToString("N" & Spin.DecimalPlaces, Globalization.CultureInfo.CurrentCulture).Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, If(Spin.ThousandsSeparator, Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, ""))
+                If Spin.Value <> d OrElse Spin.Text = "" Then Spin.Value = d : Spin.Text = d.ToString("N" & Spin.DecimalPlaces).Replace(If(Spin.ThousandsSeparator, vbNullChar, Globalization.NumberFormatInfo.CurrentInfo.NumberGroupSeparator), "")
             End If
         End Sub
         Protected Friend Overrides Sub ApplyProperties()
@@ -1588,7 +1609,7 @@ Namespace DevExpress.XtraEditors
             Return c
         End Function
         Protected Overrides Sub ReleasePopupContent(ByVal content As Control)
-            If content.Parent IsNot Nothing Then content.Parent.Controls.Remove(content)
+            MyBase.ReleasePopupContent(content)
             content.Visible = False
         End Sub
         Protected Overrides Function GetPopupValue() As Object
@@ -1717,6 +1738,7 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
         Public Sub New()
             AddHandler Box.CheckStateChanged, Sub() UserValue(Properties.GetValueByState(Box.CheckState))
+            AddHandler Box.CheckedChanged, Sub() UserValue(Properties.GetValueByState(Box.CheckState))
             InitEditValue(False)
         End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem

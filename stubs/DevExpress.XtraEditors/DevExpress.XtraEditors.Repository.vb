@@ -1108,6 +1108,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ErrorImage As Image
         Public Property InitialImage As Image
         Public Property ShowEditMenuItem As DefaultBoolean
+        Public Property UseParentBackground As Boolean
         Public Property OptionsMask As Object
         Public Event ImageChanged As EventHandler
         Public Sub RaiseImageChanged(ByVal sender As Object, ByVal e As EventArgs)

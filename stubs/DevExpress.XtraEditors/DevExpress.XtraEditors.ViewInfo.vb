@@ -19,6 +19,10 @@ Namespace DevExpress.XtraEditors.ViewInfo
         Public Overridable Sub CalcViewInfo(ByVal g As Graphics)
         End Sub
     End Class
+    Public Class GroupControlViewInfo
+        Public Property CaptionBounds As Rectangle
+        Public Property CaptionImageBounds As Rectangle
+    End Class
     Public Class CheckEditViewInfo
         Inherits BaseEditViewInfo
         Public Sub New(ByVal item As RepositoryItem)

@@ -2649,6 +2649,17 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e) : Invalidate()
         End Sub
+        ''' Where the caption band and its image lie, in this control's coordinates.
+        Public ReadOnly Property ViewInfo As DevExpress.XtraEditors.ViewInfo.GroupControlViewInfo
+            Get
+                Dim v As New DevExpress.XtraEditors.ViewInfo.GroupControlViewInfo
+                If Not _show Then Return v
+                v.CaptionBounds = New Rectangle(0, 0, Width, CaptionHeight)
+                Dim img As Image = If(CaptionImage, CaptionImageOptions.Image)
+                If img IsNot Nothing Then v.CaptionImageBounds = New Rectangle(4, (CaptionHeight - img.Height) \ 2, img.Width, img.Height)
+                Return v
+            End Get
+        End Property
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             If Not _show Then Return

@@ -4,7 +4,12 @@ Imports DevExpress.Utils.Menu
 Imports System.Drawing
 Imports DevExpress.XtraPrinting
 Public Class ElreVexGridControl
-
+    ' This is the code half of the designer class in ElreVexGridControl.Designer.vb, which
+    ' declares it Partial and inherits GridControl; the two build as one class.
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
 End Class
 
 

@@ -884,74 +884,74 @@ Public Class ElreVexChooserControl
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Certificate
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ChargingDevice
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.City
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Pošta", "code", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Pošta", "code", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Pošta", "code", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Conditioning
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ContactingStatus
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Country
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.County
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Currency
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Document
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Transakcija", "transaction_name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Transakcija", "transaction_id", 200, Enumerators.ElreVexFilterColumnType.Chooser, Database.Types.DatabaseLayerDBType.Number, Enumerators.ElreVexFilterCompareType.Equal, Enumerators.ElreVexDataTableType.Transaction))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ExpertExam
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Equipment
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Inventorni broj", "inventory_code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Opis", "description", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Inventorni broj", "inventory_code", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Opis", "description", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Vrsta", "equipment_id", 200, Enumerators.ElreVexFilterColumnType.Chooser, Database.Types.DatabaseLayerDBType.Number, Enumerators.ElreVexFilterCompareType.Contains, Enumerators.ElreVexDataTableType.EquipmentType))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Inventorni broj", "inventory_code", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Opis", "description", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Vrsta", "equipment_id", 200, Enumerators.ElreVexFilterColumnType.Chooser, Database.Types.DatabaseLayerDBType.Number, Enumerators.ElreVexFilterCompareType.XLikeX, Enumerators.ElreVexDataTableType.EquipmentType))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.EquipmentCondition
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.EquipmentType
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Language
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             ' The entity types share one column layout and filter only by name.
             Case Enumerators.ElreVexDataTableType.Bank, Enumerators.ElreVexDataTableType.Company, Enumerators.ElreVexDataTableType.Entity, Enumerators.ElreVexDataTableType.Office, Enumerators.ElreVexDataTableType.Partner, Enumerators.ElreVexDataTableType.Warehouse
@@ -959,79 +959,79 @@ Public Class ElreVexChooserControl
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Adresa", "address", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Mjesto", "city_name", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Pošta", "city_code", 60))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.PaymentType
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Product
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ProductColor
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ProductPurpose
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ProductSize
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.ProductType
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 100))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Šifra", "code", 100, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Qualification
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Oznaka", "code", 80))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Tax
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 80))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Transaction
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.Unit
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Šifra", "code", 80))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.VehicleBrand
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.VehicleCategory
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.VehicleCostType
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.WorkPosition
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 200))
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Opis", "description", 200))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.TextEdit, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.Contains))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 Exit Select
 
         End Select

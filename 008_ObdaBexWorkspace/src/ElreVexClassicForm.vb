@@ -24,6 +24,10 @@ Public Class ElreVexClassicForm
 
 #End Region
 
+    Public Sub New()
+        ' Runs the designer part, which sets the base size and name.
+        InitializeComponent()
+    End Sub
 
     ''' <summary>
     ''' Rappresents WindowMenu in Classic Form.

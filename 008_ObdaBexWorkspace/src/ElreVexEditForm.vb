@@ -242,7 +242,7 @@ Public Class ElreVexEditForm
             If Not DataCallbackProc Is Nothing Then
                 ' bNewData is read before being cleared, so the callback learns whether this
                 ' save created the record.
-                DataCallbackProc(Me, New ElreVexEventArgs, DataID, bNewData)
+                DataCallbackProc.Invoke(Me, New ElreVexEventArgs, DataID, bNewData)
             End If
 
             ' Later saves of this form are treated as updates.

@@ -79,10 +79,11 @@ Public Class ElreVexFileDialogControl
                 Dim NomeFile As String = ""
                 Dim Root As String = Trim(ElreVexFileRootFolder)
                 If Root <> "" Then
-                    ' Ending the root with a backslash makes the stripping below also drop the
-                    ' separator: root "C:\Data" becomes "C:\Data\", so "C:\Data\a.txt" becomes
-                    ' "a.txt".
-                    If Right(Root, 1) <> "\"c Then Root &= "\"c
+                    ' Ending the root with the path separator makes the stripping below also drop
+                    ' it: root "C:\Data" becomes "C:\Data\", so "C:\Data\a.txt" becomes "a.txt" (on
+                    ' Mono the separator is "/"). Strings.Right, as Right alone is the control's
+                    ' edge.
+                    If Strings.Right(Root, 1) <> IO.Path.DirectorySeparatorChar Then Root &= IO.Path.DirectorySeparatorChar
                 End If
 
                 Select Case ElreVexFileDialogStyle

@@ -691,9 +691,10 @@ Partial Public Class ElreVexFilterControl
     ''' <summary>
     ''' Writes the values into the SQL text instead of using parameters. Every field is compared
     ''' with =, Compare is ignored, custom fields are skipped, and text values have single quotes
-    ''' doubled. The filter text is the function's return value.
+    ''' doubled. The filter text is the function's return value, and wherePart (ByRef, so the
+    ''' caller gets it) receives the same text with WherePartPrefix in front.
     ''' </summary>
-    Public Function GetFilterSQLQuery(ByVal wherePart As String, Optional ByVal WherePartPrefix As String = "") As String
+    Public Function GetFilterSQLQuery(ByRef wherePart As String, Optional ByVal WherePartPrefix As String = "") As String
 
         GetFilterSQLQuery = ""
         Dim filterField As ElreVexFilterField

@@ -41,6 +41,11 @@ Partial Public Class ElreVexSearchForm
 
 #End Region
 
+    Public Sub New()
+        ' Runs the designer part, which sets the base size and name.
+        InitializeComponent()
+    End Sub
+
     Sub RaiseNewItemClick(ByRef EditForm As ElreVexEditForm)
         RaiseEvent ElreVexOnNewItemClick(Me, New ElreVexEventArgs(), EditForm)
     End Sub

@@ -141,6 +141,13 @@ Public Module Enumerators
     End Enum
 
     ''' <summary>
+    ''' Column counts for ElreVexFilterControl.ElreVexFilterColumns, which takes the number itself.
+    ''' </summary>
+    Public Enum ElreVexFilterPanelColumnsType As Short
+        One = 1
+    End Enum
+
+    ''' <summary>
     ''' Each member's value equals its number, so CType(3, ElreVexFilterLevelType) gives Level3. Values
     ''' above 10 cast without error but match no member.
     ''' </summary>

@@ -430,8 +430,8 @@ Public Module Functions
 
     Public Sub SetTextEditRegex(C As DevExpress.XtraEditors.TextEdit, TextFormatType As Enumerators.ElreVexTextFormatType)
         With C.Properties.Mask
-            ' The None type turns masking off; GetTextEditMask returns an empty mask for it.
-            If TextFormatType = Enumerators.ElreVexTextFormatType.None Then
+            ' The Text type turns masking off; GetTextEditMask returns an empty mask for it.
+            If TextFormatType = Enumerators.ElreVexTextFormatType.Text Then
                 .MaskType = DevExpress.XtraEditors.Mask.MaskType.None
             Else
                 .MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx

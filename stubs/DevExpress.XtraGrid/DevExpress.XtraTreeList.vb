@@ -48,7 +48,7 @@ Namespace DevExpress.XtraTreeList
         Inherits TreeView
         Implements ISupportInitialize
         Private _src As Object, _list As IList, _keyField As String = "ID", _parentField As String = "ParentID"
-        Private _focused As TreeListNode, _loading As Integer, _lock As Integer, _selImages As Object, _stateImages As Object
+        Private _focused As TreeListNode, _reloading As Boolean, _loading As Integer, _lock As Integer, _selImages As Object, _stateImages As Object
         Public ReadOnly Property Columns As TreeListColumnCollection
         Public Shadows ReadOnly Property Nodes As TreeListNodes
         Public ReadOnly Property Selection As TreeListMultiSelection
@@ -134,9 +134,9 @@ Namespace DevExpress.XtraTreeList
         End Sub
         Private Sub ReloadNodes()
             If _list Is Nothing Then Return
-            Dim focusKey = If(_focused Is Nothing, Nothing, _focused.GetValue(_keyField))
+            Dim oldFocus = _focused, focusKey = If(_focused Is Nothing, Nothing, _focused.GetValue(_keyField)), hadSelection = Selection.Count > 0
             Dim expanded = NodesIterator.All().Where(Function(n) n.Expanded).Select(Function(n) n.GetValue(_keyField)).ToList()
-            BeginUnboundLoad()
+            BeginUnboundLoad() : _reloading = True
             Try
                 Nodes.Clear()
                 Dim byKey As New Dictionary(Of Object, TreeListNode), made As New List(Of Tuple(Of TreeListNode, Object))
@@ -158,8 +158,12 @@ Namespace DevExpress.XtraTreeList
                 Next
                 If focusKey IsNot Nothing AndAlso byKey.ContainsKey(focusKey) Then FocusedNode = byKey(focusKey)
             Finally
-                EndUnboundLoad()
+                _reloading = False : EndUnboundLoad()
             End Try
+            ' The rebuilt nodes are new objects; the events tell only of a change of the focused row.
+            Dim newKey = If(_focused Is Nothing, Nothing, _focused.GetValue(_keyField))
+            If Not Object.Equals(focusKey, newKey) OrElse (oldFocus Is Nothing) <> (_focused Is Nothing) Then RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(oldFocus, _focused))
+            If hadSelection OrElse Selection.Count > 0 Then OnSelectionChanged()
         End Sub
         Public Sub RefreshDataSource()
             ReloadNodes()
@@ -219,7 +223,7 @@ Namespace DevExpress.XtraTreeList
             End Get
             Set(value As TreeListNode)
                 SelectedNode = If(value Is Nothing, Nothing, value.TN)
-                If value Is Nothing Then SetFocused(Nothing)
+                SetFocused(value)
             End Set
         End Property
         Public Sub SetFocusedNode(ByVal node As TreeListNode)
@@ -230,13 +234,14 @@ Namespace DevExpress.XtraTreeList
             Dim old = _focused
             _focused = node
             If node IsNot Nothing AndAlso Not (OptionsSelection.MultiSelect AndAlso (ModifierKeys And Keys.Control) <> 0) Then Selection.Set(node) Else If node IsNot Nothing Then Selection.Add(node)
-            RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, node))
+            If Not _reloading Then RaiseEvent FocusedNodeChanged(Me, New FocusedNodeChangedEventArgs(old, node))
         End Sub
         Protected Overrides Sub OnAfterSelect(e As TreeViewEventArgs)
             MyBase.OnAfterSelect(e)
             SetFocused(TryCast(e.Node.Tag, TreeListNode))
         End Sub
         Friend Sub OnSelectionChanged()
+            If _reloading Then Return
             For Each n In NodesIterator.All()
                 n.TN.BackColor = If(n.Selected AndAlso n IsNot _focused, SystemColors.GradientInactiveCaption, Color.Empty)
             Next

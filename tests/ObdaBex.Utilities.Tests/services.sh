@@ -64,6 +64,9 @@ ssl_cert = <$STATE/cert.pem
 ssl_key = <$STATE/key.pem
 disable_plaintext_auth = no
 auth_mechanisms = plain login
+# Wrong passwords are part of the tests: no answer delay, and no penalty for the loopback address
+# (the penalty needs anvil's auth-penalty socket, left out below).
+auth_failure_delay = 0
 first_valid_uid = $(id -u mail)
 mail_location = maildir:$STATE/mail/%n
 passdb {
@@ -102,6 +105,11 @@ service auth {
   inet_listener {
     address = 127.0.0.1
     port = 10026
+  }
+}
+service anvil {
+  unix_listener anvil-auth-penalty {
+    mode = 0
   }
 }
 protocol lmtp {
@@ -170,7 +178,9 @@ postlog   unix-dgram n - n - 1 postlogd
 EOF
 
 mkdir -p "$STATE/dovecot-state"
-if [ -s "$STATE/dovecot-run/master.pid" ] && kill -0 "$(cat "$STATE/dovecot-run/master.pid")" 2>/dev/null; then
+# Reload a running instance (its pid file names a live dovecot), else start one.
+pid=$(cat "$STATE/dovecot-run/master.pid" 2>/dev/null || true)
+if [ -n "$pid" ] && [ "$(cat "/proc/$pid/comm" 2>/dev/null)" = dovecot ]; then
     dovecot -c "$STATE/dovecot.conf" reload
 else
     dovecot -c "$STATE/dovecot.conf"

@@ -38,7 +38,7 @@ if ! installed; then
     apt-get update -qq
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends \
         postfix dovecot-core dovecot-imapd dovecot-pop3d dovecot-lmtpd openssl </dev/null >/dev/null
-    [ -n "$policy" ] && rm -f "$policy"
+    if [ -n "$policy" ]; then rm -f "$policy"; fi
 fi
 
 mkdir -p "$STATE/mail" "$STATE/dovecot-run" "$STATE/postfix" "$STATE/postfix-queue" "$STATE/postfix-data"

@@ -272,7 +272,9 @@ Public Class ElreVexFileBrowse
         TBRow("name") = FileName
         ' The size column has no type, so it holds text, and the grid sorts it as text.
         TBRow("size") = FormatedSize
-        TBRow("created") = Format(Created, "dd.MM.yyyy HH:mm:ss")
+        ' The created column holds dates, so the Date goes in as it is. Text in the dd.MM.yyyy form
+        ' was read back with the current culture and failed outside the Croatian one.
+        TBRow("created") = Created
 
         FileTB.Rows.Add(TBRow)
 

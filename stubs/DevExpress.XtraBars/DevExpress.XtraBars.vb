@@ -1031,6 +1031,7 @@ Namespace DevExpress.XtraBars
         Public Property AllowQuickCustomization As Boolean = True
         Public Property AllowShowToolbarsPopup As Boolean = True
         Public Property ShowFullMenus As Boolean
+        Public Property ShowCloseButton As Boolean
         Public Property UseAltKeyForMenu As Boolean = True
         Public Property UseF10KeyForMenu As Boolean = True
         Public Property Images As Object
@@ -1118,7 +1119,7 @@ Namespace DevExpress.XtraBars
     ''' A context menu of bar item links, shown as a ContextMenuStrip.
     Public Class PopupMenu
         Inherits Component
-        Implements ISupportInitialize
+        Implements ISupportInitialize, DevExpress.XtraEditors.IDXDropDownControl
         Private _menu As ContextMenuStrip
         Public Sub New()
             LinksPersistInfo = New LinksInfo(ItemLinks)
@@ -1152,11 +1153,17 @@ Namespace DevExpress.XtraBars
         Public Sub ClearLinks()
             ItemLinks.Clear()
         End Sub
-        Public ReadOnly Property Visible As Boolean
+        Public ReadOnly Property Visible As Boolean Implements DevExpress.XtraEditors.IDXDropDownControl.Visible
             Get
                 Return _menu IsNot Nothing AndAlso _menu.Visible
             End Get
         End Property
+        Private Sub ShowAt(ByVal manager As DevExpress.Utils.Menu.IDXMenuManager, ByVal control As Control, ByVal pos As Point) Implements DevExpress.XtraEditors.IDXDropDownControl.Show
+            ShowPopup(control.PointToScreen(pos))
+        End Sub
+        Private Sub HideDrop() Implements DevExpress.XtraEditors.IDXDropDownControl.Hide
+            HidePopup()
+        End Sub
         ''' Shows the menu at a point in screen coordinates.
         Public Sub ShowPopup(ByVal p As Point)
             Dim c As New CancelEventArgs
@@ -1193,6 +1200,7 @@ Namespace DevExpress.XtraBars
     <ToolboxItem(False)>
     Public Class PopupControlContainer
         Inherits DevExpress.XtraEditors.PanelControl
+        Implements DevExpress.XtraEditors.IDXDropDownControl
         Private _drop As ToolStripDropDown
         Public Sub New()
         End Sub
@@ -1226,8 +1234,20 @@ Namespace DevExpress.XtraBars
         Public Sub HidePopup()
             _drop?.Close()
         End Sub
+        Private Sub ShowAt(ByVal manager As DevExpress.Utils.Menu.IDXMenuManager, ByVal control As Control, ByVal pos As Point) Implements DevExpress.XtraEditors.IDXDropDownControl.Show
+            ShowPopup(control.PointToScreen(pos))
+        End Sub
+        Private Sub HideDrop() Implements DevExpress.XtraEditors.IDXDropDownControl.Hide
+            HidePopup()
+        End Sub
+        Private ReadOnly Property DropVisible As Boolean Implements DevExpress.XtraEditors.IDXDropDownControl.Visible
+            Get
+                Return _drop IsNot Nothing AndAlso _drop.Visible
+            End Get
+        End Property
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing Then _drop?.Dispose() : _drop = Nothing
+            Dim d = _drop : _drop = Nothing
+            If disposing Then d?.Dispose()
             MyBase.Dispose(disposing)
         End Sub
     End Class

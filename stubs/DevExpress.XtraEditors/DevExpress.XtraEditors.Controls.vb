@@ -129,11 +129,44 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(ByVal kind As ButtonPredefines, ByVal caption As String, ByVal width As Integer, ByVal enabled As Boolean, ByVal visible As Boolean, ByVal isLeft As Boolean, ByVal imageLocation As DevExpress.XtraEditors.ImageLocation, ByVal image As Image, ByVal shortcut As DevExpress.Utils.KeyShortcut, ByVal appearance As DevExpress.Utils.SerializableAppearanceObject, ByVal appearanceHovered As DevExpress.Utils.SerializableAppearanceObject, ByVal appearancePressed As DevExpress.Utils.SerializableAppearanceObject, ByVal appearanceDisabled As DevExpress.Utils.SerializableAppearanceObject, ByVal toolTip As String, ByVal tag As Object, ByVal superTip As DevExpress.Utils.SuperToolTip, ByVal toolTipAnchor As DevExpress.Utils.ToolTipAnchor)
             Me.New(kind, caption, width, enabled, visible, isLeft, imageLocation, image, shortcut, appearance, toolTip, tag, superTip, True)
         End Sub
-        Public Property Kind As ButtonPredefines = ButtonPredefines.Ellipsis
-        Public Property Caption As String = ""
+        Private _kind As ButtonPredefines = ButtonPredefines.Ellipsis, _caption As String = "", _enabled As Boolean = True, _visible As Boolean = True
+        Public Property Kind As ButtonPredefines
+            Get
+                Return _kind
+            End Get
+            Set(value As ButtonPredefines)
+                _kind = value : Changed()
+            End Set
+        End Property
+        Public Property Caption As String
+            Get
+                Return _caption
+            End Get
+            Set(value As String)
+                _caption = If(value, "") : Changed()
+            End Set
+        End Property
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value : Changed()
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value : Changed()
+            End Set
+        End Property
+        ''' Tells the editor that shows this button to show it anew.
+        Private Sub Changed()
+            If Collection IsNot Nothing Then Collection.OnButtonChanged(Me)
+        End Sub
         Public Property Width As Integer = -1
-        Public Property Enabled As Boolean = True
-        Public Property Visible As Boolean = True
         Public Property IsLeft As Boolean
         Public Property IsDefaultButton As Boolean
         Public Property Image As Image
@@ -193,6 +226,9 @@ Namespace DevExpress.XtraEditors.Controls
         Public Event CollectionChanged As CollectionChangeEventHandler
         Public Sub AddRange(ByVal buttons As EditorButton())
             For Each b As EditorButton In buttons : Add(b) : Next
+        End Sub
+        Friend Sub OnButtonChanged(ByVal b As EditorButton)
+            RaiseEvent CollectionChanged(Me, New CollectionChangeEventArgs(CollectionChangeAction.Refresh, b))
         End Sub
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As EditorButton)
             MyBase.InsertItem(index, item) : item.Collection = Me : RaiseEvent CollectionChanged(Me, New CollectionChangeEventArgs(CollectionChangeAction.Add, item))

@@ -292,10 +292,18 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
-        Private _style As TextEditStyles
+        Private _style As TextEditStyles, _default As EditorButton
         Public Sub New()
-            Buttons.Add(New EditorButton)
-            AddHandler Buttons.CollectionChanged, Sub() OnPropertiesChanged()
+            _default = New EditorButton
+            Buttons.Add(_default)
+            AddHandler Buttons.CollectionChanged, AddressOf ButtonsChanged
+        End Sub
+        ''' The designer lists every button of the editor: buttons it adds while loading replace the default one.
+        Private Sub ButtonsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            If IsLoading AndAlso e.Action = CollectionChangeAction.Add AndAlso _default IsNot Nothing AndAlso e.Element IsNot _default Then
+                Dim d = _default : _default = Nothing : Buttons.Remove(d)
+            End If
+            OnPropertiesChanged()
         End Sub
         Public ReadOnly Property Buttons As New EditorButtonCollection
         Public Property TextEditStyle As TextEditStyles

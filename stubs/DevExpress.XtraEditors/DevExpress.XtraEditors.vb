@@ -280,6 +280,10 @@ Namespace DevExpress.XtraEditors
                 If show Then ShowValue()
                 Return
             End If
+            If _props.IsLoading Then
+                ' While the designer initializes Properties (BeginInit .. EndInit) values are taken without events.
+                _value = value : ShowValue() : Return
+            End If
             Dim e As New ChangingEventArgs(_value, value)
             OnEditValueChanging(e)
             If e.Cancel Then
@@ -785,6 +789,11 @@ Namespace DevExpress.XtraEditors
         End Event
     End Class
 
+    ''' The panel a drop-down shows its content in.
+    Friend Class PopupPanel
+        Inherits Panel
+    End Class
+
     ''' The Windows Forms button of an editor button; draws the glyph of its kind.
     Friend Class EditorButtonControl
         Inherits Button
@@ -832,7 +841,7 @@ Namespace DevExpress.XtraEditors
             If content IsNot Nothing Then
                 OnPopupShowing()
                 _drop = New ToolStripDropDown With {.AutoClose = Properties.CloseOnOuterMouseClick, .Padding = Padding.Empty}
-                Dim wrap As New Panel With {.Size = content.Size, .Margin = Padding.Empty}
+                Dim wrap As New PopupPanel With {.Size = content.Size + New Size(2, 2), .Margin = Padding.Empty, .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
                 content.Dock = DockStyle.Fill
                 wrap.Controls.Add(content)
                 Dim host As New ToolStripControlHost(wrap) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False}
@@ -1651,7 +1660,7 @@ Namespace DevExpress.XtraEditors
         Public Property OwnerEdit As PopupContainerEdit
         Protected Overrides Sub OnParentChanged(ByVal e As EventArgs)
             MyBase.OnParentChanged(e)
-            If Parent IsNot Nothing AndAlso Not TypeOf Parent Is ToolStrip Then Visible = False
+            If Parent IsNot Nothing AndAlso Not TypeOf Parent Is PopupPanel Then Visible = False
         End Sub
     End Class
 

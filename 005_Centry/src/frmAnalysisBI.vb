@@ -356,10 +356,10 @@ Public Class frmAnalysisBI
             End If
 
             Filter.BeginUpdate()
-            Dim field As Classes.ElreVexFilterField = Nothing
+            Dim field As ObdaBex.Workspace.Classes.ElreVexFilterField = Nothing
             For Each row As DataRow In dt.Rows
                 If row("filter") Then
-                    field = New Classes.ElreVexFilterField
+                    field = New ObdaBex.Workspace.Classes.ElreVexFilterField
                     field.FieldName = CStr(row("field_name"))
                     ' A NULL caption falls back to the field name.
                     field.Caption = IIf(Not IsDBNull(row("caption")), row("caption"), row("field_name"))
@@ -487,7 +487,7 @@ Public Class frmAnalysisBI
     ''' <summary>
     ''' Levels 0 to 10 are mapped. Any other value leaves the field's level unchanged.
     ''' </summary>
-    Private Sub SetFilterLevel(ByRef field As Classes.ElreVexFilterField, ByVal level As Integer)
+    Private Sub SetFilterLevel(ByRef field As ObdaBex.Workspace.Classes.ElreVexFilterField, ByVal level As Integer)
         Select Case level
             Case 0
                 field.Level = Enumerators.ElreVexFilterLevelType.Level0
@@ -519,7 +519,7 @@ Public Class frmAnalysisBI
     ''' Type codes: B boolean, N integer, T text, D date, C list of strings. An unknown code leaves
     ''' both types unset.
     ''' </summary>
-    Private Sub SetSurveyFilterField(ByRef field As Classes.ElreVexFilterField, ByVal type As String)
+    Private Sub SetSurveyFilterField(ByRef field As ObdaBex.Workspace.Classes.ElreVexFilterField, ByVal type As String)
         If type = "B" Then
             field.FilterType = Enumerators.ElreVexFilterColumnType.Boolean
             field.ColumnType = DatabaseLayerDBType.Boolean

@@ -363,14 +363,14 @@ Public Class frmImportProc
 #End Region
 
 #Region "Form Events"
-    Private Sub frmImportProc_ElreVexOnAfterSaveData(sender As Object, e As Classes.ElreVexEventArgs) Handles Me.ElreVexOnAfterSaveData
+    Private Sub frmImportProc_ElreVexOnAfterSaveData(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs) Handles Me.ElreVexOnAfterSaveData
         impoortFieldsChanged = False
     End Sub
     ''' <summary>
     ''' The order matters here. The name is checked first. Then CloseEditor and UpdateCurrentRow
     ''' push the cell being edited into tb, so that ValidateGrid and the later save both see it.
     ''' </summary>
-    Private Sub frmImportProc_ElreVexOnBeforeSaveData(sender As Object, e As Classes.ElreVexEventArgs, ByRef cancel As Boolean) Handles Me.ElreVexOnBeforeSaveData
+    Private Sub frmImportProc_ElreVexOnBeforeSaveData(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef cancel As Boolean) Handles Me.ElreVexOnBeforeSaveData
         If Not IsFieldValueValidWithMessage(txtName) Then
             cancel = True
             Exit Sub
@@ -387,7 +387,7 @@ Public Class frmImportProc
     ''' Every row is stamped with the header key before the table is written, so that new rows carry
     ''' the foreign key. The commit follows in this same handler.
     ''' </summary>
-    Private Sub frmImportProc_ElreVexOnSavingData(sender As Object, e As Classes.ElreVexEventArgs, ByRef cancel As Boolean) Handles Me.ElreVexOnSavingData
+    Private Sub frmImportProc_ElreVexOnSavingData(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef cancel As Boolean) Handles Me.ElreVexOnSavingData
         FillDataColumnWithValue(tb, "Import_definition_id", TM.PrimaryKeyValue)
         Common.UpdateDataTable("Import_definition_fields", tb)
         Common.CommitTransaction()

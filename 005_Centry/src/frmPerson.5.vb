@@ -441,7 +441,7 @@ Partial Public Class frmPerson
             End If
         End If
     End Sub
-    Private Sub frmPerson_ElreVexOnAfterSaveData(ByVal sender As Object, ByVal e As Classes.ElreVexEventArgs) Handles Me.ElreVexOnAfterSaveData
+    Private Sub frmPerson_ElreVexOnAfterSaveData(ByVal sender As Object, ByVal e As ObdaBex.Workspace.Classes.ElreVexEventArgs) Handles Me.ElreVexOnAfterSaveData
         Call Visibility()
     End Sub
 

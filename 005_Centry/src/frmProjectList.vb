@@ -18,7 +18,7 @@ Public Class frmProjectList
     ''' <summary>
     ''' A missing ID gives an empty window key.
     ''' </summary>
-    Private Sub frmProjectList_ElreVexOnEditWindowPositioning(ByVal sender As Object, ByVal e As Classes.ElreVexEventArgs, ByRef EditForm As ElreVexEditForm, ID As Object) Handles MyBase.ElreVexOnEditWindowPositioning
+    Private Sub frmProjectList_ElreVexOnEditWindowPositioning(ByVal sender As Object, ByVal e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef EditForm As ElreVexEditForm, ID As Object) Handles MyBase.ElreVexOnEditWindowPositioning
         Dim EditFormID As String = ""
         If ID IsNot Nothing Then
             EditFormID = ID.ToString
@@ -26,7 +26,7 @@ Public Class frmProjectList
         CreateTabbedWindow(EditForm, EditFormID, False)
     End Sub
 
-    Private Sub frmProjectList_ElreVexOnItemChanged(ByVal sender As Object, ByVal e As Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles MyBase.ElreVexOnItemChanged
+    Private Sub frmProjectList_ElreVexOnItemChanged(ByVal sender As Object, ByVal e As ObdaBex.Workspace.Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles MyBase.ElreVexOnItemChanged
         If id <= 0 Then Return 'ne osvježavaj grid ako je novi unos odbačen
 
         Dim RowHandle As Integer

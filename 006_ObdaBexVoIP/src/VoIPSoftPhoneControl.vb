@@ -48,7 +48,7 @@ Public Class VoIPSoftPhoneControl
         End Get
         Set(value As Boolean)
 
-            If VoIPPhone.RecordAction = Enumerators.RecordActionType.Disable Then
+            If VoIPPhone.RecordAction = Enumerators.RecordActionType.Disabled Then
                 _Record = False
             Else
                 _Record = value

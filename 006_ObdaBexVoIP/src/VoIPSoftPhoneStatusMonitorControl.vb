@@ -88,8 +88,8 @@ Public Class VoIPSoftPhoneStatusMonitorControl
 			InfoDND.Appearance.ForeColor = color.Red
 		End If
 
-		' MUT is lit by the Hold call state.
-		If CallState = Enumerators.PhoneCallState.Hold Then
+		' MUT is lit by the LocalHeld call state.
+		If CallState = Enumerators.PhoneCallState.LocalHeld Then
 			InfoMute.Appearance.ForeColor = color.Red
 		End If
 
@@ -116,8 +116,8 @@ Public Class VoIPSoftPhoneStatusMonitorControl
 		lblStatusInfo.Text = VoIPPhone.GetCallStateText
 
 
-		' During InitBlindTransfer the call type and number stay empty.
-		If _CallInfo IsNot Nothing AndAlso _CallState <> Enumerators.PhoneCallState.InitBlindTransfer Then
+		' During Transferring the call type and number stay empty.
+		If _CallInfo IsNot Nothing AndAlso _CallState <> Enumerators.PhoneCallState.Transferring Then
 			If _CallInfo.Direction = CallDirection.Outgoing Then
 				lblCallTypeInfo.Text = "Odlazni poziv"
 				lblCallInfo.Text = _CallInfo.Dial

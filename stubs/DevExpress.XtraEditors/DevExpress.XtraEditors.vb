@@ -885,6 +885,14 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub ClosePopup()
             If _drop IsNot Nothing Then _drop.Close(ToolStripDropDownCloseReason.CloseCalled) Else ShowInnerDropDown(False)
         End Sub
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso _drop IsNot Nothing Then
+                Dim d = _drop
+                _drop = Nothing
+                d.Close() : d.Dispose()
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
         Public Sub CancelPopup()
             If _drop IsNot Nothing Then _drop.Close(ToolStripDropDownCloseReason.Keyboard) Else ShowInnerDropDown(False)
         End Sub

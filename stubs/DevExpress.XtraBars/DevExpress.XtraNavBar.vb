@@ -256,7 +256,7 @@ Namespace DevExpress.XtraNavBar
     Public Class NavBarControl
         Inherits Panel
         Implements ISupportInitialize
-        Private _init As Integer, _active As NavBarGroup, _selected As NavBarItemLink, _hideCaptions As Boolean
+        Private _init As Integer, _pending As Boolean, _active As NavBarGroup, _selected As NavBarItemLink, _hideCaptions As Boolean
         Private ReadOnly _content As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True}
         Public Sub New()
             Groups = New NavGroupCollection(Me) : Items = New NavItemCollection(Me)
@@ -307,15 +307,25 @@ Namespace DevExpress.XtraNavBar
             If _selected Is l Then _selected = Nothing
             Rebuild()
         End Sub
-        Private Sub Click(ByVal l As NavBarItemLink)
+        Private Sub LinkClick(ByVal l As NavBarItemLink)
             If Not l.Item.Enabled Then Return
             If LinkSelectionMode <> LinkSelectionModeType.None Then SelectedLink = l
             l.Item.RaiseLink(l, True) : RaiseEvent LinkPressed(Me, New NavBarLinkEventArgs(l))
             l.Item.RaiseLink(l, False) : RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(l))
         End Sub
-        ''' Shows the group captions as buttons at the foot and the active group's links or control above them.
+        ''' Redraws after the current event (a click may be what changed the control).
         Friend Sub Rebuild()
-            If _init > 0 Then Return
+            If _init > 0 OrElse _pending Then Return
+            If Not IsHandleCreated Then RebuildNow() : Return
+            _pending = True
+            BeginInvoke(New MethodInvoker(Sub()
+                                              _pending = False
+                                              RebuildNow()
+                                          End Sub))
+        End Sub
+        ''' Shows the group captions as buttons at the foot and the active group's links or control above them.
+        Private Sub RebuildNow()
+            If IsDisposed Then Return
             SuspendLayout()
             For Each c In Controls.OfType(Of Button).ToArray : Controls.Remove(c) : c.Dispose() : Next
             For Each c In _content.Controls.OfType(Of Control).ToArray
@@ -342,12 +352,10 @@ Namespace DevExpress.XtraNavBar
                         Dim link = l
                         Dim large = act.GroupStyle = NavBarGroupStyle.LargeIconsText OrElse act.GroupStyle = NavBarGroupStyle.LargeIconsList
                         Dim img = If(large, If(l.Item.LargeImage, l.Item.SmallImage), If(l.Item.SmallImage, l.Item.LargeImage))
-                        Dim lb As New Label With {.Text = l.Caption, .Image = img, .Dock = DockStyle.Top, .AutoSize = False, .Enabled = l.Item.Enabled,
-                            .Height = Math.Max(24, If(img Is Nothing, 0, img.Height + 6)), .ImageAlign = ContentAlignment.MiddleLeft, .TextAlign = ContentAlignment.MiddleLeft,
-                            .Padding = New Padding(If(img Is Nothing, 6, img.Width + 10), 0, 0, 0), .Cursor = Cursors.Hand}
+                        Dim lb As New LinkBox With {.Text = l.Caption, .Image = img, .Dock = DockStyle.Top, .Enabled = l.Item.Enabled,
+                            .Height = Math.Max(24, If(img Is Nothing, 0, img.Height + 6)), .Cursor = Cursors.Hand}
                         If l Is _selected Then lb.BackColor = SystemColors.Highlight : lb.ForeColor = SystemColors.HighlightText
-                        If l.Item.Hint <> "" Then lb.Tag = l.Item.Hint
-                        AddHandler lb.Click, Sub() Click(link)
+                        AddHandler lb.Click, Sub() LinkClick(link)
                         _content.Controls.Add(lb)
                     Next
                 End If
@@ -358,6 +366,20 @@ Namespace DevExpress.XtraNavBar
             MyBase.OnControlAdded(e)
             If TypeOf e.Control Is NavBarGroupControlContainer Then Rebuild()
         End Sub
+        ''' One link: its image at the left and its caption after it.
+        Private Class LinkBox
+            Inherits Control
+            Public Image As Image
+            Public Sub New()
+                SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            End Sub
+            Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+                MyBase.OnPaint(e)
+                If Image IsNot Nothing Then e.Graphics.DrawImage(Image, 6, (Height - Image.Height) \ 2, Image.Width, Image.Height)
+                Dim x = If(Image Is Nothing, 6, Image.Width + 12)
+                TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(x, 0, Width - x, Height), If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            End Sub
+        End Class
         ''' Writes the groups' expanded state and the active group.
         Public Sub SaveToXml(ByVal path As String)
             Dim x As New XElement("NavBar", New XAttribute("ActiveGroup", If(ActiveGroup?.Name, "")), New XAttribute("Width", Width),

@@ -136,6 +136,7 @@ Namespace DevExpress.XtraTreeList
             If _list Is Nothing Then Return
             Dim oldFocus = _focused, focusKey = If(_focused Is Nothing, Nothing, _focused.GetValue(_keyField)), hadSelection = Selection.Count > 0
             Dim expanded = NodesIterator.All().Where(Function(n) n.Expanded).Select(Function(n) n.GetValue(_keyField)).ToList()
+            Dim checkedKeys = NodesIterator.All().Where(Function(n) n.Checked).Select(Function(n) n.GetValue(_keyField)).ToList()
             BeginUnboundLoad() : _reloading = True
             Try
                 Nodes.Clear()
@@ -155,6 +156,9 @@ Namespace DevExpress.XtraTreeList
                 Next
                 For Each k In expanded
                     If k IsNot Nothing AndAlso byKey.ContainsKey(k) Then byKey(k).Expanded = True
+                Next
+                For Each k In checkedKeys
+                    If k IsNot Nothing AndAlso byKey.ContainsKey(k) Then byKey(k).Checked = True
                 Next
                 If focusKey IsNot Nothing AndAlso byKey.ContainsKey(focusKey) Then FocusedNode = byKey(focusKey)
             Finally
@@ -250,7 +254,7 @@ Namespace DevExpress.XtraTreeList
         Protected Overrides Sub OnAfterCheck(e As TreeViewEventArgs)
             MyBase.OnAfterCheck(e)
             Dim n = TryCast(e.Node.Tag, TreeListNode)
-            If n IsNot Nothing Then RaiseEvent AfterCheckNode(Me, New NodeEventArgs(n))
+            If n IsNot Nothing AndAlso Not _reloading Then RaiseEvent AfterCheckNode(Me, New NodeEventArgs(n))
         End Sub
         Protected Overrides Sub OnBeforeExpand(e As TreeViewCancelEventArgs)
             MyBase.OnBeforeExpand(e)
@@ -385,6 +389,7 @@ Namespace DevExpress.XtraTreeList
         ' A node shows the display text of the visible columns; its images and colours come from the events.
         Public Sub RefreshNode(ByVal n As TreeListNode)
             If n.TN.TreeView IsNot Nothing AndAlso n.TN.TreeView IsNot Me Then Return
+            If CheckBoxes <> OptionsView.ShowCheckBoxes Then CheckBoxes = OptionsView.ShowCheckBoxes
             Dim shown = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) c.VisibleIndex).ToList()
             Dim text = String.Join(" | ", shown.Select(Function(c) n.GetDisplayText(c)).Where(Function(s) s <> ""))
             If shown.Count = 0 AndAlso n.Values IsNot Nothing AndAlso n.Values.Length > 0 Then text = Convert.ToString(n.Values(0))
@@ -417,6 +422,10 @@ Namespace DevExpress.XtraTreeList
         End Sub
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
+            If CheckBoxes <> OptionsView.ShowCheckBoxes Then CheckBoxes = OptionsView.ShowCheckBoxes
+        End Sub
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
             If CheckBoxes <> OptionsView.ShowCheckBoxes Then CheckBoxes = OptionsView.ShowCheckBoxes
         End Sub
 

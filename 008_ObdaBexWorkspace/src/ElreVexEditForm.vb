@@ -45,7 +45,11 @@ Public Class ElreVexEditForm
     Private _ElreVexWindowMenu As ElreVexWindowMenu
     Private _ElreVexTransactionManager As TransactionManager
     Private _ElreVexActionMenu As New ElreVexActionMenuCollection
-    Private _CloseOnEscape As Boolean
+    ''' <summary>
+    ''' True from the start, as the DefaultValue of CloseOnEscape says: designer code leaves the
+    ''' default out, so a False start kept Esc from closing those windows.
+    ''' </summary>
+    Private _CloseOnEscape As Boolean = True
     Private _DataCallbackProc As ElreVexEditFormDataCallback
 
     Private _Parameters As ElreVexParameterCollection = Nothing

@@ -134,7 +134,7 @@ Public Class EditFormTests
     End Sub
 
     <Fact> Public Sub Escape_ClosesTheWindow_UnlessTheClosingHookCancels()
-        Dim form As New PersonEditForm With {.CloseOnEscape = True, .CancelAt = "BeforeClosing"}
+        Dim form As New PersonEditForm With {.CancelAt = "BeforeClosing"}
         form.Show()
         UI.PressKey(form, Keys.Escape)
         Assert.True(form.Visible)

@@ -404,7 +404,7 @@ Namespace DevExpress.XtraBars
                     Fill(items, DirectCast(l.Item, BarLinkContainerItem).ItemLinks, kind, large)
                     Continue For
                 End If
-                If l.BeginGroup AndAlso items.Count > 0 Then items.Add(New ToolStripSeparator With {.Available = l.Item.IsVisible AndAlso l.Visible})
+                If l.BeginGroup AndAlso items.Count > 0 AndAlso Not TypeOf items(items.Count - 1) Is ToolStripSeparator Then items.Add(New ToolStripSeparator With {.Available = l.Item.IsVisible AndAlso l.Visible})
                 Dim t = l.Item.CreateView(l, kind)
                 Dim lv = TryCast(t.Tag, LinkView)
                 If lv IsNot Nothing AndAlso large Then lv.Large = True : l.Item.UpdateView(t)

@@ -38,7 +38,7 @@ Namespace DevExpress.XtraGrid
 
         Public Property MainView As BaseView
             Get
-                If _main Is Nothing Then MainView = New GridView(Me)
+                If _main Is Nothing Then Me.MainView = New GridView(Me)
                 Return _main
             End Get
             Set(value As BaseView)

@@ -10,6 +10,10 @@ Namespace DevExpress.XtraBars.Docking2010
         Friend ReadOnly Tabs As New DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
         Public Sub New()
             View = New Views.BaseView(Me)
+            AddHandler Tabs.SelectedPageChanged, Sub()
+                                                     Dim p = Tabs.SelectedPage
+                                                     If p IsNot Nothing Then View.RaiseActivated(New Views.BaseDocument(p.MdiChild))
+                                                 End Sub
         End Sub
         Public Sub New(ByVal container As IContainer)
             Me.New() : container?.Add(Me)
@@ -49,10 +53,23 @@ Namespace DevExpress.XtraBars.Docking2010.Views
         End Property
     End Class
 
+    Public Class DocumentEventArgs
+        Inherits EventArgs
+        Public Sub New(ByVal document As BaseDocument)
+            Me.Document = document
+        End Sub
+        Public ReadOnly Property Document As BaseDocument
+    End Class
+    Public Delegate Sub DocumentEventHandler(ByVal sender As Object, ByVal e As DocumentEventArgs)
+
     Public Class BaseView
         Private ReadOnly _manager As DocumentManager
         Friend Sub New(ByVal manager As DocumentManager)
             _manager = manager
+        End Sub
+        Public Event DocumentActivated As DocumentEventHandler
+        Friend Sub RaiseActivated(ByVal d As BaseDocument)
+            RaiseEvent DocumentActivated(Me, New DocumentEventArgs(d))
         End Sub
         ''' The open MDI children, in tab order.
         Public ReadOnly Property Documents As List(Of BaseDocument)

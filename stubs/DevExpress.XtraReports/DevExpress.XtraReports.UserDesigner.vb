@@ -25,8 +25,26 @@ Namespace DevExpress.XtraReports.UserDesigner
         Private ReadOnly handlers As New List(Of ICommandHandler), panels As New List(Of XRDesignPanel)
         Private count As Integer, active As XRDesignPanel
         Public Event DesignPanelLoaded As DesignerLoadedEventHandler
-        ' The window the report windows open in (as MDI children when it is an MDI container).
+        Private _form As Form, _tabs As XRTabbedMdiManager
+        ' The window the report windows open in (as MDI children, in the tabs of the MDI manager, when it is an MDI container).
         Public Property Form As Form
+            Get
+                Return _form
+            End Get
+            Set(value As Form)
+                _form = value
+                If value IsNot Nothing AndAlso value.IsMdiContainer AndAlso XtraTabbedMdiManager.MdiParent Is Nothing Then XtraTabbedMdiManager.MdiParent = value
+            End Set
+        End Property
+        Public Property XtraTabbedMdiManager As XRTabbedMdiManager
+            Get
+                If _tabs Is Nothing Then _tabs = New XRTabbedMdiManager
+                Return _tabs
+            End Get
+            Set(value As XRTabbedMdiManager)
+                _tabs = value
+            End Set
+        End Property
         Public Property DesignDockManager As XRDesignDockManager
         Public Property ActiveDesignPanel As XRDesignPanel
             Get
@@ -150,6 +168,17 @@ Namespace DevExpress.XtraReports.UserDesigner
         Public Function GetService(serviceType As Type) As Object Implements IServiceProvider.GetService
             Return panel.GetService(serviceType)
         End Function
+    End Class
+
+    ' The designer's tabbed MDI manager: AnyDocumentActivated follows the activation of its report windows.
+    Public Class XRTabbedMdiManager : Inherits DevExpress.XtraBars.Docking2010.DocumentManager
+        Public Event AnyDocumentActivated As DevExpress.XtraBars.Docking2010.Views.DocumentEventHandler
+        Public Sub New()
+            AddHandler View.DocumentActivated, Sub(s, e) RaiseEvent AnyDocumentActivated(Me, e)
+        End Sub
+        Public Sub New(container As IContainer)
+            Me.New() : container.Add(Me)
+        End Sub
     End Class
 
     ' The designer's dock manager: it shows the active report in its report explorer panels.

@@ -260,12 +260,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             If c.UnboundType = UnboundColumnType.Bound AndAlso t IsNot Nothing Then col.DataPropertyName = c.FieldName
             col.Tag = c : col.Name = c.Name : col.HeaderText = If(c.OptionsColumn.ShowCaption, c.Caption, "")
             col.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, c.Width))
-            col.Width = Math.Max(c.Width, col.MinimumWidth)
+            col.Width = Math.Max(c.Width, col.MinimumWidth) : col.FillWeight = Math.Max(1, c.Width \ 10)
             col.Resizable = If(c.OptionsColumn.AllowSize, DataGridViewTriState.True, DataGridViewTriState.False)
             col.SortMode = If(c.OptionsColumn.AllowSort = DefaultBoolean.False OrElse col.DataPropertyName = "", DataGridViewColumnSortMode.NotSortable, DataGridViewColumnSortMode.Automatic)
             col.ReadOnly = Not (c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly)
             col.Frozen = c.Fixed = FixedStyle.Left
-            col.DefaultCellStyle.Alignment = Align(c.AppearanceCell.TextOptions.HAlignment)
+            Dim numeric = t IsNot Nothing AndAlso Array.IndexOf({TypeCode.Decimal, TypeCode.Double, TypeCode.Single, TypeCode.Int16, TypeCode.Int32, TypeCode.Int64, TypeCode.Byte}, Type.GetTypeCode(If(Nullable.GetUnderlyingType(t), t))) >= 0
+            col.DefaultCellStyle.Alignment = Align(If(c.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Default AndAlso numeric, HorzAlignment.Far, c.AppearanceCell.TextOptions.HAlignment))
             col.HeaderCell.Style.Alignment = Align(c.AppearanceHeader.TextOptions.HAlignment)
             If c.AppearanceCell.Options.UseBackColor Then col.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor
             If c.AppearanceCell.Options.UseForeColor Then col.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor

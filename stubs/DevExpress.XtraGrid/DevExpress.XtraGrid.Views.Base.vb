@@ -713,7 +713,10 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
         Friend Overrides Sub GridCellValueChanged(ByVal row As Integer, ByVal col As DataGridViewColumn)
             Dim c = ColumnOf(col)
-            If c IsNot Nothing AndAlso IsDataRow(row) Then RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(row, c, GetRowCellValue(row, c)))
+            If c Is Nothing OrElse Not IsDataRow(row) Then Return
+            Dim v = If(col.DataPropertyName = "", GridControl.Rows(row).Cells(col.Index).Value, GetRowCellValue(row, c))
+            If col.DataPropertyName = "" Then RaiseEvent CustomUnboundColumnData(Me, New CustomColumnDataEventArgs(c, GetDataSourceRowIndex(row), GetRow(row), v, False))
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(row, c, v))
         End Sub
 #End Region
 

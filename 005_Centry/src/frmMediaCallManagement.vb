@@ -174,12 +174,12 @@ Public Class frmMediaCallManagement
         End Set
     End Property
 
-    Private _CallState As Enumerators.PhoneCallState
-    Public Property CallState() As Enumerators.PhoneCallState
+    Private _CallState As ObdaBex.VoIP.Enumerators.PhoneCallState
+    Public Property CallState() As ObdaBex.VoIP.Enumerators.PhoneCallState
         Get
             Return _CallState
         End Get
-        Set(ByVal value As Enumerators.PhoneCallState)
+        Set(ByVal value As ObdaBex.VoIP.Enumerators.PhoneCallState)
             _CallState = value
             Visibility()
         End Set
@@ -256,7 +256,7 @@ Public Class frmMediaCallManagement
     ''' <param name="sender">Pokretač zahtjeva</param>
     ''' <param name="callInfo">Informacija o poziv</param>
     ''' <param name="state">Status poziva</param>
-    Private Sub VoIPPhone_PhoneCallStateHasChanged(sender As Object, callInfo As PhoneCallInfo, state As Enumerators.PhoneCallState) Handles VoIPPhone.PhoneCallStateHasChanged
+    Private Sub VoIPPhone_PhoneCallStateHasChanged(sender As Object, callInfo As PhoneCallInfo, state As ObdaBex.VoIP.Enumerators.PhoneCallState) Handles VoIPPhone.PhoneCallStateHasChanged
         If IsClosing OrElse CallEnded Then Exit Sub
         InvokeGUIThread(Sub()
                             CallState = state
@@ -266,21 +266,21 @@ Public Class frmMediaCallManagement
         ' here. In this handler, Idle is what marks the call as answered, starts the call timer
         ' and lets the form be resized.
         Select Case CallState
-            Case Enumerators.PhoneCallState.Ringing
-            Case Enumerators.PhoneCallState.Idle
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Ringing
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Idle
                 InvokeGUIThread(Sub()
                                     Answered = True
                                     FormBorderStyle = FormBorderStyle.SizableToolWindow
                                 End Sub)
-            Case Enumerators.PhoneCallState.Closed, Enumerators.PhoneCallState.Rejected, Enumerators.PhoneCallState.PersonBusy, Enumerators.PhoneCallState.HostUnreachable
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Closed, ObdaBex.VoIP.Enumerators.PhoneCallState.Rejected, ObdaBex.VoIP.Enumerators.PhoneCallState.PersonBusy, ObdaBex.VoIP.Enumerators.PhoneCallState.HostUnreachable
                 InvokeGUIThread(Sub()
                                     IsError = True
                                 End Sub)
-            Case Enumerators.PhoneCallState.UserBusy, Enumerators.PhoneCallState.Terminated
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.UserBusy, ObdaBex.VoIP.Enumerators.PhoneCallState.Terminated
                 InvokeGUIThread(Sub()
                                     IncomingCall = callInfo.Direction = CallDirection.Incoming
                                 End Sub)
-            Case Enumerators.PhoneCallState.OnCall
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.OnCall
                 InvokeGUIThread(Sub()
                                 End Sub)
         End Select
@@ -330,7 +330,7 @@ Public Class frmMediaCallManagement
         ' PhoneNumber. For outgoing calls, MakeOutgoingCall overrides them afterwards.
         IncomingCall = VoIPPhone.IsIncomingCall
         PhoneNumber = VoIPPhone.GetPhoneNumber
-        CallState = If(VoIPPhone.PhoneCallState, Enumerators.PhoneCallState.Unknown)
+        CallState = If(VoIPPhone.PhoneCallState, ObdaBex.VoIP.Enumerators.PhoneCallState.Unknown)
 
     End Sub
 
@@ -411,7 +411,7 @@ Public Class frmMediaCallManagement
                     PhoneCallPrefix = configSet.VoIPPhoneNumberPrefix
                 End If
 
-                VoIPPhone.Dial(PhoneNumber, Enumerators.PhoneCallType.Audio, PhoneCallPrefix)
+                VoIPPhone.Dial(PhoneNumber, ObdaBex.VoIP.Enumerators.PhoneCallType.Audio, PhoneCallPrefix)
             End If
         End If
     End Sub
@@ -435,11 +435,11 @@ Public Class frmMediaCallManagement
     Private Sub StatusTimer_Tick(sender As Object, e As EventArgs) Handles StatusTimer.Tick
         ' This is checked every second. The form closes itself when the call is closed, or when
         ' the host is unreachable before an answer.
-        If CallState = Enumerators.PhoneCallState.Closed Then
+        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.Closed Then
             CloseWindow()
         End If
 
-        If CallState = Enumerators.PhoneCallState.HostUnreachable AndAlso Answered = False Then
+        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.HostUnreachable AndAlso Answered = False Then
             CloseWindow()
         End If
     End Sub
@@ -563,7 +563,7 @@ Public Class frmMediaCallManagement
 
         Dim FolderName As String = ""
         _RecordedFileName = Centry.FileSystem.mdlFileSystem.GetLocalRecordingPath(mdlEnumerators.RecordingPathType.RECORDED, FolderName)
-        VoIPPhone.RecordStreaming = Enumerators.RecordStreamingType.Web
+        VoIPPhone.RecordStreaming = ObdaBex.VoIP.Enumerators.RecordStreamingType.Web
         VoIPPhone.StartRecord(RecordedFileName)
     End Sub
     Private Sub VoIPPhone_CallEnded(sender As Object, Stat As PhoneCallStat, CustomPhoneCallInfo As Object) Handles VoIPPhone.CallEnded

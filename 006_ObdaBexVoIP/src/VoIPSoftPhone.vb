@@ -1188,6 +1188,13 @@ Public Class VoIPSoftPhone
     Friend Property PhoneCall As IPhoneCall
         Set(ByVal value As IPhoneCall)
             _PhoneCall = value
+            ' A new current call starts without the last call's times and answered flag, so its
+            ' record falls back to now (and not answered) when it never reaches InCall.
+            If value IsNot Nothing Then
+                AnsweredCall = False
+                _CurrentCallStartTime = Nothing
+                _CurrentCallEndTime = Nothing
+            End If
             mediaHandlers.DetachAudio()
             mediaHandlers.DetachVideo()
             If (Not PhoneCall Is Nothing) AndAlso CallStateEx.IsRemoteMediaCommunication(PhoneCall.CallState) Then

@@ -373,7 +373,7 @@ Public Class DatabaseLayer
         Dim blank As Boolean = TypeOf value Is String AndAlso CStr(value).Trim() = ""
         Dim sqlType As SqlDbType
 
-        Select Case p.DBType
+        Select Case p.LayerDBType
             Case DatabaseLayerDBType.String, DatabaseLayerDBType.Char
                 sqlType = SqlDbType.NVarChar
             Case DatabaseLayerDBType.Boolean
@@ -424,7 +424,11 @@ Public Class DatabaseLayer
         End Select
 
         Dim parameter As New SqlParameter(name, sqlType) With {.Direction = p.Direction, .Value = value}
-        If p.Direction <> ParameterDirection.Input AndAlso sqlType = SqlDbType.NVarChar Then parameter.Size = -1
+        If p.Size <> 0 Then
+            parameter.Size = p.Size
+        ElseIf p.Direction <> ParameterDirection.Input AndAlso sqlType = SqlDbType.NVarChar Then
+            parameter.Size = -1
+        End If
         Return parameter
     End Function
 

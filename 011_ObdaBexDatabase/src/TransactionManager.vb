@@ -374,7 +374,7 @@ Public Class TransactionManager
             End Select
             Exit For
         Next
-        Return DatabaseLayer.ValueParameter("", v.Value).DBType
+        Return DatabaseLayer.ValueParameter("", v.Value).LayerDBType
     End Function
 
     ''' <summary>

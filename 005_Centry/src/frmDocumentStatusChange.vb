@@ -20,7 +20,7 @@ Public Class frmDocumentStatusChange
         Dim sql As String = ""
         If Not DocArr Is Nothing Then
             sql = "create table ##tempDocuments(id bigint)"
-            ExecuteSQL(sql)
+            Common.ExecuteSQL(sql)
 
             sql = ""
             For Each val In DocArr
@@ -31,11 +31,11 @@ Public Class frmDocumentStatusChange
                 End If
             Next
 
-            ExecuteSQL(sql)
+            Common.ExecuteSQL(sql)
             sql = "SELECT DISTINCT status_id FROM Document INNER JOIN ##tempDocuments ON Document.id = ##tempDocuments.id"
-            Dim Dt As DataTable = GetDataTable(sql)
+            Dim Dt As DataTable = Common.GetDataTable(sql)
             sql = "DROP TABLE ##tempDocuments"
-            ExecuteSQL(sql)
+            Common.ExecuteSQL(sql)
 
             ' Preselect only when every document shares one status; mixed statuses, no matching
             ' rows or a NULL status leave it unset.

@@ -181,7 +181,7 @@ Public Class ReportEditClass
             Me.FEditor.ShowDialog()
 
         Catch ex As Exception
-            Message(ex, "")
+            Functions.Message(ex, "")
         End Try
     End Sub
 #End Region
@@ -450,7 +450,7 @@ Public Class ReportEditClass
                     reader.Close()
                 End If
             Catch ex As Exception
-                Message(ex, "")
+                Functions.Message(ex, "")
             End Try
         End Sub
         Private Sub Save(ByVal command As ReportCommand)
@@ -517,7 +517,7 @@ Public Class ReportEditClass
                 mdiController.ActiveDesignPanel.ReportState = ReportState.Saved
 
             Catch ex As Exception
-                Message(ex, "")
+                Functions.Message(ex, "")
             End Try
         End Sub
 
@@ -587,7 +587,7 @@ Public Class ReportEditClass
                 Next
 
             Catch ex As Exception
-                Message(ex, "")
+                Functions.Message(ex, "")
             End Try
         End Sub
     End Class

@@ -160,8 +160,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overridable Function CreateViewInfo() As DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo
             Return New DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo(Me)
         End Function
-        Public Overridable Function CreatePainter() As DevExpress.XtraEditors.Drawing.BaseEditPainter
-            Return New DevExpress.XtraEditors.Drawing.BaseEditPainter
+        Public Overridable Function CreatePainter() As DevExpress.XtraEditors.ViewInfo.BaseEditPainter
+            Return New DevExpress.XtraEditors.ViewInfo.BaseEditPainter
         End Function
         Public Overridable Sub Assign(ByVal item As RepositoryItem)
             If item Is Nothing Then Return
@@ -1024,8 +1024,8 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function CreateViewInfo() As DevExpress.XtraEditors.ViewInfo.BaseEditViewInfo
             Return New DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo(Me)
         End Function
-        Public Overrides Function CreatePainter() As DevExpress.XtraEditors.Drawing.BaseEditPainter
-            Return New DevExpress.XtraEditors.Drawing.CheckEditPainter
+        Public Overrides Function CreatePainter() As DevExpress.XtraEditors.ViewInfo.BaseEditPainter
+            Return New DevExpress.XtraEditors.ViewInfo.CheckEditPainter
         End Function
         Public Overrides Sub Assign(ByVal item As RepositoryItem)
             MyBase.Assign(item)

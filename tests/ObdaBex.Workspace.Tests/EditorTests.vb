@@ -70,7 +70,7 @@ Public Class EditorTests
 
         Dim param = calc.GetDatabaseLayerParameter("@amount", DatabaseLayerDBType.Number)
         Assert.Equal("@amount", param.ParameterName)
-        Assert.Equal(DatabaseLayerDBType.Number, param.DBType)
+        Assert.Equal(DatabaseLayerDBType.Number, param.LayerDBType)
         Assert.Equal(12.5D, param.Value)
         Assert.Equal("Ana", text.GetDatabaseLayerParameter("@a", DatabaseLayerDBType.String).Value)
         Assert.Equal("red 1" & vbCrLf & "red 2", memo.GetDatabaseLayerParameter("@b", DatabaseLayerDBType.String).Value)

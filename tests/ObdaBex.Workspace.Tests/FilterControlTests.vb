@@ -59,7 +59,7 @@ Public Class FilterControlTests
                      " AND created=@filter_field3 AND active=@filter_field4 AND partner_id=@filter_field5", filter.GetFilterWherePart("WHERE"))
         Dim p() As DatabaseLayerParameter = filter.GetFilterParameters()
         Assert.Equal({"@filter_field0", "@filter_field1", "@filter_field2", "@filter_field3", "@filter_field4", "@filter_field5"}, p.Select(Function(x) x.ParameterName).ToArray())
-        Assert.Equal({DatabaseLayerDBType.String, DatabaseLayerDBType.Number, DatabaseLayerDBType.Number, DatabaseLayerDBType.DateTime, DatabaseLayerDBType.Boolean, DatabaseLayerDBType.Number}, p.Select(Function(x) x.DBType).ToArray())
+        Assert.Equal({DatabaseLayerDBType.String, DatabaseLayerDBType.Number, DatabaseLayerDBType.Number, DatabaseLayerDBType.DateTime, DatabaseLayerDBType.Boolean, DatabaseLayerDBType.Number}, p.Select(Function(x) x.LayerDBType).ToArray())
         Assert.Equal(New Object() {"Ana", 10D, 20.5D, #5/1/2024#, False, 7L}, p.Select(Function(x) x.Value).ToArray())
         Assert.Equal(7L, filter.GetFieldValue("partner_id"))
     End Sub
@@ -102,7 +102,7 @@ Public Class FilterControlTests
             Assert.Equal(" AND id IN (SELECT user_id FROM user_group WHERE group_id=@grp)", filter.GetFilterWherePart("AND"))
             Dim p = filter.GetFilterParameters().Single()
             Assert.Equal("@grp", p.ParameterName)
-            Assert.Equal(c.Value, p.DBType)
+            Assert.Equal(c.Value, p.LayerDBType)
             Assert.Equal(c.Key, p.Value)
         Next
 

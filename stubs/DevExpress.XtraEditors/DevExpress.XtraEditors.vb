@@ -2126,6 +2126,9 @@ Namespace DevExpress.XtraEditors
     ''' A slider over a Windows Forms TrackBar; the edit value is its value.
     Public Class TrackBarControl
         Inherits BaseEdit
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit : End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit : End Sub
         Public Sub New()
             AddHandler Bar.ValueChanged, Sub() UserValue(Bar.Value)
             InitEditValue(0)
@@ -2844,6 +2847,9 @@ Namespace DevExpress.XtraEditors
     ''' A horizontal or vertical line.
     Public Class SeparatorControl
         Inherits Control
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit : End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit : End Sub
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
         End Sub

@@ -2728,7 +2728,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             _split.Panel1.Controls.Add(Panel1) : _split.Panel2.Controls.Add(Panel2)
             Controls.Add(_split)
-            AddHandler _split.SplitterMoved, Sub(s, e) RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+            AddHandler _split.Layout, Sub() ApplyPosition()
+            AddHandler _split.SplitterMoving, Sub() _dragging = True
+            AddHandler _split.SplitterMoved, Sub(s, e)
+                                                 If _dragging Then _dragging = False : _pos = -1 : _pos = SplitterPosition
+                                                 RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+                                             End Sub
             AddHandler _split.SplitterMoved, Sub(s, e) RaiseEvent SplitterMoved(Me, EventArgs.Empty)
         End Sub
         Public ReadOnly Property Panel1 As New SplitGroupPanel
@@ -2747,22 +2752,36 @@ Namespace DevExpress.XtraEditors
                 Return _split.Orientation = Orientation.Vertical
             End Get
             Set(value As Boolean)
-                _split.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
+                _split.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal) : ApplyPosition()
             End Set
         End Property
+        Private _pos As Integer = -1, _applying As Boolean, _dragging As Boolean
+        ''' The size of the fixed panel (Panel1 unless Panel2 is fixed); kept and applied again once the control has its size.
         Public Property SplitterPosition As Integer
             Get
+                If _pos >= 0 AndAlso Not _split.IsHandleCreated Then Return _pos
                 Dim d As Integer = _split.SplitterDistance
                 If _fixed = SplitFixedPanel.Panel2 Then Return If(Horizontal, _split.Width, _split.Height) - d - _split.SplitterWidth
                 Return d
             End Get
             Set(value As Integer)
-                Dim total As Integer = If(Horizontal, _split.Width, _split.Height)
-                Dim d As Integer = If(_fixed = SplitFixedPanel.Panel2, total - value - _split.SplitterWidth, value)
-                d = Math.Max(_split.Panel1MinSize, Math.Min(d, total - _split.Panel2MinSize - _split.SplitterWidth))
-                If d > 0 Then _split.SplitterDistance = d
+                _pos = value : ApplyPosition()
             End Set
         End Property
+        Private Sub ApplyPosition()
+            If _pos < 0 OrElse _applying Then Return
+            Dim total As Integer = If(Horizontal, _split.Width, _split.Height)
+            Dim d As Integer = If(_fixed = SplitFixedPanel.Panel2, total - _pos - _split.SplitterWidth, _pos)
+            d = Math.Max(_split.Panel1MinSize, Math.Min(d, total - _split.Panel2MinSize - _split.SplitterWidth))
+            If d <= 0 OrElse d = _split.SplitterDistance Then Return
+            _applying = True
+            Try
+                _split.SplitterDistance = d
+            Catch ex As InvalidOperationException
+            Finally
+                _applying = False
+            End Try
+        End Sub
         Public Property FixedPanel As SplitFixedPanel
             Get
                 Return _fixed
@@ -2770,6 +2789,7 @@ Namespace DevExpress.XtraEditors
             Set(value As SplitFixedPanel)
                 _fixed = value
                 _split.FixedPanel = If(value = SplitFixedPanel.Panel1, System.Windows.Forms.FixedPanel.Panel1, If(value = SplitFixedPanel.Panel2, System.Windows.Forms.FixedPanel.Panel2, System.Windows.Forms.FixedPanel.None))
+                ApplyPosition()
             End Set
         End Property
         Public Property PanelVisibility As SplitPanelVisibility

@@ -13,21 +13,14 @@ Namespace DevExpress.XtraBars.Docking
         Visible = 0 : Hidden = 1 : AutoHide = 2
     End Enum
 
-    Public Class DockPanelEventArgs
+    Public Class DockPanelCancelEventArgs
         Inherits EventArgs
         Public Sub New(ByVal panel As DockPanel)
             Me.Panel = panel
         End Sub
         Public ReadOnly Property Panel As DockPanel
-    End Class
-    Public Class DockPanelCancelEventArgs
-        Inherits DockPanelEventArgs
-        Public Sub New(ByVal panel As DockPanel)
-            MyBase.New(panel)
-        End Sub
         Public Property Cancel As Boolean
     End Class
-    Public Delegate Sub DockPanelEventHandler(ByVal sender As Object, ByVal e As DockPanelEventArgs)
     Public Delegate Sub DockPanelCancelEventHandler(ByVal sender As Object, ByVal e As DockPanelCancelEventArgs)
 
     Public Class DockPanelOptions
@@ -42,10 +35,6 @@ Namespace DevExpress.XtraBars.Docking
             End Set
         End Property
         Public Property ShowMaximizeButton As Boolean = True
-        Public Property ShowAutoHideButton As Boolean = True
-        Public Property AllowFloating As Boolean = True
-        Public Property FloatOnDblClick As Boolean = True
-        Public Property AllowDockFill As Boolean = True
     End Class
 
     ''' The room of a dock panel for its controls.
@@ -77,14 +66,9 @@ Namespace DevExpress.XtraBars.Docking
         Public Property FloatVertical As Boolean
         Public Property FloatLocation As Point
         Public Property FloatSize As Size
-        Public Property SavedIndex As Integer
-        Public Property TabText As String
-        Public Property Image As Image
         Public ReadOnly Property Options As New DockPanelOptions
         Public ReadOnly Property Appearance As New DevExpress.Utils.AppearanceObject
         Public Event ClosingPanel As DockPanelCancelEventHandler
-        Public Event ClosedPanel As DockPanelEventHandler
-        Public Event VisibilityChanged As EventHandler
         Public Overrides Property Text As String
             Get
                 Return MyBase.Text
@@ -110,7 +94,6 @@ Namespace DevExpress.XtraBars.Docking
                 _vis = value
                 MyBase.Visible = value <> DockVisibility.Hidden
                 ParentPanel?.ChildrenChanged()
-                RaiseEvent VisibilityChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public Shadows Property Visible As Boolean
@@ -158,7 +141,6 @@ Namespace DevExpress.XtraBars.Docking
             RaiseEvent ClosingPanel(Me, e)
             If e.Cancel Then Return
             Hide()
-            RaiseEvent ClosedPanel(Me, New DockPanelEventArgs(Me))
         End Sub
         Private Sub ApplyDock()
             If ParentPanel IsNot Nothing Then MyBase.Dock = DockStyle.None : Return
@@ -228,8 +210,6 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
         Public Property Form As Control
         Public Property MenuManager As Object
-        Public Property Controller As Object
-        Public Property DockingOptions As Object
         Public ReadOnly Property RootPanels As New DockPanelCollection
         Public ReadOnly Property TopZIndexControls As New TopZIndexControlCollection
         Public Event ClosingPanel As DockPanelCancelEventHandler
@@ -254,13 +234,6 @@ Namespace DevExpress.XtraBars.Docking
             panel.Parent?.Controls.Remove(panel)
             panel.Dispose()
         End Sub
-        Public Function AddPanel(ByVal dock As DockingStyle) As DockPanel
-            Dim p As New DockPanel With {.ID = Guid.NewGuid}
-            Form?.Controls.Add(p)
-            p.Dock = dock
-            RootPanels.Add(p)
-            Return p
-        End Function
         Public Sub SaveToXml(ByVal path As String)
             Dim x As New XElement("DockManager", Panels.Select(Function(p) New XElement("Panel", New XAttribute("ID", p.ID), New XAttribute("Name", If(p.Name, "")),
                 New XAttribute("Visibility", p.Visibility.ToString), New XAttribute("Dock", p.Dock.ToString), New XAttribute("Width", p.Width), New XAttribute("Height", p.Height))))

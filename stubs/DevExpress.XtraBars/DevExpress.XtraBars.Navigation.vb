@@ -52,7 +52,6 @@ Namespace DevExpress.XtraBars.Navigation
         End Sub
         Public ReadOnly Property Pages As NavigationPageCollection
         Public Property RegularSize As Size
-        Public Property AllowCollapse As DevExpress.Utils.DefaultBoolean
         Public Property SelectedPage As NavigationPageBase
             Get
                 Return TryCast(SelectedTab, NavigationPageBase)

@@ -12,9 +12,6 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Enum ReduceOperationBehavior
         [Single] = 0 : UntilAvailable = 1
     End Enum
-    Public Enum RibbonControlStyle
-        [Default] = 0 : Office2007 = 1 : Office2010 = 2 : Office2013 = 3 : MacOffice = 4 : Office2019 = 5
-    End Enum
 
     Public Class ReduceOperation
         Public Property Behavior As ReduceOperationBehavior
@@ -24,22 +21,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property Operation As ReduceOperationType
     End Class
 
-    Public Class GalleryItem
-        Public Sub New()
-        End Sub
-        Public Sub New(ByVal image As Image, ByVal caption As String, ByVal description As String)
-            Me.Image = image : Me.Caption = caption : Me.Description = description
-        End Sub
-        Public Property Caption As String
-        Public Property Description As String
-        Public Property Image As Image
-        Public Property Value As Object
-        Public Property Tag As Object
-        Public Property Checked As Boolean
-    End Class
     Public Class GalleryItemGroup
         Public Property Caption As String
-        Public ReadOnly Property Items As New List(Of GalleryItem)
     End Class
     Public Class GalleryItemGroupCollection
         Inherits Collection(Of GalleryItemGroup)
@@ -47,26 +30,10 @@ Namespace DevExpress.XtraBars.Ribbon
             For Each g In groups : Add(g) : Next
         End Sub
     End Class
-    Public Class GalleryItemClickEventArgs
-        Inherits EventArgs
-        Public Sub New(ByVal item As GalleryItem)
-            Me.Item = item
-        End Sub
-        Public ReadOnly Property Item As GalleryItem
-    End Class
-    Public Delegate Sub GalleryItemClickEventHandler(ByVal sender As Object, ByVal e As GalleryItemClickEventArgs)
     Public Class InRibbonGallery
         Public Property ColumnCount As Integer
-        Public Property RowCount As Integer
         Public Property ImageSize As Size
         Public ReadOnly Property Groups As New GalleryItemGroupCollection
-        Public Event ItemClick As GalleryItemClickEventHandler
-        Friend Sub RaiseItemClick(ByVal item As GalleryItem)
-            For Each g In Groups
-                For Each i In g.Items : i.Checked = i Is item : Next
-            Next
-            RaiseEvent ItemClick(Me, New GalleryItemClickEventArgs(item))
-        End Sub
     End Class
 
     Public Class RibbonPageGroup
@@ -82,7 +49,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public Property Name As String
         Public Property Glyph As Image
-        Public Property ShowCaptionButton As Boolean = True
         Public Property AllowTextClipping As Boolean = True
         Public Property Text As String
             Get
@@ -199,10 +165,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property MaxItemId As Integer
         Public Property ShowApplicationButton As DefaultBoolean
         Public Property ShowToolbarCustomizeItem As Boolean = True
-        Public Property ShowPageHeadersMode As Integer
-        Public Property RibbonStyle As RibbonControlStyle
-        Public Property StatusBar As Object
-        Public Property ApplicationButtonDropDownControl As Object
         Public Event SelectedPageChanged As EventHandler
         Public Property SelectedPage As RibbonPage
             Get

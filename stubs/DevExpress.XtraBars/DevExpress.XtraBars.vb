@@ -206,16 +206,12 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
         Public Property ImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
         Public Property SvgImage As Object
         Public Property Location As Object
     End Class
 
     Public Class BarItemAppearances
         Public ReadOnly Property Normal As New AppearanceObject
-        Public ReadOnly Property Hovered As New AppearanceObject
-        Public ReadOnly Property Pressed As New AppearanceObject
-        Public ReadOnly Property Disabled As New AppearanceObject
     End Class
 
     ''' Base of all bar items. Every tool strip item that shows a link of this item is kept in Views and refreshed
@@ -297,11 +293,8 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String
         Public Property Tag As Object
-        Public Property Description As String
         Public Property Alignment As BarItemLinkAlignment
         Public Property SuperTip As SuperToolTip
-        Public Property AllowRightClickInMenu As Boolean = True
-        Public Property ItemShortcut As Object
         Public ReadOnly Property ItemAppearance As New BarItemAppearances
         Public ReadOnly Property ItemInMenuAppearance As New BarItemAppearances
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -320,13 +313,11 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
         Public Event ItemClick As ItemClickEventHandler
-        Public Event ItemPress As ItemClickEventHandler
         Public Sub PerformClick()
             OnClick(If(Links.Count > 0, Links(0), Nothing))
         End Sub
         Friend Overridable Sub OnClick(ByVal link As BarItemLink)
             Dim e As New ItemClickEventArgs(Me, link)
-            RaiseEvent ItemPress(Me, e)
             RaiseEvent ItemClick(Me, e)
             Manager?.RaiseItemClick(Me, e)
         End Sub
@@ -440,11 +431,8 @@ Namespace DevExpress.XtraBars
         Public Property ButtonStyle As BarButtonStyle
         Public Property DropDownControl As Object
         Public Property ActAsDropDown As Boolean
-        Public Property DropDownEnabled As Boolean = True
         Public Property AllowAllUp As Boolean
         Public Property GroupIndex As Integer
-        Public Property RememberLastCommand As Boolean
-        Public Event DownChanged As ItemClickEventHandler
         Public Property Down As Boolean
             Get
                 Return _down
@@ -457,7 +445,7 @@ Namespace DevExpress.XtraBars
                         If b IsNot Me AndAlso b.GroupIndex = GroupIndex Then b.Down = False
                     Next
                 End If
-                RefreshViews() : RaiseEvent DownChanged(Me, New ItemClickEventArgs(Me, Nothing))
+                RefreshViews()
             End Set
         End Property
         Friend Overrides Sub OnClick(ByVal link As BarItemLink)
@@ -498,12 +486,7 @@ Namespace DevExpress.XtraBars
 
     Public Class BarLargeButtonItem
         Inherits BarButtonItem
-        Public Property CaptionAlignment As BarItemCaptionAlignment
-        Public Property MinSize As Size
     End Class
-    Public Enum BarItemCaptionAlignment
-        Bottom = 0 : Left = 1 : Right = 2 : Top = 3
-    End Enum
 
     Public Class BarCheckItem
         Inherits BarItem
@@ -650,14 +633,9 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Public Property MenuDrawMode As MenuDrawMode
-        Public Property MenuCaption As String
-        Public Property ShowMenuCaption As Boolean
         Public Function AddItem(ByVal item As BarItem) As BarItemLink
             Return ItemLinks.Add(item)
         End Function
-        Public Sub AddItems(ByVal items As BarItem())
-            For Each i In items : ItemLinks.Add(i) : Next
-        End Sub
         Public Sub ClearLinks()
             ItemLinks.Clear()
         End Sub
@@ -763,8 +741,6 @@ Namespace DevExpress.XtraBars
         Public Property DrawBorder As Boolean = True
         Public Property DrawDragBorder As Boolean = True
         Public Property RotateWhenVertical As Boolean = True
-        Public Property AllowRename As Boolean
-        Public Property DrawSizeGrip As Boolean
     End Class
 
     ''' A bar is shown as a ToolStrip (MenuStrip for the manager's main menu, StatusStrip for its status bar).
@@ -796,7 +772,6 @@ Namespace DevExpress.XtraBars
         End Property
         Public Property DockCol As Integer
         Public Property DockRow As Integer
-        Public Property Offset As Integer
         Public Property FloatLocation As Point
         Public Property FloatSize As Size
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
@@ -841,9 +816,6 @@ Namespace DevExpress.XtraBars
         End Property
         Public Sub AddItem(ByVal item As BarItem)
             ItemLinks.Add(item)
-        End Sub
-        Public Sub AddItems(ByVal items As BarItem())
-            For Each i In items : ItemLinks.Add(i) : Next
         End Sub
         Public Sub ClearLinks()
             ItemLinks.Clear()
@@ -983,9 +955,6 @@ Namespace DevExpress.XtraBars
         Public Sub AddRange(ByVal items As BarItem())
             For Each i In items : Add(i) : Next
         End Sub
-        Public Function FindById(ByVal id As Integer) As BarItem
-            Return Me.FirstOrDefault(Function(i) i.Id = id)
-        End Function
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As BarItem)
             If Contains(item) Then Return
             MyBase.InsertItem(index, item)
@@ -1035,8 +1004,6 @@ Namespace DevExpress.XtraBars
         Public Property UseAltKeyForMenu As Boolean = True
         Public Property UseF10KeyForMenu As Boolean = True
         Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property Controller As Object
         Public Property ImageStream As Object
         Public Event ItemClick As ItemClickEventHandler
         Friend Sub RaiseItemClick(ByVal item As BarItem, ByVal e As ItemClickEventArgs)
@@ -1134,8 +1101,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String
         Public Property MinWidth As Integer
         Public Property MenuDrawMode As MenuDrawMode
-        Public Property MenuCaption As String
-        Public Property ShowCaption As Boolean
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
         Public Event Popup As EventHandler
@@ -1147,9 +1112,6 @@ Namespace DevExpress.XtraBars
         Public Function AddItem(ByVal item As BarItem) As BarItemLink
             Return ItemLinks.Add(item)
         End Function
-        Public Sub AddItems(ByVal items As BarItem())
-            For Each i In items : ItemLinks.Add(i) : Next
-        End Sub
         Public Sub ClearLinks()
             ItemLinks.Clear()
         End Sub
@@ -1212,7 +1174,6 @@ Namespace DevExpress.XtraBars
         Public Property ShowCloseButton As Boolean
         Public Property FormMinimumSize As Size
         Public Property CloseOnOuterMouseClick As Boolean = True
-        Public Property CloseOnLostFocus As Boolean = True
         Public Event Popup As EventHandler
         Public Event CloseUp As EventHandler
         Public Sub ShowPopup(ByVal p As Point)

@@ -248,8 +248,6 @@ Namespace DevExpress.XtraNavBar
         Public Property ShowOverflowButton As Boolean = True
         Public Property ShowOverflowPanel As Boolean = True
         Public Property ShowSplitter As Boolean = True
-        Public Property ShowGroupImageInHeader As Boolean
-        Public Property NavPaneState As Integer
     End Class
 
     <ToolboxItem(False)>
@@ -270,11 +268,8 @@ Namespace DevExpress.XtraNavBar
         Public Property View As Object
         Public Property MenuManager As Object
         Public Property ShowGroupHint As Boolean = True
-        Public Property SmallImages As Object
-        Public Property LargeImages As Object
         Public Event LinkClicked As NavBarLinkEventHandler
         Public Event LinkPressed As NavBarLinkEventHandler
-        Public Event ActiveGroupChanged As EventHandler
         Public Property HideGroupCaptions As Boolean
             Get
                 Return _hideCaptions
@@ -290,7 +285,6 @@ Namespace DevExpress.XtraNavBar
             Set(value As NavBarGroup)
                 If _active Is value Then Return
                 _active = value : Rebuild()
-                RaiseEvent ActiveGroupChanged(Me, EventArgs.Empty)
             End Set
         End Property
         Public Property SelectedLink As NavBarItemLink

@@ -9,9 +9,6 @@ Namespace DevExpress.XtraTab
     Public Enum TabHeaderLocation
         [Default] = 0 : Top = 1 : Bottom = 2 : Left = 3 : Right = 4
     End Enum
-    Public Enum TabOrientation
-        [Default] = 0 : Horizontal = 1 : Vertical = 2
-    End Enum
     Public Enum ClosePageButtonShowMode
         [Default] = 0 : InActiveTabPageHeader = 1 : InAllTabPageHeaders = 2 : InTabControlHeader = 3 : InActiveTabPageAndTabControlHeader = 4 : InAllTabPagesAndTabControlHeader = 5 : InActiveTabPageHeaderAndOnMouseHover = 6
     End Enum
@@ -24,22 +21,10 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property PrevPage As XtraTabPage
         Public ReadOnly Property Page As XtraTabPage
     End Class
-    Public Class TabPageChangingEventArgs
-        Inherits TabPageChangedEventArgs
-        Public Sub New(ByVal prevPage As XtraTabPage, ByVal page As XtraTabPage)
-            MyBase.New(prevPage, page)
-        End Sub
-        Public Property Cancel As Boolean
-    End Class
     Public Delegate Sub TabPageChangedEventHandler(ByVal sender As Object, ByVal e As TabPageChangedEventArgs)
-    Public Delegate Sub TabPageChangingEventHandler(ByVal sender As Object, ByVal e As TabPageChangingEventArgs)
 
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
-        Public ReadOnly Property HeaderDisabled As New AppearanceObject
-        Public ReadOnly Property HeaderHotTracked As New AppearanceObject
-        Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 
     <ToolboxItem(False), DesignTimeVisible(False)>
@@ -54,11 +39,7 @@ Namespace DevExpress.XtraTab
         End Sub
         Friend Owner As XtraTabControl
         Public ReadOnly Property Appearance As New PageAppearance
-        Public Property PageEnabled As Boolean = True
-        Public Property Tooltip As String
         Public Property ShowCloseButton As DefaultBoolean
-        Public Property TabPageWidth As Integer
-        Public Property Image As Image
         Public ReadOnly Property TabControl As XtraTabControl
             Get
                 Return Owner
@@ -115,17 +96,9 @@ Namespace DevExpress.XtraTab
         End Sub
         Public Shadows ReadOnly Property TabPages As XtraTabPageCollection
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property BorderStylePage As DevExpress.XtraEditors.Controls.BorderStyles
-        Public ReadOnly Property AppearancePage As New PageAppearance
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
         Public Property ClosePageButtonShowMode As ClosePageButtonShowMode
-        Public Property HeaderOrientation As TabOrientation
-        Public Property HeaderAutoFill As DefaultBoolean
-        Public Property MultiLine As DefaultBoolean
-        Public Property Images As Object
         Public Event SelectedPageChanged As TabPageChangedEventHandler
-        Public Event SelectedPageChanging As TabPageChangingEventHandler
-        Public Event CloseButtonClick As EventHandler
         Public Property HeaderLocation As TabHeaderLocation
             Get
                 Return _header
@@ -195,13 +168,6 @@ Namespace DevExpress.XtraTab
             MyBase.OnControlAdded(e)
             Dim p = TryCast(e.Control, XtraTabPage)
             If Not _syncing AndAlso p IsNot Nothing AndAlso Not TabPages.Contains(p) Then TabPages.Add(p)
-        End Sub
-        Protected Overrides Sub OnSelecting(ByVal e As TabControlCancelEventArgs)
-            MyBase.OnSelecting(e)
-            If _syncing OrElse e.Cancel Then Return
-            Dim c As New TabPageChangingEventArgs(_prev, TryCast(e.TabPage, XtraTabPage))
-            RaiseEvent SelectedPageChanging(Me, c)
-            If c.Cancel OrElse (c.Page IsNot Nothing AndAlso Not c.Page.PageEnabled) Then e.Cancel = True
         End Sub
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)

@@ -13,10 +13,6 @@ Namespace DevExpress.XtraTabbedMdi
             Tab = New TabPage(child.Text) With {.Tag = Me}
         End Sub
         Public ReadOnly Property MdiChild As Form
-        Public ReadOnly Property Appearance As New DevExpress.XtraTab.PageAppearance
-        Public Property Image As Image
-        Public Property ShowCloseButton As DefaultBoolean
-        Public Property Tooltip As String
         Public Property Text As String
             Get
                 Return Tab.Text
@@ -43,15 +39,7 @@ Namespace DevExpress.XtraTabbedMdi
         End Sub
         Public ReadOnly Property Page As XtraMdiTabPage
     End Class
-    Public Class MdiTabPageCancelEventArgs
-        Inherits MdiTabPageEventArgs
-        Public Sub New(ByVal page As XtraMdiTabPage)
-            MyBase.New(page)
-        End Sub
-        Public Property Cancel As Boolean
-    End Class
     Public Delegate Sub MdiTabPageEventHandler(ByVal sender As Object, ByVal e As MdiTabPageEventArgs)
-    Public Delegate Sub MdiTabPageCancelEventHandler(ByVal sender As Object, ByVal e As MdiTabPageCancelEventArgs)
 
     Public Class XtraTabbedMdiManager
         Inherits Component
@@ -82,13 +70,9 @@ Namespace DevExpress.XtraTabbedMdi
         Public Property FloatOnDoubleClick As DefaultBoolean
         Public Property FloatOnDrag As DefaultBoolean
         Public Property UseFormIconAsPageImage As DefaultBoolean
-        Public Property HeaderLocation As DevExpress.XtraTab.TabHeaderLocation
-        Public Property ShowHeaderFocus As DefaultBoolean
-        Public Property AppearancePage As New DevExpress.XtraTab.PageAppearance
         Public Event PageAdded As MdiTabPageEventHandler
         Public Event PageRemoved As MdiTabPageEventHandler
         Public Event SelectedPageChanged As EventHandler
-        Public Event PageClosing As MdiTabPageCancelEventHandler
         Public Property MdiParent As Form
             Get
                 Return _parent
@@ -154,11 +138,6 @@ Namespace DevExpress.XtraTabbedMdi
             f.WindowState = FormWindowState.Maximized
             AddHandler f.Load, Sub() f.WindowState = FormWindowState.Maximized
             AddHandler f.TextChanged, Sub() p.Text = f.Text
-            AddHandler f.FormClosing, Sub(s, e)
-                                          Dim c As New MdiTabPageCancelEventArgs(p)
-                                          RaiseEvent PageClosing(Me, c)
-                                          If c.Cancel Then e.Cancel = True
-                                      End Sub
             _selecting = True : _tabs.TabPages.Add(p.Tab) : _tabs.SelectedTab = p.Tab : _selecting = False
             _bar.Visible = True
             RaiseEvent PageAdded(Me, New MdiTabPageEventArgs(p))

@@ -165,6 +165,9 @@ Namespace DevExpress.XtraEditors
     Public Class BaseControl
         Inherits Control
         Private _tip As String, _tipController As ToolTipController
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As ToolTipIconType
@@ -506,10 +509,20 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
             MyBase.OnEnabledChanged(e) : ApplyProperties()
         End Sub
-        Protected Overrides Sub OnBackColorChanged(ByVal e As EventArgs)
-            MyBase.OnBackColorChanged(e)
-            If _inner IsNot Nothing Then _inner.BackColor = BackColor
-        End Sub
+        ''' A back colour set on the editor itself (not one taken from the parent) colours the inner control too.
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+                If _inner Is Nothing OrElse value.IsEmpty Then Return
+                Try
+                    _inner.BackColor = value
+                Catch ex As ArgumentException
+                End Try
+            End Set
+        End Property
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing AndAlso _errors IsNot Nothing Then _errors.Dispose()
             MyBase.Dispose(disposing)

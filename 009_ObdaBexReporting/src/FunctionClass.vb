@@ -29,6 +29,34 @@ Friend Class FunctionClass
         Return xmlFileName
     End Function
 
+    ''' <summary>
+    ''' Reads a report file as the designer's SaveCommandHandler writes it: the XML record Report
+    ''' with the layout (Base64) and the data definitions (Base64 of the binary-serialized
+    ''' collection). A record without layout gives an empty report; one without definitions leaves
+    ''' DataDefinitions Nothing.
+    ''' </summary>
+    Friend Function ReadReportFile(ByVal FileName As String, ByRef DataDefinitions As ReportDataDefinitionCollection) As XtraReport
+        Dim record As Report
+        Using fs As FileStream = File.OpenRead(FileName)
+            record = CType(New Serialization.XmlSerializer(GetType(Report)).Deserialize(fs), Report)
+        End Using
+
+        Dim rep As New XtraReport
+        If record.Report_layout IsNot Nothing Then
+            Using layout As New MemoryStream(Convert.FromBase64String(record.Report_layout))
+                rep.LoadLayout(layout)
+            End Using
+        End If
+
+        DataDefinitions = Nothing
+        If record.Report_data_definition IsNot Nothing Then
+            Using definition As New MemoryStream(Convert.FromBase64String(record.Report_data_definition))
+                DataDefinitions = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(definition), ReportDataDefinitionCollection)
+            End Using
+        End If
+        Return rep
+    End Function
+
     Friend Function GetDataSetFromDataDefiniton(db As Database.DatabaseLayer, col As ReportDataDefinitionCollection, Optional ByVal WherePart As String = "", Optional ByVal Parameters As Database.DatabaseLayerParameter() = Nothing) As DataSet
         If col Is Nothing Then Return Nothing
 

@@ -175,6 +175,8 @@ Public Class ReportClass
             AddHandler ReportForm.OnMoveNextClick, AddressOf OnMoveNextClick
             AddHandler ReportForm.OnMoveLastClick, AddressOf OnMoveLastClick
             AddHandler ReportForm.OnOrientationClick, AddressOf OnOrientationClick
+            AddHandler ReportForm.ElreVexOnNewItemClick, AddressOf OnNewReportClick
+            AddHandler ReportForm.ElreVexOnOpenItemClick, AddressOf OnEditReportClick
         End If
     End Sub
     ''' <summary>
@@ -184,11 +186,11 @@ Public Class ReportClass
         If ReportObject Is Nothing Then Exit Sub
         Dim Filter As String = ""
         Select Case format
-            Case Enumerators.ElreVexExportFormatType.PDF
+            Case Enumerators.ElreVexExportFormatType.Acrobat
                 Filter = "Adobe Acrobat|*.pdf"
-            Case Enumerators.ElreVexExportFormatType.XLS
+            Case Enumerators.ElreVexExportFormatType.Excel_XLS
                 Filter = "Excel|*.xls"
-            Case Enumerators.ElreVexExportFormatType.XLSX
+            Case Enumerators.ElreVexExportFormatType.Excel_XLSX
                 Filter = "Excel|*.xlsx"
             Case Enumerators.ElreVexExportFormatType.RTF
                 Filter = "Rich Text Format|*.rtf"
@@ -200,7 +202,7 @@ Public Class ReportClass
                 Filter = "Image|*.jpg"
             Case Enumerators.ElreVexExportFormatType.MHT
                 Filter = "MIME HTML|*.mht"
-            Case Enumerators.ElreVexExportFormatType.TXT
+            Case Enumerators.ElreVexExportFormatType.Text
                 Filter = "Text|*.txt"
         End Select
         ' A format not listed leaves the filter empty, and nothing is exported into the stream.
@@ -213,11 +215,11 @@ Public Class ReportClass
         If fileDlg.ShowDialog = DialogResult.OK Then
             Dim stream As MemoryStream = New MemoryStream()
             Select Case format
-                Case Enumerators.ElreVexExportFormatType.PDF
+                Case Enumerators.ElreVexExportFormatType.Acrobat
                     ReportObject.ExportToPdf(stream, Nothing)
-                Case Enumerators.ElreVexExportFormatType.XLS
+                Case Enumerators.ElreVexExportFormatType.Excel_XLS
                     ReportObject.ExportToXls(stream, Nothing)
-                Case Enumerators.ElreVexExportFormatType.XLSX
+                Case Enumerators.ElreVexExportFormatType.Excel_XLSX
                     ReportObject.ExportToXlsx(stream, Nothing)
                 Case Enumerators.ElreVexExportFormatType.RTF
                     ReportObject.ExportToRtf(stream, Nothing)
@@ -229,7 +231,7 @@ Public Class ReportClass
                     ReportObject.ExportToImage(stream, Nothing)
                 Case Enumerators.ElreVexExportFormatType.MHT
                     ReportObject.ExportToMht(stream, Nothing)
-                Case Enumerators.ElreVexExportFormatType.TXT
+                Case Enumerators.ElreVexExportFormatType.Text
                     ReportObject.ExportToText(stream, Nothing)
             End Select
             If stream IsNot Nothing Then
@@ -256,8 +258,8 @@ Public Class ReportClass
                     ReportObject.PrinterName = ReportForm.SelectedPrinter
                     ReportObject.Landscape = IIf(ReportForm.Orientation = Variables.ElreVexOrientationType.Landscape, True, False)
                     Select Case ReportForm.Collation
-                        Case Variables.ElreVexCollationType.True
-                        Case Variables.ElreVexCollationType.False
+                        Case Variables.ElreVexCollationType.Collated
+                        Case Variables.ElreVexCollationType.Uncollated
                     End Select
                     ' StartPrint is where the form's duplex choice reaches the print document.
                     AddHandler ReportObject.PrintingSystem.StartPrint, AddressOf PrintingSystem_StartPrint
@@ -267,8 +269,8 @@ Public Class ReportClass
             Case ReportTypeType.ObjectCollection
                 If PrintingSystems IsNot Nothing Then
                     Select Case ReportForm.Collation
-                        Case Variables.ElreVexCollationType.True
-                        Case Variables.ElreVexCollationType.False
+                        Case Variables.ElreVexCollationType.Collated
+                        Case Variables.ElreVexCollationType.Uncollated
                     End Select
                     For Each ps As PrintingSystem In PrintingSystems
                         AddHandler ps.StartPrint, AddressOf PrintingSystem_StartPrint
@@ -279,8 +281,9 @@ Public Class ReportClass
         End Select
     End Sub
     ''' <summary>
-    ''' Duplex is read when printing starts, so a change on the form after previewing still applies.
-    ''' A value not listed keeps the printer default.
+    ''' Duplex, collation and copies are read when printing starts, so a change on the form after
+    ''' previewing still applies. A duplex value not listed keeps the printer default. Vertical is
+    ''' the flip on the long edge, Horizontal the one on the short edge.
     ''' </summary>
     Private Sub PrintingSystem_StartPrint(sender As Object, e As PrintDocumentEventArgs)
         Select Case ReportForm.Duplex
@@ -289,8 +292,10 @@ Public Class ReportClass
             Case Variables.ElreVexDuplexType.BothSidedLongEdge
                 e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Vertical
             Case Variables.ElreVexDuplexType.BothSidedShortEdge
-                e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Vertical
+                e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Horizontal
         End Select
+        e.PrintDocument.PrinterSettings.Collate = (ReportForm.Collation = Variables.ElreVexCollationType.Collated)
+        e.PrintDocument.PrinterSettings.Copies = CShort(ReportForm.PrintCopies)
     End Sub
     ''' <summary>
     ''' ErrorText is ByRef so the caller receives the message. The print tab is hidden before the
@@ -341,21 +346,16 @@ Public Class ReportClass
         Return String.Empty
     End Function
     ''' <summary>
-    ''' The layout needs a companion XML data definition file, whose name comes from
-    ''' GetXMLNameFromFileName. FileMode.Open throws if that file is missing. The definitions are
-    ''' read even when a Datasource set on this class replaces the data they would load.
+    ''' Reads the report file the designer writes: the XML file, named by GetXMLNameFromFileName,
+    ''' that holds the layout and the data definitions (see FunctionClass.ReadReportFile).
+    ''' FileMode.Open throws if that file is missing. The definitions are read even when a
+    ''' Datasource set on this class replaces the data they would load.
     ''' </summary>
     Private Sub CreateReport(ReportName As String)
         Dim xmlName As String = FuncClass.GetXMLNameFromFileName(ReportName)
 
-        ReportObject = New XtraReport
-        ReportObject.LoadLayout(ReportName)
-        Dim Serializer As DataContractSerializer = New DataContractSerializer(GetType(ReportDataDefinitionCollection))
-        Dim FileStream As New FileStream(xmlName, FileMode.Open)
-        Dim Reader As XmlDictionaryReader = XmlDictionaryReader.CreateTextReader(FileStream, New XmlDictionaryReaderQuotas())
-        Dim rc As ReportDataDefinitionCollection = CType(Serializer.ReadObject(Reader), ReportDataDefinitionCollection)
-        Reader.Close()
-        FileStream.Close()
+        Dim rc As ReportDataDefinitionCollection = Nothing
+        ReportObject = FuncClass.ReadReportFile(xmlName, rc)
         If Datasource Is Nothing Then
             ReportObject.DataSource = FuncClass.GetDataSetFromDataDefiniton(DatabaseConnection, rc, ReportWherePart, ReportDatabaseParameters)
         Else
@@ -392,12 +392,17 @@ Public Class ReportClass
     Private Sub OnMoveLastClick(sender As Object, e As ElreVexEventArgs)
         If ReportObject Is Nothing Then Exit Sub
     End Sub
-    Private Sub OnNewReportClick(sender As Object, e As ElreVexEventArgs)
+    Private Sub OnNewReportClick(sender As Object, e As ElreVexEventArgs, ByRef EditForm As ElreVexEditForm)
         InitializeReportEditor()
         ReportEdit.CreateNewReport()
     End Sub
+    ''' <summary>
+    ''' Opens the report file of the report with this ID in the designer.
+    ''' </summary>
     Private Sub OnEditReportClick(sender As Object, e As ElreVexEventArgs, ReportID As Integer)
-
+        If ReportID <= 0 Then Exit Sub
+        Dim rDr As DataRow = Common.GetDataRow("SELECT file_name FROM elrevex_report WHERE id=@id", New DatabaseLayerParameter("@id", DatabaseLayerDBType.Number, ReportID))
+        If rDr IsNot Nothing Then OpenReport(DBNullStr(rDr("file_name")))
     End Sub
     Public Sub NewReport()
         InitializeReportEditor()
@@ -429,14 +434,14 @@ Public Class ReportClass
         filebrowse.ElreVexRootFolder = ReportFilePath
         filebrowse.ElreVexFilter = "*.xml"
         filebrowse.ElreVexFileSaveExtension = "xml"
-        filebrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.Open
+        filebrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileOpen
         If filebrowse.ShowDialog = Windows.Forms.DialogResult.OK Then
             FileName = filebrowse.ElreVexSelectedFile
             filebrowse = New ElreVexFileBrowse()
             filebrowse.ElreVexRootFolder = ReportFilePath
             filebrowse.ElreVexFilter = "*.xml"
             filebrowse.ElreVexFileSaveExtension = "xml"
-            filebrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.Save
+            filebrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileSave
             If filebrowse.ShowDialog = Windows.Forms.DialogResult.OK Then
                 NewFileName = filebrowse.ElreVexSelectedFile
                 File.Copy(FileName, NewFileName, True)
@@ -487,7 +492,7 @@ Public Class ReportClass
                 link = New PrintableComponentLink(PrintingSystem)
                 PrintingSystem.Links.AddRange(New Object() {link})
                 link.Component = PC
-                link.PaperKind = Printing.PaperKind.A4
+                link.PaperKind = System.Drawing.Printing.PaperKind.A4
                 link.Landscape = True
                 link.CreateDocument()
             ElseIf TypeOf PC Is ChartControl Then
@@ -495,7 +500,7 @@ Public Class ReportClass
                 link = New PrintableComponentLink(PrintingSystem)
                 PrintingSystem.Links.AddRange(New Object() {link})
                 link.Component = PC
-                link.PaperKind = Printing.PaperKind.A4
+                link.PaperKind = System.Drawing.Printing.PaperKind.A4
                 link.Landscape = True
                 link.CreateDocument()
                 'sets AutoFitToPagesWidth option

@@ -142,9 +142,11 @@ Public Class ReportEditClass
                         DatadefinitionCollection = CType(bf.Deserialize(receiveDefinitionStream), ReportDataDefinitionCollection)
                     End Using
 
-                    If Me.FuncClass.GetCurrentReportDataDefinitionCollection(Me.ReportDataCollection, Me.mdiController.ActiveDesignPanel.Report, True) Is Nothing Then
-                        Me.ReportDataCollection.Add(New ReportDataClass(Me.mdiController.ActiveDesignPanel.Report, DatadefinitionCollection))
-                        Me.mdiController.ActiveDesignPanel.Report.DataSource = Me.GetDataSetFromDataDefiniton(DatadefinitionCollection)
+                    ' The definitions belong to the report opened here: no design panel may be active yet,
+                    ' and an active one is given this report below.
+                    If Me.FuncClass.GetCurrentReportDataDefinitionCollection(Me.ReportDataCollection, report, True) Is Nothing Then
+                        Me.ReportDataCollection.Add(New ReportDataClass(report, DatadefinitionCollection))
+                        report.DataSource = Me.GetDataSetFromDataDefiniton(DatadefinitionCollection)
                     End If
                 End If
 
@@ -417,8 +419,8 @@ Public Class ReportEditClass
                                 DatadefinitionCollection = CType(bf.Deserialize(receiveDefinitionStream), ReportDataDefinitionCollection)
                             End Using
 
-                            If Me.FuncClass.GetCurrentReportDataDefinitionCollection(Me.ReportDataCollection, Me.panel.Report, True) Is Nothing Then
-                                Me.ReportDataCollection.Add(New ReportDataClass(Me.panel.Report, DatadefinitionCollection))
+                            If Me.FuncClass.GetCurrentReportDataDefinitionCollection(Me.ReportDataCollection, report, True) Is Nothing Then
+                                Me.ReportDataCollection.Add(New ReportDataClass(report, DatadefinitionCollection))
                                 report.DataSource = Me.FuncClass.GetDataSetFromDataDefiniton(DatabaseConnection, DatadefinitionCollection, "", Nothing)
                             End If
                         End If
@@ -463,7 +465,7 @@ Public Class ReportEditClass
                     elrevexBrowse.ElreVexRootFolder = Me.ReportFilePath
                     elrevexBrowse.ElreVexFilter = "*.xml"
                     elrevexBrowse.ElreVexFileSaveExtension = "xml"
-                    elrevexBrowse.ElreVexDialogType = ElreVexFileBrowserDialogTypeEnum.FileSaveAs
+                    elrevexBrowse.ElreVexDialogType = ElreVexFileBrowserDialogTypeEnum.FileSave
                     elrevexBrowse.defaultFileName = mdiController.ActiveDesignPanel.Report.Site.Name
                     If elrevexBrowse.ShowDialog <> DialogResult.OK Then
                         Exit Sub
@@ -541,7 +543,7 @@ Public Class ReportEditClass
                                 elrevexBrowse.ElreVexRootFolder = Me.ReportFilePath
                                 elrevexBrowse.ElreVexFilter = "*.xml"
                                 elrevexBrowse.ElreVexFileSaveExtension = "xml"
-                                elrevexBrowse.ElreVexDialogType = ElreVexFileBrowserDialogTypeEnum.FileSaveAs
+                                elrevexBrowse.ElreVexDialogType = ElreVexFileBrowserDialogTypeEnum.FileSave
                                 elrevexBrowse.defaultFileName = panel.Report.Site.Name
                                 If elrevexBrowse.ShowDialog <> DialogResult.OK Then
                                     Exit Sub

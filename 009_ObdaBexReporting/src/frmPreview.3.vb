@@ -136,9 +136,9 @@ Partial Friend Class frmPreview
                 Case System.Drawing.Printing.Duplex.Simplex
                     Duplex = Variables.ElreVexDuplexType.OneSided
                 Case System.Drawing.Printing.Duplex.Vertical
-                    Duplex = Variables.ElreVexDuplexType.BothSidedShortEdge
-                Case System.Drawing.Printing.Duplex.Horizontal
                     Duplex = Variables.ElreVexDuplexType.BothSidedLongEdge
+                Case System.Drawing.Printing.Duplex.Horizontal
+                    Duplex = Variables.ElreVexDuplexType.BothSidedShortEdge
             End Select
 
             If setting.Collate = True Then
@@ -249,15 +249,22 @@ Partial Friend Class frmPreview
     End Sub
 
     Private Sub pb_export_pdf_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_pdf.ItemClick
-        NotifyExport(ElreVexExportFormatType.Pdf)
+        NotifyExport(ElreVexExportFormatType.Acrobat)
     End Sub
 
     Private Sub pb_export_rtf_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_rtf.ItemClick
         NotifyExport(ElreVexExportFormatType.Rtf)
     End Sub
 
+    ''' <summary>
+    ''' Word (DOC) gets the Rich Text Format, which Word opens: Enumerators.vb has no DOC format.
+    ''' </summary>
+    Private Sub pb_export_doc_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_doc.ItemClick
+        NotifyExport(ElreVexExportFormatType.RTF)
+    End Sub
+
     Private Sub pb_export_xls_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_xls.ItemClick
-        NotifyExport(ElreVexExportFormatType.Excel)
+        NotifyExport(ElreVexExportFormatType.Excel_XLS)
     End Sub
 
     Private Sub pb_export_csv_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_csv.ItemClick
@@ -281,7 +288,7 @@ Partial Friend Class frmPreview
     End Sub
 
     Private Sub pb_export_xlsx_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_export_xlsx.ItemClick
-        NotifyExport(ElreVexExportFormatType.Excel2007)
+        NotifyExport(ElreVexExportFormatType.Excel_XLSX)
     End Sub
 
     Private Sub ReportList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ReportList.SelectedIndexChanged

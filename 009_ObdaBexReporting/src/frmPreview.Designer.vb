@@ -528,7 +528,7 @@ Partial Class frmPreview
         '
         'ExportPopupMenu
         '
-        Me.ExportPopupMenu.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_pdf), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_xls), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_xlsx), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_rtf), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_html), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_image), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_mht), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_text), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_csv)})
+        Me.ExportPopupMenu.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_pdf), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_xls), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_xlsx), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_doc), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_rtf), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_html), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_image), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_mht), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_text), New DevExpress.XtraBars.LinkPersistInfo(Me.pb_export_csv)})
         Me.ExportPopupMenu.Manager = Me.BM
         Me.ExportPopupMenu.Name = "ExportPopupMenu"
         '

@@ -2902,6 +2902,9 @@ Namespace DevExpress.XtraEditors
     ''' A list over a Windows Forms ListBox.
     Public Class ListBoxControl
         Inherits ListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit : End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit : End Sub
         Public Sub New()
             IntegralHeight = False
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)

@@ -220,7 +220,8 @@ Namespace DevExpress.Utils
             If FormatType <> FormatType.None AndAlso Not String.IsNullOrEmpty(FormatString) AndAlso TypeOf value Is IFormattable Then
                 Dim f As String = FormatString
                 If f.Contains("{") Then Return String.Format(Format, f, value)
-                Return DirectCast(value, IFormattable).ToString(f, Format)
+                ' A format the value's type does not take (an integer "d0" on a Decimal) shows the plain value.
+                Try : Return DirectCast(value, IFormattable).ToString(f, Format) : Catch ex As FormatException : End Try
             End If
             Return Convert.ToString(value)
         End Function

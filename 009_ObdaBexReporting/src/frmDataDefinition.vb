@@ -34,6 +34,8 @@ Partial Friend Class frmDataDefinition
 
     Private Sub pb_add_Click(sender As Object, e As EventArgs) Handles pb_add.Click
         DataDefinitionCollection.Add(New ReportDataDefinitionItem("<new data item>"))
+        ' The collection tells the list nothing of its changes, so the list reads it again.
+        CType(DataList.BindingContext(DataDefinitionCollection), CurrencyManager).Refresh()
     End Sub
 
     Private Sub ShowList()
@@ -90,6 +92,7 @@ Partial Friend Class frmDataDefinition
         For idx As Integer = Items.Count - 1 To 0 Step -1
             CType(DataList.DataSource, ReportDataDefinitionCollection).RemoveAt(Items(idx))
         Next
+        CType(DataList.BindingContext(DataDefinitionCollection), CurrencyManager).Refresh()
         ShowItem()
     End Sub
 

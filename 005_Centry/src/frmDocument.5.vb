@@ -228,13 +228,6 @@ Partial Public Class frmDocument
 
 #Region "ITEMS - SELECTED_TYPE"
 
-    Enum ItemType
-        Main = 0
-        ExtendedFields
-        Finance
-        Tariff
-    End Enum
-
     ''' <summary>
     ''' The setter hides every panel, shows the chosen one and moves the nav bar selection, so
     ''' setting it from code keeps both in step.

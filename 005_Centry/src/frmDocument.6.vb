@@ -423,8 +423,8 @@ Partial Public Class frmDocument
     End Sub
 
     Private Enum ItemType
-        None
-        Main
+        None = -1
+        Main = 0
         ExtendedFields
         Finance
         Tariff

@@ -13,8 +13,6 @@ Imports Centry.Classes
 Partial Public Class frmDocumentList
     Inherits ObdaBex.Workspace.ElreVexSearchForm
 
-    Public Property Documents As String()
-
     ''' <summary>
     ''' Builds and runs the document query. With no argument, the filters come from the form
     ''' controls. With a DocumentSearch, they come only from that object, which adds filters the

@@ -48,7 +48,7 @@ Partial Public Class frmSurvey
     Friend WithEvents pb_chart_type As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents txt_chart_type As ObdaBex.Workspace.ElreVexTextEdit
 
-    Private WithEvents dtChooseItems As DataTable
+    Private WithEvents dtChooseItems As New DataTable
 
     Private Sub frmSurvey_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' These columns are lost whenever the table is replaced below: by the empty schema for a

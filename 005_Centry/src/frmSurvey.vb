@@ -25,7 +25,6 @@ Partial Public Class frmSurvey
     ''' </summary>
     Dim iPosition = 0
     Dim dtPosition As New DataTable
-    Private Property dtChooseItems As New DataTable
     Dim dtGroup As New DataTable
     Dim sControl As String = ""
     Dim iParentId As Integer = 0

@@ -2312,9 +2312,10 @@ Namespace DevExpress.XtraEditors
             If Appearance.Image IsNot Nothing Then Image = Appearance.Image
             FitHeight()
         End Sub
-        ''' In the vertical mode the label keeps its width and grows to the height of its wrapped text.
+        ''' In the vertical mode the label keeps its width and grows to the height of its wrapped text
+        ''' (unless docked Left, Right or Fill, where the parent sets the height).
         Private Sub FitHeight()
-            If _mode <> LabelAutoSizeMode.Vertical OrElse Width <= 0 Then Return
+            If _mode <> LabelAutoSizeMode.Vertical OrElse Width <= 0 OrElse Dock = DockStyle.Left OrElse Dock = DockStyle.Right OrElse Dock = DockStyle.Fill Then Return
             Dim h As Integer = TextRenderer.MeasureText(If(Text = "", " ", Text), Font, New Size(Width - Padding.Horizontal, Integer.MaxValue), TextFormatFlags.WordBreak).Height + Padding.Vertical
             If Height <> h Then Height = h
         End Sub

@@ -3,14 +3,6 @@ Partial Public Class frmMediaMail
 
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
-    Private _Attachments As New List(Of ObdaBex.Utilities.MailAttachment)
-    Private _Email As String = ""
-    Private _Body As String = ""
-    Private _From As String = ""
-    Private _ReplyTo As String = ""
-    Private _BodyHTML As String = ""
-    Private _Subject As String = ""
-    Private _Direction As String = ""
     Private attachmentIconsCount As Integer = 0
 
     Public Sub New()

@@ -100,6 +100,14 @@ Namespace DevExpress.XtraBars
         End Property
     End Class
 
+    ''' The link of a button item.
+    Public Class BarBaseButtonItemLink
+        Inherits BarItemLink
+        Friend Sub New(ByVal item As BarItem)
+            MyBase.New(item)
+        End Sub
+    End Class
+
     Public Class BarItemLinkCollection
         Inherits Collection(Of BarItemLink)
         Friend Changed As Action
@@ -116,7 +124,7 @@ Namespace DevExpress.XtraBars
             Return Insert(index, item, False)
         End Function
         Friend Overloads Function Insert(ByVal index As Integer, ByVal item As BarItem, ByVal beginGroup As Boolean) As BarItemLink
-            Dim l As New BarItemLink(item)
+            Dim l As BarItemLink = If(TypeOf item Is BarButtonItem, New BarBaseButtonItemLink(item), New BarItemLink(item))
             l.BeginGroup = beginGroup
             MyBase.Insert(Math.Max(0, Math.Min(index, Count)), l)
             Return l

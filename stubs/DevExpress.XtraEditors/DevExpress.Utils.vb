@@ -523,5 +523,16 @@ Namespace DevExpress.Utils
             MyBase.Dispose(disposing)
         End Sub
     End Class
+    ''' Mouse arguments with a Handled flag a handler sets.
+    Public Class DXMouseEventArgs
+        Inherits MouseEventArgs
+        Public Sub New(ByVal e As MouseEventArgs)
+            MyBase.New(e.Button, e.Clicks, e.X, e.Y, e.Delta)
+        End Sub
+        Public Property Handled As Boolean
+        Public Shared Function GetMouseArgs(ByVal e As MouseEventArgs) As DXMouseEventArgs
+            Return If(TryCast(e, DXMouseEventArgs), New DXMouseEventArgs(e))
+        End Function
+    End Class
 End Namespace
 

@@ -34,6 +34,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property AllowFilterEditor As Boolean = True
         Public Property AllowFilterIncrementalSearch As Boolean = True
         Public Property AllowMRUFilterList As Boolean = True
+        Public Property AllowMultiSelectInCheckedFilterPopup As Boolean = True
     End Class
     Public Class GridOptionsMenu
         Public Property EnableColumnMenu As Boolean = True

@@ -23,7 +23,7 @@ Partial Class frmDocumentListPopup
         Me.ElreVexGroupControl1 = New ObdaBex.Workspace.ElreVexGroupControl()
         Me.ElreVexSpaceLabel1 = New ObdaBex.Workspace.ElreVexSpaceLabel()
         Me.SearchContact = New ObdaBex.Workspace.ElreVexTextEdit()
-        Me.ElreVexGridSupportControl1 = New CentryInterface.GridSupportControl()
+        Me.ElreVexGridSupportControl1 = New GridSupportControl()
         Me.Grid = New DevExpress.XtraGrid.GridControl()
         Me.View = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn3 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -407,7 +407,7 @@ Partial Class frmDocumentListPopup
     Friend WithEvents ElreVexGroupControl1 As ObdaBex.Workspace.ElreVexGroupControl
     Friend WithEvents ElreVexSpaceLabel1 As ObdaBex.Workspace.ElreVexSpaceLabel
     Friend WithEvents SearchContact As ObdaBex.Workspace.ElreVexTextEdit
-    Friend WithEvents ElreVexGridSupportControl1 As CentryInterface.GridSupportControl
+    Friend WithEvents ElreVexGridSupportControl1 As GridSupportControl
     Friend WithEvents pb_search_clear As ObdaBex.Workspace.ElreVexSimpleButton
     Friend WithEvents pb_search As ObdaBex.Workspace.ElreVexSimpleButton
     Friend WithEvents ElreVexSpaceLabel8 As ObdaBex.Workspace.ElreVexSpaceLabel

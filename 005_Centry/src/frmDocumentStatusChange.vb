@@ -23,7 +23,7 @@ Public Class frmDocumentStatusChange
             Common.ExecuteSQL(sql)
 
             sql = ""
-            For Each val In DocArr
+            For Each val As String In DocArr
                 Dim docId As Long
                 ' Unparsable values are skipped, so only numeric ids reach the SQL text.
                 If Long.TryParse(val, docId) Then

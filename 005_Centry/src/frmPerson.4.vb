@@ -1,7 +1,7 @@
 Imports ObdaBex.Workspace
 Imports ObdaBex.Database
 Imports ObdaBex.VoIP
-Imports Centry.mdlDataWork
+Imports Centry.mdlData
 Imports Centry.mdlEnumerators
 Imports Centry.mdlFunctions
 Imports Centry.mdlVariables

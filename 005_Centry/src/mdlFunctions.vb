@@ -339,6 +339,11 @@ Module mdlFunctions
         Return dRow
     End Function
 
+    ' Callers that open a record without a parent form (frmMain.OpenCase, PersonControl) give two arguments.
+    Friend Function EditRecord(ByVal tForm As Object, ByVal ID As Long?) As Long?
+        Return EditRecord(tForm, ID, Nothing)
+    End Function
+
     ''' <summary>
     ''' tForm is late-bound and needs a TM transaction manager and ShowDialog. An ID above 0 edits
     ''' that record; Nothing, or 0 or less, adds a new one. Returns the saved key on OK, and Nothing

@@ -287,7 +287,7 @@ Partial Public Class frmMain
 
     Public Sub OpenCase(Id As Long)
         InvokeGUIThread(Sub()
-                            EditRecord(New frmCaseN, Id)
+                            EditRecord(New frmDocument, Id)
                         End Sub)
     End Sub
 

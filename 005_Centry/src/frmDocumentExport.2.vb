@@ -230,7 +230,7 @@ Partial Public Class frmDocumentExport
 
                 ' Captions are mapped to template positions here. The CSV writers look columns up
                 ' by caption, so this list must be filled before writing.
-                lstColumnPositions.Add(New ColumnPosition With {.ColumnName = fieldCaption, .jy = fieldPosition})
+                lstColumnPositions.Add(New ColumnPosition With {.ColumnName = fieldCaption, .ColumnPosition = fieldPosition})
             Next
 
             Dim sFromPart As String = " FROM"
@@ -541,7 +541,7 @@ Partial Public Class frmDocumentExport
 
             ' The encoding name comes from the lookup, with utf-8 when none is chosen. Append is
             ' False, so an existing file is overwritten.
-            Dim csvStream As New StreamWriter(sFile, False, Text.Encoding.GetEncoding(IIf(lookUpEncoding.EditValue IsNot Nothing, lookUpEncoding.EditValue, "utf-8")))
+            Dim csvStream As New StreamWriter(sFile, False, System.Text.Encoding.GetEncoding(IIf(lookUpEncoding.EditValue IsNot Nothing, lookUpEncoding.EditValue, "utf-8")))
 
             If sFile IsNot Nothing OrElse sFile <> "" Then
                 ' An empty separator field falls back to a semicolon.
@@ -594,12 +594,12 @@ Partial Public Class frmDocumentExport
                 row_position += 1
                 Dim Position = lstColumnPositions.Find(Function(p) p.ColumnName = col.ColumnName)
 
-                If row_position = Position.jy Then
+                If row_position = Position.ColumnPosition Then
                     result.Append(sprt).Append(col.ColumnName)
                     sprt = sep
                 Else
 
-                    For i As Integer = 1 To Position.jy - row_position
+                    For i As Integer = 1 To Position.ColumnPosition - row_position
                         result.Append(sprt)
                         sprt = sep
                     Next
@@ -607,7 +607,7 @@ Partial Public Class frmDocumentExport
                     result.Append(sprt).Append(col.ColumnName)
                     sprt = sep
 
-                    row_position = Position.jy
+                    row_position = Position.ColumnPosition
                 End If
             Next
             stream.WriteLine(result.ToString())
@@ -658,12 +658,12 @@ Partial Public Class frmDocumentExport
                     row_position += 1
                     Dim Position = lstColumnPositions.Find(Function(p) p.ColumnName = col.ColumnName)
 
-                    If row_position = Position.jy Then
+                    If row_position = Position.ColumnPosition Then
                         result.Append(sprt).Append(str_row)
                         sprt = sep
                     Else
 
-                        For i As Integer = 1 To Position.jy - row_position
+                        For i As Integer = 1 To Position.ColumnPosition - row_position
                             result.Append(sprt)
                             sprt = sep
                         Next
@@ -671,7 +671,7 @@ Partial Public Class frmDocumentExport
                         result.Append(sprt).Append(str_row)
                         sprt = sep
 
-                        row_position = Position.jy
+                        row_position = Position.ColumnPosition
                     End If
                 Next
                 stream.WriteLine(result.ToString())

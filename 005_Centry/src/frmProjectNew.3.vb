@@ -94,7 +94,7 @@ Partial Public Class frmProjectNew
 
                     ' Report layouts are the .xml files under the survey report path. The relative
                     ' path is stored and the file name without extension is displayed.
-                    Dim reportList As FileInformationCollection = FileSystem.mdlFileSystem.BrowseDirectory(GetReportPath(ReportType.Survey), True, $"*.xml")
+                    Dim reportList As FileInformation = FileSystem.mdlFileSystem.BrowseDirectory(GetReportPath(ReportType.Survey), True, $"*.xml")
 
                     LookUpReport.Properties.DataSource = Nothing
                     Dim dtReports As New DataTable

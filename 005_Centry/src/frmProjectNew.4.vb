@@ -384,7 +384,7 @@ Partial Public Class frmProjectNew
             iPosition = SetRootNodePosition()
             ' The trailing array holds name and value pairs that preset the new field's project,
             ' object type, position and font.
-            n = EditRecord(New frmSurvey(), Nothing, Me, {"project_id", CInt(TM.PrimaryKeyValue), "object", objectType, "position", iPosition, "font", fontEdit.Text, "font_size", calcEditFontSize.EditValue})
+            n = EditRecord(New frmSurvey(), Nothing, Me, New String() {"project_id", CInt(TM.PrimaryKeyValue), "object", objectType, "position", iPosition, "font", fontEdit.Text, "font_size", calcEditFontSize.EditValue})
             If n Is Nothing Then Exit Sub
 
             ' A Nothing parent together with INSERT adds the reloaded record as a new node.
@@ -420,7 +420,7 @@ Partial Public Class frmProjectNew
             End If
 
             iPosition = SetChildNodePosition()
-            n = EditRecord(New frmSurvey(), Nothing, Me, {"project_id", CInt(TM.PrimaryKeyValue), "object", objectType, "parent_id", iParent, "group_parent_id", iParentGroup, "group_parent_control", sParentControl, "position", iPosition, "font", fontEdit.Text, "font_size", calcEditFontSize.EditValue})
+            n = EditRecord(New frmSurvey(), Nothing, Me, New String() {"project_id", CInt(TM.PrimaryKeyValue), "object", objectType, "parent_id", iParent, "group_parent_id", iParentGroup, "group_parent_control", sParentControl, "position", iPosition, "font", fontEdit.Text, "font_size", calcEditFontSize.EditValue})
             If n Is Nothing Then Exit Sub
 
             CreateTreeNode(treeList, Nothing, CurrentQuery, n, mdlEnumerators.eActionMode.INSERT, CurrentAlias)

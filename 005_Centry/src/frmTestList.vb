@@ -512,7 +512,7 @@ Public Class frmTestList
             Dim tblPodaci As DataTable = mdlVariables.Common.GetDataTable(strSQL, SearchFilter.GetFilterParameters)
             Grid.DataSource = tblPodaci
         Catch ex As Exception
-            Message(ex, True)
+            Errors.Message(ex, True)
         End Try
     End Sub
 
@@ -535,7 +535,7 @@ Public Class frmTestList
                 End If
             End If
         Catch ex As Exception
-            Message(ex, True)
+            Errors.Message(ex, True)
         End Try
     End Sub
 
@@ -655,7 +655,7 @@ Public Class frmTestList
                 End If
             End If
         Catch ex As Exception
-            Message(ex, True)
+            Errors.Message(ex, True)
         End Try
     End Sub
 
@@ -741,7 +741,7 @@ Public Class frmTestList
             Next element
 
         Catch ex As Exception
-            Message(ex, True)
+            Errors.Message(ex, True)
         End Try
     End Sub
 
@@ -846,7 +846,7 @@ Public Class frmTestList
             ElreVexEditFormReference = New frmWorkflow
             MyBase.NewItem(parameters)
         Catch ex As Exception
-            Message(ex, True)
+            Errors.Message(ex, True)
         End Try
     End Sub
 

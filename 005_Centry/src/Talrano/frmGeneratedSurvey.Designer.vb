@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmGeneratedSurvey
     Inherits DevExpress.XtraEditors.XtraForm
@@ -22,7 +21,7 @@ Partial Class frmGeneratedSurvey
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btnIzlaz = New DevExpress.XtraEditors.SimpleButton()
-        Me.genSurvey = New Talrano.SurveyControl()
+        Me.genSurvey = New SurveyControl()
         Me.SuspendLayout()
         '
         'btnIzlaz
@@ -69,4 +68,3 @@ Partial Class frmGeneratedSurvey
     Friend WithEvents btnIzlaz As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents genSurvey As SurveyControl
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 Public Class frmGeneratedSurvey
     Private dt As New DataTable
     Public SurveyFont As String = ""
@@ -35,4 +34,3 @@ Public Class frmGeneratedSurvey
         genSurvey.SetDataTableData(dt)
     End Sub
 End Class
-End Namespace

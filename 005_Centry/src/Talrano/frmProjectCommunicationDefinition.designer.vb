@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmProjectCommunicationDefinition
     Inherits DevExpress.XtraEditors.XtraForm
@@ -37,7 +36,7 @@ Partial Class frmProjectCommunicationDefinition
         Me.Subject = New ObdaBex.Workspace.ElreVexTextEdit()
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.GroupControl2 = New DevExpress.XtraEditors.GroupControl()
-        Me.RF = New Talrano.ReportFieldsControl()
+        Me.RF = New ReportFieldsControl()
         CType(Me.Body.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ElreVexCheckEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Data_Type.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -420,4 +419,3 @@ Partial Class frmProjectCommunicationDefinition
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
 End Class
-End Namespace

@@ -1,6 +1,5 @@
 Imports ObdaBex.Functions
 Imports Centry
-Namespace Global.Talrano
 Public Class frmProjectCommunicationDefinition
 
     Private bBlockDataType As Boolean = False
@@ -129,4 +128,3 @@ Public Class frmProjectCommunicationDefinition
     End Sub
 
 End Class
-End Namespace

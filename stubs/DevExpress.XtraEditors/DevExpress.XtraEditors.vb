@@ -2958,14 +2958,20 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             DrawMode = DrawMode.OwnerDrawFixed
             ItemHeight = 20
+            AddHandler Items.CollectionChanged, AddressOf ItemsChanged
+        End Sub
+        ''' The items with their image index; the list box shows a copy of them.
+        Public Shadows ReadOnly Property Items As New ImageListBoxItemCollection
+        Private Sub ItemsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            MyBase.Items.Clear() : MyBase.Items.AddRange(Items.ToArray())
         End Sub
         Public Property ImageList As Object
         Public Property ImageIndexMember As String = ""
         Public Property ImageMember As String = ""
         Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
             e.DrawBackground()
-            If e.Index < 0 OrElse e.Index >= Items.Count Then Return
-            Dim item = Items(e.Index)
+            If e.Index < 0 OrElse e.Index >= MyBase.Items.Count Then Return
+            Dim item = MyBase.Items(e.Index)
             Dim img As Image = Nothing
             Dim index As Integer = -1
             If TypeOf item Is ImageListBoxItem Then index = DirectCast(item, ImageListBoxItem).ImageIndex
@@ -2989,7 +2995,20 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             IntegralHeight = False
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
+            AddHandler Items.CollectionChanged, AddressOf ItemsChanged
         End Sub
+        ''' The items with their values, texts and check states; the list box shows a copy of them.
+        Public Shadows ReadOnly Property Items As New CheckedListBoxItemCollection
+        Private Sub ItemsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            MyBase.Items.Clear() : MyBase.Items.AddRange(Items.ToArray())
+            For i As Integer = 0 To Items.Count - 1
+                If Items(i).CheckState <> CheckState.Unchecked Then SetItemCheckState(i, Items(i).CheckState)
+            Next
+        End Sub
+        ''' The text of the item at the index.
+        Public Overloads Function GetItemText(ByVal index As Integer) As String
+            Return GetItemText(GetItem(index))
+        End Function
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel(Me)
         Public Property HotTrackItems As Boolean
@@ -2998,7 +3017,7 @@ Namespace DevExpress.XtraEditors
         Public Shadows Property BorderStyle As BorderStyles
         Public ReadOnly Property ItemCount As Integer
             Get
-                Return Items.Count
+                Return MyBase.Items.Count
             End Get
         End Property
         Public ReadOnly Property CheckedItemsCount As Integer
@@ -3007,7 +3026,7 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
         Public Function GetItem(ByVal index As Integer) As Object
-            Return If(index >= 0 AndAlso index < Items.Count, Items(index), Nothing)
+            Return If(index >= 0 AndAlso index < MyBase.Items.Count, MyBase.Items(index), Nothing)
         End Function
         Public Function GetItemValue(ByVal index As Integer) As Object
             Dim i = GetItem(index)
@@ -3020,10 +3039,10 @@ Namespace DevExpress.XtraEditors
             Return MyBase.GetItemCheckState(index)
         End Function
         Public Sub CheckAll()
-            For i As Integer = 0 To Items.Count - 1 : SetItemChecked(i, True) : Next
+            For i As Integer = 0 To MyBase.Items.Count - 1 : SetItemChecked(i, True) : Next
         End Sub
         Public Sub UnCheckAll()
-            For i As Integer = 0 To Items.Count - 1 : SetItemChecked(i, False) : Next
+            For i As Integer = 0 To MyBase.Items.Count - 1 : SetItemChecked(i, False) : Next
         End Sub
         Public Sub SetItemCheckState2(ByVal index As Integer, ByVal state As CheckState)
             SetItemCheckState(index, state)
@@ -3037,13 +3056,14 @@ Namespace DevExpress.XtraEditors
             If c.Cancel Then ice.NewValue = ice.CurrentValue : Return
             ice.NewValue = c.NewValue
             MyBase.OnItemCheck(ice)
+            If DataSource Is Nothing AndAlso ice.Index < Items.Count Then Items(ice.Index).CheckState = ice.NewValue
             Dim index As Integer = ice.Index, state As CheckState = ice.NewValue
             If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() RaiseEvent ItemCheck(Me, New DevExpress.XtraEditors.Controls.ItemCheckEventArgs(index, state))))
         End Sub
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
-            For i As Integer = 0 To Items.Count - 1
-                Dim it = TryCast(Items(i), CheckedListBoxItem)
+            For i As Integer = 0 To MyBase.Items.Count - 1
+                Dim it = TryCast(MyBase.Items(i), CheckedListBoxItem)
                 If it IsNot Nothing AndAlso it.CheckState <> CheckState.Unchecked Then SetItemCheckState(i, it.CheckState)
             Next
         End Sub

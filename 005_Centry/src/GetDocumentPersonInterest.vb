@@ -3,7 +3,7 @@ Imports ObdaBex.Functions.Functions
 Public Class GetDocumentPersonInterest
     Private Sub btnGetInterest_Click(sender As Object, e As EventArgs) Handles btnGetInterest.Click
         Common = New ObdaBex.Database.DatabaseLayer(ObdaBex.Database.DatabaseLayer.eDatabaseType.SqlServer)
-        Common.Connect("localhost", "db_user", "<password>", "Centry", "")
+        Common.Connect(My.Settings.InterestServer, "db_user", "<password>", "Centry", "")
 
         ' The typed ID goes through DBNullLong and GetInterestId; only the resulting interest id
         ' reaches the query.

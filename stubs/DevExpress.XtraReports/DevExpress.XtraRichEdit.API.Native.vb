@@ -120,6 +120,14 @@ Namespace DevExpress.XtraRichEdit.API.Native
         Friend Sub New(owner As RichEditControl)
             MyBase.New(owner)
         End Sub
+        Public Property CaretPosition As DocumentPosition
+            Get
+                Return New DocumentPosition(Owner.Box.SelectionStart)
+            End Get
+            Set(value As DocumentPosition)
+                Owner.Box.Select(value.Offset, 0)
+            End Set
+        End Property
     End Class
 
     Public Class DocumentImage

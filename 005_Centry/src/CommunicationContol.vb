@@ -426,7 +426,7 @@ Public Class CommunicationContol
 
                         PlayAudioFile(CStr(aMC("file_name")), False)
                     Else
-                        ViewSavedMedia(MediaType.CALL, iMCId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                        ViewSavedMedia(MediaType.PHONE_CALL, iMCId, Nothing, Nothing, Nothing, Nothing, Nothing)
                     End If
 
                 Case "SMS"
@@ -434,11 +434,11 @@ Public Class CommunicationContol
                 Case "MAIL"
                     ' MAIL_IN is passed for every mail row, whatever its direction. Of all the
                     ' types, only MAIL reloads the list afterwards.
-                    ViewSavedMedia(MediaType.MAIL_IN, iMCId, PersonId, DocumentId, Nothing, Nothing, ParentObjectId)
+                    ViewSavedMedia(MediaType.EMAIL, iMCId, PersonId, DocumentId, Nothing, Nothing, ParentObjectId)
                     RefreshList()
 
                 Case "VOICE"
-                    ViewSavedMedia(MediaType.VOICE, iMCId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(MediaType.VOICE_MESSAGE, iMCId, Nothing, Nothing, Nothing, Nothing, Nothing)
 
             End Select
 

@@ -117,12 +117,12 @@ Public Class VoIPCaseControl
         ' Throws if the call info is not a MediaProtypeViewModel.
         Dim PhoneCallInfo As MediaProtypeViewModel = CType(CustomPhoneCallInfo, MediaProtypeViewModel)
         ' The file is saved before the project check, so it is stored even when the project's
-        ' recording option is None.
+        ' recording option is NO_RECORD_NO_SAVE.
         PhoneCallInfo.RecordedFileId = VoIPFunctions.SaveRecordedFile(PhoneCallInfo.RecordedFileName, False)
         ' With no project selected, the save dialog is always shown.
         If PCC.ProjectId IsNot Nothing Then
             Select Case Centry.ModelSettings.mdlSettings.GetProjectSettings(PCC.ProjectId).RecordingOption
-                Case mdlEnumerators.RecordingType.None
+                Case mdlEnumerators.RecordingType.NO_RECORD_NO_SAVE
                     Exit Sub
             End Select
         End If

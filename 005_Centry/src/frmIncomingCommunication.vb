@@ -180,7 +180,7 @@ Public Class frmIncomingCommunication
 
                     Else
 
-                        ViewSavedMedia(mdlEnumerators.MediaType.Call, MyId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                        ViewSavedMedia(mdlEnumerators.MediaType.PHONE_CALL, MyId, Nothing, Nothing, Nothing, Nothing, Nothing)
 
                     End If
 
@@ -190,11 +190,11 @@ Public Class frmIncomingCommunication
 
                 Case "MAIL"
 
-                    ViewSavedMedia(mdlEnumerators.MediaType.Mail, MyId, DBNullNothing(MyRow.Item("person_id")), DBNullNothing(MyRow.Item("document_id")), Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.EMAIL, MyId, DBNullNothing(MyRow.Item("person_id")), DBNullNothing(MyRow.Item("document_id")), Nothing, Nothing, Nothing)
 
                 Case "VOICE"
 
-                    ViewSavedMedia(mdlEnumerators.MediaType.Voice, MyId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.VOICE_MESSAGE, MyId, Nothing, Nothing, Nothing, Nothing, Nothing)
 
             End Select
 

@@ -263,24 +263,24 @@ Public Class frmMediaCallManagement
                         End Sub)
 
         ' InvokeGUIThread is synchronous, so CallState already holds the new state when it is read
-        ' here. In this handler, Idle is what marks the call as answered, starts the call timer
+        ' here. In this handler, the Answered state is what marks the call as answered, starts the call timer
         ' and lets the form be resized.
         Select Case CallState
             Case ObdaBex.VoIP.Enumerators.PhoneCallState.Ringing
-            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Idle
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Answered
                 InvokeGUIThread(Sub()
                                     Answered = True
                                     FormBorderStyle = FormBorderStyle.SizableToolWindow
                                 End Sub)
-            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Closed, ObdaBex.VoIP.Enumerators.PhoneCallState.Rejected, ObdaBex.VoIP.Enumerators.PhoneCallState.PersonBusy, ObdaBex.VoIP.Enumerators.PhoneCallState.HostUnreachable
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Completed, ObdaBex.VoIP.Enumerators.PhoneCallState.Rejected, ObdaBex.VoIP.Enumerators.PhoneCallState.Busy, ObdaBex.VoIP.Enumerators.PhoneCallState.Error
                 InvokeGUIThread(Sub()
                                     IsError = True
                                 End Sub)
-            Case ObdaBex.VoIP.Enumerators.PhoneCallState.UserBusy, ObdaBex.VoIP.Enumerators.PhoneCallState.Terminated
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.Cancelled
                 InvokeGUIThread(Sub()
                                     IncomingCall = callInfo.Direction = CallDirection.Incoming
                                 End Sub)
-            Case ObdaBex.VoIP.Enumerators.PhoneCallState.OnCall
+            Case ObdaBex.VoIP.Enumerators.PhoneCallState.InCall
                 InvokeGUIThread(Sub()
                                 End Sub)
         End Select
@@ -300,7 +300,7 @@ Public Class frmMediaCallManagement
     Private Sub frmMediaCallManagement_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Try
-            ' The border is fixed until the call is answered. The Idle state switches it back to
+            ' The border is fixed until the call is answered. The Answered state switches it back to
             ' sizable.
             Me.FormBorderStyle = FormBorderStyle.FixedToolWindow
 
@@ -330,7 +330,7 @@ Public Class frmMediaCallManagement
         ' PhoneNumber. For outgoing calls, MakeOutgoingCall overrides them afterwards.
         IncomingCall = VoIPPhone.IsIncomingCall
         PhoneNumber = VoIPPhone.GetPhoneNumber
-        CallState = If(VoIPPhone.PhoneCallState, ObdaBex.VoIP.Enumerators.PhoneCallState.Unknown)
+        CallState = If(VoIPPhone.PhoneCallState, ObdaBex.VoIP.Enumerators.PhoneCallState.Created)
 
     End Sub
 
@@ -435,11 +435,11 @@ Public Class frmMediaCallManagement
     Private Sub StatusTimer_Tick(sender As Object, e As EventArgs) Handles StatusTimer.Tick
         ' This is checked every second. The form closes itself when the call is closed, or when
         ' the host is unreachable before an answer.
-        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.Closed Then
+        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.Completed Then
             CloseWindow()
         End If
 
-        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.HostUnreachable AndAlso Answered = False Then
+        If CallState = ObdaBex.VoIP.Enumerators.PhoneCallState.Error AndAlso Answered = False Then
             CloseWindow()
         End If
     End Sub
@@ -563,7 +563,7 @@ Public Class frmMediaCallManagement
 
         Dim FolderName As String = ""
         _RecordedFileName = Centry.FileSystem.mdlFileSystem.GetLocalRecordingPath(mdlEnumerators.RecordingPathType.RECORDED, FolderName)
-        VoIPPhone.RecordStreaming = ObdaBex.VoIP.Enumerators.RecordStreamingType.Web
+        VoIPPhone.RecordStreaming = ObdaBex.VoIP.Enumerators.RecordStreamingType.ToFile
         VoIPPhone.StartRecord(RecordedFileName)
     End Sub
     Private Sub VoIPPhone_CallEnded(sender As Object, Stat As PhoneCallStat, CustomPhoneCallInfo As Object) Handles VoIPPhone.CallEnded

@@ -95,14 +95,14 @@ Public Class frmMediaCommunication
         MediaView.Columns.Clear()
         Select Case Me.Media
             Case MediaType.EMAIL
-                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Naslov", "subject", 150, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Naslov", "subject", 150, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
 
                 ' These four fields are what MediaSearch builds its statement from; the type
                 ' filter is literal SQL text, not a parameter.
@@ -111,20 +111,20 @@ Public Class frmMediaCommunication
                 CurrentWhere = "type='MAIL'"
                 CurrentOrderBy = "send_received"
             Case MediaType.SMS
-                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
             Case MediaType.VOICE_MESSAGE
-                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.String, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Poslan/primljen", "send_received", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
             Case MediaType.PHONE_CALL
 
         End Select

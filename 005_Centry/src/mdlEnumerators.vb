@@ -266,6 +266,8 @@ Public Module mdlEnumerators
         RECORDED
         LINKED
         UNLINKED
+        LOCAL
+        CUSTOM
     End Enum
 
     Public Enum DocumentGrupaType

@@ -61,7 +61,7 @@ Public Module mdlFileSystem
         If FilePath = "" Then
             Return Path
         Else
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sPath As String = FilePath
                 Dim sResult As String = ""
                 If Right(sPath, 1) <> "\" Then sPath = sPath & "\"
@@ -85,7 +85,7 @@ Public Module mdlFileSystem
     ''' <param name="path">Putanja direktorija. Relativna</param>
     ''' <returns>Rezultat</returns>
     Public Function DirectoryExists(path As String) As Boolean
-        If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+        If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
             Dim di As New DirectoryInfo(GeneratePath(path))
             DirectoryExists = di.Exists
         Else
@@ -102,7 +102,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat</returns>
     Public Function FileExists(ByVal FolderPath As String, ByVal FileName As String) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim fiPath As String
                 ' Path.Combine returns FileName alone when it is rooted, so a full path in
                 ' FileName ignores FolderPath.
@@ -162,7 +162,7 @@ Public Module mdlFileSystem
     ''' <param name="Content">Binarni zapis datoteke</param>
     ''' <returns>Rezultat</returns>
     Public Function FileUpload(ByVal Path As String, ByVal FileName As String, ByVal Content() As Byte) As Boolean
-        If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+        If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
             Dim fsFileStream As FileStream = Nothing
             Try
                 ' FileMode.Create overwrites an existing file without asking.
@@ -198,7 +198,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat izvođenja funkcije.</returns>
     Public Function FileRename(ByVal SourcePath As String, ByVal SourceFile As String, ByVal TargetFile As String, Optional ByVal DocumentPersonId As Long? = Nothing) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sSource As String = ""
                 ' An empty SourceFile lets SourcePath carry the whole relative file path, and an
                 ' empty SourcePath lets SourceFile do so.
@@ -243,7 +243,7 @@ Public Module mdlFileSystem
     ''' <returns></returns>
     Public Function FileCopy(ByVal SourcePath As String, ByVal SourceFile As String, ByVal TargetPath As String, ByVal TargetFile As String, DocumentPersonId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sSource As String = ""
                 Dim sTarget As String = ""
                 If SourcePath <> "" AndAlso SourceFile <> "" Then
@@ -283,7 +283,7 @@ Public Module mdlFileSystem
     ''' <returns></returns>
     Public Function FileMove(ByVal SourcePath As String, ByVal SourceFile As String, ByVal TargetPath As String, ByVal TargetFile As String, DocumentPersonId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sSource As String = ""
                 Dim sTarget As String = ""
                 If SourcePath <> "" AndAlso SourceFile <> "" Then
@@ -321,7 +321,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat</returns>
     Public Function FileDelete(ByVal Path As String, ByVal FileName As String, DocumentPersonId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sFile As String = ""
                 If Path <> "" AndAlso FileName <> "" Then
                     sFile = Path & "\" & FileName
@@ -349,7 +349,7 @@ Public Module mdlFileSystem
     ''' <returns></returns>
     Public Function DeleteFiles(ByVal Files As String(), DocumentPersonId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 ' Entries that are neither file nor folder are skipped. A file is checked first,
                 ' then a folder.
                 For Each f As String In Files
@@ -385,7 +385,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat</returns>
     Public Function CreateDirectory(ByVal DocumentPersonId As Long?, ByVal ParentDir As String, ByVal DirectoryName As String) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sNewFolder = ""
 
                 If ParentDir <> "" AndAlso DirectoryName <> "" Then
@@ -419,7 +419,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat</returns>
     Public Function DeleteDirectory(ByVal Path As String, ByVal CaseId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 ' A missing folder returns False rather than throwing; an existing one is deleted
                 ' with all its content.
                 If Not Directory.Exists(GeneratePath(Path)) Then Return False
@@ -441,7 +441,7 @@ Public Module mdlFileSystem
     ''' <returns>Rezultat</returns>
     Public Function BrowseDirectory(ByVal Path As String, ByVal IncludeFiles As Boolean, ByVal FileExtension As String) As FileInformation
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim fi As New FileInformation
                 Dim sPath As String = GeneratePath(Path)
                 Dim di As New DirectoryInfo(sPath)
@@ -521,7 +521,7 @@ Public Module mdlFileSystem
     ''' <param name="FileExtension">Vrsta datoteka koje se traže</param>
     ''' <returns>Rezultat</returns>
     Public Function FileBrowse(ByVal Path As String, ByVal FileExtension As String, ByVal GetFileContent As Boolean) As FileInformation
-        If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+        If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
             Dim strExt As String = ""
             ' ".pdf" becomes "*.pdf", and an empty extension becomes "*.*". A three-letter pattern
             ' also matches longer extensions, so "*.doc" lists .docx files too.
@@ -554,7 +554,7 @@ Public Module mdlFileSystem
     ''' <param name="FileName">Naziv datoteke. Nije potreban ukoliko u <c>Path</c> naziv datoteke nedostaje ili je u DMS-u</param>
     ''' <returns>Rezultat</returns>
     Public Function FileContent(ByVal Path As String, ByVal FileName As String) As FileInformation
-        If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+        If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
             Dim sFile As String = ""
             If Path <> "" And FileName <> "" Then
                 sFile = Path & "\" & FileName
@@ -598,7 +598,7 @@ Public Module mdlFileSystem
     Public Sub CopyFilesToClipboard(ByVal files() As String, Optional ByVal cut As Boolean = False, Optional ByVal CaseId As Long? = Nothing)
         ' Nothing passes silently, and in DMS mode the clipboard is left untouched.
         If files Is Nothing Then Exit Sub
-        If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+        If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
             ' Paths go on the clipboard unchanged, so they must be full paths for another program
             ' to paste them.
             Dim data As IDataObject = New DataObject(DataFormats.FileDrop, files)
@@ -807,7 +807,7 @@ Public Module mdlFileSystem
     End Function
     Private Function SaveFileToDirectory(ByVal FI As FileInfo, ByVal Path As String, ByVal FileName As String, ByVal CaseId As Long?) As Boolean
         Try
-            If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+            If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                 Dim sTarget As String = ""
                 sTarget = MakePathString(Path, FI.Name)
                 ' This may prompt the user when the target exists; an empty result means
@@ -1124,7 +1124,7 @@ Public Module mdlFileSystem
                 Loop
                 ReturnDocumentName = sIdent
                 'Ovo se koristi u slučaju da je DMS
-                If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+                If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                     Return GeneratePath(Path.Combine(strPath, sIdent))
                 Else
                     Return Path.Combine(GetTempPath(), Guid.NewGuid.ToString & strExt.ToLower)
@@ -1133,7 +1133,7 @@ Public Module mdlFileSystem
                 'Ovo se koristi u slučaje da se ne koristi CaseId
                 ReturnDocumentName = strFile & "_" & Format(Now, "ddMMyyyy_HHmmss") & ".doc"
                 'Ovo se koristi u slučaju da je DMS
-                If AppConfig.FileSystemModel = FileSystemModelType.FileServer Then
+                If AppConfig.FileSystemModel = FileSystemModelType.FILESYSTEM Then
                     Return GeneratePath(Path.Combine(strPath, strFile & "_" & Format(Now, "ddMMyyyy_HHmmss") & ".doc"))
                 Else
                     Return Path.Combine(GetTempPath(), Guid.NewGuid.ToString & strExt.ToLower)

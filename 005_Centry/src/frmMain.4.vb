@@ -126,7 +126,7 @@ Partial Public Class frmMain
                 'Logout
                 CreateEventLog(DataObjectType.User, eActionMode.LOGOUT, LoggedUserID, 0L, "")
                 StopCalendarDataTimer()
-                StartReminderDataTimer()
+                StopReminderDataTimer()
 
             End If
 
@@ -176,6 +176,8 @@ Partial Public Class frmMain
         ' command-line login does the opposite.
         Me.UserLoggedIn = UserLogin(username.Text, password.Text, "", Me.Servers.GetColumnValue("guid").ToString, Me.LoginError)
 
+        ' Notifications are the logged user's: a refused login loads none.
+        If Not Me.UserLoggedIn Then Exit Sub
         ' A new session starts with no seen ids, so every current notification counts as new.
         seenMessageIds = New List(Of Long)
         LoadNotifications()

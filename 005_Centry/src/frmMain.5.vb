@@ -57,6 +57,45 @@ Partial Public Class frmMain
         notificationsTimer = New System.Threading.Timer(New System.Threading.TimerCallback(AddressOf checkNotifications), Nothing, 0, 10000)
     End Sub
 
+    ''' <summary>
+    ''' The notifications timer's poll (every 10 s, on a thread-pool thread): reads the logged user's
+    ''' unread incoming messages on the GUI thread, which owns the database layer, and shows their
+    ''' count. Messages not yet seen make NotificationsFlash flash the news item.
+    ''' </summary>
+    Private Sub checkNotifications(ByVal state As Object)
+        If Me.IsDisposed OrElse Not Me.IsHandleCreated Then Exit Sub
+
+        InvokeGUIThread(Sub()
+                            If Not UserLoggedIn OrElse Common Is Nothing Then Exit Sub
+                            Try
+                                unreadMessageIds = GetNotifications(LoggedUserID)("incoming_messages")
+                                pb_notifications.Caption = "Novosti (" & unreadMessageIds.Count & ")"
+                                If BM.Items("incoming_messages") IsNot Nothing Then
+                                    BM.Items("incoming_messages").Caption = "Dolazne poruke (" & unreadMessageIds.Count & ")"
+                                End If
+                            Catch ex As Exception
+                                ' A failed poll is recorded and tried again on the next tick.
+                                Errors.AddError(ex)
+                            End Try
+                        End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Every 500 ms: while an unread message is not yet seen the news item swaps between orange
+    ''' and its normal look; once all are seen (RefreshUnreadMessages) it stays normal.
+    ''' </summary>
+    Private Sub NotificationsFlash(ByVal sender As Object, ByVal e As ElapsedEventArgs)
+        If Me.IsDisposed OrElse Not Me.IsHandleCreated Then Exit Sub
+
+        InvokeGUIThread(Sub()
+                            Dim unseen As Boolean = UserLoggedIn AndAlso unreadMessageIds.Any(Function(id) Not seenMessageIds.Contains(id))
+                            notificationsFlashed = unseen AndAlso Not notificationsFlashed
+                            Dim FlashColor As Color = If(notificationsFlashed, Color.Orange, Color.Transparent)
+                            pb_notifications.ItemAppearance.Normal.BackColor = FlashColor
+                            pb_notifications.ItemAppearance.Normal.BackColor2 = FlashColor
+                        End Sub)
+    End Sub
+
     Public Sub GetUserStatuses()
         Dim DT As DataTable
         Dim CMD As String = ""

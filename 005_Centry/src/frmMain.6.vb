@@ -6,8 +6,6 @@ Imports ObdaBex.Functions
 Partial Public Class frmMain
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend Property UserLoggedIn As Boolean
-
     Private Sub pb_menu_data_action_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_menu_data_action.ItemClick
         Me.ShowDataWindow(DataObjectType.Action, False)
     End Sub
@@ -255,7 +253,7 @@ Partial Public Class frmMain
                             If Me.IsDisposed Then Exit Sub
                         End Sub)
         If callInfo.Direction = CallDirection.Incoming Then
-            If state = Enumerators.PhoneCallState.IncomingCall Then
+            If state = Enumerators.PhoneCallState.Ringing Then
                 InvokeGUIThread(Sub()
                                     VoIPFunctions.ShowMediaCallManagement("", Nothing, True)
                                 End Sub)
@@ -300,7 +298,7 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub AddToCallList(PhoneCall As PhoneCallPrototypeViewModel)
-        InvokeGUIThread(Sub() CallList.AddItem(PhoneCall))
+        InvokeGUIThread(Sub() CallList.AddToCallList(PhoneCall))
     End Sub
 
     Private Sub RefreshCallList()

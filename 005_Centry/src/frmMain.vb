@@ -125,6 +125,10 @@ Partial Public Class frmMain
     ''' RaiseEvent on these with no handler attached does nothing and raises no error, so a listener
     ''' has to subscribe before the first raise to receive it.
     ''' </summary>
+    Public Delegate Sub CheckForUpdateEventHandler()
+    Public Delegate Sub StartUpdateEventHandler()
+    Public Delegate Sub UpdateRestartEventHandler()
+
     Public Event CheckForUpdate As CheckForUpdateEventHandler
     Public Event StartUpdate As StartUpdateEventHandler
     Public Event UpdateRestart As UpdateRestartEventHandler

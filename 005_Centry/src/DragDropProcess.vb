@@ -82,20 +82,27 @@ Public Class DragDropProcess
     End Function
 
     ''' <summary>
-    ''' The content of the virtual file at Index. Without the COM data object only the first one
-    ''' can be asked for.
+    ''' The content of the virtual file at Index, asked of the COM data object with that index.
+    ''' Where the data object has no COM side (Mono's throws NotImplementedException) only the
+    ''' first one can be asked for, through GetData.
     ''' </summary>
     Private Shared Function FileContents(data As IDataObject, Index As Integer) As Byte()
         Dim com As ComTypes.IDataObject = TryCast(data, ComTypes.IDataObject)
-        If com Is Nothing Then
-            Dim st As Stream = If(Index = 0, TryCast(data.GetData("FileContents"), Stream), Nothing)
-            If st Is Nothing Then Return Nothing
-            Using buffer As New MemoryStream
-                st.CopyTo(buffer)
-                Return buffer.ToArray
-            End Using
+        If com IsNot Nothing Then
+            Try
+                Return ComFileContents(com, Index)
+            Catch ex As NotImplementedException
+            End Try
         End If
+        Dim st As Stream = If(Index = 0, TryCast(data.GetData("FileContents"), Stream), Nothing)
+        If st Is Nothing Then Return Nothing
+        Using buffer As New MemoryStream
+            st.CopyTo(buffer)
+            Return buffer.ToArray
+        End Using
+    End Function
 
+    Private Shared Function ComFileContents(com As ComTypes.IDataObject, Index As Integer) As Byte()
         Dim fmt As New ComTypes.FORMATETC
         fmt.cfFormat = BitConverter.ToInt16(BitConverter.GetBytes(DataFormats.GetFormat("FileContents").Id), 0)
         fmt.dwAspect = ComTypes.DVASPECT.DVASPECT_CONTENT

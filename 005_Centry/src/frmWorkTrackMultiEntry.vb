@@ -25,7 +25,7 @@ Public Class frmWorkTrackMultiEntry
     ''' The entry is checked field by field in tab order; the first fault is shown and stops it.
     ''' Returns the message, or "" when everything is filled in.
     ''' </summary>
-    Friend Function ValidateEntry() As String
+    Public Function ValidateEntry() As String
         If date_from.EditValue Is Nothing OrElse IsDBNull(date_from.EditValue) Then Return "Upišite datum od."
         If date_to.EditValue Is Nothing OrElse IsDBNull(date_to.EditValue) Then Return "Upišite datum do."
         If CDate(date_to.EditValue) < CDate(date_from.EditValue) Then Return "Datum do ne može biti prije datuma od."

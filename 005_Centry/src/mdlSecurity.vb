@@ -33,14 +33,14 @@ Module mdlSecurity
     End Function
 
     ''' <summary>
-    ''' Fills the table with the kept server list; without a kept list the table stays empty.
+    ''' Fills the table with the kept server list; without a kept list the table stays empty. The
+    ''' rows stay new (not accepted), so a row the list deletes leaves the table at once.
     ''' </summary>
     Public Sub LoadServers(ByVal ServersTable As DataTable)
         ServersTable.Rows.Clear()
         If File.Exists(ServersFile) Then
             AddConnections(File.ReadAllText(ServersFile), ServersTable)
         End If
-        ServersTable.AcceptChanges()
     End Sub
 
     ''' <summary>

@@ -79,13 +79,21 @@ Public Class ReportingTests
         Assert.Equal("The persons", back(0).Description)
     End Sub
 
-    <Fact> Public Sub NewReport_OpensTheDesignerOnTheGivenDataSource_WithoutTheDataPanel()
-        Dim rc As New ReportClass With {.ReportFilePath = Root, .Datasource = Survey, .Datamember = "Survey"}
+    <Fact> Public Sub NewReport_OnTheGivenDataSource_SavedUnderAName_WritesItsFileAndTellsOnSave()
+        Dim rc As New ReportClass With {.ReportFilePath = Root, .Datasource = Survey, .Datamember = "Survey", .FolderBrowserEnabled = False}
+        Dim savedName As String = Nothing
+        AddHandler rc.OnSave, Sub(s, name, created) savedName = name
         Dim report As XtraReport = Nothing
         Dim dataPanelGone As Boolean
         UI.Answer(Sub(f)
-                      report = Editor().MDIController.ActiveDesignPanel.Report
+                      Dim panel = Editor().MDIController.ActiveDesignPanel
+                      report = panel.Report
                       dataPanelGone = Editor().DataDockPanel1.IsDisposed
+                      panel.ExecCommand(ReportCommand.SaveFile)
+                  End Sub,
+                  Sub(f)
+                      f.Controls.Find("FileName", True).Single().Text = "survey"
+                      UI.Click(f.Controls.Find("pb_save", True).Single())
                   End Sub)
         rc.NewReport()
         UI.Rethrow()
@@ -93,6 +101,8 @@ Public Class ReportingTests
         Assert.Same(Survey, report.DataSource)
         Assert.Equal("Survey", report.DataMember)
         Assert.True(dataPanelGone)
+        Assert.Equal(Root & "survey.xml", savedName)
+        Assert.True(File.Exists(savedName))
     End Sub
 
     <Fact> Public Sub OpenReport_ByNameInTheReportFolder_ShowsItSavedInTheDesigner()

@@ -23,7 +23,7 @@ Friend Module UI
     End Sub
 
     Private Answered As Exception
-    Private Watch As Timer
+    Private ReadOnly Watches As New List(Of Timer)
 
     ''' <summary>
     ''' Each act gets the next modal window that opens; a window the act leaves open is cancelled.
@@ -31,35 +31,50 @@ Friend Module UI
     ''' </summary>
     Public Sub Answer(ParamArray acts() As Action(Of Form))
         Answered = Nothing
-        Dim done As New List(Of Form)
-        Dim started As Date = Now
+        Dim dog As New Timer With {.Interval = 10000}
+        Watches.Add(dog)
+        AddHandler dog.Tick, Sub()
+                                 If Answered Is Nothing Then Answered = New TimeoutException("A window was left open.")
+                                 StopWatching()
+                                 For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList() : f.DialogResult = DialogResult.Cancel : Next
+                             End Sub
+        dog.Start()
+        Watch(acts, 0, New List(Of Form))
+    End Sub
+
+    ''' <summary>
+    ''' A timer does not tick again while its own tick runs, so the next window is watched by a
+    ''' timer of its own, started before the act that may open that window.
+    ''' </summary>
+    Private Sub Watch(acts() As Action(Of Form), index As Integer, done As List(Of Form))
+        If index >= acts.Length Then Return
         Dim t As New Timer With {.Interval = 50}
-        Watch = t
+        Watches.Add(t)
         AddHandler t.Tick, Sub()
                                Dim dlg = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not done.Contains(f))
-                               If (Now - started).TotalSeconds > 10 Then
-                                   Answered = New TimeoutException("A window was left open: " & If(dlg Is Nothing, "", dlg.Text))
-                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList() : f.DialogResult = DialogResult.Cancel : Next
-                                   t.Stop() : Return
-                               End If
                                If dlg Is Nothing Then Return
+                               t.Stop()
                                done.Add(dlg)
+                               Watch(acts, index + 1, done)
                                Try
-                                   acts(done.Count - 1)(dlg)
+                                   acts(index)(dlg)
                                Catch ex As Exception
-                                   Answered = ex
+                                   If Answered Is Nothing Then Answered = ex
                                Finally
                                    If dlg.Visible AndAlso dlg.DialogResult = DialogResult.None Then dlg.DialogResult = DialogResult.Cancel
-                                   If done.Count = acts.Length Then t.Stop()
                                End Try
                            End Sub
         t.Start()
     End Sub
 
+    Private Sub StopWatching()
+        For Each t In Watches.ToList() : t.Stop() : t.Dispose() : Next
+        Watches.Clear()
+    End Sub
+
     ''' <summary>Stops answering, and throws what went wrong in an answered window.</summary>
     Public Sub Rethrow()
-        Watch.Stop()
-        Watch.Dispose()
+        StopWatching()
         If Answered IsNot Nothing Then Throw New Exception("In the window: " & Answered.Message, Answered)
     End Sub
 

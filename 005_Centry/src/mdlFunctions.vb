@@ -339,8 +339,8 @@ Module mdlFunctions
         Return dRow
     End Function
 
-    ' Callers that open a record without a parent form (frmMain.OpenCase, PersonControl) give two arguments.
-    Friend Function EditRecord(ByVal tForm As Object, ByVal ID As Long?) As Long?
+    ' Callers that open a record without a parent form (frmMain.OpenCase, PersonControl) give two arguments, a new record (mdlData, mdlFinancial) only the form.
+    Friend Function EditRecord(ByVal tForm As Object, Optional ByVal ID As Long? = Nothing) As Long?
         Return EditRecord(tForm, ID, Nothing)
     End Function
 

@@ -97,6 +97,15 @@ Namespace DevExpress.XtraTab
         Public Shadows ReadOnly Property TabPages As XtraTabPageCollection
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
         Public Shadows ReadOnly Property Appearance As New AppearanceObject
+        ''' The control's padding around the pages (TabControl's own Padding is the header text's Point).
+        Public Shadows Property Padding As Padding
+            Get
+                Return DirectCast(Me, Control).Padding
+            End Get
+            Set(value As Padding)
+                DirectCast(Me, Control).Padding = value
+            End Set
+        End Property
         Public Property ClosePageButtonShowMode As ClosePageButtonShowMode
         Public Event SelectedPageChanged As TabPageChangedEventHandler
         Public Property HeaderLocation As TabHeaderLocation

@@ -753,13 +753,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub SaveLayoutToXml(ByVal path As String)
             LayoutXml().Save(path)
         End Sub
-        Public Sub SaveLayoutToStream(ByVal stream As Stream)
+        Public Sub SaveLayoutToStream(ByVal stream As Stream, Optional ByVal options As Object = Nothing)
             LayoutXml().Save(stream)
         End Sub
         Public Sub RestoreLayoutFromXml(ByVal path As String)
             RestoreLayout(XElement.Load(path))
         End Sub
-        Public Sub RestoreLayoutFromStream(ByVal stream As Stream)
+        Public Sub RestoreLayoutFromStream(ByVal stream As Stream, Optional ByVal options As Object = Nothing)
             RestoreLayout(XElement.Load(stream))
         End Sub
         Private Function LayoutXml() As XElement

@@ -131,7 +131,7 @@ Partial Public Class frmAdministration
 		End Try
 	End Sub
 
-	Private InvoicePatternChooserMenuActivator As MenuActivator = Nothing
+	Private InvoicePatternChooserMenuActivator As DevExpress.XtraEditors.SimpleButton = Nothing
 
 	Private Sub pb_sms_test_Click(sender As System.Object, e As System.EventArgs) Handles pb_sms_test.Click
 		Try
@@ -670,7 +670,7 @@ Partial Public Class frmAdministration
 	Private Sub gcHolidays_DoubleClick(sender As Object, e As EventArgs) Handles gcHolidays.DoubleClick
 		Try
 			Dim p As Point
-			p = gvHolidays.GridControl.PointToClient(Control.MousePosition)
+			p = gvHolidays.GridControl.PointToClient(System.Windows.Forms.Control.MousePosition)
 			Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo
 			info = Me.gvHolidays.CalcHitInfo(p)
 			' Only double-clicks on a row open the editor. Clicks on headers or empty space are

@@ -203,7 +203,7 @@ Public Class frmOrganization
                     "ORDER BY name, surname"
 
             Dim parameters() As DatabaseLayerParameter = Nothing
-            AddDabaseLayerParameter(parameters, "search_keyword", DB_TYPE_STRING, sKeyword)
+            AddDabaseLayerParameter(parameters, "search_keyword", DatabaseLayerDBType.STRING, sKeyword)
 
             ' Each search replaces the whole list. Users moved out of the unit and not matched by
             ' the keyword drop from view.

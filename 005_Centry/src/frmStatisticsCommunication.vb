@@ -327,15 +327,15 @@ Public Class frmStatisticsCommunication
                     End If
                     PlayAudioFile(FileName, False)
                 Else
-                    Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.Call, IdCommunication, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.PHONE_CALL, IdCommunication, Nothing, Nothing, Nothing, Nothing, Nothing)
                 End If
 
             Case "SMS"
                 Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.SMS, IdCommunication, DBNullNothing(DRow("person_id")), DBNullNothing(DRow("document_id")), Nothing, Nothing, Nothing)
             Case "MAIL"
-                Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.Mail, IdCommunication, DBNullNothing(DRow("person_id")), DBNullNothing(DRow("document_id")), Nothing, Nothing, Nothing)
+                Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.EMAIL, IdCommunication, DBNullNothing(DRow("person_id")), DBNullNothing(DRow("document_id")), Nothing, Nothing, Nothing)
             Case "VOICE"
-                Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.VoiceMail, IdCommunication, Nothing, Nothing, Nothing, Nothing, Nothing)
+                Centry.Media.Utils.mdlMediaUtils.ViewSavedMedia(MediaType.VOICE_MESSAGE, IdCommunication, Nothing, Nothing, Nothing, Nothing, Nothing)
 
         End Select
 

@@ -146,13 +146,13 @@ Public Class frmSystemActivity
 
             Select Case type
                 Case "CALL"
-                    ViewSavedMedia(mdlEnumerators.MediaType.MEDIA_TYPE_CALL, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.PHONE_CALL, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
                 Case "SMS"
-                    ViewSavedMedia(mdlEnumerators.MediaType.MEDIA_TYPE_SMS, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.SMS, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
                 Case "MAIL"
-                    ViewSavedMedia(mdlEnumerators.MediaType.MEDIA_TYPE_MAIL, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.EMAIL, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
                 Case "VOICE"
-                    ViewSavedMedia(mdlEnumerators.MediaType.MEDIA_TYPE_VOICE, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
+                    ViewSavedMedia(mdlEnumerators.MediaType.VOICE_MESSAGE, communicationId, Nothing, Nothing, Nothing, Nothing, Nothing)
             End Select
 
         End If

@@ -55,7 +55,7 @@ Module mdlFunctions
         Dim ComLine() As String
         Dim CParam() As String = Nothing
 
-        ComLine = GetCommandLineArgs()
+        ComLine = Environment.GetCommandLineArgs()
         For Each ComL As String In ComLine
             If ComL = "" Then Continue For
 
@@ -2684,7 +2684,7 @@ Module mdlFunctions
 
         Dim ContentFolder As Integer = 0
         Dim ContentSubFolders As New List(Of Integer)
-        Dim BC As FileInformation = FileSystem.mdlFileSystem.BrowseDirectory("CONTENT", False)
+        Dim BC As FileInformation = FileSystem.mdlFileSystem.BrowseDirectory("CONTENT", False, "")
         If Not BC Is Nothing Then
             For Each fi As FileInformation In BC
                 ' A folder name that is not a number parses as 0 and still enters the list. When
@@ -2701,7 +2701,7 @@ Module mdlFunctions
         End If
         Dim Subfolder As String = "CONTENT" + "\" + ContentFolder.ToString
         If DirectoryExists(Subfolder) Then
-            If FileSystem.mdlFileSystem.FileBrowse(Subfolder).Count >= 1000 Then
+            If FileSystem.mdlFileSystem.FileBrowse(Subfolder, "", False).Count >= 1000 Then
                 ContentFolder += 1
                 Subfolder = "CONTENT" + "\" + ContentFolder.ToString
             End If

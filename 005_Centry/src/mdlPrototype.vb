@@ -186,8 +186,8 @@ Public Class MediaProtypeViewModel
     Public Property PersonPhone As String
 
     Public Property CommunicationID As System.Nullable(Of Long)
-    Public Property Recording As VoIP.Enumerators.RecordActionType = VoIP.Enumerators.RecordActionType.Default
-    Public Property SaveRecording As VoIP.Enumerators.RecordActionType = VoIP.Enumerators.RecordActionType.Default
+    Public Property Recording As VoIP.Enumerators.RecordActionType = VoIP.Enumerators.RecordActionType.Manual
+    Public Property SaveRecording As VoIP.Enumerators.RecordActionType = VoIP.Enumerators.RecordActionType.Manual
     Public Property RecordedFileName As String = ""
     Public Property RecordedFileId As System.Nullable(Of Long)
     Public Property RecordingType As Integer
@@ -200,17 +200,17 @@ Public Class MediaProtypeViewModel
             ' and switches recording and saving off. For example, setting 7 reads back as 1.
             Select Case value
                 Case 2
-                    Recording = VoIP.Enumerators.RecordActionType.InOut
-                    SaveRecording = VoIP.Enumerators.RecordActionType.InOut
+                    Recording = VoIP.Enumerators.RecordActionType.Automatic
+                    SaveRecording = VoIP.Enumerators.RecordActionType.Automatic
                 Case 3
-                    Recording = VoIP.Enumerators.RecordActionType.InOut
-                    SaveRecording = VoIP.Enumerators.RecordActionType.Default
+                    Recording = VoIP.Enumerators.RecordActionType.Automatic
+                    SaveRecording = VoIP.Enumerators.RecordActionType.Manual
                 Case 4
-                    Recording = VoIP.Enumerators.RecordActionType.Default
-                    SaveRecording = VoIP.Enumerators.RecordActionType.Default
+                    Recording = VoIP.Enumerators.RecordActionType.Manual
+                    SaveRecording = VoIP.Enumerators.RecordActionType.Manual
                 Case Else
-                    Recording = VoIP.Enumerators.RecordActionType.None
-                    SaveRecording = VoIP.Enumerators.RecordActionType.None
+                    Recording = VoIP.Enumerators.RecordActionType.Disabled
+                    SaveRecording = VoIP.Enumerators.RecordActionType.Disabled
                     _RecordingType = 1
             End Select
 

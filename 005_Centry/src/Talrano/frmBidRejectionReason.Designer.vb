@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmBidRejectionReason
     Inherits DevExpress.XtraEditors.XtraForm
@@ -252,4 +251,3 @@ Partial Class frmBidRejectionReason
     Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
     Friend WithEvents Naziv As ObdaBex.Workspace.ElreVexTextEdit
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 Public Class frmBidRejectionReason
 
     Private Sub pb_spremi_Click(sender As Object, e As EventArgs) Handles pb_spremi.Click
@@ -20,4 +19,3 @@ Public Class frmBidRejectionReason
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmDocumentationType
     Inherits DevExpress.XtraEditors.XtraForm
@@ -31,7 +30,7 @@ Partial Class frmDocumentationType
         Me.pb_cancel = New ObdaBex.Workspace.ElreVexSimpleButton()
         Me.pb_save = New ObdaBex.Workspace.ElreVexSimpleButton()
         Me.TM = New ObdaBex.Database.TransactionManager(Me.components)
-        Me.UserId = New Talrano.ChooserControl()
+        Me.UserId = New ChooserControl()
         CType(Me.txtName.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtCode.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.checkActive.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -185,16 +184,16 @@ Partial Class frmDocumentationType
         '
         'UserId
         '
-        Me.UserId.TalranoAddNewAllowed = True
-        Me.UserId.TalranoAutoFetchDataOnPopup = True
-        Me.UserId.TalranoDataObjectType = Talrano.mdlEnumerators.DataObjectType.User
-        Me.UserId.TalranoEnabledEntry = True
-        Me.UserId.TalranoEnabledFinder = True
-        Me.UserId.TalranoReadOnly = False
-        Me.UserId.TalranoReadOnlyShowLabel = False
-        Me.UserId.TalranoRemoveAllowed = True
-        Me.UserId.TalranoShowOnlyButton = False
-        Me.UserId.TalranoWhere = ""
+        Me.UserId.CentryAddNewAllowed = True
+        Me.UserId.CentryAutoFetchDataOnPopup = True
+        Me.UserId.CentryDataObjectType = mdlEnumerators.DataObjectType.User
+        Me.UserId.CentryEnabledEntry = True
+        Me.UserId.CentryEnabledFinder = True
+        Me.UserId.CentryReadOnly = False
+        Me.UserId.CentryReadOnlyShowLabel = False
+        Me.UserId.CentryRemoveAllowed = True
+        Me.UserId.CentryShowOnlyButton = False
+        Me.UserId.CentryWhere = ""
         Me.UserId.ID = Nothing
         Me.UserId.IDArray = CType(resources.GetObject("UserId.IDArray"), System.Collections.Generic.List(Of Long))
         Me.UserId.Location = New System.Drawing.Point(12, 94)
@@ -261,7 +260,6 @@ Partial Class frmDocumentationType
     Friend WithEvents checkActive As ObdaBex.Workspace.ElreVexCheckEdit
     Friend WithEvents pb_cancel As ObdaBex.Workspace.ElreVexSimpleButton
     Friend WithEvents pb_save As ObdaBex.Workspace.ElreVexSimpleButton
-    Friend WithEvents UserId As Talrano.ChooserControl
+    Friend WithEvents UserId As ChooserControl
     Public WithEvents TM As ObdaBex.Database.TransactionManager
 End Class
-End Namespace

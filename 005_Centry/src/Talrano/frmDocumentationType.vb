@@ -1,7 +1,6 @@
 Imports Centry
 Imports DevExpress.XtraEditors
 
-Namespace Global.Talrano
 Public Class frmDocumentationType
 
     Private Sub pb_save_Click(sender As System.Object, e As System.EventArgs) Handles pb_save.Click
@@ -46,4 +45,3 @@ Public Class frmDocumentationType
     End Sub
 
 End Class
-End Namespace

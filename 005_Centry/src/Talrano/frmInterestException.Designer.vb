@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmInterestException
     Inherits DevExpress.XtraEditors.XtraForm
@@ -30,7 +29,7 @@ Partial Class frmInterestException
         Me.ElreVexSpaceLabel1 = New ObdaBex.Workspace.ElreVexSpaceLabel()
         Me.ElreVexSpaceLabel2 = New ObdaBex.Workspace.ElreVexSpaceLabel()
         Me.TM = New ObdaBex.Database.TransactionManager(Me.components)
-        Me.UserId = New Talrano.ChooserControl()
+        Me.UserId = New ChooserControl()
         CType(Me.DateFrom.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DateFrom.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DateTo.Properties.CalendarTimeProperties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -169,16 +168,16 @@ Partial Class frmInterestException
         '
         'UserId
         '
-        Me.UserId.TalranoAddNewAllowed = True
-        Me.UserId.TalranoAutoFetchDataOnPopup = True
-        Me.UserId.TalranoDataObjectType = mdlEnumerators.DataObjectType.[User]
-        Me.UserId.TalranoEnabledEntry = True
-        Me.UserId.TalranoEnabledFinder = True
-        Me.UserId.TalranoReadOnly = False
-        Me.UserId.TalranoReadOnlyShowLabel = False
-        Me.UserId.TalranoRemoveAllowed = True
-        Me.UserId.TalranoShowOnlyButton = False
-        Me.UserId.TalranoWhere = ""
+        Me.UserId.CentryAddNewAllowed = True
+        Me.UserId.CentryAutoFetchDataOnPopup = True
+        Me.UserId.CentryDataObjectType = mdlEnumerators.DataObjectType.[User]
+        Me.UserId.CentryEnabledEntry = True
+        Me.UserId.CentryEnabledFinder = True
+        Me.UserId.CentryReadOnly = False
+        Me.UserId.CentryReadOnlyShowLabel = False
+        Me.UserId.CentryRemoveAllowed = True
+        Me.UserId.CentryShowOnlyButton = False
+        Me.UserId.CentryWhere = ""
         Me.UserId.ID = Nothing
         Me.UserId.IDArray = CType(resources.GetObject("UserId.IDArray"), System.Collections.Generic.List(Of Long))
         Me.UserId.Location = New System.Drawing.Point(6, 84)
@@ -246,4 +245,3 @@ Partial Class frmInterestException
     Friend WithEvents UserId As ChooserControl
     Public WithEvents TM As ObdaBex.Database.TransactionManager
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 Public Class frmInterestException
 
 #Region " Form Event "
@@ -46,4 +45,3 @@ Public Class frmInterestException
 #End Region
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports Centry
-Namespace Global.Talrano
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmUser
     Inherits ObdaBex.Workspace.ElreVexEditForm
@@ -57,7 +56,7 @@ Partial Class frmUser
         Me.ElreVexPictureEdit1 = New ObdaBex.Workspace.ElreVexPictureEdit()
         Me.pb_spremi = New ObdaBex.Workspace.ElreVexSimpleButton()
         Me.ElreVexSpaceLabel5 = New ObdaBex.Workspace.ElreVexSpaceLabel()
-        Me.chooserOrganization = New Talrano.ChooserControl()
+        Me.chooserOrganization = New ChooserControl()
         CType(Me.txtIme.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtPrezime.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtAdresa.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -762,16 +761,16 @@ Partial Class frmUser
         '
         'chooserOrganization
         '
-        Me.chooserOrganization.TalranoAddNewAllowed = True
-        Me.chooserOrganization.TalranoAutoFetchDataOnPopup = True
-        Me.chooserOrganization.TalranoDataObjectType = Talrano.mdlEnumerators.DataObjectType.Organization
-        Me.chooserOrganization.TalranoEnabledEntry = True
-        Me.chooserOrganization.TalranoEnabledFinder = True
-        Me.chooserOrganization.TalranoReadOnly = False
-        Me.chooserOrganization.TalranoReadOnlyShowLabel = False
-        Me.chooserOrganization.TalranoRemoveAllowed = True
-        Me.chooserOrganization.TalranoShowOnlyButton = False
-        Me.chooserOrganization.TalranoWhere = ""
+        Me.chooserOrganization.CentryAddNewAllowed = True
+        Me.chooserOrganization.CentryAutoFetchDataOnPopup = True
+        Me.chooserOrganization.CentryDataObjectType = mdlEnumerators.DataObjectType.Organization
+        Me.chooserOrganization.CentryEnabledEntry = True
+        Me.chooserOrganization.CentryEnabledFinder = True
+        Me.chooserOrganization.CentryReadOnly = False
+        Me.chooserOrganization.CentryReadOnlyShowLabel = False
+        Me.chooserOrganization.CentryRemoveAllowed = True
+        Me.chooserOrganization.CentryShowOnlyButton = False
+        Me.chooserOrganization.CentryWhere = ""
         Me.chooserOrganization.ID = Nothing
         Me.chooserOrganization.Location = New System.Drawing.Point(118, 79)
         Me.chooserOrganization.Name = "chooserOrganization"
@@ -881,4 +880,3 @@ Partial Class frmUser
     Friend WithEvents ElreVexSpaceLabel5 As ObdaBex.Workspace.ElreVexSpaceLabel
     Friend WithEvents chooserOrganization As ChooserControl
 End Class
-End Namespace

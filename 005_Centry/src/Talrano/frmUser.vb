@@ -1,6 +1,5 @@
 Imports Centry
 Imports ObdaBex.Database
-Namespace Global.Talrano
 Public Class frmUser
     Dim CurrentAlias As String = ""
     Dim CurrentTable As String = ""
@@ -136,4 +135,3 @@ Public Class frmUser
         Password.Enabled = Not WindowsAuth.Checked
     End Sub
 End Class
-End Namespace

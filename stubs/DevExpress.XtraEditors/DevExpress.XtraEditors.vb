@@ -2992,6 +2992,9 @@ Namespace DevExpress.XtraEditors
     ''' A list of check boxes over a Windows Forms CheckedListBox.
     Public Class CheckedListBoxControl
         Inherits CheckedListBox
+        Implements ISupportInitialize
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit : End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit : End Sub
         Public Sub New()
             IntegralHeight = False
             AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)

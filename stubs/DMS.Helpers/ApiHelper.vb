@@ -105,7 +105,7 @@ Namespace DMS.Helpers.NET
         ''' <summary>Opens a session for an application and user; the local store keeps no accounts, so any named user gets a token.</summary>
         Public Function Login(username As String, password As String, Optional attempts As Integer = 1) As Guid?
             Directory.CreateDirectory(Root)
-            Token = If(String.IsNullOrEmpty(AppID) OrElse String.IsNullOrEmpty(username), Nothing, Guid.NewGuid())
+            Token = If(String.IsNullOrEmpty(AppID) OrElse String.IsNullOrEmpty(username), New Guid?(), Guid.NewGuid())
             Return Answer(Methods.Login, Token)
         End Function
 

@@ -107,7 +107,7 @@ Module Functions
             End If
             System.Windows.Forms.Application.DoEvents()
 
-            Dim sCentryFile As String = sApplicationPath + "centry.dll"
+            Dim sCentryFile As String = sApplicationPath + "Centry.dll"
 
             ' Registered before anything is loaded from centry.dll, so its dependencies can be
             ' found in subfolders.

@@ -372,7 +372,7 @@ Namespace DevExpress.XtraScheduler
         Public ReadOnly Property DayCellSpecial As New AppearanceObject
     End Class
 
-    Public Class SchedulerControl : Inherits System.Windows.Forms.Control
+    Public Class SchedulerControl : Inherits System.Windows.Forms.Control : Implements ISupportInitialize
         Private ReadOnly list As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .HideSelection = False}
         Private _storage As SchedulerStorage, _start As DateTime = DateTime.Today, _viewType As SchedulerViewType, updating As Integer, filling As Boolean
         Private ReadOnly selection As New AppointmentBaseCollection
@@ -445,6 +445,12 @@ Namespace DevExpress.XtraScheduler
         End Sub
         Public Sub EndUpdate()
             updating = Math.Max(0, updating - 1) : RefreshData()
+        End Sub
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            BeginUpdate()
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            EndUpdate()
         End Sub
         Private Sub StorageChanged(sender As Object, e As EventArgs)
             RefreshData()

@@ -31,7 +31,7 @@ Public Class ChooserControl
 
     Private _ID As Nullable(Of Long)
     Private _IDArray As New List(Of Long)
-    Private _Text As String
+    Private _Text As String = ""
     Private _CentryAddNewAllowed As Boolean
     Private _CentryEnabledEntry As Boolean = True
     Private _CentryEnabledFinder As Boolean = True

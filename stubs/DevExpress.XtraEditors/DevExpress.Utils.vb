@@ -192,7 +192,7 @@ Namespace DevExpress.Utils
                 Try
                     c.BackColor = _back
                 Catch ex As ArgumentException
-                    c.BackColor = If(c.Parent IsNot Nothing, c.Parent.BackColor, SystemColors.Control)
+                    c.BackColor = If(c.Parent IsNot Nothing AndAlso c.Parent.BackColor.A = 255, c.Parent.BackColor, SystemColors.Control)
                 End Try
             End If
             If Options.UseForeColor AndAlso Not _fore.IsEmpty Then c.ForeColor = _fore
@@ -254,9 +254,14 @@ Namespace DevExpress.Utils
         Public ReadOnly Property Images As New List(Of Image)
         Public Sub New()
         End Sub
+        ''' A stream from a .resx keeps how many images the collection held (Count); each comes back as a blank placeholder.
         Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+            For Each entry As Runtime.Serialization.SerializationEntry In info
+                If entry.Name = "Count" Then For i As Integer = 1 To CInt(entry.Value) : Images.Add(New Bitmap(16, 16)) : Next
+            Next
         End Sub
         Public Sub GetObjectData(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext) Implements Runtime.Serialization.ISerializable.GetObjectData
+            info.AddValue("Count", Images.Count)
         End Sub
     End Class
 

@@ -1,5 +1,6 @@
 ' Small stand-in for the DevExpress.XtraRichEdit.UI namespace, written from the callers in this repository.
-' The bars, ribbon pages and command items exist so that the designer files build. The bar controller joins
+' The bars, ribbon pages and command items exist so that the designer files build; each shows a caption made
+' from its type's name ("ToggleFontBoldItem" is "Font Bold"). The bar controller joins
 ' its items to its RichEditControl: undo/redo, clipboard, bold/italic/underline/strikeout, alignment, bullets,
 ' indent, font size, case and zoom act on the control's RichTextBox; the other items do nothing.
 Imports System.ComponentModel
@@ -10,10 +11,42 @@ Namespace DevExpress.XtraRichEdit.UI
     Public Class RichEditBar : Inherits Bar
         Public Property Control As RichEditControl
     End Class
-    Public Class RichEditCommandButtonItem : Inherits BarButtonItem : End Class
-    Public Class RichEditCommandCheckItem : Inherits BarCheckItem : End Class
-    Public Class RichEditCommandSubItem : Inherits BarSubItem : End Class
-    Public Class RichEditCommandEditItem : Inherits BarEditItem : End Class
+    Friend Module Captions
+        Friend Function CaptionOf(t As Type) As String
+            Dim n = System.Text.RegularExpressions.Regex.Replace(t.Name, "^(Toggle|Show)|(UICommand|UI)?(Item|RibbonPageGroup|RibbonPage)\d*$", "")
+            Return System.Text.RegularExpressions.Regex.Replace(n, "(?<=[a-z])(?=[A-Z])", " ")
+        End Function
+    End Module
+    Public Class RichEditCommandButtonItem : Inherits BarButtonItem
+        Public Sub New()
+            Caption = CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class RichEditCommandCheckItem : Inherits BarCheckItem
+        Public Sub New()
+            Caption = CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class RichEditCommandSubItem : Inherits BarSubItem
+        Public Sub New()
+            Caption = CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class RichEditCommandEditItem : Inherits BarEditItem
+        Public Sub New()
+            Caption = CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class RichEditRibbonPage : Inherits RibbonPage
+        Public Sub New()
+            Text = CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class RichEditRibbonPageGroup : Inherits RibbonPageGroup
+        Public Sub New()
+            Text = CaptionOf(Me.GetType())
+        End Sub
+    End Class
     Public Class RichEditGalleryItem : Inherits BarItem
         Public ReadOnly Property Gallery As New InRibbonGallery
         Public Property PopupGallery As Object
@@ -30,26 +63,26 @@ Namespace DevExpress.XtraRichEdit.UI
     Public Class ClipboardBar : Inherits RichEditBar : End Class
     Public Class FontBar : Inherits RichEditBar : End Class
     Public Class ParagraphBar : Inherits RichEditBar : End Class
-    Public Class FileRibbonPage : Inherits RibbonPage : End Class
-    Public Class HomeRibbonPage : Inherits RibbonPage : End Class
-    Public Class InsertRibbonPage : Inherits RibbonPage : End Class
-    Public Class ViewRibbonPage : Inherits RibbonPage : End Class
-    Public Class ClipboardRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class CommonRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class DocumentViewsRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class EditingRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class FontRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class HeaderFooterRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class IllustrationsRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class LinksRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class PagesRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class ParagraphRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class ShowRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class StylesRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class SymbolsRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class TablesRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class TextRibbonPageGroup : Inherits RibbonPageGroup : End Class
-    Public Class ZoomRibbonPageGroup : Inherits RibbonPageGroup : End Class
+    Public Class FileRibbonPage : Inherits RichEditRibbonPage : End Class
+    Public Class HomeRibbonPage : Inherits RichEditRibbonPage : End Class
+    Public Class InsertRibbonPage : Inherits RichEditRibbonPage : End Class
+    Public Class ViewRibbonPage : Inherits RichEditRibbonPage : End Class
+    Public Class ClipboardRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class CommonRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class DocumentViewsRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class EditingRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class FontRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class HeaderFooterRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class IllustrationsRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class LinksRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class PagesRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class ParagraphRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class ShowRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class StylesRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class SymbolsRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class TablesRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class TextRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
+    Public Class ZoomRibbonPageGroup : Inherits RichEditRibbonPageGroup : End Class
     Public Class ChangeFontNameItem : Inherits RichEditCommandEditItem : End Class
     Public Class ChangeFontSizeItem : Inherits RichEditCommandEditItem : End Class
     Public Class ChangeStyleItem : Inherits RichEditCommandEditItem : End Class

@@ -1,5 +1,6 @@
 ' Small stand-in for the DevExpress.XtraScheduler.UI namespace, written from the callers in this repository.
-' The scheduler's bars and command items exist so that the designer files build; the bar controller joins its
+' The scheduler's bars and command items exist so that the designer files build, each with a caption made from
+' its type's name; the bar controller joins its
 ' items to its SchedulerControl: new appointment, open, delete, navigation, today, view switches, print and
 ' preview act on it, the other items do nothing. The resource editors keep their scheduler only.
 Imports System.ComponentModel
@@ -12,11 +13,28 @@ Namespace DevExpress.XtraScheduler.UI
     Public Class SchedulerBar : Inherits Bar
         Public Property Control As SchedulerControl
     End Class
-    Public Class SchedulerCommandButtonItem : Inherits BarButtonItem : End Class
-    Public Class SchedulerCommandCheckItem : Inherits BarCheckItem : End Class
-    Public Class SchedulerCommandSubItem : Inherits BarSubItem : End Class
-    Public Class ChangeAppointmentReminderItem : Inherits BarEditItem : End Class
-    Public Class ChangeScaleWidthItem : Inherits BarEditItem
+    Public Class SchedulerCommandButtonItem : Inherits BarButtonItem
+        Public Sub New()
+            Caption = DevExpress.XtraRichEdit.UI.CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class SchedulerCommandCheckItem : Inherits BarCheckItem
+        Public Sub New()
+            Caption = DevExpress.XtraRichEdit.UI.CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class SchedulerCommandSubItem : Inherits BarSubItem
+        Public Sub New()
+            Caption = DevExpress.XtraRichEdit.UI.CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class SchedulerCommandEditItem : Inherits BarEditItem
+        Public Sub New()
+            Caption = DevExpress.XtraRichEdit.UI.CaptionOf(Me.GetType())
+        End Sub
+    End Class
+    Public Class ChangeAppointmentReminderItem : Inherits SchedulerCommandEditItem : End Class
+    Public Class ChangeScaleWidthItem : Inherits SchedulerCommandEditItem
         Public Property UseCommandCaption As Boolean
     End Class
     Public Class AppointmentBar : Inherits SchedulerBar : End Class

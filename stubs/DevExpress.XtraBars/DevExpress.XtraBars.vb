@@ -900,10 +900,16 @@ Namespace DevExpress.XtraBars
             Dim vertical = Dock = DockStyle.Left OrElse Dock = DockStyle.Right
             Dim total = bars.Where(Function(b) b.Visible).Sum(Function(b) If(vertical, b.Strip.GetPreferredSize(New Size(0, Height)).Width, b.Strip.GetPreferredSize(New Size(Width, 0)).Height))
             If vertical Then
-                Width = total
+                _wanted = New Size(total, -1) : Width = total
             ElseIf Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom OrElse AutoSize Then
-                Height = total
+                _wanted = New Size(-1, total) : Height = total
             End If
+        End Sub
+        Private _wanted As New Size(-1, -1)
+        ''' Under Mono a late size message from the window system can undo the size just set; it is set again.
+        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            If IsHandleCreated AndAlso ((_wanted.Width >= 0 AndAlso Width <> _wanted.Width) OrElse (_wanted.Height >= 0 AndAlso Height <> _wanted.Height)) Then BeginInvoke(New MethodInvoker(AddressOf Arrange))
         End Sub
     End Class
 

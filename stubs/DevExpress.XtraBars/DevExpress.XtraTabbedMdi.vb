@@ -97,6 +97,7 @@ Namespace DevExpress.XtraTabbedMdi
                 If _tabs.SelectedTab IsNot value.Tab Then
                     _selecting = True : _tabs.SelectedTab = value.Tab : _selecting = False
                 End If
+                value.MdiChild.BringToFront()
                 If _parent?.ActiveMdiChild IsNot value.MdiChild Then value.MdiChild.Activate()
                 RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
             End Set
@@ -135,8 +136,7 @@ Namespace DevExpress.XtraTabbedMdi
             Dim p As New XtraMdiTabPage(f)
             Pages.Add(p)
             f.FormBorderStyle = FormBorderStyle.None
-            f.WindowState = FormWindowState.Maximized
-            AddHandler f.Load, Sub() f.WindowState = FormWindowState.Maximized
+            f.Dock = DockStyle.Fill
             AddHandler f.TextChanged, Sub() p.Text = f.Text
             _selecting = True : _tabs.TabPages.Add(p.Tab) : _tabs.SelectedTab = p.Tab : _selecting = False
             _bar.Visible = True
@@ -144,6 +144,7 @@ Namespace DevExpress.XtraTabbedMdi
         End Sub
         Private Sub ChildActivated(ByVal sender As Object, ByVal e As EventArgs)
             Dim p = If(_parent.ActiveMdiChild Is Nothing, Nothing, Pages(_parent.ActiveMdiChild))
+            If p IsNot Nothing Then p.MdiChild.BringToFront()
             If p IsNot Nothing AndAlso _tabs.SelectedTab IsNot p.Tab Then
                 _selecting = True : _tabs.SelectedTab = p.Tab : _selecting = False
                 RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)

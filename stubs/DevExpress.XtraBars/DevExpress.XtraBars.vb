@@ -893,7 +893,10 @@ Namespace DevExpress.XtraBars
         Public Property Manager As BarManager
         Public Overridable Property AutoSizeInLayoutControl As Boolean
         Public ReadOnly Property Appearance As New AppearanceObject
-        Friend Overridable Sub Arrange()
+        Friend Sub Arrange()
+            _retries = 0 : DoArrange()
+        End Sub
+        Private Sub DoArrange()
             Dim bars = Controls.OfType(Of ToolStrip).Select(Function(s) s.Bar).Where(Function(b) b IsNot Nothing).OrderBy(Function(b) b.DockRow).ThenBy(Function(b) b.DockCol).ToList
             ' The last control in the collection docks first, so the first row is sent to the back last.
             For i As Integer = bars.Count - 1 To 0 Step -1 : bars(i).Strip.SendToBack() : Next
@@ -905,11 +908,14 @@ Namespace DevExpress.XtraBars
                 _wanted = New Size(-1, total) : Height = total
             End If
         End Sub
-        Private _wanted As New Size(-1, -1)
-        ''' Under Mono a late size message from the window system can undo the size just set; it is set again.
+        Private _wanted As New Size(-1, -1), _retries As Integer
+        ''' Under Mono a late size message from the window system can undo the size just set; it is set again (a few times
+        ''' at most, in case the container insists).
         Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
             MyBase.OnSizeChanged(e)
-            If IsHandleCreated AndAlso ((_wanted.Width >= 0 AndAlso Width <> _wanted.Width) OrElse (_wanted.Height >= 0 AndAlso Height <> _wanted.Height)) Then BeginInvoke(New MethodInvoker(AddressOf Arrange))
+            If IsHandleCreated AndAlso _retries < 3 AndAlso ((_wanted.Width >= 0 AndAlso Width <> _wanted.Width) OrElse (_wanted.Height >= 0 AndAlso Height <> _wanted.Height)) Then
+                _retries += 1 : BeginInvoke(New MethodInvoker(AddressOf DoArrange))
+            End If
         End Sub
     End Class
 

@@ -156,9 +156,13 @@ Public Class ChooserControl
         End Get
     End Property
 
+    ''' <summary>
+    ''' The compiler emits no initializer for _Text (the name VB keeps for Text's backing field), so
+    ''' _Text starts as Nothing: a text never set reads as empty, as a control's text does.
+    ''' </summary>
     Public Overrides Property Text As String
         Get
-            Return _Text
+            Return If(_Text, "")
         End Get
         Set(ByVal Value As String)
             _Text = Value

@@ -78,6 +78,9 @@ Namespace DMS.Helpers.NET
             End If
         End Sub
 
+        ''' <summary>Calls on the store are served one at a time, as the server serves its requests.</summary>
+        Private Shared ReadOnly Serving As New Object
+
         Private Function Answer(Of T)(method As Methods, value As T) As T
             RaiseEvent OnUploadEnded(Me, New ApiWebRequestArgs With {.Method = method.ToString(), .Response = value, .Content = Text.Encoding.UTF8.GetBytes(JsonConvert.SerializeObject(value))})
             Return value
@@ -135,14 +138,18 @@ Namespace DMS.Helpers.NET
         End Function
 
         Public Function DownloadFile(client As ClientData, file As String) As Byte()
-            Return Answer(Methods.DownloadFile, IO.File.ReadAllBytes(Local(client, file)))
+            SyncLock Serving
+                Return Answer(Methods.DownloadFile, IO.File.ReadAllBytes(Local(client, file)))
+            End SyncLock
         End Function
 
         ''' <summary>Stores the content under the path, creating its folders and replacing a file of the same name.</summary>
         Public Function UploadFile(client As ClientData, file As String, content As Byte()) As Boolean
             Dim target As String = Local(client, file)
-            Directory.CreateDirectory(Path.GetDirectoryName(target))
-            IO.File.WriteAllBytes(target, content)
+            SyncLock Serving
+                Directory.CreateDirectory(Path.GetDirectoryName(target))
+                IO.File.WriteAllBytes(target, content)
+            End SyncLock
             Return Answer(Methods.UploadFile, True)
         End Function
 
@@ -161,17 +168,21 @@ Namespace DMS.Helpers.NET
         ''' <summary>False when the source is missing or the target exists and may not be replaced.</summary>
         Private Function Transfer(client As ClientData, source As String, target As String, keepSource As Boolean, overwrite As Boolean) As Boolean
             Dim s As String = Local(client, source), t As String = Local(client, target)
-            If Not IO.File.Exists(s) OrElse (IO.File.Exists(t) AndAlso Not overwrite) Then Return False
-            Directory.CreateDirectory(Path.GetDirectoryName(t))
-            IO.File.Copy(s, t, True)
-            If Not keepSource AndAlso s <> t Then IO.File.Delete(s)
+            SyncLock Serving
+                If Not IO.File.Exists(s) OrElse (IO.File.Exists(t) AndAlso Not overwrite) Then Return False
+                Directory.CreateDirectory(Path.GetDirectoryName(t))
+                IO.File.Copy(s, t, True)
+                If Not keepSource AndAlso s <> t Then IO.File.Delete(s)
+            End SyncLock
             Return True
         End Function
 
         Public Function DeleteFile(client As ClientData, file As String) As Boolean
-            Dim f As String = Local(client, file)
-            Dim found As Boolean = IO.File.Exists(f)
-            If found Then IO.File.Delete(f)
+            Dim f As String = Local(client, file), found As Boolean
+            SyncLock Serving
+                found = IO.File.Exists(f)
+                If found Then IO.File.Delete(f)
+            End SyncLock
             Return Answer(Methods.DeleteFile, found)
         End Function
 

@@ -51,29 +51,28 @@ Public Class MediaDmsTests
 
     ''' <summary>
     ''' A file opened from the DMS is a copy in the temporary folder; when the user saves it, the
-    ''' watcher stores it back under its DMS folder and name.
+    ''' watcher's change event stores it back under its DMS folder and name. The event is handed
+    ''' to the watcher's handler as the system raises it (the system's watcher itself stays off, so
+    ''' no thread outlives the test).
     ''' </summary>
     <Fact>
     Public Sub AnEditedCopyIsStoredBackInTheDms()
-        Dim edited As String = Path.Combine(Path.GetTempPath(), "centry-dms-" & Guid.NewGuid.ToString("N") & ".txt")
-        File.WriteAllText(edited, "prva verzija")
+        Dim name As String = "centry-dms-" & Guid.NewGuid.ToString("N") & ".txt"
+        Dim edited As String = Path.Combine(Path.GetTempPath(), name)
         Dim model = AppConfig.FileSystemModel
         Try
             AppConfig.FileSystemModel = FileSystemModelType.DMS
             DMS = SignedIn()
             DMSWatcherFileQueue.Add(New FilePrototypeViewModel("", edited) With {.DMSFilePath = "xRoot/CASE", .DMSFileName = "dopis.txt"})
-            DMSCreateFileWatcher()
-
             File.WriteAllText(edited, "druga verzija")
 
-            Dim until As Date = Now.AddSeconds(20)
-            While Now < until AndAlso Not (DMS.FileExists("xRoot/CASE", "dopis.txt") AndAlso Encoding.UTF8.GetString(DMS.GetFile("xRoot/CASE", "dopis.txt")) = "druga verzija")
-                Threading.Thread.Sleep(200)
-            End While
+            Dim onChanged = GetType(DMSManager).Assembly.GetType("Centry.mdlFileWatcher").GetMethod("DMSWatcherOnChanged", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic)
+            onChanged.Invoke(Nothing, {Nothing, New FileSystemEventArgs(WatcherChangeTypes.Changed, Path.GetTempPath(), name)})
+
             Assert.Equal("druga verzija", Encoding.UTF8.GetString(DMS.GetFile("xRoot/CASE", "dopis.txt")))
         Finally
-            AppConfig.FileSystemModel = model
             DMSWatcherFileQueue.Clear()
+            AppConfig.FileSystemModel = model
             DMS = Nothing
             File.Delete(edited)
         End Try

@@ -315,7 +315,7 @@ Namespace Media.SMS
                 Dim tmpPhoneNumber = ""
 
                 ' Splitting on LF after replacing CRLF turns both CRLF and LF into line breaks.
-                Dim MessageFinal = Message.Replace(Environment.NewLine, vbLf) ' Sidus mora imati \n za novi red i br.slova(vidljivih znakova)
+                Dim MessageFinal = Message.Replace(vbCrLf, vbLf) ' Sidus mora imati \n za novi red i br.slova(vidljivih znakova)
                 Dim messageEncoded = ""
 
                 Dim tmpSP = Settings.SMSMultilineString

@@ -10,9 +10,16 @@ Imports Xunit
 ''' files dropped on a case's document controls.
 ''' </summary>
 Public Class CasesFormTests
+    Implements IDisposable
+
+    Private ReadOnly culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("hr-HR")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
     Private Shared Function Find(Of T As Control)(form As Form, name As String) As T
@@ -106,6 +113,35 @@ Public Class CasesFormTests
         drop.ProcessDrop(mail)
 
         Assert.Equal({Path.GetFileName(file) & "=claim", "Opomena.msg=mail"}, got.ToArray)
+    End Sub
+
+    <Fact> Public Sub Reminders_DueOnTheStorage_AreListedOncePerAppointment_WithFiveMinutesOffered()
+        Using storage As New DevExpress.XtraScheduler.SchedulerStorage With {.RemindersCheckInterval = 50}
+            Using form As New frmCustomReminderForm(storage)
+                ' As frmMain hands the storage's alerts to its reminder window.
+                AddHandler storage.ReminderAlert, Sub(s, e) form.OnReminderAlert(e)
+                For Each subject In {"Poziv dužniku", "Rok plaćanja"}
+                    Dim apt = storage.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
+                    apt.SetId(CLng(storage.Appointments.Count + 1)) ' calendar ids are bigint
+                    apt.Subject = subject
+                    apt.Start = Now.AddMinutes(-1)
+                    apt.Reminders.Add(apt.CreateNewReminder())
+                    storage.Appointments.Add(apt)
+                Next
+                ' A second reminder of the first appointment falls due in the same alert.
+                storage.Appointments(0).Reminders.Add(storage.Appointments(0).CreateNewReminder())
+
+                Dim list = Find(Of DevExpress.XtraEditors.ListBoxControl)(form, "L1")
+                Dim until = Now.AddSeconds(5)
+                While list.Items.Count = 0 AndAlso Now < until
+                    Application.DoEvents()
+                    Thread.Sleep(20)
+                End While
+                Assert.Equal({"Poziv dužniku", "Rok plaćanja"}, list.Items.Cast(Of Object).Select(Function(i) i.ToString).ToArray)
+                Assert.Equal("2 podsjetnika", form.Text)
+                Assert.Equal("5 minuta", Find(Of DevExpress.XtraEditors.ComboBoxEdit)(form, "Podsjetnik").SelectedItem.ToString)
+            End Using
+        End Using
     End Sub
 
 End Class

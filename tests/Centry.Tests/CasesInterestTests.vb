@@ -9,10 +9,17 @@ Imports Xunit
 ''' InterestClass booking interest and payments into the case's ledger.
 ''' </summary>
 Public Class CasesInterestTests
+    Implements IDisposable
+
+    Private ReadOnly culture As CultureInfo = Thread.CurrentThread.CurrentCulture
 
     Public Sub New()
         ' The ledger filters its dates as d/M/yyyy text, as the program's Croatian locale reads them.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("hr-HR")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
     ''' <summary>interest_body rows: item_date, mark (G yearly, M monthly, D daily), interest_type (J simple, K compound), rate.</summary>

@@ -157,7 +157,7 @@ Public Class ChooserControl
     End Property
 
     ''' <summary>
-    ''' The compiler emits no initializer for _Text (the name VB keeps for Text's backing field), so
+    ''' The built assembly carries no initializer for _Text (the compiler drops it), so
     ''' _Text starts as Nothing: a text never set reads as empty, as a control's text does.
     ''' </summary>
     Public Overrides Property Text As String

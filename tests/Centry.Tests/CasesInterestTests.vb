@@ -123,4 +123,19 @@ Public Class CasesInterestTests
         Assert.Equal(50D, ic.GetObracunPotSum("P", Nothing, 0, True))
     End Sub
 
+    <Fact> Public Sub DebtCalculator_ReadsTheCaseFromSqlServer_AndEndsThereWithoutOne()
+        Dim saved = mdlVariables.Common
+        ' As the login leaves it when SQL Server on this machine cannot be reached.
+        mdlVariables.Common = New ObdaBex.Database.DatabaseLayer(ObdaBex.Database.DatabaseLayer.eDatabaseType.SqlServer)
+        Try
+            Assert.Throws(Of SqlClient.SqlException)(Sub() mdlVariables.Common.Connect("localhost", "centry", "centry", "Centry", "Connect Timeout=1"))
+            Using calc As New DebtCalculator With {.OriginalDebt = 1000D}
+                ' The case hands its id over, which recalculates: the interest calculation reads the case.
+                Assert.Throws(Of SqlClient.SqlException)(Sub() calc.DocumentId = 42)
+            End Using
+        Finally
+            mdlVariables.Common = saved
+        End Try
+    End Sub
+
 End Class

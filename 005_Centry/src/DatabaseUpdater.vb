@@ -1308,6 +1308,15 @@ Public Class DatabaseUpdater
         AddDabaseLayerParameter(parameters, "GroupIdList", ObdaBex.Database.Types.DatabaseLayerDBType.String, sqlGroups)
         Dim dt As DataTable = Common.ExecuteProc("DatabaseVersionCheck", parameters)
 
+        Return GroupsStillToRun(fullUpdateList, dt)
+
+    End Function
+
+    ''' <summary>
+    ''' The groups the server's DatabaseVersionCheck answered with (one group id per row, any
+    ''' case), in the order of its rows; Nothing when it answered none.
+    ''' </summary>
+    Friend Shared Function GroupsStillToRun(fullUpdateList As List(Of UpdateGroup), dt As DataTable) As List(Of UpdateGroup)
         If Not dt Is Nothing AndAlso dt.Rows.Count > 0 Then
             Dim resultGroups As New List(Of UpdateGroup)
             Dim resultRow As DataRow

@@ -233,6 +233,24 @@ Partial Public Class frmStatistics
         table = Common.GetDataTable(query)
         ProjectUserActionAnaliticsGrid.DataSource = table
 
+        ProjectUserActionSinteticGrid.DataSource = CountRecap(table, "id", "name")
+
+        ' A second recap is keyed by action. The action id and name go into the id and name
+        ' columns, so it keeps the same layout as the per-user recap.
+        Dim recapAnaliticsRecap As DataTable = CountRecap(table, "action_id", "action_name")
+        ProjectUserActionRecapGrid.DataSource = recapAnaliticsRecap
+
+        ' The graph starts on the per-user totals. Changing tabs rebinds the graph to that tab's
+        ' table.
+        ProjectUserActionGraph.DataSource = ProjectUserActionSinteticGrid.DataSource
+    End Sub
+
+    ''' <summary>
+    ''' The per-user / per-action rows of the project's actions summed by one key: a row per distinct
+    ''' value of IdColumn (in the order first met) with its name and the sum of count, in the layout
+    ''' of the rows (id, name, series, count).
+    ''' </summary>
+    Friend Shared Function CountRecap(table As DataTable, IdColumn As String, NameColumn As String) As DataTable
         Dim found As Boolean = False
         ' Clone copies only the schema. After the action columns are removed, the recap keeps the
         ' id, name, series and count columns. New rows do not copy the series value.
@@ -242,9 +260,9 @@ Partial Public Class frmStatistics
 
         For Each row In table.Rows
             found = False
-            ' Linear search, so the cost grows with rows times distinct users.
+            ' Linear search, so the cost grows with rows times distinct keys.
             For Each recapRow As DataRow In recap.Rows
-                If row.Item("id") = recapRow("id") Then
+                If row.Item(IdColumn) = recapRow("id") Then
                     recapRow("count") += row.Item("count")
                     found = True
                     Exit For
@@ -253,44 +271,14 @@ Partial Public Class frmStatistics
             If Not found Then
                 Dim newRow As DataRow
                 newRow = recap.NewRow
-                newRow.Item("id") = row.Item("id")
-                newRow.Item("name") = row.Item("name")
+                newRow.Item("id") = row.Item(IdColumn)
+                newRow.Item("name") = row.Item(NameColumn)
                 newRow.Item("count") = row.Item("count")
                 recap.Rows.Add(newRow)
             End If
         Next
-        ProjectUserActionSinteticGrid.DataSource = recap
-
-        ' A second recap is keyed by action. The action id and name go into the id and name
-        ' columns, so it keeps the same layout as the per-user recap.
-        Dim recapAnaliticsRecap As DataTable = table.Clone
-        recapAnaliticsRecap.Columns.Remove("action_id")
-        recapAnaliticsRecap.Columns.Remove("action_name")
-        Dim newRecapRow As DataRow
-
-        For Each row In table.Rows
-            found = False
-            For Each recapRow As DataRow In recapAnaliticsRecap.Rows
-                If row.Item("action_id") = recapRow("id") Then
-                    recapRow("count") += row.Item("count")
-                    found = True
-                    Exit For
-                End If
-            Next
-            If Not found Then
-                newRecapRow = recapAnaliticsRecap.NewRow
-                newRecapRow.Item("id") = row.Item("action_id")
-                newRecapRow.Item("name") = row.Item("action_name")
-                newRecapRow.Item("count") = row.Item("count")
-                recapAnaliticsRecap.Rows.Add(newRecapRow)
-            End If
-        Next
-        ProjectUserActionRecapGrid.DataSource = recapAnaliticsRecap
-
-        ' The graph starts on the per-user totals. Changing tabs rebinds the graph to that tab's
-        ' table.
-        ProjectUserActionGraph.DataSource = ProjectUserActionSinteticGrid.DataSource
-    End Sub
+        Return recap
+    End Function
 
     Private Sub ProjectUserActionTC_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles ProjectUserActionTC.SelectedPageChanged
         If e.Page Is ProjectUserActionSinteticPage Then

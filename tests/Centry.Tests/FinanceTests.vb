@@ -1,0 +1,170 @@
+Imports System.Reflection
+Imports Centry
+Imports Xunit
+
+''' <summary>
+''' Finance (issue 19): the invoice's line and total sums with their taxes, the input invoice's
+''' amounts, the invoice list's totals, the tariff's kind of value and the interest rate entry.
+''' </summary>
+Public Class FinanceTests
+
+    Private Shared Function CallPrivate(owner As Object, name As String, ParamArray args() As Object) As Object
+        Return owner.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(owner, args)
+    End Function
+
+    Private Shared Function Field(owner As Object, name As String) As FieldInfo
+        Return owner.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+    End Function
+
+    Private Shared Function N2(value As Decimal) As String
+        Return value.ToString("n2")
+    End Function
+
+    <Fact> Public Sub Invoice_DiscountsCompound_TaxComesFromTheLookup_DeletedLinesLeaveTheTotals()
+        Using form As New frmInvoice
+            form.InvoiceDiscount.EditValue = 5D
+            Dim taxes As New DataTable
+            taxes.Columns.Add("tax_id", GetType(Long)) : taxes.Columns.Add("tax_name") : taxes.Columns.Add("tax_rate", GetType(Decimal))
+            taxes.Rows.Add(1L, "PDV 25%", 25D)
+            form.lookup_tax.DataSource = taxes
+
+            CallPrivate(form, "InitializeInvoiceItemTable")
+            Dim items = DirectCast(Field(form, "dtItems").GetValue(form), DataTable)
+            Dim gone = items.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing, 3, Nothing, "Storno", 9D, 9D, Nothing, 0D, 1L)
+            items.AcceptChanges()
+            gone.Delete()
+            ' 2 x 50 with 10% off the line and 5% off the invoice: 85.50 and 25% tax on it.
+            Dim taxed = items.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing, 1, Nothing, "Opomena", 2D, 50D, Nothing, 10D, 1L)
+            ' A tax the lookup does not know carries no tax.
+            Dim untaxed = items.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing, 2, Nothing, "Poštarina", 1D, 20D, Nothing, 0D, 99L)
+
+            CallPrivate(form, "RecalculateAmounts")
+
+            Assert.Equal({100D, 85.5D, 25D, 21.375D, 106.875D}, {taxed("original_amount"), taxed("amount"), taxed("tax_rate"), taxed("tax_amount"), taxed("total_amount")}.Cast(Of Decimal))
+            Assert.Equal({20D, 19D, 0D, 0D, 19D}, {untaxed("original_amount"), untaxed("amount"), untaxed("tax_rate"), untaxed("tax_amount"), untaxed("total_amount")}.Cast(Of Decimal))
+            Assert.Equal({N2(120D), N2(15.5D), N2(104.5D), N2(21.375D), N2(125.875D)},
+                         {form.lbl_total_original_amount.Text, form.lbl_total_discount_amount.Text, form.lbl_total_discounted_amount.Text, form.lbl_total_tax_amount.Text, form.lbl_total_amount.Text})
+        End Using
+    End Sub
+
+    <Fact> Public Sub InputInvoice_TaxSplitsTheTotal_AndATotalBelowTheTaxLeavesNoNetAmount()
+        Using form As New frmInputInvoice
+            form.PaidAmount = 30D
+            form.InvoiceTotalAmount.EditValue = 125D
+            form.InvoiceTax.EditValue = 25D
+            form.InvoiceTaxable.EditValue = 80D
+            Assert.Equal(100D, CDec(form.InvoiceAmount.EditValue))
+            Assert.Equal(N2(45D), form.InvoiceNonTaxable.Text)
+            Assert.Equal(N2(95D), form.InvoiceUnpaidAmount.Text)
+
+            ' Editing the net amount moves the difference into the tax; a tax above the total is refused.
+            form.InvoiceAmount.EditValue = 110D
+            Assert.Equal(15D, CDec(form.InvoiceTax.EditValue))
+            form.InvoiceTax.EditValue = 200D
+            Assert.Equal(15D, CDec(form.InvoiceTax.EditValue))
+
+            ' 20 against a tax of 15 leaves 5 net, which also caps the taxable part.
+            form.InvoiceTotalAmount.EditValue = 20D
+            Assert.Equal({5D, 15D, 5D}, {form.InvoiceAmount.EditValue, form.InvoiceTax.EditValue, form.InvoiceTaxable.EditValue}.Cast(Of Decimal))
+            ' 10 against the tax of 15: the net amount stops at 0 and the tax takes the whole total.
+            form.InvoiceTotalAmount.EditValue = 10D
+            Assert.Equal({0D, 10D}, {form.InvoiceAmount.EditValue, form.InvoiceTax.EditValue}.Cast(Of Decimal))
+            Assert.Equal(N2(-20D), form.InvoiceUnpaidAmount.Text)
+        End Using
+    End Sub
+
+    <Fact> Public Sub InvoiceList_TotalsSumTheListedInvoices_WithoutTheDeletedOnes()
+        Using form As New frmInvoiceList
+            Dim tb As New DataTable
+            For Each c In {"amount", "tax_amount", "total_amount", "paid_amount", "open_amount"}
+                tb.Columns.Add(c, GetType(Decimal))
+            Next
+            tb.Rows.Add(100D, 25D, 125D, 125D, 0D)
+            tb.Rows.Add(40D, DBNull.Value, 40D, 10D, 30D)
+            Dim gone = tb.Rows.Add(1000D, 250D, 1250D, 0D, 1250D)
+            tb.AcceptChanges()
+            gone.Delete()
+            Field(form, "tb").SetValue(form, tb)
+
+            CallPrivate(form, "SetTotalAmounts")
+
+            Assert.Equal({N2(140D), N2(25D), N2(165D), N2(165D), N2(135D), N2(30D)},
+                         {form.lbl_total_amount.Text, form.lbl_total_tax_amount.Text, form.lbl_total_total_amount.Text,
+                          form.lbl_payment_total_amount.Text, form.lbl_payment_total_paid_amount.Text, form.lbl_payment_total_open_amount.Text})
+            ' The count is the table's, deleted rows included.
+            Assert.Equal("Ukupno stavaka: 3", form.group_total_amounts.Text)
+        End Using
+    End Sub
+
+    <Fact> Public Sub Tariff_AFixedAmountOrATable_TheOtherIsClearedAndLocked()
+        Using form As New frmTariff
+            form.Show()
+            Assert.Equal("A", form.radioTariffType.EditValue)
+            Assert.True(form.spinTariffAmount.Enabled)
+            Assert.False(form.chooserTariffCalculationType.Enabled)
+
+            form.spinTariffAmount.EditValue = 120D
+            form.radioTariffType.EditValue = "C"
+            Assert.Equal(0D, CDec(form.spinTariffAmount.EditValue))
+            Assert.False(form.spinTariffAmount.Enabled)
+            Assert.True(form.chooserTariffCalculationType.Enabled)
+
+            form.radioTariffType.EditValue = "A"
+            Assert.True(form.spinTariffAmount.Enabled)
+            Assert.False(form.chooserTariffCalculationType.Enabled)
+        End Using
+    End Sub
+
+    <Fact> Public Sub InterestRate_NeedsItsDate_ThenHandsBackDateRateMarkAndType()
+        Using guard As New FinanceModalCloser, form As New frmInterestRate
+            form.Show()
+            ' New rates start yearly (G) on the simple method (J).
+            Assert.Equal({"G", "J"}, {form.Mark.EditValue, form.InterestType.EditValue})
+            CallPrivate(form, "pb_spremi_Click", form, EventArgs.Empty)
+            Assert.Equal({"frmMessage"}, guard.Closed)
+            Assert.Null(form.InterestRate)
+            Assert.Equal(DialogResult.None, form.DialogResult)
+
+            form.ItemDate.EditValue = #7/1/2024#
+            form.Rate.EditValue = 8.25D
+            form.Mark.EditValue = "M"
+            CallPrivate(form, "pb_spremi_Click", form, EventArgs.Empty)
+            Assert.Equal(DialogResult.OK, form.DialogResult)
+            Assert.Equal(#7/1/2024#, form.InterestRate.ItemDate)
+            Assert.Equal(8.25D, form.InterestRate.Rate)
+            Assert.Equal({"M", "J"}, {form.InterestRate.Mark, form.InterestRate.InterestType})
+        End Using
+    End Sub
+
+    <Fact> Public Sub InterestRate_AnEditedRateShowsItsValues()
+        Dim rate As New InterestRatePrototypeViewModel With {.ItemDate = #1/1/2023#, .Rate = 11.5D, .Mark = "D", .InterestType = "K"}
+        Using form As New frmInterestRate With {.InterestRate = rate}
+            form.Show()
+            Assert.Equal(#1/1/2023#, form.ItemDate.DateTime)
+            Assert.Equal(11.5D, form.Rate.Value)
+            Assert.Equal({"D", "K"}, {form.Mark.EditValue, form.InterestType.EditValue})
+        End Using
+    End Sub
+
+End Class
+
+''' <summary>Closes every modal window that opens while it lives and keeps their type names.</summary>
+Friend Class FinanceModalCloser
+    Implements IDisposable
+
+    Public ReadOnly Closed As New List(Of String)
+    Private ReadOnly _timer As New System.Windows.Forms.Timer With {.Interval = 100}
+
+    Public Sub New()
+        AddHandler _timer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                        If f.Modal Then Closed.Add(f.GetType.Name) : f.Close()
+                                    Next
+                                End Sub
+        _timer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+    End Sub
+End Class

@@ -867,7 +867,36 @@ Namespace DevExpress.XtraEditors
             End If
             Properties.RaisePopup(Me, EventArgs.Empty)
         End Sub
+        Private _fromCode As Boolean
+        ''' The inner ComboBox of the editors that drop down by themselves; Nothing for the others.
+        Protected ReadOnly Property Combo As ComboBox
+            Get
+                Return TryCast(InnerControl, ComboBox)
+            End Get
+        End Property
+        ''' The user's drop-down of the inner ComboBox asks QueryPopUp and raises Popup; its closing ends the popup.
+        Protected Sub HookInnerDropDown()
+            AddHandler Combo.DropDown, AddressOf InnerDropDown
+            AddHandler Combo.DropDownClosed, Sub() If Not IsUpdating Then FinishPopup(True, PopupCloseMode.Normal)
+        End Sub
+        Private Sub InnerDropDown(ByVal sender As Object, ByVal e As EventArgs)
+            If _fromCode OrElse IsUpdating Then Return
+            Dim q As New CancelEventArgs
+            Properties.RaiseQueryPopUp(Me, q)
+            If q.Cancel Then
+                BeginInvoke(New MethodInvoker(Sub() Combo.DroppedDown = False))
+            Else
+                Properties.RaisePopup(Me, EventArgs.Empty)
+            End If
+        End Sub
         Protected Overridable Sub ShowInnerDropDown(ByVal show As Boolean)
+            If Combo Is Nothing Then Return
+            _fromCode = True
+            Try
+                Combo.DroppedDown = show
+            Finally
+                _fromCode = False
+            End Try
         End Sub
         Private Sub OnPopupClosed(ByVal accept As Boolean)
             Dim d = _drop
@@ -970,11 +999,9 @@ Namespace DevExpress.XtraEditors
     ''' A drop-down list over a Windows Forms ComboBox; the edit value is the chosen item.
     Public Class ComboBoxEdit
         Inherits PopupBaseEdit
-        Private _fromCode As Boolean
         Public Sub New()
             AddHandler Combo.SelectedIndexChanged, AddressOf InnerIndexChanged
-            AddHandler Combo.DropDown, AddressOf InnerDropDown
-            AddHandler Combo.DropDownClosed, Sub() If Not IsUpdating Then FinishPopup(True, PopupCloseMode.Normal)
+            HookInnerDropDown()
         End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemComboBox
@@ -985,11 +1012,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
             Get
                 Return DirectCast(MyBase.Properties, RepositoryItemComboBox)
-            End Get
-        End Property
-        Protected ReadOnly Property Combo As ComboBox
-            Get
-                Return DirectCast(InnerControl, ComboBox)
             End Get
         End Property
         Protected Overrides ReadOnly Property InnerHasDropDown As Boolean
@@ -1010,24 +1032,6 @@ Namespace DevExpress.XtraEditors
             Dim items = ListItems()
             If i >= 0 AndAlso i < items.Count Then UserValue(ItemValue(items(i)))
             Properties.RaiseSelectedIndexChanged(Me, e)
-        End Sub
-        Private Sub InnerDropDown(ByVal sender As Object, ByVal e As EventArgs)
-            If _fromCode OrElse IsUpdating Then Return
-            Dim q As New CancelEventArgs
-            Properties.RaiseQueryPopUp(Me, q)
-            If q.Cancel Then
-                BeginInvoke(New MethodInvoker(Sub() Combo.DroppedDown = False))
-            Else
-                Properties.RaisePopup(Me, EventArgs.Empty)
-            End If
-        End Sub
-        Protected Overrides Sub ShowInnerDropDown(ByVal show As Boolean)
-            _fromCode = True
-            Try
-                Combo.DroppedDown = show
-            Finally
-                _fromCode = False
-            End Try
         End Sub
         Protected Overrides Function ParseText(ByVal text As String, ByRef ok As Boolean) As Object
             Dim items = ListItems()
@@ -1237,11 +1241,10 @@ Namespace DevExpress.XtraEditors
     ''' A list from a data source over a Windows Forms ComboBox: it shows the DisplayMember, the edit value is the ValueMember.
     Public Class LookUpEdit
         Inherits LookUpEditBase
-        Private _rows As IList, _fromCode As Boolean
+        Private _rows As IList
         Public Sub New()
             AddHandler Combo.SelectedIndexChanged, AddressOf InnerIndexChanged
-            AddHandler Combo.DropDown, AddressOf InnerDropDown
-            AddHandler Combo.DropDownClosed, Sub() If Not IsUpdating Then FinishPopup(True, PopupCloseMode.Normal)
+            HookInnerDropDown()
         End Sub
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemLookUpEdit
@@ -1252,11 +1255,6 @@ Namespace DevExpress.XtraEditors
         Public Shadows ReadOnly Property Properties As RepositoryItemLookUpEdit
             Get
                 Return DirectCast(MyBase.Properties, RepositoryItemLookUpEdit)
-            End Get
-        End Property
-        Protected ReadOnly Property Combo As ComboBox
-            Get
-                Return DirectCast(InnerControl, ComboBox)
             End Get
         End Property
         Protected Overrides ReadOnly Property InnerHasDropDown As Boolean
@@ -1273,24 +1271,6 @@ Namespace DevExpress.XtraEditors
             If IsUpdating OrElse _rows Is Nothing Then Return
             Dim i As Integer = Combo.SelectedIndex
             UserValue(If(i < 0 OrElse i >= _rows.Count, Nothing, ListSource.Field(_rows(i), Properties.ValueMember)))
-        End Sub
-        Private Sub InnerDropDown(ByVal sender As Object, ByVal e As EventArgs)
-            If _fromCode OrElse IsUpdating Then Return
-            Dim q As New CancelEventArgs
-            Properties.RaiseQueryPopUp(Me, q)
-            If q.Cancel Then
-                BeginInvoke(New MethodInvoker(Sub() Combo.DroppedDown = False))
-            Else
-                Properties.RaisePopup(Me, EventArgs.Empty)
-            End If
-        End Sub
-        Protected Overrides Sub ShowInnerDropDown(ByVal show As Boolean)
-            _fromCode = True
-            Try
-                Combo.DroppedDown = show
-            Finally
-                _fromCode = False
-            End Try
         End Sub
         Protected Overrides Function ParseText(ByVal text As String, ByRef ok As Boolean) As Object
             ok = False : Return EditValue

@@ -273,11 +273,12 @@ Public Class ImapClient
     End Function
 
     ''' <summary>
-    ''' Needs a selected mailbox, because UID SEARCH and UID FETCH do. Results are appended to
-    ''' m_arrMailList, which this class never clears, so a later call also returns earlier entries.
+    ''' Needs a selected mailbox, because UID SEARCH and UID FETCH do. Each call fills a new
+    ''' m_arrMailList.
     ''' </summary>
     Public Function GetMailList(Optional GetMailHeader As Boolean = False) As ArrayList
         Try
+            m_arrMailList = New ArrayList
 
             Dim UIDs As String() = GetUIDList()
 

@@ -425,6 +425,8 @@ Public Class SMTPClient
 
                 If smtpTcpClient.Connected Then
 
+                    ' Reads and discards the greeting, as the plain branch does.
+                    sslStream.Read(bufferReceive, 0, bufferReceive.Length)
                     If Not CorrectedResponse(SendCommand("EHLO " & Me.RemoteServerAddress), strResponse) Then
                         Return False
                     End If

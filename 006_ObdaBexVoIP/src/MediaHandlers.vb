@@ -82,6 +82,12 @@ Public Class MediaHandlers
         RecordStartTime = Now
     End Sub
 
+    Public ReadOnly Property IsRecording As Boolean
+        Get
+            Return Recorder IsNot Nothing
+        End Get
+    End Property
+
     ''' <summary>Writes what the microphone heard since the start and closes the file.</summary>
     Public Sub StopWavRecording()
         If Recorder Is Nothing Then Exit Sub

@@ -894,7 +894,7 @@ Public Class VoIPSoftPhone
 
     Public ReadOnly Property IsRecording As Boolean
         Get
-            Return False
+            Return mediaHandlers IsNot Nothing AndAlso mediaHandlers.IsRecording
         End Get
     End Property
 

@@ -10,8 +10,11 @@ Imports System.Net.Sockets
 Public Module MailServer
 
     Public Const Host As String = "127.0.0.1"
+    ''' <summary>The name the servers' certificate is made for (Mono checks names, not addresses).</summary>
+    Public Const TlsHost As String = "localhost"
     Public Const Password As String = "centry-test"
     Public Const SmtpPort As Integer = 10025
+    Public Const SmtpsPort As Integer = 10465
     Public Const Pop3Port As Integer = 10110
     Public Const ImapPort As Integer = 10143
     Private Const LmtpPort As Integer = 10024

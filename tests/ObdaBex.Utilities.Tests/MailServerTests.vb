@@ -59,11 +59,13 @@ Public Class MailServerTests
     End Sub
 
     <Theory>
-    <InlineData(MailServer.Password, True)>
-    <InlineData("wrong", False)>
-    Public Sub TestOutgoingCredentials_SignsInThroughSMTPClient(Pass As String, Expected As Boolean)
+    <InlineData(Host, SmtpPort, EncryptedConnectionType.None, MailServer.Password, True)>
+    <InlineData(Host, SmtpPort, EncryptedConnectionType.None, "wrong", False)>
+    <InlineData(TlsHost, SmtpsPort, EncryptedConnectionType.SSL, MailServer.Password, True)>
+    <InlineData(TlsHost, SmtpsPort, EncryptedConnectionType.SSL, "wrong", False)>
+    Public Sub TestOutgoingCredentials_SignsInThroughSMTPClient(Server As String, Port As Integer, Encryption As EncryptedConnectionType, Pass As String, Expected As Boolean)
         Dim Communicator As New EMailCommunicator()
-        Communicator.SetOutgoingProperties(Host, NewUser(), Pass, SmtpPort, EncryptedConnectionType.None)
+        Communicator.SetOutgoingProperties(Server, NewUser(), Pass, Port, Encryption)
 
         Dim Info As MailServerConnectionInformation = Communicator.TestOutgoingCredentials()
 
@@ -115,6 +117,22 @@ Public Class MailServerTests
 
         Assert.Equal({"Old"}, Removed.Select(Function(m) m.Mail.Subject))
         Assert.Equal({"Recent"}, Incoming(EMailType.POP3, User).ReceiveEmailHeaders().Select(Function(m) m.Mail.Subject))
+    End Sub
+
+    ''' <summary>
+    ''' Each IMAP listing on one communicator starts afresh: an earlier listing neither comes back
+    ''' in the next one nor, without dates, counts as old for RemoveOldEmails.
+    ''' </summary>
+    <Fact> Public Sub ImapListings_OnOneCommunicator_StartFromAnEmptyList()
+        Dim User As String = NewUser()
+        Deliver(User, PlainMail(User, "Old", "a", Now.AddDays(-8)))
+        Deliver(User, PlainMail(User, "Today", "b"))
+        Dim Communicator As EMailCommunicator = Incoming(EMailType.IMAP, User)
+        Communicator.EMailPreservationDays = 7
+
+        Assert.Equal(2, Communicator.ReceiveEmailIDs().Count)
+        Assert.Equal(2, Communicator.ReceiveEmailIDs().Count)
+        Assert.Equal({"Old"}, Communicator.RemoveOldEmails().Select(Function(m) m.Mail.Subject))
     End Sub
 
     ''' <summary>

@@ -4,7 +4,8 @@
 #   Dovecot  POP3 10110, POP3S 10995, IMAP 10143, IMAPS 10993, LMTP 10024 (Postfix delivers to it)
 # Mail domain centry.test; any user name logs in with the password "centry-test", and its mailbox
 # is made on first use (Maildir under /var/lib/centry-mailtest/mail/<user>), so each test takes a
-# fresh name. TLS uses a self-signed certificate for localhost made here.
+# fresh name. TLS uses a self-signed certificate for localhost made here, put into Mono's machine
+# store of trusted certificates (Mono checks the name, not the address: connect to "localhost").
 # Own instances with their own configuration below /var/lib/centry-mailtest: /etc/postfix and
 # /etc/dovecot are left alone. Installs what is missing, then returns once every port answers; a
 # second run with everything up returns at once.
@@ -25,7 +26,12 @@ installed() {
         [ -x /usr/lib/dovecot/pop3 ] && [ -x /usr/lib/dovecot/lmtp ] && command -v openssl >/dev/null
 }
 
-if installed && listening; then exit 0; fi
+# The file Mono's TLS looks the certificate up by: its subject hash, in new-certs/Trust.
+mono_trust() {
+    echo "/usr/share/.mono/new-certs/Trust/$(openssl x509 -hash -noout -in "$STATE/cert.pem" 2>/dev/null).0"
+}
+
+if installed && listening && [ -s "$(mono_trust)" ]; then exit 0; fi
 
 if ! installed; then
     # Keep the packages' own services from starting with their default configuration.
@@ -51,6 +57,7 @@ if [ ! -s "$STATE/cert.pem" ]; then
         -keyout "$STATE/key.pem" -out "$STATE/cert.pem" 2>/dev/null
     chmod 600 "$STATE/key.pem"
 fi
+mkdir -p "$(dirname "$(mono_trust)")" && cp "$STATE/cert.pem" "$(mono_trust)"
 
 cat >"$STATE/dovecot.conf" <<EOF
 instance_name = centry-mailtest

@@ -88,4 +88,20 @@ Public Class ControlTests
         End Try
     End Sub
 
+    <Fact> Public Sub StatusMonitor_LightsRecWhileARecordingRuns()
+        Dim monitor As New VoIPSoftPhoneStatusMonitorControl()
+        Dim form = Host(monitor)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "voip-test-rec-flag.wav")
+        Try
+            CallParty("200")
+            Phone.StartRecord(file)
+            Assert.Equal(Color.Red, monitor.InfoRec.Appearance.ForeColor)
+            Phone.StopRecord()
+            Assert.Equal(Color.Silver, monitor.InfoRec.Appearance.ForeColor)
+        Finally
+            form.Dispose()
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class

@@ -147,15 +147,21 @@ End Class
 
 ''' <summary>
 ''' The main window behind the licence, as ICentry.Initialize creates it, with the database layer
-''' pointed at SQL Server on this machine (none answers: that is where database jobs end).
+''' pointed at SQL Server on this machine (none answers: that is where database jobs end). Its server
+''' list (one server, so no server editor opens) and layouts are kept in a data folder of its own.
 ''' </summary>
 Public Class MainWindowFixture
     Implements IDisposable
 
     Public ReadOnly Main As frmMain
     Private ReadOnly _savedCommon As ObdaBex.Database.DatabaseLayer
+    Private ReadOnly _savedUserDataPath As String = mdlVariables.AppConfig.UserDataPath
+    Private ReadOnly _userDataPath As String = IO.Path.Combine(IO.Path.GetTempPath(), "centry-main-" & Guid.NewGuid().ToString("N"))
 
     Public Sub New()
+        mdlVariables.AppConfig.UserDataPath = _userDataPath
+        mdlSecurity.SaveServers("<connections><connection><type>SQL</type><name>Centry</name><server>localhost</server><catalog>centry</catalog>" &
+                                "<guid>G1</guid><username>centry</username><password>centry</password><folder></folder></connection></connections>")
         Main = New frmMain()
         mdlFunctions.AppMainForm = Main
         Main.Show()
@@ -171,6 +177,8 @@ Public Class MainWindowFixture
         mdlVariables.Common = _savedCommon
         Main.Dispose()
         mdlFunctions.AppMainForm = Nothing
+        mdlVariables.AppConfig.UserDataPath = _savedUserDataPath
+        IO.Directory.Delete(_userDataPath, True)
     End Sub
 End Class
 

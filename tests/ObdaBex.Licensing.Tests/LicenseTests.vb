@@ -5,8 +5,22 @@ Imports ObdaBex.Licensing
 Imports Xunit
 
 ' Runs through ObdaBexLicense and its dialogs on the CryptoLicensing stand-in, which refuses every code.
-' Each test stores under a validation key of its own and removes what it stored.
+' Each test stores under a validation key of its own and removes what it stored, in a local application data folder
+' of its own (Mono finds it through XDG_DATA_HOME), not the user's.
 Public Class LicenseTests
+    Implements IDisposable
+
+    Private ReadOnly DataHome As String = IO.Path.Combine(IO.Path.GetTempPath(), "licence-data-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly SavedDataHome As String = Environment.GetEnvironmentVariable("XDG_DATA_HOME")
+
+    Public Sub New()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", DataHome)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", SavedDataHome)
+        If IO.Directory.Exists(DataHome) Then IO.Directory.Delete(DataHome, True)
+    End Sub
 
     Private Shared Function NewLicense(culture As String) As ObdaBexLicense
         Thread.CurrentThread.CurrentCulture = New CultureInfo(culture)

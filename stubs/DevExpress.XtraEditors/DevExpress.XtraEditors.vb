@@ -2461,12 +2461,12 @@ Namespace DevExpress.XtraEditors
         ReadOnly Property Visible As Boolean
     End Interface
 
-    ''' A button with a drop-down arrow: the arrow (or the whole button when ActAsDropDown) shows DropDownControl.
+    ''' A button with a drop-down arrow: the arrow (or the whole button when ActAsDropDown, the default) shows DropDownControl, after Click.
     Public Class DropDownButton
         Inherits SimpleButton
         Private Const ArrowWidth As Integer = 16
         Public Property DropDownControl As Object
-        Public Property ActAsDropDown As Boolean
+        Public Property ActAsDropDown As Boolean = True
         Public Property DropDownArrowStyle As DropDownArrowStyle
         Public Property MenuManager As DevExpress.Utils.Menu.IDXMenuManager
         Public Property ShowArrowButton As Boolean = True
@@ -2505,13 +2505,8 @@ Namespace DevExpress.XtraEditors
         End Sub
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             Dim onArrow As Boolean = HasArrow AndAlso PointToClient(MousePosition).X >= Width - ArrowWidth
-            If ActAsDropDown OrElse onArrow OrElse GetDropDownArrowStyle() = DropDownArrowStyle.Show Then
-                If onArrow Then RaiseEvent ArrowButtonClick(Me, e)
-                ShowDropDown()
-                If Not ActAsDropDown AndAlso Not onArrow Then MyBase.OnClick(e)
-            Else
-                MyBase.OnClick(e)
-            End If
+            If onArrow Then RaiseEvent ArrowButtonClick(Me, e) Else MyBase.OnClick(e)
+            If ActAsDropDown OrElse onArrow OrElse GetDropDownArrowStyle() = DropDownArrowStyle.Show Then ShowDropDown()
         End Sub
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)

@@ -393,6 +393,9 @@ Namespace DevExpress.XtraPrinting
             AddHandler pd.BeginPrint, Sub() index = 0
             AddHandler pd.PrintPage, Sub(s, e)
                                          If index = 0 Then pages = Document.Pages(e.MarginBounds.Size)
+                                         ' Mono's printing surface places and sizes text in points whatever the page unit (in hundredths of an inch,
+                                         ' text drawn into a cell fell outside it and was dropped): the page is drawn in points, a hundredth of an inch being 0.72.
+                                         e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.ScaleTransform(0.72F, 0.72F)
                                          Document.Draw(e.Graphics, e.MarginBounds, pages(index)) : index += 1
                                          e.HasMorePages = index < pages.Count
                                      End Sub

@@ -1,12 +1,12 @@
 ' Small stand-in for the DevExpress.XtraSplashScreen namespace, written from the callers in this repository.
-' The splash form runs on a thread of its own, so the caller's thread can go on working while it shows.
+' The splash form shows on the caller's thread, which lives on after the splash closes: under Mono every callback
+' posted to the program's windows goes to the thread of its first window, and the loader's first window is its splash.
 Imports System.Threading
 
 Namespace DevExpress.XtraSplashScreen
     Public Class SplashScreenManager
         Inherits System.ComponentModel.Component
         Private Shared _form As Form
-        Private Shared _thread As Thread
         Public Sub New()
         End Sub
         Public Sub New(ByVal parentForm As Form, ByVal formType As Type, ByVal useFadeIn As Boolean, ByVal useFadeOut As Boolean)
@@ -44,20 +44,12 @@ Namespace DevExpress.XtraSplashScreen
                 If throwExceptionIfAlreadyOpened Then Throw New InvalidOperationException("Splash Form has already been opened.")
                 Return
             End If
-            Dim ready As New ManualResetEvent(False)
-            _thread = New Thread(Sub()
-                                     Dim f As Form = DirectCast(Activator.CreateInstance(type), Form)
-                                     f.StartPosition = FormStartPosition.CenterScreen
-                                     f.ShowInTaskbar = False
-                                     _form = f
-                                     AddHandler f.Shown, Sub() ready.Set()
-                                     Application.Run(f)
-                                     ready.Set()
-                                 End Sub)
-            _thread.SetApartmentState(ApartmentState.STA)
-            _thread.IsBackground = True
-            _thread.Start()
-            ready.WaitOne(10000)
+            Dim f As Form = DirectCast(Activator.CreateInstance(type), Form)
+            f.StartPosition = FormStartPosition.CenterScreen
+            f.ShowInTaskbar = False
+            _form = f
+            f.Show()
+            f.Refresh()
         End Sub
         Public Sub ShowWaitForm()
             ShowForm(ParentForm, FormType)
@@ -79,8 +71,6 @@ Namespace DevExpress.XtraSplashScreen
                 If f.IsHandleCreated Then f.Invoke(New MethodInvoker(AddressOf f.Close)) Else f.Close()
             Catch ex As ObjectDisposedException
             End Try
-            If _thread IsNot Nothing AndAlso _thread IsNot Thread.CurrentThread Then _thread.Join(5000)
-            _thread = Nothing
         End Sub
         Public Shared Sub CloseForm(ByVal throwExceptionIfAlreadyClosed As Boolean, ByVal closingDelay As Integer, ByVal parentForm As Form)
             If closingDelay > 0 Then Thread.Sleep(closingDelay)

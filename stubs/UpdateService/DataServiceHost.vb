@@ -7,7 +7,8 @@
 '   port=8731                      port to listen on (the program's second argument wins)
 '   application=CENTRY             application id the updates are for (HeaderSettings.ApplicationID)
 '   updates=updates                update folder, relative to the settings file
-'   licence.<LicenceID>=yyyy-MM-dd a licence the service knows, with its subscription end date
+'   licence.<LicenceID>=yyyy-MM-dd a licence the service knows, with its subscription end date (past it: not
+'                                  subscribed, the end date still given, no updates)
 '
 ' Update folder: one subfolder per version, named as the version (1.2.0.0). Its files are the
 ' update; its release.txt (not sent) holds the release date on the first line (yyyy-MM-dd) and
@@ -135,12 +136,12 @@ Public Class DataServiceHost
                 If Caller.LicenceID = "" OrElse EndDate = "" Then
                     Return Result(Name, "<subscription xmlns=""""><subscripted>NO</subscripted><date /></subscription>")
                 End If
-                Return Result(Name, "<subscription xmlns=""""><subscripted>YES</subscripted><date>" & SecurityElementEscape(EndDate) & "</date></subscription>")
+                Return Result(Name, "<subscription xmlns=""""><subscripted>" & If(Subscribed(EndDate), "YES", "NO") & "</subscripted><date>" & SecurityElementEscape(EndDate) & "</date></subscription>")
         End Select
 
-        ' The update operations answer only a known licence of the application the updates are for.
+        ' The update operations answer only a known licence, still subscribed, of the application the updates are for.
         Dim Newest As DirectoryInfo = Nothing
-        If Caller.LicenceID <> "" AndAlso Setting(S, "licence." & Caller.LicenceID) <> "" AndAlso
+        If Caller.LicenceID <> "" AndAlso Subscribed(Setting(S, "licence." & Caller.LicenceID)) AndAlso
            String.Equals(Caller.ApplicationID, Setting(S, "application"), StringComparison.OrdinalIgnoreCase) Then
             Newest = NewestUpdate(Path.Combine(Path.GetDirectoryName(SettingsFile), Setting(S, "updates", "updates")))
         End If
@@ -178,6 +179,11 @@ Public Class DataServiceHost
                 Return Result(Name, "<files xmlns="""">" & Content.ToString & "</files>")
         End Select
         Throw New Exception("Unknown operation " & Name & ".")
+    End Function
+
+    ''' <summary>A subscription runs up to and with its end date (yyyy-MM-dd); an unlisted licence has none.</summary>
+    Private Shared Function Subscribed(ByVal EndDate As String) As Boolean
+        Return EndDate <> "" AndAlso Date.ParseExact(EndDate, "yyyy-MM-dd", Globalization.CultureInfo.InvariantCulture) >= Date.Today
     End Function
 
     ''' <summary>The operation's result element; an XmlNode result is the one element inside it.</summary>

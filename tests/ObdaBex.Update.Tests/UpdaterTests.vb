@@ -46,6 +46,44 @@ Public Class UpdaterTests
         End Using
     End Sub
 
+    <Fact> Public Sub Update_EndsAfterTheLoadersSplash()
+        ' A domain of its own, so the loader's splash is the first window in it, as in the loader's process.
+        Dim Domain As AppDomain = AppDomain.CreateDomain("loader", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Try
+            Dim Start = CType(Domain.CreateInstanceAndUnwrap(GetType(LoaderStart).Assembly.FullName, GetType(LoaderStart).FullName), LoaderStart)
+            Assert.True(Start.SplashThenUpdate(), "the download did not end within 30 s with its file in UPDATE")
+        Finally
+            AppDomain.Unload(Domain)
+        End Try
+    End Sub
+
+    ''' <summary>The loader's main thread: its splash shown and closed at Initialized, then an update started.</summary>
+    Public Class LoaderStart
+        Inherits MarshalByRefObject
+        Public Function SplashThenUpdate() As Boolean
+            Using S As New UpdateServiceFolder(Today.AddDays(30))
+                S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 1000))
+                Dim Updated As Boolean = False
+                Dim Main As New Threading.Thread(Sub()
+                                                     DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(GetType(CentryLoader.frmLoading))
+                                                     DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm()
+                                                     Updated = S.CreateUpdater("1.0.0.0").Update()
+                                                 End Sub) With {.IsBackground = True}
+                Main.SetApartmentState(Threading.ApartmentState.STA)
+                Main.Start()
+                If Not Main.Join(30000) Then
+                    ' A download that has not ended is cancelled in its progress window, so the domain can be unloaded.
+                    For Each F As ObdaBex.Update.frmProgress In Application.OpenForms.OfType(Of ObdaBex.Update.frmProgress).ToList()
+                        F.BeginInvoke(New MethodInvoker(AddressOf CType(F.Controls("btnCancel"), Button).PerformClick))
+                    Next
+                    Main.Join(30000)
+                    Return False
+                End If
+                Return Updated AndAlso File.Exists(Path.Combine(S.InstallFolder, "UPDATE", "Centry.dll"))
+            End Using
+        End Function
+    End Class
+
     <Fact> Public Sub GetSubscriptionInfo_ReadsTheStateAndTheDaysLeft()
         Using S As New UpdateServiceFolder(Today.AddDays(30))
             Dim Info As ObdaBex.UpdateInterface.SubscriptionInfo = S.CreateUpdater("1.0.0.0").GetSubscriptionInfo()
@@ -92,6 +130,18 @@ Public Class UpdaterTests
 
             Assert.False(Info.IsSubscripted)
             Assert.Equal(-1, Info.SubscriptionEndsInDays)
+        End Using
+    End Sub
+
+    <Fact> Public Sub GetSubscriptionInfo_EndedSubscriptionIsNotSubscribedAndGetsNoUpdate()
+        Using S As New UpdateServiceFolder(Today.AddDays(-10))
+            S.AddVersion("1.2.0.0", "2026-11-02", "Faster dialer", FileOf("Centry.dll", 200))
+            Dim U As ObdaBex.Update.IUpdate = S.CreateUpdater("1.0.0.0")
+            Dim Info As ObdaBex.UpdateInterface.SubscriptionInfo = U.GetSubscriptionInfo()
+
+            Assert.False(Info.IsSubscripted)
+            Assert.Equal(Today.AddDays(-10), Info.SubscriptionDate)
+            Assert.False(U.IsUpdateAvailable())
         End Using
     End Sub
 

@@ -409,7 +409,8 @@ Namespace DevExpress.XtraPrinting
         End Sub
         Private Function PreviewForm() As Form
             Dim f As New Form With {.Text = "Print Preview", .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterScreen}
-            f.Controls.Add(New Control.PrintControl With {.Dock = DockStyle.Fill, .PrintingSystem = Me})
+            Dim bar As New ToolStrip : bar.Items.Add("Print", Nothing, Sub() PrintDlg())
+            f.Controls.Add(New Control.PrintControl With {.Dock = DockStyle.Fill, .PrintingSystem = Me}) : f.Controls.Add(bar)
             Return f
         End Function
     End Class

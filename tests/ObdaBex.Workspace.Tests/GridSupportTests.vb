@@ -2,7 +2,7 @@ Imports DevExpress.Utils.Menu
 Imports ObdaBex.Workspace
 Imports Xunit
 
-' The print/export button beside a grid: a click opens its menu of print and exports.
+' The print/export button beside a grid: a click opens its menu of print and exports; its print preview offers printing.
 Public Class GridSupportTests
 
     ''' <summary>The menu manager the button shows its menu through; it keeps the menu it was given.</summary>
@@ -22,6 +22,11 @@ Public Class GridSupportTests
             button.PerformClick()
             Assert.NotNull(shown.Menu)
             Assert.Equal({"Print", "Export"}, shown.Menu.Items.Select(Function(i) i.Caption))
+            ' Print opens the preview, which offers printing.
+            shown.Menu.Items(0).GenerateClickEvent()
+            Using preview = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Text = "Print Preview")
+                Assert.Contains("Print", preview.Controls.OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).Select(Function(i) i.Text))
+            End Using
         End Using
     End Sub
 

@@ -259,6 +259,8 @@ Public Class ImapClient
 
             ' Starts at the first case-sensitive "SEARCH", dropping any untagged lines before it.
             serverResponse = Mid(serverResponse, InStr(serverResponse, "SEARCH", CompareMethod.Binary))
+            ' Keeps the SEARCH line alone: later untagged lines, such as "* 1 FETCH (FLAGS (\Seen))", hold no UIDs.
+            serverResponse = serverResponse.Split(vbLf)(0)
 
             serverResponse = serverResponse.Replace("SEARCH", "").Trim
 

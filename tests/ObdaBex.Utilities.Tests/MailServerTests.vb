@@ -136,6 +136,29 @@ Public Class MailServerTests
     End Sub
 
     ''' <summary>
+    ''' Another session reads two of three mails after A's SELECT, so Dovecot tells A of their \Seen
+    ''' flags in untagged FETCH lines within its UID SEARCH reply: A still lists each mail once.
+    ''' </summary>
+    <Fact> Public Sub ImapListing_AfterAnotherSessionReadMails_ListsEachMailOnce()
+        Dim User As String = NewUser()
+        For Each Subject In {"One", "Two", "Three"}
+            Deliver(User, PlainMail(User, Subject, "b"))
+        Next
+        Dim A As New ImapClient(Host, User, MailServer.Password, False, ImapPort)
+        Assert.True(A.Login())
+        A.SelectInbox()
+        Dim Other As New ImapClient(Host, User, MailServer.Password, False, ImapPort)
+        Assert.True(Other.Login())
+        Other.SelectInbox()
+        Other.GetMessageIDs("1")
+        Other.GetMessageIDs("2")
+        Other.Disconnect()
+
+        Assert.Equal({"1", "2", "3"}, A.GetMailList(False).Cast(Of EMail).Select(Function(m) m.UniqueID))
+        A.Disconnect()
+    End Sub
+
+    ''' <summary>
     ''' A mail made by EncodeMail and read back by the POP3 client keeps the attachment's bytes,
     ''' name and Content-ID and the non-ASCII subject.
     ''' </summary>

@@ -197,7 +197,7 @@ Public Class MainWindowJobTests
 
     ''' <summary>Clicks the menu item; returns the window it opened and the modal windows met.</summary>
     Private Function Click(handler As String, ByRef modals As List(Of String)) As Form
-        Using closer As New FinanceModalCloser
+        Using closer As New ModalGuard
             CloseWindows()
             closer.Closed.Clear()
             GetType(frmMain).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(_main, {Nothing, Nothing})
@@ -318,7 +318,7 @@ Public Class MainWindowJobTests
         Dim rows As New DataTable("Survey")
         rows.Columns.Add("pitanje") : rows.Rows.Add("Zadovoljni?")
         Dim report As New DevExpress.XtraReports.UI.XtraReport With {.DisplayName = "Ankete", .DataSource = rows}
-        Using New FinanceModalCloser
+        Using New ModalGuard
             CloseWindows()
         End Using
 

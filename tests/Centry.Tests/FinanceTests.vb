@@ -116,7 +116,7 @@ Public Class FinanceTests
     End Sub
 
     <Fact> Public Sub InterestRate_NeedsItsDate_ThenHandsBackDateRateMarkAndType()
-        Using guard As New FinanceModalCloser, form As New frmInterestRate
+        Using guard As New ModalGuard, form As New frmInterestRate
             form.Show()
             ' New rates start yearly (G) on the simple method (J).
             Assert.Equal({"G", "J"}, {form.Mark.EditValue, form.InterestType.EditValue})
@@ -146,25 +146,4 @@ Public Class FinanceTests
         End Using
     End Sub
 
-End Class
-
-''' <summary>Closes every modal window that opens while it lives and keeps their type names.</summary>
-Friend Class FinanceModalCloser
-    Implements IDisposable
-
-    Public ReadOnly Closed As New List(Of String)
-    Private ReadOnly _timer As New System.Windows.Forms.Timer With {.Interval = 100}
-
-    Public Sub New()
-        AddHandler _timer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
-                                        If f.Modal Then Closed.Add(f.GetType.Name) : f.Close()
-                                    Next
-                                End Sub
-        _timer.Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _timer.Dispose()
-    End Sub
 End Class

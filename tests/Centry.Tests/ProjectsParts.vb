@@ -42,12 +42,13 @@ End Module
 
 ''' <summary>
 ''' Closes every modal window (a message box, the error window) that opens while it lives, and
-''' keeps their text (frmMessage's message, else the caption), so a test that reaches one ends instead of waiting on it.
+''' keeps their text (frmMessage's message, else the caption) and their type names, so a test that reaches one ends instead of waiting on it.
 ''' </summary>
 Friend Class ModalGuard
     Implements IDisposable
 
     Public ReadOnly Shown As New List(Of String)
+    Public ReadOnly Closed As New List(Of String)
     Private ReadOnly _timer As New System.Windows.Forms.Timer With {.Interval = 100}
 
     Public Sub New()
@@ -56,6 +57,7 @@ Friend Class ModalGuard
                                         If Not f.Modal Then Continue For
                                         Dim message = f.Controls.Find("MessageText", True)
                                         Shown.Add(If(message.Length > 0, message(0).Text, f.Text))
+                                        Closed.Add(f.GetType.Name)
                                         f.Close()
                                     Next
                                 End Sub

@@ -281,6 +281,11 @@ Public Class Updater
 
     Private Sub GetUpdateContentCompleted(ByVal sender As Object, ByVal e As ObdaBex.Update.DataService.GetUpdateContentCompletedEventArgs)
         _UpdateError = e.Error
+        If Not e.Error Is Nothing Then
+            ProgressText("Update unsuccessful.")
+            Downloading = False
+            Return
+        End If
         If Downloading = True Then
             Dim N As XmlNode = e.Result
             If N Is Nothing Then
@@ -318,6 +323,10 @@ Public Class Updater
                 If System.IO.File.Exists(InstalationPath & FilePrefix & F1.Name) Then
                     If Not ((New UserFileAccessRights(InstalationPath & FilePrefix & F1.Name)).canWrite()) Then
                         MsgBox("File " & F1.Name & " cannot be overwriten. Current user does not have rights.")
+                        _UpdateError = New UnauthorizedAccessException("File " & F1.Name & " cannot be overwriten. Current user does not have rights.")
+                        ProgressText("Update unsuccessful.")
+                        Downloading = False
+                        Return
                     End If
                 End If
             Next
@@ -331,6 +340,10 @@ Public Class Updater
                 ResultNode = N
             Catch MEx As Exception
                 MsgBox(MEx.Message)
+                _UpdateError = MEx
+                ProgressText("Update unsuccessful.")
+                Downloading = False
+                Return
             End Try
             Downloading = False
         End If

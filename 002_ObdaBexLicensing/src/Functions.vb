@@ -18,8 +18,9 @@ Module Functions
         Dim XmlStrings As New XmlDocument
         Dim StringFileResource As String = System.Reflection.Assembly.GetExecutingAssembly.GetName().Name & ".Strings.xml"
 
-        Dim XmlStream As Stream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(StringFileResource)
-        XmlStrings.Load(XmlStream)
+        Using XmlStream As Stream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(StringFileResource)
+            XmlStrings.Load(XmlStream)
+        End Using
 
         LanguageStringTable = New DataTable
         Dim drLanguage As DataRow = Nothing
@@ -103,15 +104,16 @@ Module Functions
     End Function
 
     Friend Function ShowMessage(ByVal MessageText As String, Optional ByVal Title As String = "") As DialogResult
-        Dim fMsg As New frmMessage
+        Using fMsg As New frmMessage
 
-        ' A blank or whitespace-only title falls back to AppName.
-        Dim txtTitle As String = Trim(Title)
-        If txtTitle = "" Then txtTitle = AppName
-        fMsg.Title = txtTitle
-        fMsg.MessageText = MessageText
+            ' A blank or whitespace-only title falls back to AppName.
+            Dim txtTitle As String = Trim(Title)
+            If txtTitle = "" Then txtTitle = AppName
+            fMsg.Title = txtTitle
+            fMsg.MessageText = MessageText
 
-        Return fMsg.ShowDialog()
+            Return fMsg.ShowDialog()
+        End Using
     End Function
 
 End Module

@@ -37,9 +37,9 @@ Module Functions
             AppendUpdate()
             Dim aCommandLine() As String = Nothing
             For Each Command As String In My.Application.CommandLineArgs
-                ' Only the text between the first and second "=" is used as the value, so
-                ' "PASS=a=b" yields "a".
-                aCommandLine = Command.Split("=")
+                ' Everything after the first "=" is used as the value, so "PASS=a=b" yields
+                ' "a=b".
+                aCommandLine = Command.Split(New Char() {"="c}, 2)
                 ' Keys are trimmed and compared case-insensitively. A key without "=" keeps the
                 ' field's previous value.
                 Select Case UCase(Trim(aCommandLine(0)))
@@ -66,6 +66,7 @@ Module Functions
                 End Select
             Next
             Functions.LoadCentry()
+            If cLoader.Restart Then System.Windows.Forms.Application.Restart()
         Catch ex As System.Exception
             MsgBox(ex.Message, vbCritical)
         End Try
@@ -278,7 +279,7 @@ Module Functions
             Try
                 ' Stopping the timer first means each timer performs one check, even though
                 ' AutoReset is set. The handler runs on a thread-pool thread.
-                UpdateTimer.Stop()
+                DirectCast(source, System.Timers.Timer).Stop()
                 Dim sNewApplicationVersion As String = "", dNewApplicationReleaseDate As String = "", sNewApplicationURL As String = ""
                 If IUpdater.IsUpdateAvailable(sNewApplicationVersion, dNewApplicationReleaseDate, sNewApplicationURL) Then
                     ICentry.UpdateAvailable(sNewApplicationVersion, dNewApplicationReleaseDate, sNewApplicationURL)
@@ -318,6 +319,10 @@ Module Functions
             End Try
         End Sub
         Private Sub InitializeUpdateTimer(Optional IntervalMS As Integer = 1000)
+            If Me.UpdateTimer IsNot Nothing Then
+                Me.UpdateTimer.Stop()
+                Me.UpdateTimer.Dispose()
+            End If
             Me.UpdateTimer = New System.Timers.Timer(IntervalMS)
             AddHandler Me.UpdateTimer.Elapsed, AddressOf OnUpdateTimerTimedEvent
             Me.UpdateTimer.AutoReset = True

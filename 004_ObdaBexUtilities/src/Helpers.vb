@@ -16,6 +16,23 @@ Public Module Helpers
 
     Private invalidMail As Boolean = False
 
+    Private Function ReadWholeStream(s As Stream) As Byte()
+        s.Position = 0
+        Using copy As New MemoryStream
+            s.CopyTo(copy)
+            Return copy.ToArray
+        End Using
+    End Function
+
+    Private Function GetViewEncoding(ct As ContentType) As System.Text.Encoding
+        If String.IsNullOrEmpty(ct.CharSet) Then Return System.Text.Encoding.UTF8
+        Try
+            Return System.Text.Encoding.GetEncoding(ct.CharSet)
+        Catch ex As ArgumentException
+            Return System.Text.Encoding.UTF8
+        End Try
+    End Function
+
     ''' <summary>
     ''' Copies the arguments into a new EMail stamped with the current local time. Attachments are
     ''' appended in list order, and a Nothing list adds none.
@@ -102,7 +119,7 @@ Public Module Helpers
 
                 Dim r As Utilities.XMLMail.Recipient = New Utilities.XMLMail.Recipient
 
-                Dim tmpRecipient As String = m
+                Dim tmpRecipient As String = m.Trim
 
                 If tmpRecipient.Contains("<") And tmpRecipient.Contains(">") Then
                     r.To_address = tmpRecipient.Substring(tmpRecipient.IndexOf("<") + 1, tmpRecipient.Length - tmpRecipient.IndexOf("<") - 2).Trim
@@ -135,7 +152,7 @@ Public Module Helpers
 
                 Dim r As ObdaBex.Utilities.XMLMail.Cc_recipient = New ObdaBex.Utilities.XMLMail.Cc_recipient
 
-                Dim tmpRecipient As String = m
+                Dim tmpRecipient As String = m.Trim
 
                 If tmpRecipient.Contains("<") And tmpRecipient.Contains(">") Then
                     r.Cc_to_address = tmpRecipient.Substring(tmpRecipient.IndexOf("<") + 1, tmpRecipient.Length - tmpRecipient.IndexOf("<") - 2).Trim
@@ -164,7 +181,7 @@ Public Module Helpers
 
                 Dim r As ObdaBex.Utilities.XMLMail.Bcc_recipient = New ObdaBex.Utilities.XMLMail.Bcc_recipient
 
-                Dim tmpRecipient As String = m
+                Dim tmpRecipient As String = m.Trim
 
                 If tmpRecipient.Contains("<") And tmpRecipient.Contains(">") Then
                     r.Bcc_to_address = tmpRecipient.Substring(tmpRecipient.IndexOf("<") + 1, tmpRecipient.Length - tmpRecipient.IndexOf("<") - 2).Trim
@@ -225,14 +242,12 @@ Public Module Helpers
             xmlMail.Alternate_view.Linked_resources = New ObdaBex.Utilities.XMLMail.Linked_resources
             xmlMail.Alternate_view.Linked_resources.Linked_resource = New List(Of ObdaBex.Utilities.XMLMail.Linked_resource)
 
-            ' The upper bound is Length - 1, so the array holds exactly Length bytes. The stream
-            ' is read from its current position with a single Read call.
-            Dim alternateViewByteArray(mail.AltView.ContentStream.Length - 1) As Byte
-            mail.AltView.ContentStream.Read(alternateViewByteArray, 0, mail.AltView.ContentStream.Length)
+            ' The whole stream is read from its start, so the array holds exactly Length bytes.
+            Dim alternateViewByteArray() As Byte = ReadWholeStream(mail.AltView.ContentStream)
 
             xmlMail.Alternate_view.Content_type = mail.AltView.ContentType.MediaType
-            ' The view is stored as UTF-8 text, whatever charset its content type names.
-            xmlMail.Alternate_view.Html_text = System.Text.Encoding.UTF8.GetString(alternateViewByteArray)
+            ' The view is decoded with the charset its content type names, or UTF-8 when none is named.
+            xmlMail.Alternate_view.Html_text = GetViewEncoding(mail.AltView.ContentType).GetString(alternateViewByteArray)
 
             ' Each resource keeps its ContentId so that "cid:" references in the HTML still
             ' resolve after deserializing.
@@ -243,9 +258,7 @@ Public Module Helpers
                 r.File_type = linkedResource.ContentType.MediaType
                 r.File_size = linkedResource.ContentStream.Length
 
-                Dim LinkedResourceByteArray(linkedResource.ContentStream.Length - 1) As Byte
-
-                linkedResource.ContentStream.Read(LinkedResourceByteArray, 0, linkedResource.ContentStream.Length)
+                Dim LinkedResourceByteArray() As Byte = ReadWholeStream(linkedResource.ContentStream)
                 r.File_data_base64 = Convert.ToBase64String(LinkedResourceByteArray)
 
                 xmlMail.Alternate_view.Linked_resources.Linked_resource.Add(r)
@@ -334,7 +347,9 @@ Public Module Helpers
                     mail.To &= recipient.To_address & ";"
                 Next
                 ' Drops the trailing ";". Cc and Bcc below keep theirs.
-                mail.To = mail.To.Remove(mail.To.Length - 1)
+                If mail.To.Length > 0 Then
+                    mail.To = mail.To.Remove(mail.To.Length - 1)
+                End If
             Else
                 mail.To = ""
             End If

@@ -121,6 +121,7 @@ Public Class SMTPClient
         Set(ByVal Value As EncryptedConnectionType)
             ' Cryptage
             m_EncryptionType = Value
+            m_StartedTls = False
         End Set
     End Property
 
@@ -155,6 +156,7 @@ Public Class SMTPClient
 
     Public Sub New(ByVal RemoteServer As String, ByVal UserName As String, ByVal Password As String, _
                     Optional ByVal RemoteServerPort As Short = 25)
+        m_Port = RemoteServerPort
         Try
             ' Unlike the property setter, this constructor throws when the name cannot be
             ' resolved.
@@ -178,8 +180,8 @@ Public Class SMTPClient
 
     Public Function SendMail(ByVal MailToSend As EMail) As Short
 
-        ' Every entry from the split is sent, including empty ones. An empty To still yields one
-        ' bare "RCPT TO:".
+        ' Blank entries from the split are skipped, and each address is sent without surrounding
+        ' spaces.
         Dim ToList As String() = MailToSend.To.Split(";"c)
         Dim CCList As String()
         Dim BccList As String()
@@ -196,7 +198,8 @@ Public Class SMTPClient
         End If
 
         For i = 0 To ToList.Length - 1
-            Dim MailToResponse As Byte() = SendCommand("RCPT TO:" & ToList(i))
+            If ToList(i).Trim() = "" Then Continue For
+            Dim MailToResponse As Byte() = SendCommand("RCPT TO:" & ToList(i).Trim())
             strMessage = ""
             If Not CorrectedResponse(MailToResponse, strMessage) Then
                 Reset()
@@ -207,7 +210,8 @@ Public Class SMTPClient
         If MailToSend.Cc <> "" Then
             CCList = MailToSend.Cc.Split(";"c)
             For i = 0 To CCList.Length - 1
-                Dim mailCcResponse As Byte() = SendCommand("RCPT TO:" & CCList(i))
+                If CCList(i).Trim() = "" Then Continue For
+                Dim mailCcResponse As Byte() = SendCommand("RCPT TO:" & CCList(i).Trim())
                 strMessage = ""
                 If Not CorrectedResponse(mailCcResponse, strMessage) Then
                     Reset()
@@ -218,7 +222,8 @@ Public Class SMTPClient
         If MailToSend.Bcc <> "" Then
             BccList = MailToSend.Bcc.Split(";"c)
             For i = 0 To BccList.Length - 1
-                Dim mailBccResponse As Byte() = SendCommand("RCPT TO:" & BccList(i))
+                If BccList(i).Trim() = "" Then Continue For
+                Dim mailBccResponse As Byte() = SendCommand("RCPT TO:" & BccList(i).Trim())
                 strMessage = ""
                 If Not CorrectedResponse(mailBccResponse, strMessage) Then
                     Reset()
@@ -259,6 +264,7 @@ Public Class SMTPClient
         If CorrectedResponse(QuitReply, QuitRequest) Then
             ' The socket is closed only when the server accepts QUIT.
             sockSMTP.Close()
+            CloseTcpClient()
             Return True
         Else
             Return False
@@ -266,6 +272,7 @@ Public Class SMTPClient
     End Function
 
     Private strResponse As String = ""
+    Private m_StartedTls As Boolean
 
     Public Function AuthLogin() As Boolean
         If Me.EncryptionType = EncryptedConnectionType.TLS Then
@@ -281,6 +288,7 @@ Public Class SMTPClient
             ' SSL. EHLO is repeated because the server forgets the pre-TLS session state, and the
             ' fresh reply in strResponse decides the AUTH method below.
             Me.EncryptionType = EncryptedConnectionType.SSL
+            m_StartedTls = True
             If Not CorrectedResponse(SendCommand("EHLO " & Me.RemoteServerAddress), strResponse) Then
                 Return False
             End If
@@ -354,6 +362,12 @@ Public Class SMTPClient
 
     Public Sub CloseForcedly()
         sockSMTP.Close()
+        CloseTcpClient()
+    End Sub
+
+    Private Sub CloseTcpClient()
+        smtpTcpClient.Close()
+        smtpTcpClient = New TcpClient
     End Sub
 
     Private Function SendCommand(ByVal Command As String) As Byte()
@@ -397,6 +411,7 @@ Public Class SMTPClient
         If ReceivedBytes Is Nothing Then Return False
         Dim strResponse As String = System.Text.Encoding.ASCII.GetString(ReceivedBytes)
         Message = strResponse
+        If strResponse = "" OrElse Not Char.IsDigit(strResponse(0)) Then Return False
         ' Only the first character of the reply code is checked. 4xx and 5xx fall out of the
         ' Select and return False.
         Select Case strResponse.Substring(0, 1)
@@ -410,6 +425,10 @@ Public Class SMTPClient
 
     Public Function Connect() As Boolean
         Try
+            If m_StartedTls AndAlso Not smtpTcpClient.Connected Then
+                m_StartedTls = False
+                m_EncryptionType = EncryptedConnectionType.TLS
+            End If
             If Me.EncryptionType = EncryptedConnectionType.SSL Then
                 If smtpTcpClient.Connected Then Return True
 
@@ -444,6 +463,9 @@ Public Class SMTPClient
                 smtpReader = New BinaryReader(smtpTcpClient.GetStream())
 
                 If smtpTcpClient.Connected Then
+                    ' Reads and discards the greeting so that the next read returns the EHLO
+                    ' reply.
+                    smtpReader.Read(bufferReceive, 0, bufferReceive.Length)
                     If Not CorrectedResponse(SendCommand("EHLO " & Me.RemoteServerAddress), strResponse) Then
                         Return False
                     End If
@@ -460,6 +482,8 @@ Public Class SMTPClient
             Else
 
                 If sockSMTP.Connected Then Return True
+                sockSMTP.Close()
+                sockSMTP = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
                 sockSMTP.Connect(m_Remote)
                 If sockSMTP.Connected Then
 
@@ -480,6 +504,7 @@ Public Class SMTPClient
             ' Any failure in any mode, such as resolution, connection or handshake, ends here with
             ' False.
             sockSMTP.Close()
+            CloseTcpClient()
             Return False
         End Try
     End Function

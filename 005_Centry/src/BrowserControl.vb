@@ -796,7 +796,7 @@ Public Class BrowserControl
             ' Menu states are refreshed before the popup opens so they match the selection that
             ' was just set.
             SrediMenu()
-            PopUpContext.ShowPopup(MousePosition)
+            If Me._AllowAction Then PopUpContext.ShowPopup(MousePosition)
         End If
     End Sub
 

@@ -71,8 +71,9 @@ Public Class CallInfo
 
         Try
 
-            Dim frm = New frmDocumentCommunicationSave With {.CallHistoryId = CallHistoryId}
-            frm.ShowDialog(Me)
+            Using frm = New frmDocumentCommunicationSave With {.CallHistoryId = CallHistoryId}
+                frm.ShowDialog(Me)
+            End Using
 
 
         Catch ex As Exception

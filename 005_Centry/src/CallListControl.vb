@@ -188,6 +188,10 @@ Public Class CallListControl
         ' This removes the details control on close, so each popup holds only the control made for
         ' the row it opened on.
         popupCallInfo.Controls.Remove(ucCallInfo)
+        If Not ucCallInfo Is Nothing Then
+            ucCallInfo.Dispose()
+            ucCallInfo = Nothing
+        End If
     End Sub
 
     Private Sub popup_call_info_Popup(ByVal sender As Object, ByVal e As EventArgs) Handles popup_call_info.Popup

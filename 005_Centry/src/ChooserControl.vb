@@ -892,10 +892,12 @@ Public Class ChooserControl
             Me.IDArray.Clear()
             Me.Text = ""
 
-            ' Text is built from whichever column is second in visible order, while the id always
+            ' Text is built from whichever column is second in visible order (the first when the
+            ' second is the chosen checkbox), while the id always
             ' comes from the "id" field. Example: chosen rows named A and B give "A;B" once the
             ' trailing ';' is cut.
             Dim edit_field_name As String = ViewSearch.VisibleColumns(1).FieldName
+            If edit_field_name = "chosen" Then edit_field_name = ViewSearch.VisibleColumns(0).FieldName
             'pošto guid more bitt string, onda edit_field_id je id
             For Each dr1 As DataRow In dt1.Rows
                 Me.IDArray.Add(dr1("id"))
@@ -971,6 +973,7 @@ Public Class ChooserControl
             GridSearch.DataSource = dt1
 
             Dim edit_field_name As String = ViewSearch.VisibleColumns(1).FieldName
+            If edit_field_name = "chosen" Then edit_field_name = ViewSearch.VisibleColumns(0).FieldName
             Me.IDArray.Clear()
             Me.Text = ""
             For Each dr1 As DataRow In dt1.Rows
@@ -1037,6 +1040,7 @@ Public Class ChooserControl
             GridSearch.DataSource = dt1
 
             field_name_id = ViewSearch.VisibleColumns(1).FieldName
+            If field_name_id = "chosen" Then field_name_id = ViewSearch.VisibleColumns(0).FieldName
 
             Me.IDArray.Clear()
             Me.Text = ""
@@ -1097,6 +1101,7 @@ Public Class ChooserControl
             GridSearch.DataSource = dt1
 
             field_name_id = ViewSearch.VisibleColumns(1).FieldName
+            If field_name_id = "chosen" Then field_name_id = ViewSearch.VisibleColumns(0).FieldName
 
             Me.IDArray.Clear()
             Me.Text = ""

@@ -377,6 +377,9 @@ Public Class CommunicationContol
 
             InsertedCommunicationId = vm.CommunicationID
 
+            ' A closed panel stays subscribed to the shared phone, and a disabled one loads nothing.
+            If Enabled AndAlso IsHandleCreated Then InvokeGUIThread(AddressOf RefreshList)
+
 
         Catch ex As Exception
             Errors.Message(ex, True)

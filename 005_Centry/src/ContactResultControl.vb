@@ -57,7 +57,7 @@ Public Class ContactResultControl
         ' Mid is 1-based, so starting at 5 drops the leading " AND" (4 characters): " AND
         ' document_person_id=@..." becomes " document_person_id=@...".
         LayerWhere = Mid(LayerWhere, 5)
-        LayerQuery &= LayerWhere
+        LayerQuery &= LayerWhere & " " & CurrentActionOrderBy
 
         ResultGrid.DataSource = Common.GetDataTable(LayerQuery, LayerParameters)
     End Sub

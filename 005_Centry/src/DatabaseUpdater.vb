@@ -314,11 +314,11 @@ Public Class DatabaseUpdater
 "	DECLARE @counter_id bigint; " & lnChar &
 "	IF @code IS NOT NULL " & lnChar &
 "	BEGIN " & lnChar &
-"		SELECT @counter_id = id, @number = number FROM Counter WHERE document_code = @document_code AND [year] = @year AND code = @code " & lnChar &
+"		SELECT @counter_id = id, @number = number FROM Counter WITH (UPDLOCK, HOLDLOCK) WHERE document_code = @document_code AND [year] = @year AND code = @code " & lnChar &
 "	END " & lnChar &
 "	ELSE " & lnChar &
 "	BEGIN " & lnChar &
-"		SELECT  @counter_id = id, @number = number FROM Counter WHERE document_code = @document_code AND [year] = @year " & lnChar &
+"		SELECT  @counter_id = id, @number = number FROM Counter WITH (UPDLOCK, HOLDLOCK) WHERE document_code = @document_code AND [year] = @year " & lnChar &
 "	END " & lnChar &
 "	IF @number IS NOT NULL " & lnChar &
 "	BEGIN " & lnChar &
@@ -392,15 +392,21 @@ Public Class DatabaseUpdater
 "	DECLARE @invoice_number_pattern VARCHAR(50); " & lnChar &
 "	DECLARE @invoice_reference_number_pattern VARCHAR(50); " & lnChar &
 "	DECLARE @code VARCHAR(20); " & lnChar &
-"	SELECT TOP 1 @invoice_counter_type = invoice_counter_type, @invoice_number_pattern = invoice_number_pattern, @invoice_reference_number_pattern = invoice_reference_number_pattern FROM Config " & lnChar &
-"	SELECT @id = i.id, @year = YEAR(i.invoice_date), @business_space_code = ISNULL(bs.code,''), @payment_device_code = ISNULL(pd.code,'') " & lnChar &
+"	DECLARE cur_inserted CURSOR LOCAL FOR " & lnChar &
+"	SELECT i.id, YEAR(i.invoice_date), ISNULL(bs.code,''), ISNULL(pd.code,'') " & lnChar &
 "			FROM Inserted i  " & lnChar &
 "			LEFT JOIN Business_space bs on bs.id = i.business_space_id  " & lnChar &
 "			LEFT JOIN Payment_device pd on pd.id = i.payment_device_id " & lnChar &
+"	OPEN cur_inserted " & lnChar &
+"	FETCH NEXT FROM cur_inserted INTO @id, @year, @business_space_code, @payment_device_code " & lnChar &
+"	WHILE @@FETCH_STATUS = 0 " & lnChar &
+"	BEGIN " & lnChar &
+"	SELECT TOP 1 @invoice_counter_type = invoice_counter_type, @invoice_number_pattern = invoice_number_pattern, @invoice_reference_number_pattern = invoice_reference_number_pattern FROM Config " & lnChar &
 "	IF @invoice_counter_type = 'NU' SET @code = @payment_device_code " & lnChar &
 "	IF @invoice_counter_type = 'PP' SET @code = @business_space_code " & lnChar &
 "	EXEC @number = NextDocumentNumber 'INV', @year, @code " & lnChar &
-"	IF @number IS NULL RETURN; " & lnChar &
+"	IF @number IS NOT NULL " & lnChar &
+"	BEGIN " & lnChar &
 "	SET @invoice_number_pattern = REPLACE(@invoice_number_pattern, '{br}', CONVERT(VARCHAR(20), @number)) " & lnChar &
 "	SET @invoice_number_pattern = REPLACE(@invoice_number_pattern, '{nu}', ISNULL(@payment_device_code,'')) " & lnChar &
 "	SET @invoice_number_pattern = REPLACE(@invoice_number_pattern, '{pp}', ISNULL(@business_space_code,'')) " & lnChar &
@@ -415,6 +421,11 @@ Public Class DatabaseUpdater
 "	SET @invoice_reference_number = @invoice_reference_number_pattern " & lnChar &
 "	UPDATE Invoice_head SET invoice_number = @invoice_number, reference_number = @invoice_reference_number " & lnChar &
 "	WHERE id = @id " & lnChar &
+"	END " & lnChar &
+"	FETCH NEXT FROM cur_inserted INTO @id, @year, @business_space_code, @payment_device_code " & lnChar &
+"	END " & lnChar &
+"	CLOSE cur_inserted " & lnChar &
+"	DEALLOCATE cur_inserted " & lnChar &
 "END "})
         updateGroup.Items.Add(New UpdateItem With {.Command = "ALTER TABLE [dbo].[Invoice_head] ENABLE TRIGGER [trg_invoice_number]"})
         updateGroup.Items.Add(New UpdateItem With {.Command = "alter table Payment_type ADD code nvarchar(20) NULL"})
@@ -824,7 +835,7 @@ Public Class DatabaseUpdater
         updateGroup.Items.Add(New UpdateItem("CREATE VIEW [dbo].[vwContacting] " & lnChar &
                                              "AS " & lnChar &
                                              "SELECT        c.id, c.time_stamp, c.guid, c.project_id, c.name, c.address, c.id_number, c.city_id, c.phone1, c.phone2, c.phone3, ISNULL(c.phone1, '') + ';' + ISNULL(c.phone2, '') + ';' + ISNULL(c.phone3, '') AS phone_preview, c.email,  " & lnChar &
-                                             "                         c.contacting_status_id, c.case_id, d.case_number, cs.name AS status_name, p.name AS project_name, ci.name AS city_name, ci.zip AS city_zip, c.person_type_id, pt.id as person_type_name, ca.name as last_action " & lnChar &
+                                             "                         c.contacting_status_id, c.case_id, d.case_number, cs.name AS status_name, p.name AS project_name, ci.name AS city_name, ci.zip AS city_zip, c.person_type_id, pt.name as person_type_name, ca.name as last_action " & lnChar &
                                              "FROM            dbo.Contacting AS c LEFT OUTER JOIN " & lnChar &
                                              "                         dbo.[Document] AS d ON d.id = c.case_id LEFT OUTER JOIN " & lnChar &
                                              "                         dbo.Contacting_status AS cs ON cs.id = c.contacting_status_id LEFT OUTER JOIN " & lnChar &
@@ -928,6 +939,7 @@ Public Class DatabaseUpdater
                                              "	DELETE FROM Document_workflow WHERE document_id=@CaseId; " & lnChar &
                                              "	DELETE FROM Document_documentation WHERE document_id=@CaseId; " & lnChar &
                                              "	DELETE FROM UsersAction WHERE document_id=@CaseId; " & lnChar &
+                                             "	DELETE FROM Document_Tariff WHERE document_id=@CaseId; " & lnChar &
                                              "	DELETE FROM Document WHERE id=@CaseId; " & lnChar &
                                              "END"))
         updateGroup.Items.Add(New UpdateItem("ALTER TABLE dbo.Contacting_action ADD time_stamp datetime NULL"))
@@ -1010,7 +1022,7 @@ Public Class DatabaseUpdater
                                              "	SET NOCOUNT ON; " & lnChar &
                                              " " & lnChar &
                                              "    UPDATE Communication  " & lnChar &
-                                             "	SET person_id = @person_id, document_id = @document_id, parent_object_id = @parent_object_id, send_received =@send_receive_date, @document_person_id = @document_person_id,  from_to = @from_to, subject = @subject, body = @message, body_html = @message_html, processed = 0, user_id = dbo.GetLoggedUser(), parent_id=@parent_id  " & lnChar &
+                                             "	SET person_id = @person_id, document_id = @document_id, parent_object_id = @parent_object_id, send_received =@send_receive_date, document_person_id = @document_person_id,  from_to = @from_to, subject = @subject, body = @message, body_html = @message_html, processed = 0, user_id = dbo.GetLoggedUser(), parent_id=@parent_id  " & lnChar &
                                              "	WHERE id = @mail_id " & lnChar &
                                              "END "))
         updateGroup.Items.Add(New UpdateItem("ALTER PROCEDURE [dbo].[EmailAdd] (@person_id BIGINT, @document_id BIGINT, @document_person_id BIGINT, @from_to NVARCHAR(200), @subject NVARCHAR(200), @message NVARCHAR(MAX), @message_html NVARCHAR(MAX), @file_id BIGINT, @parent_id BIGINT, @direction NVARCHAR(3), @address NVARCHAR(200), @send_receive_date DATETIME, @parent_object_id BIGINT) AS " & lnChar &

@@ -18,6 +18,7 @@ Public Class DocumentPersonControl
     Dim DocumentPersonTB As DataTable = Nothing
     Dim SelectedPerson As DocumentPersonPrototypeViewModel
     Dim DocumentPersonSQL As String = ""
+    Private _ClearingTabs As Boolean = False
 
     Public Event CommunicationChanged(ByVal sender As Object, ByVal e As CommunicationEventArgs)
     Public Event PersonChanged(sender As Object, e As DocumentPersonEventArgs)
@@ -104,7 +105,7 @@ Public Class DocumentPersonControl
         End Get
         Set(ByVal value As Boolean)
             _MediaSMSEnabled = value
-            Me.pb_person_call.Enabled = _MediaSMSEnabled
+            Me.pb_person_sms.Enabled = _MediaSMSEnabled
         End Set
     End Property
 
@@ -115,7 +116,7 @@ Public Class DocumentPersonControl
         End Get
         Set(ByVal value As Boolean)
             _MediaPhoneEnabled = value
-            Me.pb_person_sms.Enabled = _MediaPhoneEnabled
+            Me.pb_person_call.Enabled = _MediaPhoneEnabled
         End Set
     End Property
 
@@ -182,9 +183,14 @@ Public Class DocumentPersonControl
         ' Tabs from a previous load are removed first, walking backwards because RemovePerson
         ' takes items out of PersonList.
         If PersonList IsNot Nothing AndAlso PersonList.Count > 0 Then
-            For i = PersonList.Count - 1 To 0 Step -1
-                RemovePerson(PersonList(i))
-            Next
+            _ClearingTabs = True
+            Try
+                For i = PersonList.Count - 1 To 0 Step -1
+                    RemovePerson(PersonList(i))
+                Next
+            Finally
+                _ClearingTabs = False
+            End Try
         End If
         Me.DocumentPersonSQL = "SELECT id, document_id, person_id, active, inactivity_reason_id, delay_date, payment_grace_period, payment_discount, currency_id, payment_deadline, settlement_amount, settlement_date, maximum_payment, payment_type, annuity_count, commission_fee, locked_debt, debtor_position_id,  name, inactivity_reason_name, case_count, person_data_check_requested, settlement_type_id, bid_rejection_reason_id, bid_rejection_strategy_id, comment  FROM vwDocumentPerson "
         strSQL = DocumentPersonSQL & " WHERE document_id=@document_id "
@@ -248,9 +254,8 @@ Public Class DocumentPersonControl
                         DocumentPersonRow.Item("person_id") = DocumentPerson.PersonId
                         DocumentPersonRow.Item("document_id") = DocumentId.Value
                     End If
-                    ' Changed is cleared before anything is written. If a later step throws, the
-                    ' flags stay cleared and any deletions already executed stay done.
-                    DocumentPerson.Changed = False
+                    ' Changed is cleared only after the person's data is written. If a step throws,
+                    ' any deletions already executed stay done.
                 End If
             Next
 
@@ -282,6 +287,7 @@ Public Class DocumentPersonControl
                     ' is written.
                     FillDataColumnWithValue(DocumentPerson.Annuity, "document_person_id", DocumentPersonRow.Item("id"))
                     Common.UpdateDataTable("document_person_annuity", DocumentPerson.Annuity, , {"guid"})
+                    DocumentPerson.Changed = False
                 End If
             Next
 
@@ -529,7 +535,7 @@ Public Class DocumentPersonControl
                             Me.NC.Items.Remove(PersonTab)
                         End If
                     Next
-                    CreateEventLog(DataObjectType.DocumentPerson, eActionMode.DELETE, P.Id)
+                    If Not _ClearingTabs Then CreateEventLog(DataObjectType.DocumentPerson, eActionMode.DELETE, P.Id)
                     P.DocumentPerson.Dispose()
                     PersonList.Remove(P)
                     ' Nothing is deleted in the database here. The row is only marked, and Save
@@ -755,10 +761,12 @@ Public Class DocumentPersonControl
 
         ' Only the first returned value is passed on in CommunicationChanged. Nothing is raised
         ' when the list is empty.
-        Dim numbers As Long() = MailPrepareWithWindow(Me.SelectedPerson.PersonId, Me.DocumentId)
+        Dim person As DocumentPersonPrototypeViewModel = Me.GetSelectedPerson
+        If person Is Nothing Then Exit Sub
+        Dim numbers As Long() = MailPrepareWithWindow(person.PersonId, Me.DocumentId)
 
         If numbers IsNot Nothing AndAlso numbers.Length > 0 Then
-            RaiseEvent CommunicationChanged(Me, New CommunicationEventArgs(Me.DocumentId, SelectedPerson.PersonId, numbers(0)))
+            RaiseEvent CommunicationChanged(Me, New CommunicationEventArgs(Me.DocumentId, person.PersonId, numbers(0)))
         End If
 
     End Sub

@@ -365,7 +365,7 @@ Public Class DocumentPersonEditControl
         ' only sees live instalments.
         For Each Red As DataRow In Annuity.Rows
             If Red.RowState <> DataRowState.Deleted Then
-                AnnuityList.Add(New DocumentPersonAnnuityPrototypeViewModel(DBNullLong(Red.Item("annuity_position")), DBNullDate(Red.Item("annuity_date")), DBNullLong(Red.Item("annuity_amount"))))
+                AnnuityList.Add(New DocumentPersonAnnuityPrototypeViewModel(DBNullLong(Red.Item("annuity_position")), DBNullDate(Red.Item("annuity_date")), DBNullDec(Red.Item("annuity_amount"))))
             End If
 
         Next

@@ -46,6 +46,7 @@ Imports ObdaBex.Functions
         End Get
         Set(ByVal value As Boolean)
             _ValidOnly = value
+            Me.pb_valid_only.Checked = value
             GetList()
         End Set
     End Property
@@ -89,7 +90,7 @@ Imports ObdaBex.Functions
                             VoIPFunctions.MakePhoneCall(PersonId, DocumentId, Nothing, Name, True)
                         Case mdlEnumerators.PhoneActionType.SMS
                             ListOfId = Media.SMS.mdlMediaSMS.SMSPrepare(PersonId, DocumentId, RowD("id"), Nothing, Nothing)
-                            If ListOfId IsNot Nothing Then
+                            If ListOfId IsNot Nothing AndAlso ListOfId.Length > 0 Then
                                 RaiseEvent SMSSent(Me, New EventArgs(), ListOfId)
                             End If
                     End Select

@@ -19,6 +19,7 @@ Partial Class DocumentTariffControl
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.TariffGrid = New DevExpress.XtraGrid.GridControl()
         Me.TariffView = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn11 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -35,7 +36,7 @@ Partial Class DocumentTariffControl
         Me.GridColumn9 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn10 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.StandaloneBarDockControl1 = New DevExpress.XtraBars.StandaloneBarDockControl()
-        Me.BM = New DevExpress.XtraBars.BarManager()
+        Me.BM = New DevExpress.XtraBars.BarManager(Me.components)
         Me.Bar1 = New DevExpress.XtraBars.Bar()
         Me.menu_add = New DevExpress.XtraBars.BarButtonItem()
         Me.menu_edit = New DevExpress.XtraBars.BarButtonItem()
@@ -52,7 +53,7 @@ Partial Class DocumentTariffControl
         Me.pb_menu_create_invoices_all = New DevExpress.XtraBars.BarButtonItem()
         Me.menu_for_calculation = New DevExpress.XtraBars.BarButtonItem()
         Me.menu_not_for_calculation = New DevExpress.XtraBars.BarButtonItem()
-        Me.ViewPopupMenu = New DevExpress.XtraBars.PopupMenu()
+        Me.ViewPopupMenu = New DevExpress.XtraBars.PopupMenu(Me.components)
         CType(Me.TariffGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TariffView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ImagePictureEdit, System.ComponentModel.ISupportInitialize).BeginInit()

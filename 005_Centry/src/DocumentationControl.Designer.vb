@@ -19,7 +19,8 @@ Partial Class DocumentationControl
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.BM = New DevExpress.XtraBars.BarManager()
+        Me.components = New System.ComponentModel.Container()
+        Me.BM = New DevExpress.XtraBars.BarManager(Me.components)
         Me.MainMenu = New DevExpress.XtraBars.Bar()
         Me.pb_documentation_new = New DevExpress.XtraBars.BarButtonItem()
         Me.pb_documentation_edit = New DevExpress.XtraBars.BarButtonItem()
@@ -39,7 +40,7 @@ Partial Class DocumentationControl
         Me.GridColumn1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn53 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn52 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.popupOptions = New DevExpress.XtraBars.PopupMenu()
+        Me.popupOptions = New DevExpress.XtraBars.PopupMenu(Me.components)
         CType(Me.BM, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DocumentationGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DocumentationView, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -44,7 +44,7 @@ Public Class DocumentationControl
     End Sub
 
     Private Sub DocumentationList()
-        Dim strSQL As String = CurrentDocumentationQuery + " WHERE "
+        Dim strSQL As String = CurrentDocumentationQuery
         Dim strWhere As String = ""
         Dim DAL_param() As DatabaseLayerParameter = Nothing
 
@@ -59,7 +59,7 @@ Public Class DocumentationControl
         ' Mid(strWhere, 5) has dropped the first four characters, so " AND
         ' document_id=@document_id" became " document_id=@document_id" and can follow the WHERE
         ' directly.
-        strSQL += strWhere
+        If strWhere <> "" Then strSQL += " WHERE " + strWhere
 
         DocumentationGrid.DataSource = Common.GetDataTable(strSQL, DAL_param)
     End Sub

@@ -226,7 +226,7 @@ Public Module mdlFileSystem
                 AddUserAction(UserActionType.FILE_RENAME, GeneratePath(sSource) & " -> " & GeneratePath(sTarget), , DocumentPersonId)
             Else
                 DMS.FileMove(SourcePath, SourceFile, SourcePath, TargetFile)
-                AddUserAction(UserActionType.FILE_RENAME, SourcePath & "\" & SourceFile & " -> " & SourcePath & TargetFile, , DocumentPersonId)
+                AddUserAction(UserActionType.FILE_RENAME, SourcePath & "\" & SourceFile & " -> " & SourcePath & "\" & TargetFile, , DocumentPersonId)
             End If
             Return True
         Catch ex As Exception
@@ -733,7 +733,7 @@ Public Module mdlFileSystem
                 Dim blnCut As Boolean = (iCopy = 2)
                 For Each sourceFile As String In xCopy
                     oFileInfo = New FileInfo(sourceFile)
-                    Select Case oFileInfo.Attributes
+                    Select Case oFileInfo.Attributes And FileAttributes.Directory
                         Case FileAttributes.Directory
                             If Not Paste_File_To_Directory2(sourceFile, Path & "\" & oFileInfo.Name, blnCut, DocumentPersonId) Then Return False
                         Case Else
@@ -770,7 +770,7 @@ Public Module mdlFileSystem
                         Dim xImg As Image = Clipboard.GetImage
                         Dim ms As New MemoryStream()
                         xImg.Save(ms, ImageFormat.Tiff)
-                        If Not FileUpload(Path, strNewDocumentName, ms.GetBuffer) Then
+                        If Not FileUpload(Path, strNewDocumentName, ms.ToArray) Then
                             Return False
                         End If
                     End If
@@ -797,7 +797,7 @@ Public Module mdlFileSystem
             'Now, the directories...
             For Each d In System.IO.Directory.GetDirectories(SourceDirectory)
                 Dim di As New DirectoryInfo(d)
-                If Not Paste_File_To_Directory2(d, TargetDirectory & "\" & di.Name, Cut) Then Return False
+                If Not Paste_File_To_Directory2(d, TargetDirectory & "\" & di.Name, Cut, DocumentPersonId) Then Return False
             Next
             Return True
         Catch ex As Exception
@@ -820,7 +820,7 @@ Public Module mdlFileSystem
                 AddUserAction(UserActionType.FILE_SAVE, FileName & " -> " & sTarget)
             Else
                 ' The DMS branch uploads directly, without an existence check or prompt.
-                DMS.FileUpload(Path, FI.Name, ReadFile(FI.FullName))
+                If Not DMS.FileUpload(Path, FI.Name, ReadFile(FI.FullName)) Then Return False
             End If
             Return True
         Catch ex As Exception
@@ -843,12 +843,12 @@ Public Module mdlFileSystem
         Try
             Dim sTarget As String = ""
             If AppConfig.FileSystemModel = FileSystemModelType.DMS Then
-                sTarget = DMSCheckFileExistance(Path, FileName)
+                If Overwrite Then sTarget = System.IO.Path.Combine(Path, FileName) Else sTarget = DMSCheckFileExistance(Path, FileName)
                 If sTarget = "" Then Return False
-                FileUpload("", sTarget, bytes)
+                If Not FileUpload("", sTarget, bytes) Then Return False
             Else
                 sTarget = MakePathString(Path, FileName)
-                sTarget = CheckFileExistance(sTarget, FileName)
+                If Not Overwrite Then sTarget = CheckFileExistance(sTarget, FileName)
                 If sTarget = "" Then Return False
                 ' SaveFileStream receives the full path from MakePathString, since it does not go
                 ' through GeneratePath.
@@ -1102,7 +1102,7 @@ Public Module mdlFileSystem
             Else
                 strFile = DocumentName
             End If
-            If strFile.ToUpper().Contains(".DOTX") Then strExt = ".DOCX"
+            If strFile.ToUpper().Contains(".DOTX") OrElse (Trim(DocumentName) = "" AndAlso TemplateName.ToUpper().Contains(".DOTX")) Then strExt = ".DOCX"
             Dim sIdent As String = ""
             Dim iIndent As Integer = 0
             If iIndent = 0 Then

@@ -46,7 +46,7 @@ Public Class frmMediaSMSTest
         ' A maximum of 0 means no limit, and the colour is then left unchanged.
         If Sett.SMSMaxCharNum <> 0 Then
             lblSMSLength.Text &= " (MAX " & Sett.SMSMaxCharNum.ToString & ")"
-            If SMSMessageText.Text.Length > Sett.SMSMaxCharNum Then
+            If Trim(SMSMessageText.Text).Length > Sett.SMSMaxCharNum Then
                 lblSMSLength.ForeColor = Drawing.Color.Red
             Else
                 lblSMSLength.ForeColor = Drawing.Color.Black

@@ -95,7 +95,7 @@ Public Class ICentry
 
             For Each Argument As String In Arguments
 
-                If Argument <> "" Then
+                If Argument <> "" AndAlso Argument.Contains("=") Then
 
                     ArgumentSplited = Argument.Split(New Char() {"="c}, 2)
 

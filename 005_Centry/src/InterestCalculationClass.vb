@@ -286,7 +286,7 @@ Public Class InterestCalculationClass
                                         ' 0.1% on 1000 gives 1.00, then 1.00 again on 1001.00.
                                         For i As Integer = 1 To BrojDana
                                             Kamata = Math.Round(DugovnaKamata.Stopa / 100 * 1 * GlavniznosObracuna, 2)
-                                            Call AddObracun(DugovnaId, BrSlogaObracuna, DugovnoOpis, DatumOd, DatumDo, BrojDana, GlavniznosObracuna, Kamata, DugovnaKamata)
+                                            Call AddObracun(DugovnaId, BrSlogaObracuna, DugovnoOpis, DatumOd, DatumDo, 1, GlavniznosObracuna, Kamata, DugovnaKamata)
                                             KamataUkupno += Kamata
                                             GlavniznosObracuna += Kamata
                                         Next

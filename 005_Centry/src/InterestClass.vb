@@ -512,6 +512,8 @@ Public Class InterestClass
             ' payments only.
             ClearFakeUplata()
 
+            Return GetInterestSum()
+
         Catch ex As Exception
             Message(ex, True)
         End Try

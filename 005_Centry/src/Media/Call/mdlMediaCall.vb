@@ -4,12 +4,13 @@ Namespace Media.Call
         ''' Returns the entered number, or an empty string unless the dialog closes with OK.
         ''' </summary>
         Public Function GetPhoneNumberEntry() As String
-            Dim F As New frmMediaCallEdit()
-            If F.ShowDialog() <> DialogResult.OK Then
-                Return String.Empty
-            Else
-                Return F.PhoneNumber.Text
-            End If
+            Using F As New frmMediaCallEdit()
+                If F.ShowDialog() <> DialogResult.OK Then
+                    Return String.Empty
+                Else
+                    Return F.PhoneNumber.Text
+                End If
+            End Using
         End Function
     End Module
 End Namespace

@@ -518,6 +518,8 @@ Module mdlMediaMail
                 MailCommit(pd.PersonId, pd.DocumentId, emailTo, Frm.EmailSubject.Text, Exporter.GetText(), Exporter.GetHtmlText(), Frm.Attachments, Image)
             Next
 
+            Return True
+
         End If
 
     End Function

@@ -67,7 +67,13 @@ Namespace Media.SMS
 
                 If smsId.HasValue Then rId.Add(smsId.Value)
                 Common.CommitTransaction()
-                If smsId.HasValue Then SMSSend(smsId.Value, False)
+                If smsId.HasValue Then
+                    Try
+                        SMSSend(smsId.Value, False)
+                    Catch sendEx As Exception
+                        Errors.Message(sendEx, True)
+                    End Try
+                End If
                 Return rId.ToArray
             Catch ex As Exception
                 Common.RollbackTransaction()
@@ -214,7 +220,7 @@ Namespace Media.SMS
                 F.PersonPhoneList = retPhoneNumbers
                 F.PersonWithoutNumberList = retPhoneNumbersWithoutPhone
 
-                If F.ShowDialog() <> DialogResult.OK Then
+                If F.ShowDialog() = DialogResult.OK Then
                     Return True
                 End If
             End If

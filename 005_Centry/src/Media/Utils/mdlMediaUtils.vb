@@ -144,17 +144,21 @@ Module mdlMediaUtils
             End If
 
             Dim Dr As System.IO.BinaryReader = New System.IO.BinaryReader(Centry.FileSystem.mdlFileSystem.GetFileStream("", FileName))
-            Dr.BaseStream.Position = 0
+            Dim EmailMessage As EMail
+            Try
+                Dr.BaseStream.Position = 0
 
-            Dim BLOB As Byte() = Dr.ReadBytes(Dr.BaseStream.Length)
-            Dim Strom As IO.MemoryStream = New IO.MemoryStream(BLOB, 0, BLOB.Length)
-            ' Writing the same bytes over the buffer leaves the content unchanged but moves the
-            ' position to the end, so the position must be reset before deserializing.
-            Strom.Write(BLOB, 0, BLOB.Length)
-            Strom.Position = 0
-            Dim EmailMessage As EMail = Helpers.DeserializeMailMessage(Strom)
-            Strom.Close()
-            Dr.Close()
+                Dim BLOB As Byte() = Dr.ReadBytes(Dr.BaseStream.Length)
+                Dim Strom As IO.MemoryStream = New IO.MemoryStream(BLOB, 0, BLOB.Length)
+                ' Writing the same bytes over the buffer leaves the content unchanged but moves the
+                ' position to the end, so the position must be reset before deserializing.
+                Strom.Write(BLOB, 0, BLOB.Length)
+                Strom.Position = 0
+                EmailMessage = Helpers.DeserializeMailMessage(Strom)
+                Strom.Close()
+            Finally
+                Dr.Close()
+            End Try
 
             MailForm.Body = EmailMessage.Body
             If EmailMessage.BodyHTML <> Nothing Then
@@ -240,10 +244,12 @@ Module mdlMediaUtils
 
                 End If
             End If
+            MailForm.Dispose()
         Else
             Dim OpenMedia = New frmMediaView() With {.MType = MType, .Id = Id}
             OpenMedia.Initialize()
             OpenMedia.ShowDialog()
+            OpenMedia.Dispose()
         End If
 
 
@@ -299,7 +305,10 @@ Module mdlMediaUtils
             ' Segments without "#]" give InStr 0 and so an empty string. "#vwPerson.name#] x"
             ' gives "vwPerson.name" after the "#" characters are removed.
             tmp = Mid(S, 1, InStr(S, "#]"))
-            tmp = Trim(tmp.Replace("#", ""))
+            ' Only the opening and closing "#" are dropped, so a "#" inside a format stays.
+            If tmp.EndsWith("#") Then tmp = tmp.Substring(0, tmp.Length - 1)
+            If tmp.StartsWith("#") Then tmp = tmp.Substring(1)
+            tmp = Trim(tmp)
             If tmp <> "" Then
                 ' Counts every non-empty placeholder, including rejected ones, so aliases can skip
                 ' numbers but stay unique.

@@ -14,7 +14,7 @@ Module mdlSettings
 
         If row Is Nothing Then Return Settings
 
-        Settings.CommissionFee = DBNullLong(row("commission_fee"))
+        Settings.CommissionFee = DBNullDec(row("commission_fee"))
         Settings.NewCaseStatusId = DBNullNothing(row("new_case_status_id"))
         ' PhoneCallRecording becomes 1 when DBNullNothing yields Nothing.
         Settings.PhoneCallRecording = If(DBNullNothing(row("phone_call_recording")), 1)

@@ -248,10 +248,10 @@ Public Class NaudioUserControl
 
             ' The file is copied to memory so it closes at once while the whole recording stays
             ' seekable.
-            Dim fsWav As System.IO.FileStream = System.IO.File.OpenRead(FilePath)
             Dim msWav As System.IO.MemoryStream = New System.IO.MemoryStream()
-            fsWav.CopyTo(msWav)
-            fsWav.Close()
+            Using fsWav As System.IO.FileStream = System.IO.File.OpenRead(FilePath)
+                fsWav.CopyTo(msWav)
+            End Using
 
             LoadFile(msWav)
         End If
@@ -259,6 +259,7 @@ Public Class NaudioUserControl
     End Sub
     Private Sub LoadFile(ByVal FileStream As System.IO.Stream)
         If FileStream IsNot Nothing Then
+            If player IsNot Nothing Then player.Dispose() : player = Nothing
             If audio IsNot Nothing Then audio.Close()
             If ChunkCount > 0 Then ChunkCount = 0
             If FirstChunkTime > 0 Then FirstChunkTime = 0
@@ -351,6 +352,7 @@ Public Class NaudioUserControl
                 PlayerStatus = PLAYER_STATUS.STOPPED
             Catch ex As Exception
                 ' Any failure above ends here, leaving the counters reset.
+                FileStream2 = Nothing
                 MessageBox.Show("Izaberi ispravnu datoteku")
             End Try
         End If
@@ -358,6 +360,7 @@ Public Class NaudioUserControl
     End Sub
 
     Private Sub LoadChunk()
+        If player IsNot Nothing Then player.Dispose()
         audio.Close()
         Dim HeaderArray(HeaderSize - 5) As Byte
         Dim ChunkLength(3) As Byte
@@ -365,12 +368,12 @@ Public Class NaudioUserControl
         FileStream2.Position = 0
 
         Dim ChunkArray(31457280 - 1) As Byte
-        If FileStream2.Length - ChunkArray.Length * CurrentChunk < 31457280 Then
-            ReDim ChunkArray(FileStream2.Length - ChunkArray.Length * CurrentChunk - 1)
+        If FileStream2.Length - ChunkArray.Length * CLng(CurrentChunk) < 31457280 Then
+            ReDim ChunkArray(FileStream2.Length - ChunkArray.Length * CLng(CurrentChunk) - 1)
         End If
 
         FileStream2.Read(HeaderArray, 0, HeaderArray.Length)
-        FileStream2.Position = HeaderSize + CurrentChunk * 31457280
+        FileStream2.Position = HeaderSize + CLng(CurrentChunk) * 31457280
         ChunkLength = BitConverter.GetBytes(ChunkArray.Length)
 
         FileStream2.Read(ChunkArray, 0, ChunkArray.Length)
@@ -383,9 +386,9 @@ Public Class NaudioUserControl
         ChunkStream = New System.IO.MemoryStream(WavData)
 
         audio = New WaveChannel32(New WaveFileReader(ChunkStream))
-        ' 31457324 is one chunk plus a 44-byte header, so this holds only while chunk 0 is loaded.
+        ' Set only while chunk 0 is loaded.
         ' FirstChunkTime then serves as the duration of every chunk before the last.
-        If FileStream2.Position <= 31457324 Then
+        If CurrentChunk = 0 Then
             FirstChunkTime = audio.TotalTime.Ticks
         End If
         ' Without padding, Position reaches Length at the end of the chunk, and the end-of-track
@@ -625,7 +628,10 @@ Public Class NaudioUserControl
         g.DrawLine(sp, pt1, pt2)
         sp.Dispose()
         g.Flush()
+        g.Dispose()
+        Dim old As Image = P1.Image
         P1.Image = copy
+        If old IsNot Nothing AndAlso old IsNot WaveFormImage Then old.Dispose()
     End Sub
 
     Private Sub P1_MouseDown(sender As Object, e As MouseEventArgs) Handles P1.MouseDown

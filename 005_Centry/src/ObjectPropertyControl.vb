@@ -58,14 +58,15 @@ Public Class ObjectPropertyControl
 
     Private Sub EditProperties()
         Try
-            Dim frm As New frmObjectProperty
-            frm.ObjectGuid = Me.ObjectGuid
-            frm.ObjectType = Me.ObjectType
-            ' The list reloads only when the dialog returns OK; cancelling leaves the shown rows
-            ' unchanged.
-            If frm.ShowDialog() = DialogResult.OK Then
-                LoadProperties()
-            End If
+            Using frm As New frmObjectProperty
+                frm.ObjectGuid = Me.ObjectGuid
+                frm.ObjectType = Me.ObjectType
+                ' The list reloads only when the dialog returns OK; cancelling leaves the shown rows
+                ' unchanged.
+                If frm.ShowDialog() = DialogResult.OK Then
+                    LoadProperties()
+                End If
+            End Using
         Catch expt As Exception
             Errors.Message(expt, True)
         End Try

@@ -176,14 +176,11 @@ Partial Public Class PersonControl
                 ' shifts the rows still in the view.
                 row_index = GetGridViewRowIndex(EmployerView, ID, "id")
 
-                ' The log entry is written before the delete, so it exists even when the delete
-                ' that follows reports zero rows.
-                CreateEventLog(DataObjectType.PersonEmployer, eActionMode.DELETE, ID, TM.PrimaryKeyValue, "person")
-
                 ' If a delete reports zero rows, the loop stops. Rows already deleted in this pass
                 ' stay deleted, and later ids are left untouched, with no message from this
-                ' method.
+                ' method. The log entry is written only after the delete reports a row.
                 If Common.DeleteDataRow(CurrentEmployerTable, ID.ToString, "") <= 0 Then Return
+                CreateEventLog(DataObjectType.PersonEmployer, eActionMode.DELETE, ID, TM.PrimaryKeyValue, "person")
 
                 EmployerView.DeleteRow(row_index)
 
@@ -313,11 +310,10 @@ Partial Public Class PersonControl
 
                 row_index = GetGridViewRowIndex(AdEarningsView, ID, "id")
 
-                CreateEventLog(DataObjectType.PersonAdditionalEarnings, eActionMode.DELETE, ID, 0, "person")
-
                 ' A zero result stops the loop; rows deleted earlier in this pass are not
                 ' restored.
                 If Common.DeleteDataRow(CurrentAdEarningsTable, ID.ToString, "") <= 0 Then Return
+                CreateEventLog(DataObjectType.PersonAdditionalEarnings, eActionMode.DELETE, ID, TM.PrimaryKeyValue, "person")
 
                 AdEarningsView.DeleteRow(row_index)
 

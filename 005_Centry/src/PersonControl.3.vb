@@ -32,11 +32,12 @@ Partial Public Class PersonControl
                 vRow = GetGridViewRowIndex(RealEstateView, vID, "id")
                 ' CLng throws on an empty person key. The handler below then catches it before
                 ' this row is logged or deleted.
-                CreateEventLog(DataObjectType.PersonRealEstate, eActionMode.DELETE, vID, CLng(TM.PrimaryKeyValue), "person")
-                ' The event log entry is written before the row is deleted. If the delete reports
-                ' zero or fewer rows, that id still has a DELETE entry, the loop stops, and the
+                Dim vPersonID As Long = CLng(TM.PrimaryKeyValue)
+                ' The event log entry is written only after the delete reports a row. If the delete
+                ' reports zero or fewer rows, that id gets no DELETE entry, the loop stops, and the
                 ' remaining selected rows stay in both the table and the grid.
                 If Common.DeleteDataRow(CurrentRealEstateTable, vID.ToString, "") <= 0 Then Exit Sub
+                CreateEventLog(DataObjectType.PersonRealEstate, eActionMode.DELETE, vID, vPersonID, "person")
                 RealEstateView.DeleteRow(vRow)
                 ' Runs after each deleted row, so after an early exit the summary still matches
                 ' the rows actually removed.
@@ -120,7 +121,7 @@ Partial Public Class PersonControl
         End Try
     End Sub
     ''' <summary>
-    ''' Follows the same order as RealEstateDelete: log, delete, remove the grid row, refresh the
+    ''' Follows the same order as RealEstateDelete: delete, log, remove the grid row, refresh the
     ''' summary. It stops at the first delete that reports zero or fewer rows.
     ''' </summary>
     Private Sub MovablePropertyDelete()
@@ -133,8 +134,9 @@ Partial Public Class PersonControl
             For Each sID As String In vListID
                 vID = sID
                 vRow = GetGridViewRowIndex(MovablePropertyView, vID, "id")
-                CreateEventLog(DataObjectType.PersonMovableProperty, eActionMode.DELETE, vID, CLng(TM.PrimaryKeyValue), "person")
+                Dim vPersonID As Long = CLng(TM.PrimaryKeyValue)
                 If Common.DeleteDataRow(CurrentMovablePropertyTable, vID.ToString, "") <= 0 Then Exit Sub
+                CreateEventLog(DataObjectType.PersonMovableProperty, eActionMode.DELETE, vID, vPersonID, "person")
                 MovablePropertyView.DeleteRow(vRow)
                 DocumentInfo()
             Next
@@ -215,8 +217,9 @@ Partial Public Class PersonControl
             For Each sID As String In vListID
                 vID = sID
                 vRow = GetGridViewRowIndex(AssetsView, vID, "id")
-                CreateEventLog(DataObjectType.PersonAssets, eActionMode.DELETE, vID, CLng(TM.PrimaryKeyValue), "person")
+                Dim vPersonID As Long = CLng(TM.PrimaryKeyValue)
                 If Common.DeleteDataRow(CurrentAssetsTable, vID.ToString, "") <= 0 Then Exit Sub
+                CreateEventLog(DataObjectType.PersonAssets, eActionMode.DELETE, vID, vPersonID, "person")
                 AssetsView.DeleteRow(vRow)
                 DocumentInfo()
             Next
@@ -297,8 +300,9 @@ Partial Public Class PersonControl
             For Each sID As String In vListID
                 vID = sID
                 vRow = GetGridViewRowIndex(LeadershipView, vID, "id")
-                CreateEventLog(DataObjectType.PersonLeadership, eActionMode.DELETE, vID, CLng(TM.PrimaryKeyValue), "person")
+                Dim vPersonID As Long = CLng(TM.PrimaryKeyValue)
                 If Common.DeleteDataRow(CurrentLeadershipTable, vID.ToString, "") <= 0 Then Exit Sub
+                CreateEventLog(DataObjectType.PersonLeadership, eActionMode.DELETE, vID, vPersonID, "person")
                 LeadershipView.DeleteRow(vRow)
                 DocumentInfo()
             Next
@@ -381,8 +385,9 @@ Partial Public Class PersonControl
             For Each sID As String In vListID
                 vID = sID
                 vRow = GetGridViewRowIndex(DataView, vID, "id")
-                CreateEventLog(DataObjectType.PersonData, eActionMode.DELETE, vID, CLng(TM.PrimaryKeyValue), "person")
+                Dim vPersonID As Long = CLng(TM.PrimaryKeyValue)
                 If Common.DeleteDataRow(CurrentDataTable, vID.ToString, "") <= 0 Then Exit Sub
+                CreateEventLog(DataObjectType.PersonData, eActionMode.DELETE, vID, vPersonID, "person")
                 DataView.DeleteRow(vRow)
                 DocumentInfo()
             Next

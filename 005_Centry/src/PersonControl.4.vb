@@ -167,7 +167,7 @@ Partial Public Class PersonControl
         Dim dr As DataRow
         Dim Params As DatabaseLayerParameter() = Nothing
         AddDabaseLayerParameter(Params, "id", DatabaseLayerDBType.Number, PersonType.ID)
-        dr = Common.GetDataRow("SELECT pt.mark FROM person_type pt INNER JOIN person p ON pt.id=p.person_type_id WHERE p.id=@id", Params)
+        dr = Common.GetDataRow("SELECT pt.mark FROM person_type pt WHERE pt.id=@id", Params)
 
 
         ' When no row comes back, PersonMark, visibility and heights keep their previous state.
@@ -252,20 +252,21 @@ Partial Public Class PersonControl
 
     Private Sub pb_add_record_Click(sender As Object, e As EventArgs) Handles pb_add_record.Click
         Try
-            Dim addressChanging = New frmPersonRecordChange()
-            addressChanging.TM.Common = Common
-            ' CLng throws on an empty key, which is the case for an unsaved person. The Catch
-            ' below reports that error.
-            addressChanging.PersonId = CLng(Me.TM.PrimaryKeyValue)
+            Using addressChanging As New frmPersonRecordChange()
+                addressChanging.TM.Common = Common
+                ' CLng throws on an empty key, which is the case for an unsaved person. The Catch
+                ' below reports that error.
+                addressChanging.PersonId = CLng(Me.TM.PrimaryKeyValue)
 
-            Dim result = addressChanging.ShowDialog(Me)
-            ' Values are copied back only on OK. Cancelling leaves the shown fields unchanged.
-            If result = DialogResult.OK Then
-                Address.Text = addressChanging.Address.Text
-                City.ID = addressChanging.City.ID
-                ResidenceAddress.Text = addressChanging.ResidenceAddress.Text
-                ResidenceCity.ID = addressChanging.ResidenceCity.ID
-            End If
+                Dim result = addressChanging.ShowDialog(Me)
+                ' Values are copied back only on OK. Cancelling leaves the shown fields unchanged.
+                If result = DialogResult.OK Then
+                    Address.Text = addressChanging.Address.Text
+                    City.ID = addressChanging.City.ID
+                    ResidenceAddress.Text = addressChanging.ResidenceAddress.Text
+                    ResidenceCity.ID = addressChanging.ResidenceCity.ID
+                End If
+            End Using
 
         Catch ex As Exception
             Errors.Message(ex, True)
@@ -275,19 +276,20 @@ Partial Public Class PersonControl
 
     Private Sub pb_change_name_Click(sender As Object, e As EventArgs) Handles pb_change_name.Click
         Try
-            Dim nameChanging = New frmPersonNameChange()
-            nameChanging.TM.Common = Common
-            ' CLng throws on an empty key, which is the case for an unsaved person. The Catch
-            ' below reports that error.
-            nameChanging.PersonId = CLng(Me.TM.PrimaryKeyValue)
+            Using nameChanging As New frmPersonNameChange()
+                nameChanging.TM.Common = Common
+                ' CLng throws on an empty key, which is the case for an unsaved person. The Catch
+                ' below reports that error.
+                nameChanging.PersonId = CLng(Me.TM.PrimaryKeyValue)
 
-            Dim result = nameChanging.ShowDialog(Me)
-            ' The name and id numbers are copied back only on OK.
-            If result = DialogResult.OK Then
-                PersonName.Text = nameChanging.PersonName.Text
-                IdNumber.Text = nameChanging.IdNumber.Text
-                IdNumber2.Text = nameChanging.IdNumber2.Text
-            End If
+                Dim result = nameChanging.ShowDialog(Me)
+                ' The name and id numbers are copied back only on OK.
+                If result = DialogResult.OK Then
+                    PersonName.Text = nameChanging.PersonName.Text
+                    IdNumber.Text = nameChanging.IdNumber.Text
+                    IdNumber2.Text = nameChanging.IdNumber2.Text
+                End If
+            End Using
         Catch ex As Exception
             Errors.Message(ex, True)
         End Try

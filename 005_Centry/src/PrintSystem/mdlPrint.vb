@@ -97,7 +97,7 @@ Module mdlPrint
             Dim tArray(0) As String
             tArray(0) = Dokument
 
-            DocumentPrint(tArray, DokumentType, JustSelected)
+            Return DocumentPrint(tArray, DokumentType, JustSelected)
         Catch ex As Exception
             Errors.Message(ex, "Function: SN_DokumentPrint")
             Return 0
@@ -542,7 +542,7 @@ Module mdlPrint
                     FormField(tDoc, dr, XTable.Table_Num, XTable.Row + XRow)
 
                     XRbr += 1
-                    FormField(tDoc, tPrefix & "_RBR", FormatNumber(XRbr, 0))
+                    FormField(tDoc, tPrefix.TrimEnd("_"c) & "_RBR", FormatNumber(XRbr, 0))
 
                     XRow += 1
                 Next
@@ -615,7 +615,7 @@ Module mdlPrint
                 argTEnum = ScanDocumentTable(tDoc, argEnum)
 
                 For Each dr As DataRow In argTbl.Rows
-                    argTotalAmount += DBNullLong(dr(argPrefix & "_AMOUNT"))
+                    argTotalAmount += DBNullDec(dr(argPrefix & "_AMOUNT"))
                 Next
 
                 If argTEnum.Count <= 0 Then
@@ -968,7 +968,8 @@ Module mdlPrint
         Dim tBook As Object
         Dim tFormField As Object
 
-        For Each tBook In tDoc.BookMarks
+        For i As Integer = tDoc.BookMarks.Count To 1 Step -1
+            tBook = tDoc.BookMarks(i)
             ' STARNET_FIELD bookmarks keep their content; all others are typed over with a space.
             If Not tBook.Name Like "STARNET_FIELD*" Then
                 tBook.Select
@@ -1137,6 +1138,7 @@ nxBookmark:
         Dim argMakeDocument As Object
         Dim argDocSpisNumber As String = ""
         Dim NewDocument As String = ""
+        Dim tPrinted As Boolean = True
 
         DatumIspisa = Datum
 
@@ -1149,12 +1151,12 @@ nxBookmark:
         Select Case cIspis.DocumentGroup
             Case DocumentGrupaType.CASE
                 For Each argDocument As String In cIspis.DocumentList
-                    ' Lets the form process a cancel click. StopPrint returns before the next
+                    ' Lets the form process a cancel click. StopPrint ends the loop before the next
                     ' document, so documents already made stay done; _StopPrint stays True until
                     ' set False.
                     Windows.Forms.Application.DoEvents()
                     If _StopPrint Then
-                        Return True
+                        Exit For
                     End If
 
                     argDocSpisNumber = Common.GetSingleValue("document", "case_number", argDocument).ToString
@@ -1162,12 +1164,19 @@ nxBookmark:
 
                     Dim tDocumentOut As New TemplatePrintClass
                     tDocumentOut.Name = cIspis.TemplateName.Replace(".dot", "").Replace(".DOT", "")
+                    argMakeDocument = Nothing
                     argMakeDocument = Active_Word.Documents.Add(cIspis.TemplateName)
+                    If argMakeDocument Is Nothing Then
+                        tPrinted = False
+                        Continue For
+                    End If
                     ' Prefixes and names must be scanned for each new document before filling,
                     ' because BookmarkPrefixExists and BookmarkNameExists read these collections.
                     ScanBookmarkPrefix(argMakeDocument)
 
-                    CaseToWord(Active_Word, argMakeDocument, argDocument, cIspis.DocumentPersonId)
+                    If Not CaseToWord(Active_Word, argMakeDocument, argDocument, cIspis.DocumentPersonId) Then
+                        tPrinted = False
+                    End If
 
                     Ispis_Progress_Text("Završavam predmet : " & argDocSpisNumber, 1)
 
@@ -1191,7 +1200,7 @@ nxBookmark:
         End If
 
 
-        Return True
+        Return tPrinted
     End Function
 
 #Region "Progres"
@@ -1240,7 +1249,7 @@ nxBookmark:
 
     Public Function ParameterValue(ByVal tName As String) As Object
         Try
-            If Parameter_Collection(tName.ToUpper) Is Nothing Then
+            If Not Parameter_Collection.Contains(tName.ToUpper) Then
                 Return ""
             Else
                 ' Returns the stored PrintParameter, not its Value.
@@ -1310,7 +1319,11 @@ nxBookmark:
             tSel = Active_Word.Selection
         End If
 
+        Dim tBkmList As New Collection
         For Each tBkm In tSel.BookMarks
+            tBkmList.Add(tBkm)
+        Next
+        For Each tBkm In tBkmList
             If Trim(tBkm.Name) <> "" Then
                 tBkm.Select
                 Active_Word.Selection.TypeText(" ")

@@ -97,7 +97,7 @@ Partial Public Class SurveyControl
 
             If Not odt Is Nothing Then
                 Me.SurveyFont = DBNullStr(odt.Item("survey_font"))
-                Me.SurveyFontSize = DBNullLong(odt.Item("survey_font_size"))
+                Me.SurveyFontSize = DBNullDec(odt.Item("survey_font_size"))
             End If
 
         End If
@@ -113,6 +113,9 @@ Partial Public Class SurveyControl
         If dt Is Nothing Then
             Return False
         Else
+            For i As Integer = MainPanel.Controls.Count - 1 To 0 Step -1
+                MainPanel.Controls(i).Dispose()
+            Next
             MainPanel.Controls.Clear()
             ObjectCollection = New Collection
             iHeight = 0
@@ -899,6 +902,7 @@ Partial Public Class SurveyControl
             .BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Default
             .AutoSize = True
             .AutoSizeMode = AutoSizeMode.GrowAndShrink
+            .Width = width
             .Anchor = AnchorStyles.Right Or AnchorStyles.Left Or AnchorStyles.Top
         End With
     End Sub
@@ -1025,7 +1029,7 @@ Partial Public Class SurveyControl
                             CurControl.Height = CurWidth + CurRealHeight + VerticalSpacing
                             CurControl.Visible = True
                             StartFromTop += CurControl.Height + VerticalSpacing
-                            CurCurrentY += CurWidth + VerticalSpacing + CurControl.Height
+                            CurCurrentY += CurControl.Height + VerticalSpacing
                         End If
                         PanelHeight += CurControl.Height
                     End If
@@ -1057,6 +1061,7 @@ Partial Public Class SurveyControl
             Dim g As Graphics = ctrlElreVexLabel.CreateGraphics
             ctrlElreVexLabel.Top = CurY + (CurObj.Height - g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Height) / 2
             currentX = g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Width
+            g.Dispose()
             ctrlElreVexLabel.Width = currentX
             currentX += 5
             CurObj.Left = currentX
@@ -1080,6 +1085,7 @@ Partial Public Class SurveyControl
             Dim g As Graphics = ctrlElreVexLabel.CreateGraphics
             ctrlElreVexLabel.Top = CurY + (CurObj.Height - g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Height) / 2
             currentX = g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Width
+            g.Dispose()
             ctrlElreVexLabel.Width = currentX
             currentX += 5
             CurObj.Left = currentX
@@ -1103,6 +1109,7 @@ Partial Public Class SurveyControl
             Dim g As Graphics = ctrlElreVexLabel.CreateGraphics
             ctrlElreVexLabel.Top = CurY + (CurObj.Height - g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Height) / 2
             currentX = g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Width
+            g.Dispose()
             ctrlElreVexLabel.Width = currentX
             currentX += 5
             CurObj.Left = currentX
@@ -1177,6 +1184,7 @@ Partial Public Class SurveyControl
             End If
 
             currentX = g.MeasureString(ctrlElreVexLabel.Text, ctrlElreVexLabel.Font).Width
+            g.Dispose()
             ctrlElreVexLabel.Width = Me.MainPanel.Width - CurX
             currentX += 5
 

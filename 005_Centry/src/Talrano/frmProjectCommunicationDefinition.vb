@@ -123,7 +123,7 @@ Public Class frmProjectCommunicationDefinition
         Body.Focus()
         ' The 4 counts "[#" and "#]", lenFormat the comma plus format; e.g. field "Date", format
         ' "dd.MM" gives "[#Date,dd.MM#]", 4 + 4 + 6 = 14 characters.
-        Body.SelectionStart = SelectionStart + SelectionLength + Len(FieldName) + lenFormat + 4
+        Body.SelectionStart = SelectionStart + Len(FieldName) + lenFormat + 4
         Body.SelectionLength = 0
     End Sub
 

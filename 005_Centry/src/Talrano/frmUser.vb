@@ -74,12 +74,12 @@ Public Class frmUser
                 Next
             End If
             CreateEventLog(mdlEnumerators.DataObjectType.User, actionMode, CLng(TM.PrimaryKeyValue), 0L, "")
+            Common.CommitTransaction()
             Me.DialogResult = DialogResult.OK
         Catch ex As Exception
             Common.RollbackTransaction()
             Errors.Message(ex, True)
         End Try
-        Common.CommitTransaction()
     End Sub
 
     Public Sub PopulateCheckBox()

@@ -96,6 +96,12 @@ Public Class VoIPCaseControl
             ' The drop-down button appears only when several people match; the first match is
             ' shown.
             PersonList.Properties.Buttons(0).Visible = dt.Rows.Count > 1
+        Else
+            PersonName.Text = ""
+            PersonAddress.Text = ""
+            PersonCity.ID = Nothing
+            PCC.PersonId = Nothing
+            PCC.Initialize()
         End If
         ' Enabled even with no match, but DataNew does nothing until a person is chosen.
         pb_phone_add.Enabled = True

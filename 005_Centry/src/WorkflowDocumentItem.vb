@@ -4,7 +4,7 @@ Imports ObdaBex.Functions.Functions
 
 ''' <summary>
 ''' Shows a document's current workflow step. The previous and next menus are built on first click
-''' and reused until a move resets them.
+''' and reused until a move or another DocumentId resets them.
 ''' </summary>
 Public Class WorkflowDocumentItem
     ''' <summary>
@@ -20,6 +20,7 @@ Public Class WorkflowDocumentItem
         End Get
         Set(ByVal Value As Long?)
             mDocumentId = Value
+            RestartItems()
             ' Skipped in the designer, where no database is available.
             If Not Me.DesignMode Then
                 If IsNothing(mDocumentId) Then
@@ -52,6 +53,19 @@ Public Class WorkflowDocumentItem
         NextItemsLoaded = False
     End Sub
 
+    Private Sub ClearMenu(ByVal Menu As DevExpress.XtraBars.PopupMenu)
+        Dim Items As New List(Of DevExpress.XtraBars.BarItem)
+        For Each Link As DevExpress.XtraBars.BarItemLink In Menu.ItemLinks
+            Items.Add(Link.Item)
+        Next
+        Menu.ClearLinks()
+        For Each Item As DevExpress.XtraBars.BarItem In Items
+            RemoveHandler Item.ItemClick, AddressOf MoveWorkflowItem
+            BM.Items.Remove(Item)
+            Item.Dispose()
+        Next
+    End Sub
+
     Private Sub WorkflowDocumentItem_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         With PanelItem
             .Left = 0
@@ -66,7 +80,7 @@ Public Class WorkflowDocumentItem
         Try
             If Not mDocumentId.HasValue Then Exit Sub
             If Not PreviousItemsLoaded Then
-                PopupMenuPrevious.ClearLinks()
+                ClearMenu(PopupMenuPrevious)
                 Dim params As DatabaseLayerParameter() = Nothing
                 AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Number, Me.DocumentId)
                 Dim Dt As DataTable = Common.ExecuteProc("GetDocumentWorkflowPreviousItems", params)
@@ -93,7 +107,7 @@ Public Class WorkflowDocumentItem
         Try
             If Not mDocumentId.HasValue Then Exit Sub
             If Not NextItemsLoaded Then
-                PopupMenuNext.ClearLinks()
+                ClearMenu(PopupMenuNext)
                 Dim params As DatabaseLayerParameter() = Nothing
                 AddDabaseLayerParameter(params, "DocumentId", DatabaseLayerDBType.Number, Me.DocumentId)
                 Dim Dt As DataTable = Common.ExecuteProc("GetDocumentWorkflowNextItems", params)

@@ -129,6 +129,7 @@ Public Class WorkflowItemTriggersControl
                         ' removed.
                         trigger.Deleted = True
                         Me.TriggerTC.TabPages.Remove(selectedTab)
+                        NumerizePages()
                         Exit For
                     End If
                 Next

@@ -175,8 +175,6 @@ Partial Public Class frmAdministration
         ' This aligns the top edge of PanelDMS with PanelDocumentSaveFolder.
         PanelDMS.Top = PanelDocumentSaveFolder.Top
 
-        CreateEventLog(DataObjectType.Config, eActionMode.OPEN, TM.PrimaryKeyValue, 0, "")
-
     End Sub
     Private Sub chkProjectAllowDelete_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProjectAllowDelete.CheckedChanged
         Visibility()
@@ -202,7 +200,10 @@ Partial Public Class frmAdministration
             If LockMinutes.Value < 1 Then LockMinutes.Value = 1
 
             'ubacen poziv na funkciju za snimanje podataka u bazu
-            If TM.Command(TransactionManager.CommandType.Save) < 0 Then Exit Sub
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then
+                Common.RollbackTransaction()
+                Exit Sub
+            End If
 
             Dim Parameters As DatabaseLayerParameter() = Nothing
             Dim SQL As String

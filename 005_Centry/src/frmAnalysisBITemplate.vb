@@ -136,6 +136,8 @@ Public Class frmAnalysisBITemplate
             field_type = "N"
         ElseIf type.Equals("System.Decimal") Then
             field_type = "N"
+        ElseIf type.Equals("System.Double") OrElse type.Equals("System.Single") OrElse type.Equals("System.Int16") OrElse type.Equals("System.Byte") Then
+            field_type = "N"
         ElseIf type.Equals("System.String") Then
             field_type = "T"
         ElseIf type.Equals("System.DateTime") Then
@@ -206,8 +208,10 @@ Public Class frmAnalysisBITemplate
                 'begin transaction
                 Common.BeginTransaction()
 
-                'close window setting dialog result
-                DialogResult = DialogResult.OK
+                'link fields to the saved template
+                For Each field_row As DataRow In CType(grd_template_fields.DataSource, DataTable).Rows
+                    If field_row.RowState <> DataRowState.Deleted AndAlso Convert.ToString(field_row("template_id")) <> TM.PrimaryKeyValue Then field_row("template_id") = TM.PrimaryKeyValue
+                Next
 
                 'update fields data
                 Common.UpdateDataTable("Bi_template_field", grd_template_fields.DataSource, "id", Nothing, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
@@ -218,6 +222,9 @@ Public Class frmAnalysisBITemplate
 
                 'commit
                 Common.CommitTransaction()
+
+                'close window setting dialog result
+                DialogResult = DialogResult.OK
 
                 'create event log
                 CreateEventLog(mdlEnumerators.DataObjectType.BITemplate, mode, TM.PrimaryKeyValue, 0L, "")

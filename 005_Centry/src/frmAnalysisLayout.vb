@@ -117,18 +117,6 @@ Public Class frmAnalysisLayout
             GeneratePivotFields(dtSurvey)
         End If
 
-        If LayoutID > 0 Then
-            ' GetDataSourceRowIndex returns -1 for an unknown id, which leaves nothing selected.
-            ' Setting ItemIndex changes EditValue, so lookupLayout_EditValueChanged restores the
-            ' stored layout here, before GetData binds the data.
-            Dim RowIndex As Integer = lookupLayout.Properties.GetDataSourceRowIndex("id", LayoutID)
-            lookupLayout.ItemIndex = RowIndex
-        End If
-
-        ' This must run after GeneratePivotFields. In BI mode that call bound the pivot to the
-        ' field definition table, and GetData replaces it with the query result.
-        GetData()
-
         ' Captures the designer size so that the first save or toggle has a size to restore.
         If groupPivot.Dock = DockStyle.Left Then
             iGPLeftH = groupPivot.Height
@@ -141,6 +129,18 @@ Public Class frmAnalysisLayout
 
             sSplitterOrient = "H"
         End If
+
+        If LayoutID > 0 Then
+            ' GetDataSourceRowIndex returns -1 for an unknown id, which leaves nothing selected.
+            ' Setting ItemIndex changes EditValue, so lookupLayout_EditValueChanged restores the
+            ' stored layout here, before GetData binds the data.
+            Dim RowIndex As Integer = lookupLayout.Properties.GetDataSourceRowIndex("id", LayoutID)
+            lookupLayout.ItemIndex = RowIndex
+        End If
+
+        ' This must run after GeneratePivotFields. In BI mode that call bound the pivot to the
+        ' field definition table, and GetData replaces it with the query result.
+        GetData()
     End Sub
 
     Private Sub barBtnClose_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnClose.ItemClick
@@ -175,7 +175,7 @@ Public Class frmAnalysisLayout
         If LayoutName <> "" Then
             ' Single quotes are doubled so that a name containing an apostrophe stays a valid
             ' string literal.
-            Dim sql As String = "SELECT name FROM bi_project_layout WHERE bi_project_id = " & BiProjectID & " AND name = '" & LayoutName.Replace("'", "''") & "'"
+            Dim sql As String = "SELECT name FROM bi_project_layout WHERE " & If(ProjectID > 0, "project_id = " & ProjectID, "bi_project_id = " & BiProjectID) & " AND name = '" & LayoutName.Replace("'", "''") & "'"
             Dim dr As DataRow = Common.GetDataRow(sql)
             If dr Is Nothing Then
                 SaveLayout()
@@ -641,7 +641,17 @@ Public Class frmAnalysisLayout
         ' must match the Case labels in PrintAnalysis exactly. Renaming one makes its click do
         ' nothing.
         Dim action As String = e.Item.Caption
-        PrintAnalysis(action, SetPrintingOptions())
+        Dim link As CompositeLink = SetPrintingOptions()
+        Try
+            PrintAnalysis(action, link)
+        Finally
+            Dim ps As PrintingSystem = link.PrintingSystem
+            For Each subLink As LinkBase In link.Links
+                subLink.Dispose()
+            Next
+            link.Dispose()
+            ps.Dispose()
+        End Try
     End Sub
 
     Private Sub PrintAnalysis(ByVal action As String, ByVal link As CompositeLink)

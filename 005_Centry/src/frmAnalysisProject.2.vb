@@ -135,12 +135,14 @@ Partial Public Class frmAnalysisProject
 
         'for update purposes need to check if there are already fields selected in edit mode
         'if so, need to copy that existing data source and after repopulating datagrid refill existing fields if they still exist in dtLookupFields
-        If viewProjectFields.DataRowCount > 1 Then
+        If viewProjectFields.DataRowCount > 0 Then
             dtExistingFields = CType(Me.gridProjectFields.DataSource, DataTable).Copy()
+        Else
+            dtExistingFields = New DataTable
         End If
         dtFields = Common.GetDataTable("SELECT * FROM bi_project_field WHERE bi_project_id = " & iID.ToString)
         Me.gridProjectFields.DataSource = dtFields
-        If dtExistingFields.Rows.Count > 1 Then
+        If dtExistingFields.Rows.Count > 0 Then
             viewProjectFields.SelectAll()
             viewProjectFields.DeleteSelectedRows()
             FillSameFields(Me.viewProjectFields, dtExistingFields, dtLookupFields)
@@ -148,13 +150,15 @@ Partial Public Class frmAnalysisProject
 
 
         'same goes for filters
-        If viewProjectFilter.DataRowCount > 1 Then
+        If viewProjectFilter.DataRowCount > 0 Then
             dtExistingFilters = CType(Me.gridProjectFilter.DataSource, DataTable).Copy()
+        Else
+            dtExistingFilters = New DataTable
         End If
         dtFieldsFilter = Common.GetDataTable("SELECT * FROM bi_project_filter WHERE bi_project_id = " & iID.ToString)
 
         Me.gridProjectFilter.DataSource = dtFieldsFilter
-        If dtExistingFilters.Rows.Count > 1 Then
+        If dtExistingFilters.Rows.Count > 0 Then
             viewProjectFilter.SelectAll()
             viewProjectFilter.DeleteSelectedRows()
             FillSameFields(Me.viewProjectFilter, dtExistingFilters, dtLookupFields)
@@ -274,7 +278,7 @@ Partial Public Class frmAnalysisProject
 
         If view.DataRowCount > 0 Then
             Dim r As DataRow
-            For i As Integer = 0 To view.DataRowCount - 1
+            For i As Integer = view.DataRowCount - 1 To 0 Step -1
                 r = view.GetDataRow(i)
                 If r Is Nothing Then
                     view.DeleteRow(i)
@@ -295,7 +299,7 @@ Partial Public Class frmAnalysisProject
     End Sub
 
     Private Sub DeleteEmptyRows(view As GridView)
-        For i As Integer = 0 To view.DataRowCount - 1
+        For i As Integer = view.DataRowCount - 1 To 0 Step -1
             If view.GetDataRow(i) Is Nothing OrElse view.GetRowCellDisplayText(i, "field_name") = "" Then
                 view.DeleteRow(i)
             End If
@@ -388,7 +392,7 @@ Partial Public Class frmAnalysisProject
         Dim dr As DataRow
         Dim bFlag As Boolean
         If Me.viewProjectFields.DataRowCount > 0 Then
-            For i As Integer = 0 To Me.viewProjectFields.DataRowCount
+            For i As Integer = 0 To Me.viewProjectFields.DataRowCount - 1
                 bFlag = False
                 dr = Me.viewProjectFields.GetDataRow(i)
                 If dr Is Nothing OrElse CheckRowExists(dr, Me.viewProjectFilter) Then
@@ -415,7 +419,7 @@ Partial Public Class frmAnalysisProject
         Dim dr As DataRow
         Dim bFlag As Boolean
         If Me.viewProjectFilter.DataRowCount > 0 Then
-            For i As Integer = 0 To Me.viewProjectFilter.DataRowCount
+            For i As Integer = 0 To Me.viewProjectFilter.DataRowCount - 1
                 bFlag = False
                 dr = Me.viewProjectFilter.GetDataRow(i)
                 If dr Is Nothing OrElse CheckRowExists(dr, Me.viewProjectFields) Then

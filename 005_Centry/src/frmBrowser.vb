@@ -158,7 +158,6 @@ Public Class frmBrowser
 					Next
 				End If
 				phones = Nothing
-				ContactName = ""
 				ContactAddress = ""
 				ContactPhone = ""
 
@@ -175,6 +174,7 @@ Public Class frmBrowser
 		If documentID > 0 Then
 			Dim main, childs As HtmlElementCollection
 			Dim r As DataRow
+			Dim ContactName As String = ""
 
 			Dim desc As String = ""
 
@@ -206,6 +206,7 @@ Public Class frmBrowser
 								If ContactAddress <> "" Then
 									r("contact_address") = ContactAddress
 								End If
+								ContactPhone = ""
 								For j = 0 To childs.Count - 1
 									If childs(j).GetAttribute("classname") = "imenikTelefon" Then
 										ContactPhone = childs(j).InnerText.Trim()
@@ -223,6 +224,7 @@ Public Class frmBrowser
 							r("desc") = desc
 							dtFoundContact.Rows.Add(r)
 							r = dtFoundContact.NewRow
+							r("document_id") = documentID
 							desc = ""
 						End If
 					Next

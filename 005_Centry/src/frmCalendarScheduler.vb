@@ -88,8 +88,8 @@ Public Class frmCalendarScheduler
         e.Allow = False
     End Sub
     Private Sub SC_EditAppointmentFormShowing(sender As Object, e As DevExpress.XtraScheduler.AppointmentFormEventArgs) Handles SC.EditAppointmentFormShowing
+        Dim Frm As frmCalendar = Nothing
         Try
-            Dim Frm As frmCalendar
             Dim Msg As String = ""
 
             Frm = New frmCalendar
@@ -119,6 +119,8 @@ Public Class frmCalendarScheduler
             End If
         Catch ex As Exception
             Errors.Message(ex, True)
+        Finally
+            If Frm IsNot Nothing Then Frm.Dispose()
         End Try
     End Sub
     Private Sub SC_KeyDown(sender As Object, e As KeyEventArgs) Handles SC.KeyDown

@@ -457,6 +457,9 @@ Public Class frmContacting
   Private Sub TM_TM_Post_Bind(source As Object, e As ObdaBex.Database.TransactionManager.DataSetEventArgs) Handles TM.TM_Post_Bind
 
     ' Povezivanje eventa koji se okida kada se osvježe komunikacije i dođe do novog broja
+    RemoveHandler CC.ItemCountChanged, AddressOf SetCalendarTabText
+    RemoveHandler ComCtrl.ItemCountChanged, AddressOf SetCommunicationTabText
+    RemoveHandler BC.FileCountChanged, AddressOf SetDocumentTabText
     AddHandler CC.ItemCountChanged, AddressOf SetCalendarTabText
     AddHandler ComCtrl.ItemCountChanged, AddressOf SetCommunicationTabText
     AddHandler BC.FileCountChanged, AddressOf SetDocumentTabText

@@ -31,8 +31,10 @@ Public Class frmContent
         ' ContentTypeId must have a value here, since .Value on an empty Nullable throws.
         GenerateFields(CInt(ContentTypeId.Value))
         TLDocument.AllowDrop = True
-        clsDropProcess = New DragDropProcess(TLDocument)
-        AddHandler clsDropProcess.DroppedByteArrayAvailable, AddressOf DropEvent
+        If clsDropProcess Is Nothing Then
+            clsDropProcess = New DragDropProcess(TLDocument)
+            AddHandler clsDropProcess.DroppedByteArrayAvailable, AddressOf DropEvent
+        End If
     End Sub
 
     Private Sub Save()
@@ -68,6 +70,9 @@ Public Class frmContent
                     If documentInfo IsNot Nothing Then
                         ' Snimiti sadržaj fajla na HDD.
                         documentInfo = SaveContentDocument(documentInfo.Name, documentInfo.FileContent)
+                    Else
+                        txtDocumentPath.EditValue = Nothing
+                        txtDocumentName.EditValue = Nothing
                     End If
                 End If
             End If

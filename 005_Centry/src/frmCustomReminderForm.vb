@@ -182,7 +182,7 @@ Public Class frmCustomReminderForm
                 For i As Integer = L1.Items.Count - 1 To 0 Step -1
                     Stavka = DirectCast(L1.Items(i), clsAppointment)
                     ' Cancelling all also clears the appointment's in-memory reminders. The
-                    ' selected-only branch below only resets the stored flag.
+                    ' selected-only branch below does the same.
                     Stavka.Appointment.Reminders.Clear()
                     Call RemoveAppointmentReminder(Stavka.Appointment.Id)
                     L1.Items.RemoveAt(i)
@@ -196,6 +196,7 @@ Public Class frmCustomReminderForm
                 For i As Integer = iAppID.Length - 1 To 0 Step -1
                     iAppCurrentIndex = iAppID(i)
                     Stavka = DirectCast(L1.Items(iAppCurrentIndex), clsAppointment)
+                    Stavka.Appointment.Reminders.Clear()
                     Call RemoveAppointmentReminder(Stavka.Appointment.Id)
                     L1.Items.RemoveAt(iAppCurrentIndex)
                 Next
@@ -243,9 +244,10 @@ Public Class frmCustomReminderForm
     Private Sub CustomReminderForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
 
-        ' Cancelling every close request keeps this instance alive so OnReminderAlert can show it
+        ' Cancelling every user close request keeps this instance alive so OnReminderAlert can show it
         ' again. The Me.Close() calls elsewhere therefore only reach this handler, which minimizes
         ' or hides the form.
+        If e.CloseReason <> CloseReason.UserClosing Then Exit Sub
         e.Cancel = True                                                                                 'Onemogućava se pravo zatvaranje prozora (X ne radi)
 
         ' While reminders remain, the window stays on the taskbar. Once empty, it disappears until

@@ -37,6 +37,9 @@ Public Class frmDataList
     Private bAutoSearch As Boolean = True
     Private mCentryDataObjectType As DataObjectType = DataObjectType.None
 
+    <System.Runtime.InteropServices.DllImport("user32.dll")> Private Shared Function DestroyIcon(hIcon As IntPtr) As Boolean
+    End Function
+
 
     ''' <summary>
     ''' Setting this rebuilds the grid columns and sets the query, titles, glyphs and icons for the
@@ -641,7 +644,11 @@ Public Class frmDataList
             'Setiraj slike
             CaptionImage.Image = GlyphCaption
             ' GlyphFormIcon must not be Nothing here, or GetHicon throws.
-            Me.Icon = Icon.FromHandle(GlyphFormIcon.GetHicon())
+            Dim hFormIcon As IntPtr = GlyphFormIcon.GetHicon()
+            Using tmpIcon As System.Drawing.Icon = System.Drawing.Icon.FromHandle(hFormIcon)
+                Me.Icon = CType(tmpIcon.Clone(), System.Drawing.Icon)
+            End Using
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hFormIcon)
             Me.ShowIcon = True
 
         End Set
@@ -937,6 +944,7 @@ Public Class frmDataList
     ''' </summary>
     Public Sub Obrisi()
 
+        Dim bTransactionOpen As Boolean = False
         Try
             If View.SelectedRowsCount <= 0 Then Exit Sub
 
@@ -949,7 +957,9 @@ Public Class frmDataList
 
             ' All deletes from one confirmation share this transaction. Any exception in the loop
             ' rolls back every row of the batch.
+            ' A refusal that leaves through Exit Sub rolls the batch back as well and reloads the grid.
             Common.BeginTransaction()
+            bTransactionOpen = True
 
             'Za svaki odabrani red napravi
             Dim IDList() As String = GetGridViewListArray(View, "id", True)
@@ -981,8 +991,8 @@ Public Class frmDataList
                         Dim broj As Integer = CType(Common.GetSingleValue(sSQL, params), Integer)
                         If broj > 0 Then
                             MessageBox.Show("Partner ima vezane projekte i nije ga moguće obrisati.")
-                            ' This stops the whole batch at this partner. Selected ids after it
-                            ' are not deleted.
+                            ' This stops the whole batch at this partner, and Finally rolls it
+                            ' back.
                             Exit Sub
                         End If
 
@@ -1018,7 +1028,7 @@ Public Class frmDataList
                         ' checks only the row it returns.
                         rResult = Common.ExecuteProc("DeleteWorkflow", params)
 
-                        If Not rResult Is Nothing AndAlso rResult.Rows.Count <= 0 Then
+                        If rResult Is Nothing OrElse rResult.Rows.Count <= 0 Then
                             ShowMessage("Greška prilikom brisanja.", "")
                             Exit Sub
                         End If
@@ -1130,13 +1140,20 @@ Public Class frmDataList
 
             ' Reached only when every selected id was handled without Exit Sub or an exception.
             Common.CommitTransaction()
+            bTransactionOpen = False
 
         Catch ex As Exception
+            bTransactionOpen = False
             Common.RollbackTransaction()
 
             'Handle exception
             Errors.Message(ex, True)
 
+        Finally
+            If bTransactionOpen Then
+                Common.RollbackTransaction()
+                Trazi()
+            End If
         End Try
 
 

@@ -15,6 +15,7 @@ Public Class frmDelete
 
         txtPassword.Visible = UsePassword
         lblPassword.Visible = UsePassword
+        btnDelete.Enabled = CanDelete
 
         txtPassword.Focus()
 

@@ -154,7 +154,7 @@ Partial Public Class frmDocument
                 DPC.ProjectObjectProperty = .ObjectProperty
                 DPC.MediaMailEnabled = .MediaMailEnabled
                 DPC.MediaPhoneEnabled = .MediaPhoneEnabled
-                DPC.MediaSMSEnabled = .MediaPhoneEnabled
+                DPC.MediaSMSEnabled = .MediaSMSEnabled
                 ProjectCommissionFee = .CommissionFee
             End With
 
@@ -295,6 +295,7 @@ Partial Public Class frmDocument
     Public Function SaveDataModal(Optional SaveAndClose As Boolean = True) As Boolean
         Try
             Dim cancel As Boolean = False
+            frmDocument_ElreVexOnBeforeSaveData(Me, Nothing, cancel)
             If cancel Then Return False
             ElreVexDatabaseLayer.BeginTransaction()
 
@@ -430,9 +431,9 @@ Partial Public Class frmDocument
                         ctr = ctrDte
                         If sFieldFormatString <> "" Then
                             With ctrDte.Properties
-                                .DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                                .DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                                 .DisplayFormat.FormatString = sFieldFormatString
-                                .EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                                .EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                                 .EditFormat.FormatString = sFieldFormatString
                                 .EditMask = sFieldFormatString
                             End With

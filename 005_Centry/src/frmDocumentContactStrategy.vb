@@ -15,7 +15,8 @@ Public Class frmDocumentContactStrategy
         If DocArr IsNot Nothing Then
 
             'Kreiranje temp tablice
-            fsSQL = "create table ##tempDocuments(id bigint)"
+            Dim tempTable As String = "##tempDocuments_" + Guid.NewGuid().ToString("N")
+            fsSQL = "create table " + tempTable + "(id bigint)"
             Common.ExecuteSQL(fsSQL)
 
             fsSQL = ""
@@ -26,7 +27,7 @@ Public Class frmDocumentContactStrategy
                 ' Entries that are not whole numbers are skipped, so only digits enter the SQL
                 ' text.
                 If Long.TryParse(Document, documentId) Then
-                    fsSQL += "INSERT INTO ##tempDocuments VALUES(" + documentId.ToString() + ") "
+                    fsSQL += "INSERT INTO " + tempTable + " VALUES(" + documentId.ToString() + ") "
                 End If
             Next
 
@@ -34,12 +35,12 @@ Public Class frmDocumentContactStrategy
 
             ' DISTINCT makes the row count equal the number of different strategies, with NULL
             ' counted as its own row.
-            fsSQL = "SELECT DISTINCT contact_strategy_id FROM Document INNER JOIN ##tempDocuments ON Document.id = ##tempDocuments.id"
+            fsSQL = "SELECT DISTINCT contact_strategy_id FROM Document INNER JOIN " + tempTable + " ON Document.id = " + tempTable + ".id"
 
             Dim datariKontaktStrategija As DataTable = Common.GetDataTable(fsSQL)
 
             'Brisanje temp tablice
-            fsSQL = "DROP TABLE ##tempDocuments"
+            fsSQL = "DROP TABLE " + tempTable
             Common.ExecuteSQL(fsSQL)
 
             ' Preselect only when all selected cases share one non-null strategy; mixed or empty

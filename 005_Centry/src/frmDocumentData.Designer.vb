@@ -144,7 +144,7 @@ Partial Class frmDocumentData
         Me.Naziv.Location = New System.Drawing.Point(194, 44)
         Me.Naziv.Name = "Naziv"
         Me.Naziv.Properties.Mask.EditMask = "\(\d{3}\)[0-9A-Z]{3}[0-9A-Z]{4}"
-        Me.Naziv.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.Naziv.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.Naziv.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.Naziv.Properties.MaxLength = 200
         Me.Naziv.Size = New System.Drawing.Size(391, 20)

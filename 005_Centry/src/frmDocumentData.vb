@@ -30,7 +30,9 @@ Public Class frmDocumentData
 
         AddDabaseLayerParameter(dbParams, "person_id", DatabaseLayerDBType.Number, PersonId)
         AddDabaseLayerParameter(dbParams, "name", DatabaseLayerDBType.String, Trim(Naziv.Text))
-        If Common.GetSingleValue(query, dbParams) > 0 Then
+        ' An edit that keeps its name (case and spaces aside, as SQL compares) would count this record itself.
+        Dim sameAsStored As Boolean = TM.PrimaryKeyValue <> "" AndAlso String.Compare(Trim(DBNullStr(Common.GetSingleValue(TM.TableViewName, "name", TM.PrimaryKeyValue, "", ""))), value, True) = 0
+        If (Not sameAsStored) AndAlso Common.GetSingleValue(query, dbParams) > 0 Then
             ShowMessage("Odabrani broj je već unešen za osobu.", "")
             Exit Sub
         End If
@@ -95,6 +97,7 @@ Public Class frmDocumentData
             Dim po As Long
 
             If Long.TryParse(Common.GetSingleValue(TM.TableViewName, "person_id", TM.PrimaryKeyValue, "", "").ToString, po) Then
+                PersonId = po
                 CreateEventLog(DataObjectType.PersonData, eActionMode.OPEN, CLng(TM.PrimaryKeyValue), po, "person")
             Else
                 CreateEventLog(DataObjectType.PersonData, eActionMode.OPEN, CLng(TM.PrimaryKeyValue), 0, "")
@@ -127,8 +130,8 @@ Public Class frmDocumentData
             End If
 
             If TM.GetDefaultValue("person_id") IsNot Nothing Then
-                ' PersonId is set only for new records, and it feeds the duplicate check in
-                ' pb_spremi_Click.
+                ' PersonId is set here for new records (on load for existing ones), and it feeds
+                ' the duplicate check in pb_spremi_Click.
                 PersonId = CLng(TM.GetDefaultValue("person_id"))
             End If
 
@@ -138,9 +141,8 @@ Public Class frmDocumentData
 
     Private Sub Data_Type_EditValueChanged(sender As Object, e As EventArgs) Handles Data_Type.EditValueChanged
         Try
-            ' A cleared lookup leaves EditValue as Nothing, so ToString throws and the error goes
-            ' to Errors.Message.
-            Dim dataTypeId As String = Data_Type.EditValue.ToString
+            ' A cleared lookup leaves EditValue as Nothing, which reads as an empty id.
+            Dim dataTypeId As String = DBNullStr(Data_Type.EditValue)
             If dataTypeId = "E" Then
                 Naziv.ElreVexTextType = Enumerators.ElreVexTextFormatType.Email
             Else

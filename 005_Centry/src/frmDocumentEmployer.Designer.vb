@@ -444,7 +444,7 @@ Partial Class frmDocumentEmployer
         Me.ElreVexTextEdit5.Properties.MaxLength = 200
         Me.ElreVexTextEdit5.Size = New System.Drawing.Size(391, 20)
         Me.ElreVexTextEdit5.TabIndex = 9
-        Me.TM.SettmBindableProperty(Me.ElreVexTextEdit5, "")
+        Me.TM.SettmBindableProperty(Me.ElreVexTextEdit5, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexTextEdit5, "phone")
         Me.TM.SettmDataFormatString(Me.ElreVexTextEdit5, "")
         Me.TM.SettmDefaultValue(Me.ElreVexTextEdit5, "")
@@ -486,7 +486,7 @@ Partial Class frmDocumentEmployer
         Me.ElreVexTextEdit7.Properties.MaxLength = 200
         Me.ElreVexTextEdit7.Size = New System.Drawing.Size(391, 20)
         Me.ElreVexTextEdit7.TabIndex = 10
-        Me.TM.SettmBindableProperty(Me.ElreVexTextEdit7, "")
+        Me.TM.SettmBindableProperty(Me.ElreVexTextEdit7, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexTextEdit7, "email")
         Me.TM.SettmDataFormatString(Me.ElreVexTextEdit7, "")
         Me.TM.SettmDefaultValue(Me.ElreVexTextEdit7, "")

@@ -546,7 +546,12 @@ Partial Public Class frmDocumentExport
             If sFile IsNot Nothing OrElse sFile <> "" Then
                 ' An empty separator field falls back to a semicolon.
                 WriteHeaderCSV(dtDocument, csvStream, IIf(txtSeperator.Text <> "", txtSeperator.Text, ";"))
-                WriteRowsCSV(dtDocument, csvStream, IIf(txtSeperator.Text <> "", txtSeperator.Text, ";"))
+                Try
+                    WriteRowsCSV(dtDocument, csvStream, IIf(txtSeperator.Text <> "", txtSeperator.Text, ";"))
+                Catch ex As Exception
+                    csvStream.Close()
+                    Exit Sub
+                End Try
 
                 csvStream.Close()
             End If
@@ -648,6 +653,7 @@ Partial Public Class frmDocumentExport
                         End If
                     End If
 
+                    str_row = str_row.Replace("""", """""")
                     ' Values starting with 0 are written as ="..." so spreadsheet programs keep
                     ' leading zeros instead of reading a number.
                     If str_row.StartsWith("0") Then
@@ -678,6 +684,7 @@ Partial Public Class frmDocumentExport
             Next
         Catch ex As Exception
             Errors.Message(ex, True)
+            Throw
         End Try
 
     End Sub

@@ -181,7 +181,7 @@ Partial Public Class frmDocumentExport
             ' count of 2 at x = 2 and fails.
             Dim countDupl As Integer = 0
             For x As Integer = 0 To viewActiveTemplateFields.DataRowCount - 1
-                If viewActiveTemplateFields.GetRowCellValue(x, "position") = viewActiveTemplateFields.GetRowCellValue(r, "position") Then
+                If Not IsDBNull(viewActiveTemplateFields.GetRowCellValue(x, "position")) AndAlso viewActiveTemplateFields.GetRowCellValue(x, "position") = viewActiveTemplateFields.GetRowCellValue(r, "position") Then
                     countDupl = countDupl + 1
                     If countDupl > 1 Then
                         MessageBox.Show("Postoje pozicije stupaca sa istom vrijednosti.")

@@ -113,11 +113,14 @@ Public Class frmDocumentExportTemplate
                     CreateEventLog(DataObjectType.ExportTemplate, eActionMode.DELETE, template_id, 0L, "")
 
                     mdlVariables.Common.DeleteDataRow("Export_template", CStr(template_id), "id")
-                    ' Grid rows are removed before the commit, so a rollback does not put them
-                    ' back on screen.
-                    view_templates.DeleteSelectedRows()
 
                     mdlVariables.Common.CommitTransaction()
+
+                    ' Only this template's grid row is removed, after the commit, so a rollback
+                    ' leaves it on screen.
+                    For Each row As DataRow In CType(grd_export_templates.DataSource, DataTable).Select("id = " & template_id)
+                        row.Delete()
+                    Next
 
                 Catch ex As Exception
                     mdlVariables.Common.RollbackTransaction()

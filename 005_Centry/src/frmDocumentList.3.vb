@@ -76,28 +76,33 @@ Partial Public Class frmDocumentList
         ' non-numeric entry drops out silently instead of failing the load.
         If Not Documents Is Nothing Then
             'create temp table with documents
-            sSql = "create table ##tempDocuments(id bigint)"
+            Dim sTempTable As String = "##tempDocuments" & Guid.NewGuid().ToString("N")
+            sSql = "create table " & sTempTable & "(id bigint)"
             Common.ExecuteSQL(sSql)
-            sSql = ""
-            For Each sDoc As String In Documents
-                Dim lDocID As Long = 0
-                If Long.TryParse(sDoc, lDocID) Then
-                    ' All inserts are concatenated into one batch and sent in a single call, one
-                    ' statement per parsed id.
-                    sSql = sSql & "INSERT INTO ##tempDocuments VALUES(" & lDocID & ") "
-                End If
-            Next
-            Common.ExecuteSQL(sSql)
+            Try
+                sSql = ""
+                For Each sDoc As String In Documents
+                    Dim lDocID As Long = 0
+                    If Long.TryParse(sDoc, lDocID) Then
+                        ' All inserts are concatenated into one batch and sent in a single call, one
+                        ' statement per parsed id.
+                        sSql = sSql & "INSERT INTO " & sTempTable & " VALUES(" & lDocID & ") "
+                    End If
+                Next
+                Common.ExecuteSQL(sSql)
 
-            CurrentQuery = "SELECT * FROM vwDocument INNER JOIN ##tempDocuments ON vwDocument.id = ##tempDocuments.id"
-            Dim dtDocuments As DataTable
-            ' The join result is read into a DataTable here, so the grid no longer needs the temp
-            ' table once this returns.
-            dtDocuments = Common.GetDataTable(CurrentQuery)
-            Grid.DataSource = dtDocuments
-            ' CurrentQuery is later handed to CreateGridRow by ItemChanged, so it is reset to the
-            ' plain view rather than left referring to a table that is dropped before Load ends.
-            CurrentQuery = "SELECT * FROM vwDocument"
+                CurrentQuery = "SELECT * FROM vwDocument INNER JOIN " & sTempTable & " ON vwDocument.id = " & sTempTable & ".id"
+                Dim dtDocuments As DataTable
+                ' The join result is read into a DataTable here, so the grid no longer needs the temp
+                ' table once this returns.
+                dtDocuments = Common.GetDataTable(CurrentQuery)
+                Grid.DataSource = dtDocuments
+                ' CurrentQuery is later handed to CreateGridRow by ItemChanged, so it is reset to the
+                ' plain view rather than left referring to a table that is dropped before Load ends.
+                CurrentQuery = "SELECT * FROM vwDocument"
+            Finally
+                Common.ExecuteSQL("DROP TABLE " & sTempTable)
+            End Try
         Else
             CurrentQuery = "SELECT * FROM vwDocument"
         End If
@@ -132,12 +137,6 @@ Partial Public Class frmDocumentList
             Grid.DataSource = dtProjectDocuments
             ' Reset for the same reason as above: row refreshes must not carry the project filter.
             CurrentQuery = "SELECT * FROM vwDocument"
-        End If
-        ' The drop has to come after both grid loads above, which are the only reads of the temp
-        ' table.
-        If Not Documents Is Nothing Then
-            sSql = "DROP TABLE ##tempDocuments"
-            Common.ExecuteSQL(sSql)
         End If
         sSql = "SELECT TOP 1 show_case_invoiced_amount, show_case_uninvoiced_amount FROM Config"
         drConfig = Common.GetDataRow(sSql)

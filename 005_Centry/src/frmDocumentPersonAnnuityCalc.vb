@@ -65,10 +65,10 @@ Public Class frmDocumentPersonAnnuityCalc
                 ' January gives the end of February, then 31 March.
                 RataDatumDospijeca = DateAdd(DateInterval.Month, position - 1, BazniDatumDospijeca)
 
-                ' The last row takes whatever the whole amounts left uncovered, so the rows always
-                ' add up to Debt.
+                ' The last row takes up the difference between the whole amounts and Debt, so the
+                ' rows always add up to Debt.
                 If (position = BrojRata) Then
-                    If (IznosPlaceno < Debt) Then
+                    If (IznosPlaceno <> Debt) Then
                         amount = amount + (Debt - IznosPlaceno)
                     End If
                 End If
@@ -100,7 +100,7 @@ Public Class frmDocumentPersonAnnuityCalc
 
             ' Rounds up to cover the whole debt. Example: Debt 1000 at 300 gives 3, which is
             ' raised to 4.
-            Dim RataCount As Integer = CLng(Debt) \ CLng(InstallmentAmount)
+            Dim RataCount As Integer = CInt(Math.Floor(Debt / InstallmentAmount))
 
             If RataCount * InstallmentAmount < Debt Then RataCount += 1
             OLista = New List(Of DocumentPersonAnnuityPrototypeViewModel)

@@ -20,7 +20,8 @@ Public Class frmDocumentResponsibleSet
 
         ' Without DocArr nothing is prefilled.
         If Not DocArr Is Nothing Then
-            sql = "create table ##tempDocuments(id bigint)"
+            Dim tempTable As String = "##tempDocuments" + Guid.NewGuid().ToString("N")
+            sql = "create table " + tempTable + "(id bigint)"
             Common.ExecuteSQL(sql)
 
             sql = ""
@@ -28,16 +29,16 @@ Public Class frmDocumentResponsibleSet
                 Dim docId As Long
                 ' Entries that don't parse as Long are skipped.
                 If Long.TryParse(doc, docId) Then
-                    sql += "INSERT INTO ##tempDocuments VALUES(" + docId.ToString(Globalization.CultureInfo.InvariantCulture) + ") "
+                    sql += "INSERT INTO " + tempTable + " VALUES(" + docId.ToString(Globalization.CultureInfo.InvariantCulture) + ") "
                 End If
             Next
 
             Common.ExecuteSQL(sql)
 
-            sql = "SELECT DISTINCT implementation_activity_id FROM Document INNER JOIN ##tempDocuments ON Document.id = ##tempDocuments.id"
+            sql = "SELECT DISTINCT implementation_activity_id FROM Document INNER JOIN " + tempTable + " ON Document.id = " + tempTable + ".id"
             dt = Common.GetDataTable(sql)
 
-            sql = "DROP TABLE ##tempDocuments"
+            sql = "DROP TABLE " + tempTable
             Common.ExecuteSQL(sql)
 
             ' Prefill only when every document shares one non-null responsible person; two

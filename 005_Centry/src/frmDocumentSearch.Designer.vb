@@ -808,7 +808,7 @@ Partial Class frmDocumentSearch
         '
         'SearchMultilineTextRows
         '
-        Me.SearchMultilineTextRows.Location = New System.Drawing.Point(140, 196)
+        Me.SearchMultilineTextRows.Location = New System.Drawing.Point(140, 156)
         Me.SearchMultilineTextRows.Name = "SearchMultilineTextRows"
         Me.SearchMultilineTextRows.Size = New System.Drawing.Size(4, 13)
         Me.SearchMultilineTextRows.TabIndex = 22

@@ -19,7 +19,8 @@ Public Class frmDocumentStatusChange
     Private Sub frmDocumentStatusChange_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim sql As String = ""
         If Not DocArr Is Nothing Then
-            sql = "create table ##tempDocuments(id bigint)"
+            Dim tmpTable As String = "##tempDocuments_" & Guid.NewGuid().ToString("N")
+            sql = "create table " & tmpTable & "(id bigint)"
             Common.ExecuteSQL(sql)
 
             sql = ""
@@ -27,14 +28,14 @@ Public Class frmDocumentStatusChange
                 Dim docId As Long
                 ' Unparsable values are skipped, so only numeric ids reach the SQL text.
                 If Long.TryParse(val, docId) Then
-                    sql += "INSERT INTO ##tempDocuments VALUES(" & docId.ToString() & ") "
+                    sql += "INSERT INTO " & tmpTable & " VALUES(" & docId.ToString() & ") "
                 End If
             Next
 
             Common.ExecuteSQL(sql)
-            sql = "SELECT DISTINCT status_id FROM Document INNER JOIN ##tempDocuments ON Document.id = ##tempDocuments.id"
+            sql = "SELECT DISTINCT status_id FROM Document INNER JOIN " & tmpTable & " ON Document.id = " & tmpTable & ".id"
             Dim Dt As DataTable = Common.GetDataTable(sql)
-            sql = "DROP TABLE ##tempDocuments"
+            sql = "DROP TABLE " & tmpTable
             Common.ExecuteSQL(sql)
 
             ' Preselect only when every document shares one status; mixed statuses, no matching

@@ -4,8 +4,8 @@ Imports ObdaBex.Database
 Public Class frmEmploymentStatus
 
     Private Sub pb_spremi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_spremi.Click
-        ' A name made only of spaces passes this check.
-        If Naziv.Text = "" Then
+        ' A name made only of spaces counts as empty.
+        If Naziv.Text.Trim() = "" Then
             MsgBox("Upišite naziv")
             Naziv.Focus()
             Exit Sub

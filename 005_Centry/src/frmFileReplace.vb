@@ -89,7 +89,7 @@ Public Class frmFileReplace
                 CanSave = False
 
             ElseIf (
-                FileName.ToUpper().Trim() = NazivDatoteke.Text.ToUpper().Trim() & "." & FileExtension
+                FileName.ToUpper().Trim() = NazivDatoteke.Text.ToUpper().Trim() & "." & FileExtension.ToUpper()
             ) Then
 
                 CanSave = False

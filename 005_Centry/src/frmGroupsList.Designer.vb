@@ -5,21 +5,6 @@ Partial Class frmGroupsList
     'Form je zamijenio Dispose za čišćenje liste komponenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Me.View.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn3, Me.GridColumn1})
-        Me.View.FocusRectStyle = DevExpress.XtraGrid.Views.Grid.DrawFocusRectStyle.RowFocus
-        Me.View.GridControl = Me.Grid
-        Me.View.Name = "View"
-        Me.View.OptionsBehavior.Editable = False
-        Me.View.OptionsBehavior.ReadOnly = True
-        Me.View.OptionsCustomization.AllowFilter = False
-        Me.View.OptionsFilter.AllowColumnMRUFilterList = False
-        Me.View.OptionsFilter.AllowFilterEditor = False
-        Me.View.OptionsFilter.AllowFilterIncrementalSearch = False
-        Me.View.OptionsFilter.AllowMRUFilterList = False
-        Me.View.OptionsSelection.EnableAppearanceFocusedCell = False
-        Me.View.OptionsView.ColumnAutoWidth = False
-        Me.View.OptionsView.EnableAppearanceEvenRow = True
-        Me.View.OptionsView.EnableAppearanceOddRow = True
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If

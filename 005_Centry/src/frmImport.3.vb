@@ -170,51 +170,54 @@ Partial Public Class frmImport
                 Dim drIS As DataRow = Nothing
 
                 objApp = CreateObject("Excel.Application")
-                objApp.UserControl = True
-                ' Only the first worksheet of the workbook is read.
-                objSheet = objApp.Workbooks.Open(file).WorkSheets(1)
-                Dim currentRow As Integer
-                ' The data starts right after the header rows; with header_rows 1 the first data
-                ' row is sheet row 2.
-                currentRow = number_of_rows + 1
-                ' Reading stops at the first row whose column 1 is blank, so values after a gap in
-                ' that column are never read.
-                While Trim(objSheet.Cells(currentRow, 1).Text) <> ""
-                    Dim hasChange As Boolean = False
-                    drIS = dtImportData.NewRow
-                    For Each fieldDef As FieldDefinition In FieldList
-                        ' Excel cells are 1-based, so column_position is used as it stands, unlike
-                        ' the CSV branch.
-                        aktivnaKolona = fieldDef.GetRowValue("column_position")
+                Try
+                    objApp.UserControl = True
+                    ' Only the first worksheet of the workbook is read.
+                    objSheet = objApp.Workbooks.Open(file).WorkSheets(1)
+                    Dim currentRow As Integer
+                    ' The data starts right after the header rows; with header_rows 1 the first data
+                    ' row is sheet row 2.
+                    currentRow = number_of_rows + 1
+                    ' Reading stops at the first row whose column 1 is blank, so values after a gap in
+                    ' that column are never read.
+                    While Trim(objSheet.Cells(currentRow, 1).Text) <> ""
+                        Dim hasChange As Boolean = False
+                        drIS = dtImportData.NewRow
+                        For Each fieldDef As FieldDefinition In FieldList
+                            ' Excel cells are 1-based, so column_position is used as it stands, unlike
+                            ' the CSV branch.
+                            aktivnaKolona = fieldDef.GetRowValue("column_position")
 
-                        If Not CheckValueType(fieldDef.ColumnName, Trim(objSheet.Cells(currentRow, aktivnaKolona).Text), drIS) Then
-                            drIS(fieldDef.ColumnName) = DBNull.Value
-                            If Trim(objSheet.Cells(currentRow, aktivnaKolona).Text) <> "" Then
-                                If DBNullStr(drIS("Greške")) = "" Then
-                                    rowErrorCount += 1
+                            If Not CheckValueType(fieldDef.ColumnName, Trim(objSheet.Cells(currentRow, aktivnaKolona).Text), drIS) Then
+                                drIS(fieldDef.ColumnName) = DBNull.Value
+                                If Trim(objSheet.Cells(currentRow, aktivnaKolona).Text) <> "" Then
+                                    If DBNullStr(drIS("Greške")) = "" Then
+                                        rowErrorCount += 1
+                                    End If
+                                    drIS("Greške") &= "Vrijednost """ & Trim(objSheet.Cells(currentRow, aktivnaKolona).Text) & """ nije ispravna u stupcu " & aktivnaKolona & "."
+                                    errorNumber += 1
                                 End If
-                                drIS("Greške") &= "Vrijednost """ & Trim(objSheet.Cells(currentRow, aktivnaKolona).Text) & """ nije ispravna u stupcu " & aktivnaKolona & "."
-                                errorNumber += 1
                             End If
-                        End If
-                    Next
-                    ' In Excel rows the change check runs only after every field of the row is
-                    ' filled.
-                    For Each fieldDef As FieldDefinition In FieldList
-                        If fieldDef.ChangeValidation Then
-                            If CheckChangeValidationValue(drIS, fieldDef) Then
-                                hasChange = True
+                        Next
+                        ' In Excel rows the change check runs only after every field of the row is
+                        ' filled.
+                        For Each fieldDef As FieldDefinition In FieldList
+                            If fieldDef.ChangeValidation Then
+                                If CheckChangeValidationValue(drIS, fieldDef) Then
+                                    hasChange = True
+                                End If
                             End If
-                        End If
-                    Next
-                    currentRow += 1
-                    drIS("show_change_validation") = hasChange
-                    dtImportData.Rows.Add(drIS)
-                End While
+                        Next
+                        currentRow += 1
+                        drIS("show_change_validation") = hasChange
+                        dtImportData.Rows.Add(drIS)
+                    End While
 
-                objSheet = Nothing
-                objApp.Quit()
-                objApp = Nothing
+                Finally
+                    objSheet = Nothing
+                    objApp.Quit()
+                    objApp = Nothing
+                End Try
             End If
 
             ' The copy keeps the Greške column for the first grid, and dtImportData is then
@@ -226,7 +229,7 @@ Partial Public Class frmImport
             If importType = "predmeti" Then
                 dtImportData = CheckTableErrors(dtPregledDatotekeGreske, identificatorDocument, identificatorDocumentType, "document")
             ElseIf importType = "kontakti" Then
-                dtImportData = CheckTableErrors(dtPregledDatotekeGreske, identificatorDocument, identificatorDocumentType, "person")
+                dtImportData = CheckTableErrors(dtPregledDatotekeGreske, identificatorPerson, identificatorPersonType, "person")
             ElseIf importType = "uplate" Or importType = "dug" Then
                 ' Payments and debts are matched to case files, so a document identifier is
                 ' required.

@@ -71,7 +71,7 @@ Partial Public Class frmImport
 
                     End If
 
-                    If (identificatorPersonType = GetType(String) Or identificatorPersonType = GetType(DateTime)) Then
+                    If (identificatorDocumentType = GetType(String) Or identificatorDocumentType = GetType(DateTime)) Then
 
                         query = "SELECT TOP 1 " & fd.FieldName & " FROM document WHERE " & identificatorDocument & " = '" & CStr(dr(columnName)).Replace("'", "''") & "'"
 
@@ -123,7 +123,7 @@ Partial Public Class frmImport
         End If
 
         Dim val As Object = Common.GetSingleValue(query)
-        If val = Nothing Then
+        If val Is Nothing Then
             val = System.DBNull.Value
 
         End If
@@ -188,7 +188,7 @@ Partial Public Class frmImport
 
                 Dim maxLength As Integer = Common.GetSingleValue(query)
 
-                If value.Length > maxLength Then
+                If maxLength >= 0 AndAlso value.Length > maxLength Then
                     Return False
 
                 Else
@@ -227,7 +227,7 @@ Partial Public Class frmImport
 
                 End If
             ElseIf datatype = "bigint" Then
-                Dim i As Integer = ToNumberExt(value)
+                Dim i As Long = ToNumberExt(value)
 
                 If i > Long.MaxValue Or i < -9223372036854775807 Then
 

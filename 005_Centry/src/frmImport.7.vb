@@ -794,7 +794,7 @@ Partial Public Class frmImport
                                     ' A value is added only once per person, even if it appears in
                                     ' several columns or rows. For example, the same mobile number
                                     ' in two rows of one person gives one record.
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -808,7 +808,7 @@ Partial Public Class frmImport
                                     sSQL = "SELECT TOP 1 id FROM person_data WHERE person_id= " & dRow.Item("person_id") & " AND name= @name"
                                     existing_id = Common.GetSingleValue(sSQL, parametersPersonData)
 
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -821,7 +821,7 @@ Partial Public Class frmImport
                                     sSQL = "SELECT TOP 1 id FROM person_data WHERE person_id= " & dRow.Item("person_id") & " AND name= @name"
                                     existing_id = Common.GetSingleValue(sSQL, parametersPersonData)
 
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -1292,7 +1292,7 @@ Partial Public Class frmImport
                                     sSQL = "SELECT TOP 1 id FROM person_data WHERE person_id= " & dRow.Item("person_id") & " AND name= @name"
                                     existing_id = Common.GetSingleValue(sSQL, parametersPersonData)
 
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).LongCount = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -1306,7 +1306,7 @@ Partial Public Class frmImport
                                     sSQL = "SELECT TOP 1 id FROM person_data WHERE person_id= " & dRow.Item("person_id") & " AND name= @name"
                                     existing_id = Common.GetSingleValue(sSQL, parametersPersonData)
 
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).Any = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).Any = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -1319,7 +1319,7 @@ Partial Public Class frmImport
                                     sSQL = "SELECT TOP 1 id FROM person_data WHERE person_id= " & dRow.Item("person_id") & " AND name= @name"
                                     existing_id = Common.GetSingleValue(sSQL, parametersPersonData)
 
-                                    If (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).Any = 0 Then
+                                    If existing_id = 0 AndAlso (From rw As DataRow In dtPDSQL Where rw.Item("person_id") = dRow.Item("person_id") And rw.Item("name") = dRow.Item(dCol.ColumnName).ToString()).Any = 0 Then
                                         Dim drPDSQL As DataRow = dtPDSQL.NewRow
                                         drPDSQL.Item("person_id") = dRow.Item("person_id")
                                         drPDSQL.Item("name") = dRow.Item(dCol.ColumnName).ToString()
@@ -1484,7 +1484,7 @@ Partial Public Class frmImport
                     Else
                         parametersD(1).Value = CStr(DBNullDec(row.Item(columnName)))
                     End If
-                    sSQL = "SELECT TOP 1 id FROM document WHERE " & identificatorDocument & " = @identificator AND " & ProjectsFilter
+                    sSQL = "SELECT TOP 1 id FROM document WHERE " & identificatorDocument & " = @identificator" & If(ProjectsFilter <> "", " AND " & ProjectsFilter, "")
                     row.Item("document_payment.document_id") = Common.GetSingleValue(sSQL, parametersD)
                 Next
 
@@ -1572,7 +1572,7 @@ Partial Public Class frmImport
                     Else
                         parametersD(1).Value = CStr(DBNullDec(row.Item(columnName)))
                     End If
-                    sSQL = "SELECT TOP 1 id FROM document WHERE " & identificatorDocument & " = @identificator AND " & ProjectsFilter
+                    sSQL = "SELECT TOP 1 id FROM document WHERE " & identificatorDocument & " = @identificator" & If(ProjectsFilter <> "", " AND " & ProjectsFilter, "")
                     row.Item("document_transaction.document_id") = Common.GetSingleValue(sSQL, parametersD)
 
                     ' In this mode every existing transaction and payment of the matched document

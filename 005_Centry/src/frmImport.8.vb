@@ -144,9 +144,9 @@ Partial Public Class frmImport
             For T = dt_new.Rows.Count - 1 To 0 Step -1
                 If tableName <> "document" And tableName <> "person" And identificator <> "" Then
                     If identificatorType Is GetType(String) Or identificatorType Is GetType(System.DateTime) Then
-                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = '" & Replace(CStr(DBNullStr(dt_new.Rows(T).Item(fieldName))), "'", "''") & "' AND " & projectWhereSql
+                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = '" & Replace(CStr(DBNullStr(dt_new.Rows(T).Item(fieldName))), "'", "''") & "'" & If(projectWhereSql <> "", " AND " & projectWhereSql, "")
                     Else
-                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = " & DBNullDec(dt_new.Rows(T).Item(fieldName)) & " AND " & projectWhereSql
+                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = " & DBNullDec(dt_new.Rows(T).Item(fieldName)) & If(projectWhereSql <> "", " AND " & projectWhereSql, "")
                     End If
 
                     If CLng(Common.GetSingleValue(query, params)) = 0 Then
@@ -291,7 +291,6 @@ Partial Public Class frmImport
 
     Private Sub btnStopImport_Click(sender As Object, e As EventArgs)
         bStopped = True
-        btnStopImport_Click(Nothing, New System.EventArgs())
     End Sub
 
     Private Sub view_data_validation_CustomRowCellEdit(sender As Object, e As CustomRowCellEditEventArgs) Handles view_data_validation.CustomRowCellEdit

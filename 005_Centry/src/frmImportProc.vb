@@ -59,9 +59,9 @@ Public Class frmImportProc
             End If
             ' The two save buttons differ only in the argument passed here.
             EditWindowSaveAction(True)
-            CreateEventLog(DataObjectType.ImportDefinition, ActionMode, TM.PrimaryKeyValue, 0, "")
+            If TM.PrimaryKeyValue <> "" Then CreateEventLog(DataObjectType.ImportDefinition, ActionMode, TM.PrimaryKeyValue, 0, "")
         Catch ex As Exception
-
+            Errors.Message(ex, True)
         End Try
     End Sub
     Private Sub barBtnSaveAndContinue_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnSaveAndContinue.ItemClick
@@ -72,7 +72,7 @@ Public Class frmImportProc
             ActionMode = eActionMode.INSERT
         End If
         EditWindowSaveAction(False)
-        CreateEventLog(DataObjectType.ImportDefinition, ActionMode, TM.PrimaryKeyValue, 0, "")
+        If TM.PrimaryKeyValue <> "" Then CreateEventLog(DataObjectType.ImportDefinition, ActionMode, TM.PrimaryKeyValue, 0, "")
     End Sub
 
     Private Sub TM_TM_Post_Bind(ByVal source As Object, ByVal e As ObdaBex.Database.TransactionManager.DataSetEventArgs) Handles TM.TM_Post_Bind
@@ -575,7 +575,7 @@ Public Class frmImportProc
     End Sub
 
     ''' <summary>
-    ''' The prompt appears only when grid rows changed. Yes saves and logs an UPDATE but keeps the
+    ''' The prompt appears only when grid rows changed. Yes saves and logs an INSERT or UPDATE but keeps the
     ''' form open. No closes without setting DialogResult, and with no changes the form closes with
     ''' Cancel.
     ''' </summary>
@@ -588,8 +588,9 @@ Public Class frmImportProc
                 Me.Close()
                 Exit Sub
             ElseIf result = DialogResult.Yes Then
+                Dim ActionMode As eActionMode = If(TM.PrimaryKeyValue <> "", eActionMode.UPDATE, eActionMode.INSERT)
                 EditWindowSaveAction(True) ' ovo pomocu metode koja vec postoji izvrsava IS 
-                CreateEventLog(DataObjectType.ImportDefinition, eActionMode.UPDATE, TM.PrimaryKeyValue, 0, "")
+                If TM.PrimaryKeyValue <> "" Then CreateEventLog(DataObjectType.ImportDefinition, ActionMode, TM.PrimaryKeyValue, 0, "")
             End If
         Else
             Me.DialogResult = Windows.Forms.DialogResult.Cancel

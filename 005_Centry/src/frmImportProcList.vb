@@ -40,12 +40,12 @@ Public Class frmImportProcList
             View.FocusedRowHandle = row
             View.Focus()
         Else
-            ' An update applies to the first selected row, so the edited item must still be the
-            ' selected one.
-            dataRow = View.GetDataRow(View.GetSelectedRows()(0))
+            ' An update applies to the row found by the edited item's id.
+            row = mdlFunctions.GetGridViewRowIndex(View, CStr(CInt(id)), "id")
+            dataRow = View.GetDataRow(row)
             Call CreateGridRow(Grid, dataRow, CurrentQuery, CInt(id), eActionMode.UPDATE, CurrentAlias)
-            View.RefreshRow(View.GetSelectedRows()(0))
-            View.SelectRow(View.GetSelectedRows()(0))
+            View.RefreshRow(row)
+            View.SelectRow(row)
         End If
 
 
@@ -232,13 +232,13 @@ Public Class frmImportProcList
     Private Sub barBtnImport_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnImport.ItemClick, contextMenuProcImport.ItemClick
         Dim idProject As Object = Nothing
         If View.SelectedRowsCount > 0 Then
-            ' Import needs exactly one selected row. The procedure id, however, is read from the
-            ' focused row.
+            ' Import needs exactly one selected row. The procedure id is read from that selected
+            ' row.
             If View.SelectedRowsCount > 1 Then
                 MessageBox.Show("Odaberite samo jednu importnu proceduru.")
                 Exit Sub
             End If
-            Dim p As Object = View.GetRowCellValue(View.FocusedRowHandle, "id")
+            Dim p As Object = View.GetRowCellValue(View.GetSelectedRows()(0), "id")
             Dim form As New Centry.frmImport()
             ' idProject is never assigned, so CInt(Nothing) always gives 0 here.
             form.ProjectID = CInt(idProject)

@@ -79,7 +79,7 @@ Public Class frmImportRollback
             progressBarDelete.Properties.PercentView = True
             ' Each of the five delete loops below steps the bar once per document, so the step
             ' count is five times the document count.
-            progressBarDelete.Properties.Maximum = (dtDocuments.Rows.Count - 1) * 5
+            progressBarDelete.Properties.Maximum = dtDocuments.Rows.Count * 5
             progressBarDelete.Properties.Minimum = 0
             progressBarDelete.Properties.ShowTitle = True
 

@@ -421,6 +421,8 @@ Public Class frmIncomingCommunication
                 ' The wait form is closed before Trazi, which opens its own.
                 KillWaitForm()
                 Trazi()
+            Else
+                KillWaitForm()
             End If
 
             ' Trazi reloads the data, so focus is restored by row handle, which is a position.
@@ -538,11 +540,11 @@ Public Class frmIncomingCommunication
 
                 MailDelete(files)
 
-                For Each r As DataRow In dt.Rows
-                    DeleteCommunicationItem(CType(DBNullLong(r("id")), Integer))
-                Next
-
             End If
+
+            For Each row As Integer In View.GetSelectedRows()
+                DeleteCommunicationItem(CType(DBNullLong(View.GetDataRow(row).Item("id")), Integer))
+            Next
 
             ' Rows are removed from the grid directly, without searching again.
             View.DeleteSelectedRows()

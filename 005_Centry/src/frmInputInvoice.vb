@@ -166,6 +166,7 @@ Public Class frmInputInvoice
 
             UIupdating = False
         Catch ex As Exception
+            UIupdating = False
             Errors.Message(ex, True)
         End Try
     End Sub
@@ -299,9 +300,9 @@ Public Class frmInputInvoice
         If Not UIupdating Then
             Dim producedNewTax As Decimal = 0
             If TypeOf e.NewValue Is String Then
-                ' Typed text is parsed with en-US rules, so "1,234.50" reads as 1234.50. On a
+                ' Typed text is parsed with the current culture rules. On a
                 ' parse failure the value stays 0 and the change is allowed.
-                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, New Globalization.CultureInfo("en-US"), producedNewTax)
+                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, producedNewTax)
             Else
                 producedNewTax = CType(e.NewValue, Decimal)
             End If
@@ -317,7 +318,7 @@ Public Class frmInputInvoice
         If Not UIupdating Then
             Dim producedNewAmount As Decimal = 0
             If TypeOf e.NewValue Is String Then
-                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, New Globalization.CultureInfo("en-US"), producedNewAmount)
+                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, producedNewAmount)
             Else
                 producedNewAmount = CType(e.NewValue, Decimal)
             End If
@@ -332,7 +333,7 @@ Public Class frmInputInvoice
         If Not UIupdating Then
             Dim producedNewTaxable As Decimal = 0
             If TypeOf e.NewValue Is String Then
-                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, New Globalization.CultureInfo("en-US"), producedNewTaxable)
+                Decimal.TryParse(e.NewValue.ToString, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, producedNewTaxable)
             Else
                 producedNewTaxable = CType(e.NewValue, Decimal)
             End If

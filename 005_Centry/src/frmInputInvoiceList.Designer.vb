@@ -245,7 +245,7 @@ Partial Class frmInputInvoiceList
         ElreVexFilterField3.Compare1 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.Compare2 = ObdaBex.Workspace.Enumerators.ElreVexFilterCompareType.Equal
         ElreVexFilterField3.CustomControl = Nothing
-        ElreVexFilterField3.FieldName = "p.name"
+        ElreVexFilterField3.FieldName = "p.id"
         ElreVexFilterField3.FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Number
         ElreVexFilterField3.Format = Nothing
         ElreVexFilterField3.LabelWidth = 100

@@ -15,7 +15,7 @@ Public Class frmInputInvoicePayment
             Dim AmountValue As Decimal = 0
             If TypeOf PaymentAmount.EditValue Is String Then
                 ' A failed parse sets AmountValue to 0, so the zero check below rejects it.
-                Decimal.TryParse(PaymentAmount.EditValue.ToString, Globalization.NumberStyles.Any, New Globalization.CultureInfo("en-US"), AmountValue)
+                Decimal.TryParse(PaymentAmount.EditValue.ToString, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, AmountValue)
             Else
                 AmountValue = PaymentAmount.EditValue
             End If

@@ -1,6 +1,7 @@
 Imports ObdaBex.Database
 Imports ObdaBex.Functions.Functions
 Imports DevExpress.XtraGrid.Views.Grid
+Imports System.Collections.Generic
 
 Partial Public Class frmInvoice
     Inherits DevExpress.XtraEditors.XtraForm
@@ -80,8 +81,11 @@ Partial Public Class frmInvoice
         Try
             If gvItems.SelectedRowsCount = 0 Then Return
             If MsgBox("OBRISATI OZNAČENE STAVKE?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Return
+            Dim rowsToDelete As New List(Of DataRow)
             For Each RowNumber As String In gvItems.GetSelectedRows()
-                Dim row As DataRow = gvItems.GetDataRow(CInt(RowNumber))
+                rowsToDelete.Add(gvItems.GetDataRow(CInt(RowNumber)))
+            Next
+            For Each row As DataRow In rowsToDelete
                 ' Delete marks loaded rows for removal on save and drops rows that were only
                 ' added.
                 row.Delete()

@@ -95,7 +95,7 @@ Public Class frmInvoiceList
 
         If Not tb Is Nothing AndAlso tb.Rows.Count > 0 Then
 
-            intRowCount = tb.Rows.Count
+            intRowCount = tb.Select().Length
 
             For Each dtrRow As DataRow In tb.Rows
 

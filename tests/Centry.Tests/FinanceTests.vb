@@ -91,8 +91,8 @@ Public Class FinanceTests
             Assert.Equal({N2(140D), N2(25D), N2(165D), N2(165D), N2(135D), N2(30D)},
                          {form.lbl_total_amount.Text, form.lbl_total_tax_amount.Text, form.lbl_total_total_amount.Text,
                           form.lbl_payment_total_amount.Text, form.lbl_payment_total_paid_amount.Text, form.lbl_payment_total_open_amount.Text})
-            ' The count is the table's, deleted rows included.
-            Assert.Equal("Ukupno stavaka: 3", form.group_total_amounts.Text)
+            ' The count leaves the deleted invoice out too.
+            Assert.Equal("Ukupno stavaka: 2", form.group_total_amounts.Text)
         End Using
     End Sub
 

@@ -249,9 +249,7 @@ Partial Public Class frmMain
 
     Private Sub VoIPPhone_PhoneCallStateHasChanged(ByVal sender As Object, ByVal callInfo As PhoneCallInfo, ByVal state As Enumerators.PhoneCallState) Handles VoIPPhone.PhoneCallStateHasChanged
         On Error Resume Next
-        InvokeGUIThread(Sub()
-                            If Me.IsDisposed Then Exit Sub
-                        End Sub)
+        If Me.IsDisposed Then Exit Sub
         If callInfo.Direction = CallDirection.Incoming Then
             If state = Enumerators.PhoneCallState.Ringing Then
                 InvokeGUIThread(Sub()

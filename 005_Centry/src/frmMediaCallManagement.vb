@@ -296,6 +296,7 @@ Public Class frmMediaCallManagement
 
     Private Sub frmMediaCallManagement_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         RemoveMediaCommunicationForm(FormCode)
+        VoIPPhone = Nothing
     End Sub
     Private Sub frmMediaCallManagement_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -310,7 +311,7 @@ Public Class frmMediaCallManagement
             End If
 
             ' When CallOnClick is False, the call is answered or dialed as soon as the form loads.
-            If Not MediaCallParameters.CallOnClick Then
+            If MediaCallParameters Is Nothing OrElse Not MediaCallParameters.CallOnClick Then
                 StartCall()
             End If
 
@@ -486,7 +487,7 @@ Public Class frmMediaCallManagement
             mdlFunctions.AddDabaseLayerParameter(QueryParameters, "PhoneNumber", Types.DatabaseLayerDBType.String, Me.PhoneNumber)
             Dim RowPerson As DataTable = Nothing
             RowPerson = CallCommon.ExecuteProc("FindPersonByNumber", QueryParameters)
-            Dim NumberOfRows As Integer = RowPerson.Rows.Count
+            Dim NumberOfRows As Integer = If(RowPerson Is Nothing, 0, RowPerson.Rows.Count)
             InvokeGUIThread(Sub()
                                 MultiPerson.Visible = False
                                 PersonName.Visible = False

@@ -10,6 +10,8 @@ Public Class frmMediaCommunication
 #End Region
 
 #Region " MEDIA "
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
+
     Private mMedia As mdlEnumerators.MediaType
     Private mMediaAction As mdlEnumerators.MediaActionType
     Public Property Media() As mdlEnumerators.MediaType
@@ -47,8 +49,13 @@ Public Class frmMediaCommunication
                 ' keeps whichever link was selected before.
                 Me.Text = Me.NC.SelectedLink.Item.Caption
 
-                Dim bmpMedia As Bitmap = New Bitmap(Me.NC.SelectedLink.Item.SmallImage)
-                Me.Icon = System.Drawing.Icon.FromHandle(bmpMedia.GetHicon)
+                Using bmpMedia As Bitmap = New Bitmap(Me.NC.SelectedLink.Item.SmallImage)
+                    Dim hIcon As IntPtr = bmpMedia.GetHicon
+                    Using tmpIcon As Icon = System.Drawing.Icon.FromHandle(hIcon)
+                        Me.Icon = CType(tmpIcon.Clone(), Icon)
+                    End Using
+                    If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
+                End Using
                 Me.ShowIcon = True
 
                 Visiblity()

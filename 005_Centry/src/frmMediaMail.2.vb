@@ -68,11 +68,13 @@ Partial Public Class frmMediaMail
             Call Visibility()
             Call LoadAttachments()
             Call InitializeMenuItems()
-            AllowDrop = True
+            If Direction <> "IN" Then
+                AllowDrop = True
 
-            img_listbox_attachments.AllowDrop = True
-            clsDropProcess = New DragDropProcess(img_listbox_attachments)
-            AddHandler clsDropProcess.DroppedByteArrayAvailable, AddressOf DropEvent
+                img_listbox_attachments.AllowDrop = True
+                clsDropProcess = New DragDropProcess(img_listbox_attachments)
+                AddHandler clsDropProcess.DroppedByteArrayAvailable, AddressOf DropEvent
+            End If
 
         Catch ex As Exception
             Errors.Message(ex, True)
@@ -237,7 +239,9 @@ Partial Public Class frmMediaMail
                 ' extension is created only to get its associated icon. It is deleted right after.
                 Dim stream = New FileStream(Path.Combine(tempfolder, Path.GetFileName(filename) & "ico" & ext), FileMode.Create)
                 stream.Close()
-                bitmap = System.Drawing.Icon.ExtractAssociatedIcon(New IO.FileInfo(Path.Combine(tempfolder, Path.GetFileName(filename) & "ico" & ext)).FullName).ToBitmap()
+                Using associatedIcon As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(New IO.FileInfo(Path.Combine(tempfolder, Path.GetFileName(filename) & "ico" & ext)).FullName)
+                    bitmap = associatedIcon.ToBitmap()
+                End Using
                 img_list_attachments.Images.Add(bitmap)
                 My.Computer.FileSystem.DeleteFile(Path.Combine(tempfolder, Path.GetFileName(filename) & "ico" & ext))
                 img_listbox_attachments.ImageList = img_list_attachments
@@ -414,7 +418,7 @@ Partial Public Class frmMediaMail
 
                 For Each f As String In openFileDialog1.FileNames
                     ' Privremena Lista
-                    attachment = Attachments.Find(Function(file) file.FileName = f)
+                    attachment = Attachments.Find(Function(file) file.FileName = GetFileName(f))
                     If attachment IsNot Nothing Then
                         AttachmentsTemp.Add(attachment)
                     Else
@@ -427,7 +431,9 @@ Partial Public Class frmMediaMail
                         Dim ext As String = Path.GetExtension(f)
                         Dim stream = New FileStream(Path.Combine(tempfolder, Path.GetFileName(f) & "ico" & ext), FileMode.Create)
                         stream.Close()
-                        bitmap = System.Drawing.Icon.ExtractAssociatedIcon(New IO.FileInfo(Path.Combine(tempfolder, Path.GetFileName(f) & "ico" & ext)).FullName).ToBitmap()
+                        Using associatedIcon As System.Drawing.Icon = System.Drawing.Icon.ExtractAssociatedIcon(New IO.FileInfo(Path.Combine(tempfolder, Path.GetFileName(f) & "ico" & ext)).FullName)
+                            bitmap = associatedIcon.ToBitmap()
+                        End Using
                         img_list_attachments.Images.Add(bitmap)
                         My.Computer.FileSystem.DeleteFile(Path.Combine(tempfolder, Path.GetFileName(f) & "ico" & ext))
                     End If

@@ -56,6 +56,7 @@ Public Class frmMediaSMS
             Visibility()
 
             Sett = ModelSettings.mdlSettings.GetConfigSettings(Nothing)
+            SetMessageTextInfo()
 
         Catch ex As Exception
             Errors.Message(ex, True)

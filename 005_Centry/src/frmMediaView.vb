@@ -76,6 +76,9 @@ Public Class frmMediaView
     ''' The log control is built each time the popup opens.
     ''' </summary>
     Private Sub popup_communication_log_Popup(sender As Object, e As EventArgs) Handles popup_communication_log.Popup
+        Do While popupControl.Controls.Count > 0
+            popupControl.Controls(0).Dispose()
+        Loop
         Dim ctrl As CommunicationLogControl = New CommunicationLogControl(Id)
         popupControl.Controls.Add(ctrl)
         ctrl.Dock = DockStyle.Fill

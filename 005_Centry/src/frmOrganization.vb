@@ -75,6 +75,7 @@ Public Class frmOrganization
             drBusinessPartner.Delete()
 
             grid_unselected_users.DataSource = dtUnselectedUsers
+            pb_select_user.Enabled = True
 
             If (ViewSelectedUsers.RowCount = 0) Then
                 pb_unselect_user.Enabled = False
@@ -105,6 +106,7 @@ Public Class frmOrganization
             drBusinessPartner.Delete()
 
             grid_selected_users.DataSource = dtSelectedUsers
+            pb_unselect_user.Enabled = True
 
             If (ViewUnselectedUsers.RowCount = 0) Then
                 pb_select_user.Enabled = False
@@ -144,6 +146,7 @@ Public Class frmOrganization
             Next
 
             grid_unselected_users.DataSource = dtUnselectedUsers
+            pb_select_user.Enabled = True
 
             If (ViewSelectedUsers.RowCount = 0) Then
                 pb_unselect_user.Enabled = False
@@ -180,6 +183,7 @@ Public Class frmOrganization
             Next
 
             grid_selected_users.DataSource = dtSelectedUsers
+            pb_unselect_user.Enabled = True
 
             If (ViewUnselectedUsers.RowCount = 0) Then
                 pb_select_user.Enabled = False
@@ -209,7 +213,7 @@ Public Class frmOrganization
             ' the keyword drop from view.
             dtUnselectedUsers = Common.GetDataTable(sSQL, parameters)
 
-            If (dtUnselectedUsers Is Nothing) OrElse (dtUnselectedUsers.Rows.Count = 0) Then Exit Sub
+            If (dtUnselectedUsers Is Nothing) Then Exit Sub
 
             ' Walks backwards because RemoveAt shifts the later rows.
             For i As Integer = dtUnselectedUsers.Rows.Count - 1 To 0 Step -1

@@ -362,7 +362,9 @@ Partial Public Class frmPerson
         Else
             EditWindowSaveAction(True)
         End If
-        CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode, CType(TM.PrimaryKeyValue, Long), 0, "")
+        If TM.PrimaryKeyValue <> "" Then
+            CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode, CType(TM.PrimaryKeyValue, Long), 0, "")
+        End If
     End Sub
 
     Private Sub menu_save_continue_ItemClick(sender As Object, e As ItemClickEventArgs) Handles menu_save_continue.ItemClick
@@ -379,7 +381,9 @@ Partial Public Class frmPerson
         Else
             EditWindowSaveAction(False)
         End If
-        CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode, CType(TM.PrimaryKeyValue, Long), 0, "")
+        If TM.PrimaryKeyValue <> "" Then
+            CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode, CType(TM.PrimaryKeyValue, Long), 0, "")
+        End If
     End Sub
 
     ''' <summary>
@@ -399,7 +403,9 @@ Partial Public Class frmPerson
             End If
             ElreVexDatabaseLayer.BeginTransaction()
             If Not ElreVexTransactionManager Is Nothing Then
-                ElreVexTransactionManager.Command(4)
+                If ElreVexTransactionManager.Command(4) < 0 Then
+                    cancel = True
+                End If
             End If
             If cancel Then
                 ElreVexDatabaseLayer.RollbackTransaction()
@@ -452,8 +458,11 @@ Partial Public Class frmPerson
         If CType(sender, ElreVexEditForm).IsDataChanged Then
             result = MsgBox("Podaci o osobi su izmjenjeni. Spremiti promjene?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.DefaultButton3)
             If result = System.Windows.Forms.DialogResult.Yes Then
+                Dim eMode As eActionMode = If(TM.PrimaryKeyValue <> "", eActionMode.UPDATE, eActionMode.INSERT)
                 Call SaveData(True)
-                CreateEventLog(mdlEnumerators.DataObjectType.Person, eActionMode.UPDATE, CType(TM.PrimaryKeyValue, Long), 0, "")
+                If TM.PrimaryKeyValue <> "" Then
+                    CreateEventLog(mdlEnumerators.DataObjectType.Person, eMode, CType(TM.PrimaryKeyValue, Long), 0, "")
+                End If
             ElseIf result = System.Windows.Forms.DialogResult.Cancel Then
                 cancel = True
             End If
@@ -684,9 +693,9 @@ Partial Public Class frmPerson
                         cnt = date_
                         If sFormat <> "" Then
                             With date_.Properties
-                                .DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                                .DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                                 .DisplayFormat.FormatString = sFormat
-                                .EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+                                .EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
                                 .EditFormat.FormatString = sFormat
                                 .EditMask = sFormat
                             End With

@@ -177,7 +177,7 @@ Partial Public Class frmPerson
         Me.InfoEmail.Properties.CloseOnLostFocus = False
         Me.InfoEmail.Properties.ShowPopupCloseButton = False
         Me.InfoEmail.Size = New System.Drawing.Size(250, 20)
-        Me.InfoEmail.TabIndex = 1
+        Me.InfoEmail.TabIndex = 11
         Me.TM.SettmBindableProperty(Me.InfoEmail, "")
         Me.TM.SettmColumnName(Me.InfoEmail, "")
         Me.TM.SettmDataFormatString(Me.InfoEmail, "")

@@ -229,7 +229,7 @@ Partial Class frmPersonSearch
         Me.pb_clear.AllowFocus = False
         Me.pb_clear.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.pb_clear.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.pb_clear.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.pb_clear.DialogResult = System.Windows.Forms.DialogResult.None
         Me.pb_clear.Location = New System.Drawing.Point(91, 84)
         Me.pb_clear.Name = "pb_clear"
         Me.pb_clear.Size = New System.Drawing.Size(75, 23)

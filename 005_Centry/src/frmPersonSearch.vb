@@ -47,6 +47,7 @@ Public Class frmPersonSearch
             If SearchAll.Checked Then
                 search &= " OR a.address LIKE '%' + @name + '%' OR a.city_name LIKE '%' + @name + '%' OR a.phone_preview LIKE '%' + @name + '%'"
             End If
+            search = " OR (" & Mid(search, 5) & ")"
 
             If Trim(SearchCase.Text) <> "" Then
                 AddDabaseLayerParameter(dbParameters, "case", Types.DatabaseLayerDBType.String, Trim(SearchCase.Text))
@@ -54,7 +55,7 @@ Public Class frmPersonSearch
                 search &= " AND person=1 AND a.id IN (SELECT person_id FROM document_person dp INNER JOIN document d ON dp.document_id=d.id AND d.case_number LIKE '%' + @case + '%')"
             End If
 
-            If MustHaveCase Then search &= " AND a.id IN (SELECT person_id FROM document_person)"
+            If MustHaveCase Then search &= " AND person=1 AND a.id IN (SELECT person_id FROM document_person)"
 
             ' Split always yields at least one word, so search starts with " OR" here; with an
             ' empty name the clause is LIKE '%%' and matches every row.

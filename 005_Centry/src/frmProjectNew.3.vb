@@ -342,7 +342,7 @@ Partial Public Class frmProjectNew
     End Sub
 
     Private Sub LoadTextFields()
-        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'text%' "
+        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'text%' ORDER BY LEN(field), field "
         Dim params As DatabaseLayerParameter() = Nothing
         AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
@@ -374,7 +374,7 @@ Partial Public Class frmProjectNew
     End Sub
 
     Private Sub LoadNumericFields()
-        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'num%' "
+        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'num%' ORDER BY LEN(field), field "
         Dim params As DatabaseLayerParameter() = Nothing
         AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
@@ -398,7 +398,7 @@ Partial Public Class frmProjectNew
     End Sub
 
     Private Sub LoadDateFields()
-        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'date%' "
+        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'date%' ORDER BY LEN(field), field "
         Dim params As DatabaseLayerParameter() = Nothing
         AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 
@@ -423,7 +423,7 @@ Partial Public Class frmProjectNew
     End Sub
 
     Private Sub LoadBitFields()
-        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'bit%' "
+        Dim sql As String = "SELECT id, caption, field, format FROM Project_extended_fields WHERE project_id = @project_id AND field LIKE 'bit%' ORDER BY LEN(field), field "
         Dim params As DatabaseLayerParameter() = Nothing
         AddDabaseLayerParameter(params, "project_id", Types.DatabaseLayerDBType.Number, CType(TM.PrimaryKeyValue, Long))
 

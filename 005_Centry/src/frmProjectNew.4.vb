@@ -102,7 +102,7 @@ Partial Public Class frmProjectNew
             gvActions.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, gcActionPriority, dr("priority"))
             gvActions.UpdateCurrentRow()
 
-            Dim h As Integer = GetGridViewRowIndex(gvActions, n, "id")
+            Dim h As Integer = GetGridViewRowIndex(gvActions, n, "action_id")
             gvActions.FocusedRowHandle = h
 
             gvActions.Focus()
@@ -170,7 +170,7 @@ Partial Public Class frmProjectNew
             gvStatus.SetRowCellValue(DevExpress.XtraGrid.GridControl.NewItemRowHandle, gcStatusType, dr("status_type"))
             gvStatus.UpdateCurrentRow()
 
-            Dim h As Integer = GetGridViewRowIndex(gvStatus, n, "id")
+            Dim h As Integer = GetGridViewRowIndex(gvStatus, n, "status_id")
             gvStatus.FocusedRowHandle = h
 
             gvStatus.Focus()
@@ -263,17 +263,19 @@ Partial Public Class frmProjectNew
 #Region "Inplace Edding"
     Private Sub repStatusItemLookUp_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles repStatusItemLookUp.EditValueChanged
         Dim lueStatus As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
-        ' The chosen key must exist in the lookup's data source, because its row supplies the
-        ' status_type that is copied into the focused grid row.
-        Dim lueValueStatus As Object = CType(lueStatus.Properties.GetDataSourceRowByKeyValue(lueStatus.EditValue), DataRowView)("status_type")
+        ' The chosen key's row in the lookup's data source supplies the status_type that is
+        ' copied into the focused grid row; with no matching row the cell is cleared.
+        Dim drvStatus As DataRowView = CType(lueStatus.Properties.GetDataSourceRowByKeyValue(lueStatus.EditValue), DataRowView)
+        Dim lueValueStatus As Object = If(drvStatus Is Nothing, DBNull.Value, drvStatus("status_type"))
         gvStatus.SetRowCellValue(gvStatus.FocusedRowHandle, "status_type", lueValueStatus)
     End Sub
 
     Private Sub repActionItemLookUp_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles repActionItemLookUp.EditValueChanged
         Dim lueAction As DevExpress.XtraEditors.LookUpEdit = CType(sender, DevExpress.XtraEditors.LookUpEdit)
-        ' The chosen key must exist in the lookup's data source, because its row supplies the
-        ' priority that is copied into the focused grid row.
-        Dim lueValueAction As Object = CType(lueAction.Properties.GetDataSourceRowByKeyValue(lueAction.EditValue), DataRowView)("priority")
+        ' The chosen key's row in the lookup's data source supplies the priority that is
+        ' copied into the focused grid row; with no matching row the cell is cleared.
+        Dim drvAction As DataRowView = CType(lueAction.Properties.GetDataSourceRowByKeyValue(lueAction.EditValue), DataRowView)
+        Dim lueValueAction As Object = If(drvAction Is Nothing, DBNull.Value, drvAction("priority"))
         gvActions.SetRowCellValue(gvActions.FocusedRowHandle, "priority", lueValueAction)
     End Sub
 #End Region
@@ -507,10 +509,11 @@ Partial Public Class frmProjectNew
     Private Sub barBtnPreview_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnPreview.ItemClick
         ' The dialog receives the tree's own DataSource, the same table that drives the inline
         ' preview.
-        Dim frm As New frmGeneratedSurvey(treeList.DataSource)
-        frm.SurveyFont = fontEdit.Text
-        frm.SurveyFontSize = calcEditFontSize.EditValue
-        frm.ShowDialog()
+        Using frm As New frmGeneratedSurvey(treeList.DataSource)
+            frm.SurveyFont = fontEdit.Text
+            frm.SurveyFontSize = calcEditFontSize.EditValue
+            frm.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>

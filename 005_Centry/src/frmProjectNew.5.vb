@@ -34,7 +34,7 @@ Partial Public Class frmProjectNew
         Dim objectTypeList As DataTable = New DataTable()
         objectTypeList.Columns.Add("name")
         With objectTypeList.Rows
-            .Add("Labela")
+            .Add("Label")
             .Add("TextBox")
             .Add("Odabir")
             .Add("Group")
@@ -206,16 +206,17 @@ Partial Public Class frmProjectNew
         Dim iNodeIndex As Integer
 
         tree.Focus()
-        ' The swap below addresses treeList.Nodes, the root collection, at this index. An index of
+        ' The swap below addresses the focused node's sibling collection at this index. An index of
         ' 0 (already first) or -1 (no node) stops here.
         iNodeIndex = tree.GetNodeIndex(tree.FocusedNode)
         If iNodeIndex <= 0 Then Exit Sub
-        childPos = treeList.Nodes(iNodeIndex).GetDisplayText("position")
-        childPos2 = treeList.Nodes(iNodeIndex - 1).GetDisplayText("position")
+        Dim siblings As TreeListNodes = If(tree.FocusedNode.ParentNode Is Nothing, treeList.Nodes, tree.FocusedNode.ParentNode.Nodes)
+        childPos = siblings(iNodeIndex).GetDisplayText("position")
+        childPos2 = siblings(iNodeIndex - 1).GetDisplayText("position")
         ' Both position values are swapped before the node index changes, so the stored order and
         ' the displayed order agree.
-        treeList.Nodes(iNodeIndex).SetValue("position", childPos2)
-        treeList.Nodes(iNodeIndex - 1).SetValue("position", childPos)
+        siblings(iNodeIndex).SetValue("position", childPos2)
+        siblings(iNodeIndex - 1).SetValue("position", childPos)
         treeList.SetNodeIndex(treeList.FocusedNode, iNodeIndex - 1)
         ShowSurveyPreview()
     End Sub
@@ -252,7 +253,7 @@ Partial Public Class frmProjectNew
                     If dtDelNodes.Rows(i)("object_type") = "Odabir" Then Common.ExecuteSQL("DELETE FROM project_survey_list WHERE project_survey_id = " & CInt(dtDelNodes.Rows(i)("id")))
 
                     CreateEventLog(DataObjectType.ProjectSurvey, eActionMode.DELETE, CLng(dtDelNodes.Rows(i)("id")), Nothing, "")
-                    If Common.DeleteDataRow("project_survey", CStr(dtDelNodes.Rows(i)("id")), "") <= 0 Then Exit Sub
+                    If Common.DeleteDataRow("project_survey", CStr(dtDelNodes.Rows(i)("id")), "") <= 0 Then treeList.UnlockReloadNodes() : Exit Sub
                 Else
                     Exit For
                 End If
@@ -266,9 +267,11 @@ Partial Public Class frmProjectNew
             treeList.DeleteNode(CType(hasTab.Item(1), DevExpress.XtraTreeList.Nodes.TreeListNode))
             If object_type = "Odabir" Then Common.ExecuteSQL("DELETE FROM project_survey_list WHERE project_survey_id = " & id)
             CreateEventLog(DataObjectType.ProjectSurvey, eActionMode.DELETE, id, Nothing, "")
-            If Common.DeleteDataRow("project_survey", id.ToString, "") > 0 Then treeList.UnlockReloadNodes()
+            Common.DeleteDataRow("project_survey", id.ToString, "")
+            treeList.UnlockReloadNodes()
         Else
             treeList.DeleteSelectedNodes()
+            If object_type = "Odabir" Then Common.ExecuteSQL("DELETE FROM project_survey_list WHERE project_survey_id = @id", {New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number) With {.Value = id}})
             CreateEventLog(DataObjectType.ProjectSurvey, eActionMode.DELETE, id, Nothing, "")
             Common.DeleteDataRow("project_survey", id.ToString, "")
         End If
@@ -298,7 +301,7 @@ Partial Public Class frmProjectNew
             dbAction = eActionMode.UPDATE
         End If
         EditWindowSaveAction(True)
-        CreateEventLog(DataObjectType.Project, dbAction, CLng(TM.PrimaryKeyValue), Nothing, "")
+        If TM.PrimaryKeyValue <> "" Then CreateEventLog(DataObjectType.Project, dbAction, CLng(TM.PrimaryKeyValue), Nothing, "")
     End Sub
 
     Private Sub barBtnSaveAndContinue_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnSaveAndContinue.ItemClick
@@ -314,7 +317,7 @@ Partial Public Class frmProjectNew
             dbAction = eActionMode.UPDATE
         End If
         EditWindowSaveAction(False)
-        CreateEventLog(DataObjectType.Project, dbAction, CLng(TM.PrimaryKeyValue), Nothing, "")
+        If TM.PrimaryKeyValue <> "" Then CreateEventLog(DataObjectType.Project, dbAction, CLng(TM.PrimaryKeyValue), Nothing, "")
         Me.Text = sProjectName
     End Sub
 
@@ -360,7 +363,7 @@ Partial Public Class frmProjectNew
             ' Sibling rows are matched on the parent id as text, since GetDisplayText returns a
             ' string. The node index is used to index this Select result, so the rows must come
             ' back in the same order as the tree shows them.
-            drOne = dt.Select("parent_object_id = '" & treeList.FocusedNode.ParentNode.GetDisplayText("id") & "'")
+            drOne = dt.Select("parent_object_id = '" & treeList.FocusedNode.ParentNode.GetDisplayText("id") & "'", "position")
 
             tsPlus = drOne(iNodeIndex)("position")
 
@@ -375,7 +378,7 @@ Partial Public Class frmProjectNew
 
             treeList.RefreshDataSource()
         Else
-            drOne = dt.Select("parent_object_id IS NULL")
+            drOne = dt.Select("parent_object_id IS NULL", "position")
 
             tsPlus = drOne(iNodeIndex)("position")
 
@@ -401,7 +404,7 @@ Partial Public Class frmProjectNew
         Dim iNodeIndex As Integer
         iNodeIndex = tree.GetNodeIndex(tree.FocusedNode)
         If Not treeList.FocusedNode.ParentNode Is Nothing Then
-            drOne = dt.Select("parent_object_id = '" & treeList.FocusedNode.ParentNode.GetDisplayText("id") & "'")
+            drOne = dt.Select("parent_object_id = '" & treeList.FocusedNode.ParentNode.GetDisplayText("id") & "'", "position")
 
             tsPlus = drOne(iNodeIndex)("position")
 
@@ -415,7 +418,7 @@ Partial Public Class frmProjectNew
 
             treeList.RefreshDataSource()
         Else
-            drOne = dt.Select("parent_object_id IS NULL")
+            drOne = dt.Select("parent_object_id IS NULL", "position")
 
             tsPlus = drOne(iNodeIndex)("position")
 

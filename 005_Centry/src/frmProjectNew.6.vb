@@ -304,7 +304,7 @@ Partial Public Class frmProjectNew
     Public Sub NewCommunicationDefinition()
 
         Try
-            CurrentQuery = "SELECT * FROM vwProject_import_definition"
+            CurrentCommQuery = "SELECT * FROM vwProjectCommunicationDefinition"
             Dim ID As New Nullable(Of Long)
             ' The new record gets project_id as a preset field. A key beyond the Integer range
             ' makes CInt throw, which the Catch reports.
@@ -337,7 +337,7 @@ Partial Public Class frmProjectNew
             ID = EditRecord(New frmProjectCommunicationDefinition, ID, Me)
 
             If ID.HasValue Then
-                CreateGridRow(Grid, ROW, CurrentCommQuery, CInt(ID.Value), eActionMode.UPDATE, CurrentCommAlias)
+                CreateGridRow(CommGrid, ROW, CurrentCommQuery, CInt(ID.Value), eActionMode.UPDATE, CurrentCommAlias)
                 CommView.RefreshRow(CommView.GetSelectedRows()(0))
                 CommView.SelectRow(CommView.GetSelectedRows()(0))
             End If

@@ -109,8 +109,9 @@ Public Class frmProjectSecurity
                 Continue For
             End If
 
-            ' The id is compared against both user_id and group_id.
-            If ObdaBex.Functions.Functions.DBNullLong(RowDta("user_id")) = id OrElse ObdaBex.Functions.Functions.DBNullLong(RowDta("group_id")) = id Then
+            ' The id is compared against user_id or group_id, depending on the selected option.
+            Dim sIdColumn As String = If(radioGroup.SelectedIndex = 0, "user_id", "group_id")
+            If ObdaBex.Functions.Functions.DBNullLong(RowDta(sIdColumn)) = id Then
                 Return True
             End If
 

@@ -230,7 +230,7 @@ Public Class frmStatisticsCommunication
         barBtnOpenCase.Enabled = Enabled
         btn_resend.Enabled = False
 
-        If e.HitInfo.InRow OrElse e.HitInfo.InRowCell Then
+        If (e.HitInfo.InRow OrElse e.HitInfo.InRowCell) AndAlso View.GetDataRow(e.HitInfo.RowHandle) IsNot Nothing Then
             Dim DRow As DataRow = View.GetDataRow(e.HitInfo.RowHandle)
             Dim Direction As String = DBNullStr(DRow("direction"))
             Dim Type As String = DBNullStr(DRow("type"))
@@ -377,6 +377,7 @@ Public Class frmStatisticsCommunication
         If View.SelectedRowsCount <= 0 Then Exit Sub
 
         For Each SlideIndex As Integer In View.GetSelectedRows
+            If View.GetDataRow(SlideIndex) Is Nothing Then Continue For
 
             ' After the database update, the grid cell is changed in place, so the locked column
             ' updates without running the search again.
@@ -392,6 +393,7 @@ Public Class frmStatisticsCommunication
         If View.SelectedRowsCount <= 0 Then Exit Sub
 
         For Each SlideIndex As Integer In View.GetSelectedRows
+            If View.GetDataRow(SlideIndex) Is Nothing Then Continue For
 
             mdlFunctions.LockCommunication(DBNullLong(View.GetDataRow(SlideIndex).Item("id")))
             View.SetRowCellValue(SlideIndex, "att_locked", True)
@@ -524,7 +526,7 @@ Public Class frmStatisticsCommunication
                             Select Case DBNullStr(Row("type"))
                                 Case "MAIL"
                                     DataType = "E"
-                                Case "SMS"
+                                Case "SMS", "VOICE"
                                     DataType = "C"
                             End Select
                             Call AddDabaseLayerParameter(RowParams, "data_type", ObdaBex.Database.Types.DatabaseLayerDBType.String, DataType)
@@ -538,6 +540,8 @@ Public Class frmStatisticsCommunication
                 KillWaitForm()
                 Trazi()
 
+            Else
+                KillWaitForm()
             End If
 
 

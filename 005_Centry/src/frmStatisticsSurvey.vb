@@ -143,7 +143,7 @@ Public Class frmStatisticsSurvey
 
         dtGridSource = New DataTable ' once formated, then populated
 
-        For i As Integer = 0 To iNodeCount - 1
+        For i As Integer = 0 To Math.Min(iNodeCount, dtSurveyValues.Rows.Count) - 1
             GenerateSurveyFilterFields(dtSurveyValues.Rows(i)("value"), ObdaBex.Functions.Functions.DBNullStr(dtSurveyValues.Rows(i)("object_type")))
             dtGridSource.Columns.Add(dtSurveyValues.Rows(i)("value"), GetColumnType(ObdaBex.Functions.Functions.DBNullStr(dtSurveyValues.Rows(i)("object_type"))))
         Next

@@ -39,6 +39,7 @@ Partial Public Class frmSurvey
             End If
         End If
 
+        Dim bCommitted As Boolean = False
         Try
             Dim eActionMode_ As eActionMode
 
@@ -58,6 +59,7 @@ Partial Public Class frmSurvey
                 Exit Sub
             End If
             Common.CommitTransaction()
+            bCommitted = True
 
             ' The log entry uses the mode captured before the save, so a first save is recorded as
             ' INSERT.
@@ -236,10 +238,11 @@ Partial Public Class frmSurvey
 
         Catch ex As Exception
             Errors.Message(ex, True)
-            Common.RollbackTransaction()
+            If Not bCommitted Then Common.RollbackTransaction()
+            Exit Sub
         End Try
-        ' This line is also reached after the Catch, so the dialog closes with OK even when a
-        ' follow-up UPDATE threw. Only the validation exits and a failed save keep the form open.
+        ' This line is not reached after the Catch, so the dialog stays open when a follow-up
+        ' UPDATE threw. The validation exits, a failed save and any error keep the form open.
         DialogResult = DialogResult.OK
 
     End Sub

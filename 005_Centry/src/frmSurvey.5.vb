@@ -126,10 +126,11 @@ Partial Public Class frmSurvey
         group.UnregisterPage(group.Pages(2))
         group.UnregisterPage(group.Pages(1))
 
-        If wizard.ShowDialog() = DialogResult.OK Then
+        If wizard.ShowDialog() = DialogResult.OK AndAlso chartControl.Series.Count > 0 Then
             ' The view name is written back so the next call can rebuild the series from it.
             txt_chart_type.Text = chartControl.Series(0).View.ToString()
         End If
+        chartControl.Dispose()
     End Sub
     Private Sub pb_chart_type_Click(sender As Object, e As EventArgs) Handles pb_chart_type.Click
         ChooseChartType()

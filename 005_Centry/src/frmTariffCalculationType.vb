@@ -2,7 +2,7 @@ Public Class frmTariffCalculationType
     Private Sub pb_save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pb_save.Click
         Try
             If IsFieldValueValidWithMessage(Me.txtName) = False Then
-                Me.txtName.FindForm()
+                Me.txtName.Focus()
                 Exit Sub
             End If
 

@@ -65,7 +65,7 @@ Partial Class frmTax
         Me.ElreVexMemoEdit1.Properties.MaxLength = 4000
         Me.ElreVexMemoEdit1.Size = New System.Drawing.Size(369, 79)
         Me.ElreVexMemoEdit1.TabIndex = 2
-        Me.TM.SettmBindableProperty(Me.ElreVexMemoEdit1, "")
+        Me.TM.SettmBindableProperty(Me.ElreVexMemoEdit1, "EditValue")
         Me.TM.SettmColumnName(Me.ElreVexMemoEdit1, "description")
         Me.TM.SettmDataFormatString(Me.ElreVexMemoEdit1, "")
         Me.TM.SettmDefaultValue(Me.ElreVexMemoEdit1, "")

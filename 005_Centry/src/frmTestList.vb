@@ -29,6 +29,10 @@ Public Class frmTestList
     Private bAutoSearch As Boolean = True                                   'Automatska pretraga podataka
 #End Region
 
+    <System.Runtime.InteropServices.DllImport("user32.dll")>
+    Private Shared Function DestroyIcon(hIcon As IntPtr) As Boolean
+    End Function
+
     ''' <summary>
     ''' Fields that a case does not assign keep their declared value or the value from an earlier
     ''' set. CurrentOrderBy, the glyphs and bAutoSearch are never reset here.
@@ -306,10 +310,8 @@ Public Class frmTestList
                     TitleEdit = "Ažuriraj vrstu"
                     TitleDelete = "Obriši vrstu"
                     ' Stvori stupce poglede
-                    AddViewColumn(View, "Naziv", "name", 200)
-                    AddViewColumn(View, "Adresa", "address", 200)
-                    AddViewColumn(View, "Mjesto", "mjesto", 200)
-                    AddViewColumn(View, "Telefon", "phone", 200)
+                    AddViewColumn(View, "Naziv", "name", 400)
+                    AddViewColumn(View, "Opis", "description", 500)
                     'Deaktiviraj automatsku pretragu
                     bAutoSearch = False
                 Case mdlEnumerators.DataObjectType.SettlementType
@@ -432,7 +434,11 @@ Public Class frmTestList
             ' The caption image and icon are set here, while the texts and glyphs are applied only
             ' in Load.
             CaptionImage.Image = GlyphCaption
-            Me.Icon = System.Drawing.Icon.FromHandle(GlyphFormIcon.GetHicon)
+            Dim hIcon As IntPtr = GlyphFormIcon.GetHicon
+            Using tmpIcon As System.Drawing.Icon = System.Drawing.Icon.FromHandle(hIcon)
+                Me.Icon = CType(tmpIcon.Clone(), System.Drawing.Icon)
+            End Using
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
             Me.ShowIcon = True
         End Set
     End Property
@@ -681,14 +687,15 @@ Public Class frmTestList
                 ' before it shifts the handles of the rows that follow.
                 nDataRowIndex = mdlFunctions.GetGridViewRowIndex(Me.View, CStr(nCurrentID), "id")
                 'Evidentiranje u eventlog
-                mdlFunctions.CreateEventLog(CentryDataObjectType, mdlEnumerators.eActionMode.DELETE, nCurrentID, 0, "")
+                If mCentryDataObjectType <> mdlEnumerators.DataObjectType.Entity Then mdlFunctions.CreateEventLog(CentryDataObjectType, mdlEnumerators.eActionMode.DELETE, nCurrentID, 0, "")
                 Select Case mCentryDataObjectType
                     Case mdlEnumerators.DataObjectType.StatisticsAnalysisTemplate
-                        ' At this point the current template row still exists, so this statement
-                        ' only removes field rows whose template is already gone. It does not
-                        ' remove the fields of the template being deleted.
-                        strSQL = "delete from bi_template_field where template_id not in (select id from bi_template)"
-                        mdlVariables.Common.ExecuteSQL(strSQL)
+                        ' This statement removes the fields of the template being deleted
+                        ' together with field rows whose template is already gone.
+                        Dim prms() As ObdaBex.Database.DatabaseLayerParameter = Nothing
+                        AddDabaseLayerParameter(prms, "template_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, nCurrentID)
+                        strSQL = "delete from bi_template_field where template_id = @template_id or template_id not in (select id from bi_template)"
+                        mdlVariables.Common.ExecuteSQL(strSQL, prms)
                         ' Layouts that point to the template are unlinked, not deleted. The
                         ' template row itself is then removed by DeleteDataRow below.
                         strSQL = "UPDATE Bi_layout SET template_id = null WHERE template_id = " & CStr(nCurrentID)
@@ -702,6 +709,7 @@ Public Class frmTestList
                             MessageBox.Show("Partner ima vezane projekte i nije ga moguće obrisati.")
                             Exit Sub
                         End If
+                        mdlFunctions.CreateEventLog(CentryDataObjectType, mdlEnumerators.eActionMode.DELETE, nCurrentID, 0, "")
                     Case mdlEnumerators.DataObjectType.Organization
                         Dim prms() As ObdaBex.Database.DatabaseLayerParameter = Nothing
                         AddDabaseLayerParameter(prms, "OrganizationID", ObdaBex.Database.Types.DatabaseLayerDBType.Number, nCurrentID)
@@ -767,12 +775,13 @@ Public Class frmTestList
             Me.View.FocusedRowHandle = nRowIndex
             Me.View.Focus()
         Else
-            ' An update refreshes the first selected row, so the changed item must be the one
-            ' selected in the grid.
-            Dim CurrentDatarow As DataRow = View.GetDataRow(View.GetSelectedRows()(0))
+            ' An update refreshes the grid row whose "id" matches the changed item.
+            nRowIndex = mdlFunctions.GetGridViewRowIndex(Me.View, CStr(CInt(id)), "id")
+            Dim CurrentDatarow As DataRow = View.GetDataRow(nRowIndex)
+            If CurrentDatarow Is Nothing Then Exit Sub
             mdlFunctions.CreateGridRow(Me.Grid, CurrentDatarow, CurrentQuery, CInt(id), mdlEnumerators.eActionMode.UPDATE, CurrentAlias)
-            View.RefreshRow(View.GetSelectedRows()(0))
-            View.SelectRow(View.GetSelectedRows()(0))
+            View.RefreshRow(nRowIndex)
+            View.SelectRow(nRowIndex)
         End If
     End Sub
     'Rezervirano

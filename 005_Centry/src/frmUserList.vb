@@ -93,6 +93,7 @@ Public Class frmUserList
         Dim AdminID As Integer
         Dim LastAdminId As Integer
         Dim i As Integer
+        Dim DeleteQuery As String
 
         Try
 
@@ -123,11 +124,11 @@ Public Class frmUserList
                     ' the grid.
                     i = GetGridViewRowIndex(View, CStr(AdminID), "id")
 
-                    CurrentQuery = "SELECT u.name + ' ' + u.surname FROM Users u WHERE id = " & AdminID
-                    Dim UserName As String = CStr(Common.GetSingleValue(CurrentQuery))
+                    DeleteQuery = "SELECT u.name + ' ' + u.surname FROM Users u WHERE id = " & AdminID
+                    Dim UserName As String = CStr(Common.GetSingleValue(DeleteQuery))
 
-                    CurrentQuery = "SELECT g.id, g.name FROM Users u JOIN UsersGroups ug ON(u.id = ug.user_id) JOIN Groups g ON(g.id = ug.group_id) WHERE u.id = " & AdminID & " AND g.name LIKE 'admin%'"
-                    Row = Common.GetDataRow(CurrentQuery)
+                    DeleteQuery = "SELECT g.id, g.name FROM Users u JOIN UsersGroups ug ON(u.id = ug.user_id) JOIN Groups g ON(g.id = ug.group_id) WHERE u.id = " & AdminID & " AND g.name LIKE 'admin%'"
+                    Row = Common.GetDataRow(DeleteQuery)
                     If Row IsNot Nothing Then
                         LastAdminId = CInt(Row.Item(0))
                         Dim GroupName As String = Row.Item(1).ToString
@@ -136,8 +137,8 @@ Public Class frmUserList
                     ' The last-administrator check runs only when the user's admin group has id 1
                     ' and an admin group id was read before the loop.
                     If LastAdminId = 1 AndAlso AdminCount > 0 Then
-                        CurrentQuery = "SELECT COUNT('group_id') FROM UsersGroups WHERE group_id = " & AdminCount
-                        Row = Common.GetDataRow(CurrentQuery)
+                        DeleteQuery = "SELECT COUNT('group_id') FROM UsersGroups WHERE group_id = " & AdminCount
+                        Row = Common.GetDataRow(DeleteQuery)
                         LastAdminId = CInt(Row.Item(0))
 
                         'ako je samo jedan admin onda ne možeš brisati

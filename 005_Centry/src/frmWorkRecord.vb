@@ -7,17 +7,17 @@ Public Class frmWorkRecord
         Try
             ' Fields are checked in tab order, and the first invalid one stops the save.
             If Not IsFieldValueValidWithMessage(date_work_date) Then
-                date_work_date.FindForm()
+                date_work_date.Focus()
                 Exit Sub
             End If
 
             If Not IsFieldValueValidWithMessage(chooser_employee) Then
-                chooser_employee.FindForm()
+                chooser_employee.Focus()
                 Exit Sub
             End If
 
             If Not IsFieldValueValidWithMessage(spin_work_hour) Then
-                spin_work_hour.FindForm()
+                spin_work_hour.Focus()
                 Exit Sub
             End If
 

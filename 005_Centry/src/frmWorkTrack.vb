@@ -105,12 +105,13 @@ Public Class frmWorkTrack
 
     Private Sub WorkTrackMultiEntry()
         Try
-            Dim frm As New frmWorkTrackMultiEntry
+            Using frm As New frmWorkTrackMultiEntry
 
-            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' After a bulk entry the whole list is reloaded instead of adding rows one by one.
-                Search()
-            End If
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' After a bulk entry the whole list is reloaded instead of adding rows one by one.
+                    Search()
+                End If
+            End Using
 
         Catch Ex As Exception
             Errors.Message(Ex, True)

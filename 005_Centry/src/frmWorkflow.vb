@@ -164,6 +164,9 @@ Public Class frmWorkflow
         Dim yMovePointer As Integer = vRowGap
         Dim maxItemHeight As Integer = 0
 
+        For i As Integer = PanelDesign.Controls.Count - 1 To 0 Step -1
+            PanelDesign.Controls(i).Dispose()
+        Next
         PanelDesign.Controls.Clear()
 
         For Each wrkITem As Classes.WorkflowItem In Workflow.Items
@@ -281,9 +284,11 @@ Public Class frmWorkflow
                                  " position=@position, linked_item_id=@linked_item_id " &
                                  " WHERE id = @id"
         Dim delWorkflowItemTrigger As String = "DELETE FROM Workflow_item_trigger WHERE id = @id"
+        Dim delWorkflowItem As String = "DELETE FROM Workflow_item WHERE id = @id"
 
 
         For Each item As Classes.WorkflowItem In Workflow.Items
+            If item.Deleted Then Continue For
             ' The @id parameter must stay at index 10. The code below reads and writes
             ' workflowItemParams(10) by position.
             Dim workflowItemParams() As DatabaseLayerParameter =
@@ -321,7 +326,7 @@ Public Class frmWorkflow
         Dim TargetItemId As Long? = Nothing
         For Each item As Classes.WorkflowItem In Workflow.Items
             For Each trig As Classes.WorkflowItemTrigger In item.Triggers
-                If Not trig.Deleted Then
+                If Not trig.Deleted AndAlso Not item.Deleted Then
                     Dim workflowItemTriggerParams(7) As DatabaseLayerParameter
                     workflowItemTriggerParams(0) = New DatabaseLayerParameter("@workflow_item_id", Types.DatabaseLayerDBType.Number) With {.Value = item.Id}
                     workflowItemTriggerParams(1) = New DatabaseLayerParameter("@name", Types.DatabaseLayerDBType.String) With {.Value = trig.Name.ToDBParameterValue}
@@ -363,16 +368,25 @@ Public Class frmWorkflow
             Next
         Next
 
+        For Each item As Classes.WorkflowItem In Workflow.Items
+            If item.Deleted AndAlso item.Id.HasValue Then
+                Dim delItemParams() As DatabaseLayerParameter =
+                {
+                New DatabaseLayerParameter("@id", Types.DatabaseLayerDBType.Number) With {.Value = item.Id}
+                }
+                Common.ExecuteSQL(delWorkflowItem, delItemParams)
+            End If
+        Next
 
         Return True
     End Function
 
     ''' <summary>
-    ''' Returns Nothing when the Guid is missing or matches no item.
+    ''' Returns Nothing when the Guid is missing or matches no item that is not deleted.
     ''' </summary>
     Private Function GetItemIdFromGuid(g As Guid?) As Long?
         Dim trg As Classes.WorkflowItem = GetItemFromGuid(g)
-        If trg Is Nothing Then
+        If trg Is Nothing OrElse trg.Deleted Then
             Return Nothing
         Else
             Return trg.Id
@@ -573,11 +587,13 @@ Public Class frmWorkflow
                                     cap.AddLine(0, 10, 10, 0)
                                     ' This filled 3x3 arrow cap replaces the ArrowAnchor end cap
                                     ' set above.
-                                    pn.CustomEndCap =
-                                        New Drawing2D.AdjustableArrowCap(3.0!, 3.0!, True)
-                                    g.DrawPath(pn, gp)
+                                    Using arrowCap As New Drawing2D.AdjustableArrowCap(3.0!, 3.0!, True)
+                                        pn.CustomEndCap = arrowCap
+                                        g.DrawPath(pn, gp)
+                                    End Using
                                 End Using
                             End Using
+                            gp.Dispose()
                         End If
                     End If
                 End If

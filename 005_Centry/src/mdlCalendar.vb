@@ -28,7 +28,7 @@ Module mdlCalendar
 
     Public Function AddCalendar(ByVal Document As Long?, ByVal DocumentPersonId As Long?) As Long?
         Try
-            AddCalendar = EditRecord(New frmCalendar, Nothing, Nothing, New String() {"document_person_id", DocumentPersonId})
+            AddCalendar = EditRecord(New frmCalendar, Nothing, Nothing, New String() {"document_id", Document, "document_person_id", DocumentPersonId})
         Catch ex As Exception
             Errors.Message(ex, True)
             Return Nothing

@@ -327,7 +327,7 @@ Module mdlCase
         End If
 
         Common.ExecuteProc("SetDocumentResponsibility", params)
-        CreateEventLog(DataObjectType.DocumentResponsible, eActionMode.INSERT, UserId.Value, DocumentId, "case")
+        If UserId.HasValue Then CreateEventLog(DataObjectType.DocumentResponsible, eActionMode.INSERT, UserId.Value, DocumentId, "case")
         Return True
     End Function
 
@@ -565,7 +565,9 @@ Module mdlCase
         Dim params() As DatabaseLayerParameter = Nothing
         AddDabaseLayerParameter(params, "id", Types.DatabaseLayerDBType.Number, DocumentId)
         Dim sql As String = "SELECT project_id FROM document WHERE id=@id"
-        Return CLng(Common.GetSingleValue(sql, params))
+        Dim ProjectValue As Object = Common.GetSingleValue(sql, params)
+        If ProjectValue Is Nothing OrElse TypeOf (ProjectValue) Is DBNull Then Return Nothing
+        Return CLng(ProjectValue)
     End Function
 
     Public Function SetCaseProject(ByVal DocumentArray As String()) As Boolean
@@ -667,7 +669,7 @@ Module mdlCase
         rdata = Common.GetDataTable(SQL, params)
 
         For Each r As Object In rdata.Rows
-            suma += DBNullLong(r("amount"))
+            suma += DBNullDec(r("amount"))
         Next
 
         Return suma

@@ -92,15 +92,16 @@ Module mdlDesign
     ''' </summary>
     Public Function CustomInputBox(Optional ByVal Prompt As String = "Upišite", Optional ByVal Title As String = "Upišite vrijednost...", Optional ByVal DefaultText As String = "") As String
         Try
-            Dim _frmInputBox As New frmInputBox
-            _frmInputBox.Prompt = Prompt
-            _frmInputBox.Title = Title
-            _frmInputBox.DefaultText = DefaultText
-            If _frmInputBox.ShowDialog() = DialogResult.OK Then
-                CustomInputBox = _frmInputBox.ReturnValue
-            Else
-                CustomInputBox = String.Empty
-            End If
+            Using _frmInputBox As New frmInputBox
+                _frmInputBox.Prompt = Prompt
+                _frmInputBox.Title = Title
+                _frmInputBox.DefaultText = DefaultText
+                If _frmInputBox.ShowDialog() = DialogResult.OK Then
+                    CustomInputBox = _frmInputBox.ReturnValue
+                Else
+                    CustomInputBox = String.Empty
+                End If
+            End Using
         Catch ex As Exception
             Errors.Message(ex, True)
             CustomInputBox = String.Empty

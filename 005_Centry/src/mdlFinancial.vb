@@ -37,9 +37,9 @@ Module mdlFinancial
 
                     DT.DocumentId = DBNullLong(DbRow("document_id"))
                     DT.CaseNumber = DBNullStr(DbRow("case_number"))
-                    ' Overwritten on every entry, so the invoice person comes from the last entry
-                    ' that returned a row.
-                    Invoice.PersonId = DBNullLong(DbRow("person_id"))
+                    ' Overwritten by every entry with a linked person, so the invoice person comes
+                    ' from the last such entry.
+                    If Not IsDBNull(DbRow("person_id")) Then Invoice.PersonId = DBNullLong(DbRow("person_id"))
 
                 End If
 

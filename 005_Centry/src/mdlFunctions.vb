@@ -285,7 +285,7 @@ Module mdlFunctions
         Dim TreeTable As DataTable = Tree.DataSource
         If ActionMode = eActionMode.INSERT Then
             TreeTable.ImportRow(dTable.Rows(0))
-            dRow = TreeTable.Rows(0)
+            dRow = TreeTable.Rows(TreeTable.Rows.Count - 1)
         Else
             ' Only columns present in both rows are copied; the rest of CurrentRow is left
             ' unchanged. The returned row is the freshly loaded one, not CurrentRow.
@@ -327,7 +327,7 @@ Module mdlFunctions
         Dim tmpTable As DataTable = Grid.DataSource
         If ActionMode = eActionMode.INSERT Then
             tmpTable.ImportRow(dTable.Rows(0))
-            dRow = tmpTable.Rows(0)
+            dRow = tmpTable.Rows(tmpTable.Rows.Count - 1)
         Else
             For Each col As DataColumn In CurrentRow.Table.Columns
                 If dTable.Columns.Item(col.ColumnName) Is Nothing Then Continue For
@@ -1098,7 +1098,7 @@ Module mdlFunctions
 
     Public Sub OpenPhoneSearch(Optional ByVal Callback As PhoneSearchDelegate = Nothing, Optional ByVal OnlyActiveProjects As Boolean = False)
         Dim pes As New frmPhoneEntry
-        pes.Initialize(Callback, False)
+        pes.Initialize(Callback, OnlyActiveProjects)
         pes.ShowDialog()
     End Sub
 
@@ -1772,7 +1772,10 @@ Module mdlFunctions
         Try
             Common.BeginTransaction()
 
-            If Id Is Nothing Then Return False
+            If Id Is Nothing Then
+                Common.RollbackTransaction()
+                Return False
+            End If
 
             AddDabaseLayerParameter(Parameters, "id", Types.DatabaseLayerDBType.Number, Id.Value)
             Call Common.ExecuteProc("DeleteCommunication", Parameters)
@@ -2033,7 +2036,7 @@ Module mdlFunctions
                     EventText = EventText + " grupu (administracija)"
 
                 Case DataObjectType.SIPAccount
-                    SqlString = SqlString + "SELECT * FROM SIPA_acount WHERE id = " & ObjectID & " FOR XML AUTO"
+                    SqlString = SqlString + "SELECT * FROM sip_account WHERE id = " & ObjectID & " FOR XML AUTO"
                     EventText = EventText + " voip SIP račun (administracija)"
 
                 Case DataObjectType.User

@@ -147,30 +147,31 @@ Module mdlPerson
                               Optional MustHaveCase As Boolean = False) As Long?
 
 
-        Dim frmP As New frmPersonSearch
-        frmP.ShowPhoneBook = ShowPhoneBook
-        frmP.MustHaveCase = MustHaveCase
+        Using frmP As New frmPersonSearch
+            frmP.ShowPhoneBook = ShowPhoneBook
+            frmP.MustHaveCase = MustHaveCase
 
-        If Title <> "" Then
-            frmP.Text = Title
-        End If
+            If Title <> "" Then
+                frmP.Text = Title
+            End If
 
-        If ReturnButtonText <> "" Then
-            frmP.pb_spremi.Text = ReturnButtonText
-        End If
+            If ReturnButtonText <> "" Then
+                frmP.pb_spremi.Text = ReturnButtonText
+            End If
 
-        frmP.pb_new_person.Visible = NewPersonEnabled
-        frmP.TopMost = TopMost
-        frmP.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+            frmP.pb_new_person.Visible = NewPersonEnabled
+            frmP.TopMost = TopMost
+            frmP.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
 
-        If ParentForm IsNot Nothing Then
-            ' When a parent is given it becomes the owner of the dialog.
-            If frmP.ShowDialog(ParentForm) <> DialogResult.OK Then Return Nothing
-        Else
-            If frmP.ShowDialog <> DialogResult.OK Then Return Nothing
-        End If
+            If ParentForm IsNot Nothing Then
+                ' When a parent is given it becomes the owner of the dialog.
+                If frmP.ShowDialog(ParentForm) <> DialogResult.OK Then Return Nothing
+            Else
+                If frmP.ShowDialog <> DialogResult.OK Then Return Nothing
+            End If
 
-        Return frmP.SelectedPersonId
+            Return frmP.SelectedPersonId
+        End Using
 
     End Function
 

@@ -105,11 +105,14 @@ Public Class VoIPSoftPhone
                     softPhone.UnregisterPhoneLine(PhoneLine)
                 End If
                 RemoveHandler softPhone.IncomingCall, AddressOf SoftPhone_IncomingCall
+                UnsubscribeFromLineEvents()
+                PhoneLine.Dispose()
                 softPhone.Close()
             End If
 
             ' The server port is fixed at 5060, the standard SIP port.
             Dim sipAccount = New SIPAccount(True, DisplayName, UserName, RegisterName, Password, Domain, 5060)
+            SIPUserName = UserName
 
             ' The default local IP is looked up every time but used only when LocalIPAddress
             ' is empty.
@@ -137,14 +140,16 @@ Public Class VoIPSoftPhone
             softPhone.RegisterPhoneLine(PhoneLine)
             ' Media handlers are created only after registration is requested. MediaConnected
             ' follows Init, so its handlers can adjust devices that already exist.
+            If mediaHandlers IsNot Nothing Then mediaHandlers.Dispose()
             mediaHandlers = New MediaHandlers
             mediaHandlers.Init()
             RaiseEvent MediaConnected(Me, New EventArgs)
-            ' _Active is set last. If any earlier step throws, a first initialization leaves
-            ' it False, and every event gated on IsActive stays silent.
+            ' _Active is set last. If any earlier step throws, the Catch leaves it False,
+            ' and every event gated on IsActive stays silent.
             _Active = True
             WriteToLog("End: InitializeSoftPhone")
         Catch ex As Exception
+            _Active = False
             WriteToLog("Error: InitializeSoftPhone", ex)
         End Try
     End Sub
@@ -403,9 +408,6 @@ Public Class VoIPSoftPhone
             End If
 
             PhoneCall.BlindTransfer(transferNumber)
-            If (Not PhoneCall Is Nothing) Then
-                PhoneCall.BlindTransfer(PhoneNumber)
-            End If
             WriteToLog("End: TransferCall")
         Catch ex As Exception
             WriteToLog("Error: TransferCall")
@@ -541,6 +543,8 @@ Public Class VoIPSoftPhone
                         Exit Select
                     Case CallState.InCall
                         AnsweredCall = True
+                        ' The answered current call gets its audio here, in either direction.
+                        If callObject.Equals(PhoneCall) Then mediaHandlers.AttachAudio(callObject)
                         ' Start and end are set to the same moment, so
                         ' CurrentCallElapsedSeconds reads 0 until RaiseCallEnded stamps the
                         ' end time.
@@ -639,7 +643,7 @@ Public Class VoIPSoftPhone
             WriteToLog("Start: CheckStopRingback")
             SyncLock _sync
                 Dim isOk As Boolean = True
-                If (PhoneCall.IsIncoming = False) AndAlso PhoneCall.CallState.IsRinging() Then
+                If PhoneCall IsNot Nothing AndAlso (PhoneCall.IsIncoming = False) AndAlso PhoneCall.CallState.IsRinging() Then
                     isOk = False
                 End If
 
@@ -658,7 +662,7 @@ Public Class VoIPSoftPhone
             WriteToLog("Start: CheckStopRingtone")
             SyncLock _sync
                 Dim isOk As Boolean = True
-                If (PhoneCall.IsIncoming = True) AndAlso PhoneCall.CallState.IsRinging() Then
+                If PhoneCall IsNot Nothing AndAlso (PhoneCall.IsIncoming = True) AndAlso PhoneCall.CallState.IsRinging() Then
                     isOk = False
                 End If
                 If isOk Then

@@ -493,7 +493,7 @@ Public Module Classes
         Public Property ChooserFetchDataOnPopup As Boolean = False
 
         <Category("Chooser")>
-        <DefaultValue(GetType(Boolean), "True")>
+        <DefaultValue(GetType(Boolean), "False")>
         <Description("If True, grid header of the dropdown is visible.")>
         Public Property ChooserShowGridHeader As Boolean = False
 
@@ -856,7 +856,7 @@ Public Module Classes
         ''' </summary>
         Public Function GetItemByKey(ByVal Key As String) As ElreVexParameterItem
             For Each ParameterItem As ElreVexParameterItem In List
-                If ParameterItem.Key.Equals(Key) Then Return ParameterItem
+                If ParameterItem.Key IsNot Nothing AndAlso ParameterItem.Key.Equals(Key) Then Return ParameterItem
             Next
             Return Nothing
         End Function
@@ -867,7 +867,7 @@ Public Module Classes
         ''' </summary>
         Public Function GetItemByValue(ByVal Value As Object) As ElreVexParameterItem
             For Each ParameterItem As ElreVexParameterItem In List
-                If ParameterItem.Value.Equals(Value) Then Return ParameterItem
+                If ParameterItem.Value IsNot Nothing AndAlso ParameterItem.Value.Equals(Value) Then Return ParameterItem
             Next
             Return Nothing
         End Function

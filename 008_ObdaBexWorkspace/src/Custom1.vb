@@ -125,41 +125,47 @@ Public Class ElreVexGridSupportControl
                 Case "Single File Web Page (*.mht)"
                     printableComponentLink1.PrintingSystemBase.ExportToMht(path)
             End Select
+            ' The preview window still uses the document, so only exports release it here.
+            If exportType <> "Print" Then
+                printableComponentLink1.Dispose()
+                PrintSys.Dispose()
+            End If
         End If
     End Sub
     Private Function ChooseExportFile(ByVal exportType As String) As String
-        Dim saveDialog As New SaveFileDialog()
-        Select Case exportType
-            Case "Excel Workbook (*.xlsx)"
-                saveDialog.Filter = "Excel Workbook (*.xlsx)|*.xlsx"
-            Case "Excel Workbook 97-2003 (*.xls)"
-                saveDialog.Filter = "Excel Workbook 97-2003 (*.xls)|*.xls"
-            Case "CSV (Comma delimited) (*.csv)"
-                saveDialog.Filter = "CSV (Comma delimited) (*.csv)|*.csv"
-            Case "Text (*.txt)"
-                saveDialog.Filter = "Text (*.txt)|*.txt"
-            Case "Rich Text Format (*.rtf)"
-                saveDialog.Filter = "Rich Text Format (*.rtf)|*.rtf"
-            Case "Web page (*.html)"
-                saveDialog.Filter = "Web page (*.html)|*.html"
-            Case "PDF (*.pdf)"
-                saveDialog.Filter = "PDF (*.pdf)|*.pdf"
-            Case "Image (*.jpg)"
-                saveDialog.Filter = "Image (*.jpg)|*.jpg"
-            Case "Single File Web Page (*.mht)"
-                saveDialog.Filter = "Single File Web Page (*.mht)|*.mht"
-        End Select
-        saveDialog.FilterIndex = 0
-        If saveDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Dim stream As System.IO.Stream
-            ' OpenFile creates the file, or truncates an existing one. It is closed at once so the
-            ' export can write to the same path.
-            stream = saveDialog.OpenFile
-            If Not stream Is Nothing Then
-                stream.Close()
-                Return saveDialog.FileName
+        Using saveDialog As New SaveFileDialog()
+            Select Case exportType
+                Case "Excel Workbook (*.xlsx)"
+                    saveDialog.Filter = "Excel Workbook (*.xlsx)|*.xlsx"
+                Case "Excel Workbook 97-2003 (*.xls)"
+                    saveDialog.Filter = "Excel Workbook 97-2003 (*.xls)|*.xls"
+                Case "CSV (Comma delimited) (*.csv)"
+                    saveDialog.Filter = "CSV (Comma delimited) (*.csv)|*.csv"
+                Case "Text (*.txt)"
+                    saveDialog.Filter = "Text (*.txt)|*.txt"
+                Case "Rich Text Format (*.rtf)"
+                    saveDialog.Filter = "Rich Text Format (*.rtf)|*.rtf"
+                Case "Web page (*.html)"
+                    saveDialog.Filter = "Web page (*.html)|*.html"
+                Case "PDF (*.pdf)"
+                    saveDialog.Filter = "PDF (*.pdf)|*.pdf"
+                Case "Image (*.jpg)"
+                    saveDialog.Filter = "Image (*.jpg)|*.jpg"
+                Case "Single File Web Page (*.mht)"
+                    saveDialog.Filter = "Single File Web Page (*.mht)|*.mht"
+            End Select
+            saveDialog.FilterIndex = 0
+            If saveDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                Dim stream As System.IO.Stream
+                ' OpenFile creates the file, or truncates an existing one. It is closed at once so the
+                ' export can write to the same path.
+                stream = saveDialog.OpenFile
+                If Not stream Is Nothing Then
+                    stream.Close()
+                    Return saveDialog.FileName
+                End If
             End If
-        End If
+        End Using
         ' This returns "" when the dialog is cancelled or no stream was opened, and callers treat
         ' "" as cancel.
         Return ""

@@ -65,7 +65,7 @@ Public Class ElreVexComboBoxEdit
             ' Returns Nothing when there is no data source, no selection or a selection not built
             ' from a row.
             If DataSource Is Nothing OrElse SelectedItem Is Nothing OrElse TypeOf SelectedItem IsNot DataItem Then Return Nothing
-            Return CType(SelectedItem, DataItem).Value.ToString
+            Return If(CType(SelectedItem, DataItem).Value Is Nothing, Nothing, CType(SelectedItem, DataItem).Value.ToString)
         End Get
         Set(ByVal value As String)
             ' Nothing clears the selection. Matching compares string forms ignoring case, so "abc"
@@ -73,7 +73,7 @@ Public Class ElreVexComboBoxEdit
             If DataSource Is Nothing OrElse value Is Nothing Then SelectedIndex = -1 : Exit Property
             Dim i As DataItem
             For Each i In Properties.Items
-                If i.Value.ToString.ToUpper = value.ToUpper Then
+                If i.Value IsNot Nothing AndAlso i.Value.ToString.ToUpper = value.ToUpper Then
                     SelectedItem = i
                     Exit Property
                 End If
@@ -85,7 +85,7 @@ Public Class ElreVexComboBoxEdit
     <System.ComponentModel.Browsable(False)>
     Public Property SelectedValue() As Object
         Get
-            If DataSource Is Nothing OrElse SelectedItem Is Nothing Then Return Nothing
+            If DataSource Is Nothing OrElse SelectedItem Is Nothing OrElse TypeOf SelectedItem IsNot DataItem Then Return Nothing
             Return CType(SelectedItem, DataItem).Value
         End Get
         Set(ByVal value As Object)
@@ -94,7 +94,7 @@ Public Class ElreVexComboBoxEdit
             If DataSource Is Nothing OrElse value Is Nothing Then SelectedIndex = -1 : Exit Property
             Dim i As DataItem
             For Each i In Properties.Items
-                If i.Value.Equals(value) Then
+                If i.Value IsNot Nothing AndAlso i.Value.Equals(value) Then
                     SelectedItem = i
                     Exit Property
                 End If

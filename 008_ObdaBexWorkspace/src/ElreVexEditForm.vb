@@ -293,6 +293,11 @@ Public Class ElreVexEditForm
         If cancel Then e.Cancel = True
     End Sub
 
+    Private Sub ElreVexEditForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' The designer does not store the default value, so the setter may never run.
+        If _CloseOnEscape AndAlso Not Me.KeyPreview Then Me.KeyPreview = True
+    End Sub
+
     Private Sub ElreVexEditForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If CloseOnEscape AndAlso e.KeyCode = Keys.Escape Then
             Me.Close()

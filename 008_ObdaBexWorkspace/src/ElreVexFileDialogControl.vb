@@ -8,7 +8,7 @@ Public Class ElreVexFileDialogControl
 
     Private _ElreVexFileRootFolder As String
     Private _ElreVexFileFilter As String
-    Private _ElreVexShowFileRootFolder As Boolean
+    Private _ElreVexShowFileRootFolder As Boolean = True
     Private _ElreVexControlType As Enumerators.ElrevexFileDialogControlType
     Private _ElreVexFileDialogStyle As Enumerators.ElreVexFileDialogStyleType
 
@@ -88,21 +88,23 @@ Public Class ElreVexFileDialogControl
 
                 Select Case ElreVexFileDialogStyle
                     Case Enumerators.ElreVexFileDialogStyleType.ObdaBexStyle
-                        Dim Che As New ElreVexFileBrowse
-                        Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileOpen
-                        Che.ElreVexFilter = ElreVexFileFilter
-                        Che.ElreVexRootFolder = Root
-                        ' Cancelling leaves EditValue unchanged.
-                        If Che.ShowDialog <> DialogResult.OK Then Exit Sub
-                        NomeFile = Che.ElreVexSelectedFile
+                        Using Che As New ElreVexFileBrowse
+                            Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileOpen
+                            Che.ElreVexFilter = ElreVexFileFilter
+                            Che.ElreVexRootFolder = Root
+                            ' Cancelling leaves EditValue unchanged.
+                            If Che.ShowDialog <> DialogResult.OK Then Exit Sub
+                            NomeFile = Che.ElreVexSelectedFile
+                        End Using
                     Case Enumerators.ElreVexFileDialogStyleType.SystemStyle
-                        Dim DialogoFile As New OpenFileDialog
-                        DialogoFile.Filter = ElreVexFileFilter
-                        If Root <> "" Then
-                            DialogoFile.InitialDirectory = Root
-                        End If
-                        If DialogoFile.ShowDialog <> DialogResult.OK Then Exit Sub
-                        NomeFile = DialogoFile.FileName
+                        Using DialogoFile As New OpenFileDialog
+                            DialogoFile.Filter = ElreVexFileFilter
+                            If Root <> "" Then
+                                DialogoFile.InitialDirectory = Root
+                            End If
+                            If DialogoFile.ShowDialog <> DialogResult.OK Then Exit Sub
+                            NomeFile = DialogoFile.FileName
+                        End Using
                 End Select
 
                 ' The root is stripped only when it is hidden and a root is set; otherwise the
@@ -118,7 +120,7 @@ Public Class ElreVexFileDialogControl
                             ' Len("C:\Data\") = 8, so Mid from position 9.
                             NomeFile = Mid(NomeFile, Len(Root) + 1)
                         Else
-                            NomeFile = Mid(NomeFile, 1, Posizione - 1) & Mid(NomeFile, Posizione + Len(Root) + 1)
+                            NomeFile = Mid(NomeFile, 1, Posizione - 1) & Mid(NomeFile, Posizione + Len(Root))
                         End If
                     End If
                 End If
@@ -127,19 +129,21 @@ Public Class ElreVexFileDialogControl
             Case Enumerators.ElrevexFileDialogControlType.FolderSelection
                 Select Case ElreVexFileDialogStyle
                     Case Enumerators.ElreVexFileDialogStyleType.ObdaBexStyle
-                        Dim Che As New ElreVexFileBrowse
-                        Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.BrowseFolder
-                        ' Folder selection passes the property as is, without the trimming and
-                        ' trailing backslash applied for files.
-                        Che.ElreVexRootFolder = ElreVexFileRootFolder
-                        If Che.ShowDialog <> DialogResult.OK Then Exit Sub
-                        EditValue = Che.ElreVexSelectedFolder
+                        Using Che As New ElreVexFileBrowse
+                            Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.BrowseFolder
+                            ' Folder selection passes the property as is, without the trimming and
+                            ' trailing backslash applied for files.
+                            Che.ElreVexRootFolder = ElreVexFileRootFolder
+                            If Che.ShowDialog <> DialogResult.OK Then Exit Sub
+                            EditValue = Che.ElreVexSelectedFolder
+                        End Using
                     Case Enumerators.ElreVexFileDialogStyleType.SystemStyle
-                        Dim DialogoCartella As New FolderBrowserDialog
-                        ' The system folder dialog is not given the root folder.
-                        If DialogoCartella.ShowDialog = DialogResult.OK Then
-                            EditValue = DialogoCartella.SelectedPath
-                        End If
+                        Using DialogoCartella As New FolderBrowserDialog
+                            ' The system folder dialog is not given the root folder.
+                            If DialogoCartella.ShowDialog = DialogResult.OK Then
+                                EditValue = DialogoCartella.SelectedPath
+                            End If
+                        End Using
                 End Select
             Case Enumerators.ElrevexFileDialogControlType.ChildFileSelection
 

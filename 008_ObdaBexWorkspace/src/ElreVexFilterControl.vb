@@ -95,7 +95,7 @@ Partial Public Class ElreVexFilterControl
         End Set
     End Property
 
-    <DefaultValue(True)>
+    <DefaultValue(False)>
     Public Property ElreVexSearchPanelBorderVisible() As Boolean
         Get
             Return _ElreVexSearchPanelBorderVisible
@@ -285,7 +285,15 @@ Partial Public Class ElreVexFilterControl
 
         ' Clearing replaces every editor, so values typed into the filter do not survive a
         ' rebuild. Custom controls come from their field and are moved into the new root panel.
+        For Each fc As FilterControlsClass In FilterControls
+            If fc.FilterField.FilterType = Enumerators.ElreVexFilterColumnType.Custom AndAlso DirectCast(fc.FilterObject, Control).Parent IsNot Nothing Then
+                DirectCast(fc.FilterObject, Control).Parent.Controls.Remove(DirectCast(fc.FilterObject, Control))
+            End If
+        Next fc
         MainScrollPanel.Controls.Clear()
+        For Each oldItem As LevelItem In LevelCollection
+            DirectCast(oldItem.Object, Control).Dispose()
+        Next oldItem
         FilterControls.Clear()
         LevelCollection = New Collection()
 
@@ -1254,8 +1262,8 @@ Partial Public Class ElreVexFilterControl
         For Each fcontrol As FilterControlsClass In FilterControls
             filterfcObject = fcontrol.FilterObject
 
-            If maxtHeight < filterfcObject.Bottom Then
-                maxtHeight = filterfcObject.Bottom
+            If maxtHeight < filterfcObject.Bottom + filterfcObject.Parent.Top + filterfcObject.Parent.Parent.Top Then
+                maxtHeight = filterfcObject.Bottom + filterfcObject.Parent.Top + filterfcObject.Parent.Parent.Top
             End If
         Next
         Return maxtHeight
@@ -1269,14 +1277,14 @@ Partial Public Class ElreVexFilterControl
             If Not (ElreVexFilterFields IsNot Nothing AndAlso ElreVexFilterFields.Count > 0) Then
                 Dim rect As New Rectangle(e.ClipRectangle.X, e.ClipRectangle.Y, e.ClipRectangle.Width - 1, e.ClipRectangle.Height - 1)
                 Dim startY As Integer = 0
-                e.Graphics.FillRectangle(New SolidBrush(Color.White), rect)
+                e.Graphics.FillRectangle(Brushes.White, rect)
                 e.Graphics.DrawRectangle(Pens.Gray, rect)
 
                 If (SearchPanel IsNot Nothing AndAlso SearchPanel.Visible) Then
                     startY += SearchPanel.Height + 5
                 End If
 
-                e.Graphics.DrawString("Filter Control", Me.Font, New SolidBrush(Color.Gray), 0, startY)
+                e.Graphics.DrawString("Filter Control", Me.Font, Brushes.Gray, 0, startY)
             End If
         End If
     End Sub

@@ -15,8 +15,8 @@ Public Class ElreVexSpaceLabel
         End If
 
         Dim g As Graphics = e.Graphics
-        Dim rClip As Rectangle = e.ClipRectangle
-        ' The space to fill is twice the clip width. For example, a 100 px clip gives 200, and 80
+        Dim rClip As Rectangle = ClientRectangle
+        ' The space to fill is twice the label width. For example, a 100 px label gives 200, and 80
         ' px of text leaves 120.
         Dim iMaxWidth As Integer = rClip.Width * 2
         Dim iTextWidth As Integer = CInt(g.MeasureString(Text, Font, iMaxWidth).Width)
@@ -34,13 +34,15 @@ Public Class ElreVexSpaceLabel
         Dim iNumPoint As Integer = CInt(Math.Floor(iDiff / iPointWidth))
 
         If iNumPoint < 0 Then
+            b.Dispose()
             MyBase.OnPaint(e)
             Return
         End If
 
         ' Each pair of blanks becomes " .", so 30 blanks give 15 dots. The string is drawn from
         ' the top-left corner.
-        g.DrawString(Text & Space(iNumPoint).Replace("  ", " ."), Font, New SolidBrush(ForeColor), 0, 0)
+        g.DrawString(Text & Space(iNumPoint).Replace("  ", " ."), Font, b, 0, 0)
+        b.Dispose()
 
     End Sub
 #End Region
@@ -90,6 +92,7 @@ Public Class ElreVexSpaceLabel
 
             AddHandler oItem.MouseDown, AddressOf ItemMouseDown
             oMenu.Items.Add(oItem)
+            AddHandler oMenu.Closed, Sub() BeginInvoke(New MethodInvoker(AddressOf oMenu.Dispose))
 
             oMenu.Show(Me, e.Location)
         End If
@@ -97,7 +100,9 @@ Public Class ElreVexSpaceLabel
 
     Private Sub ItemMouseDown(sender As Object, e As EventArgs)
         ' Copies Text alone; the dots are only painted and are not part of it.
-        Clipboard.SetText(Text)
+        If Not String.IsNullOrEmpty(Text) Then
+            Clipboard.SetText(Text)
+        End If
     End Sub
 #End Region
 

@@ -46,15 +46,18 @@ Public Class UpdaterTests
         End Using
     End Sub
 
-    <Fact> Public Sub Update_EndsAfterTheLoadersSplash()
-        ' A domain of its own, so the loader's splash is the first window in it, as in the loader's process.
-        Dim Domain As AppDomain = AppDomain.CreateDomain("loader", Nothing, AppDomain.CurrentDomain.SetupInformation)
+    ''' <summary>Runs a check in a domain of its own, so the window thread it starts is the first one in it, as in the program's process.</summary>
+    Private Shared Function InOwnDomain(Of T As MarshalByRefObject)(Check As Func(Of T, Boolean)) As Boolean
+        Dim Domain As AppDomain = AppDomain.CreateDomain(GetType(T).Name, Nothing, AppDomain.CurrentDomain.SetupInformation)
         Try
-            Dim Start = CType(Domain.CreateInstanceAndUnwrap(GetType(LoaderStart).Assembly.FullName, GetType(LoaderStart).FullName), LoaderStart)
-            Assert.True(Start.SplashThenUpdate(), "the download did not end within 30 s with its file in UPDATE")
+            Return Check(CType(Domain.CreateInstanceAndUnwrap(GetType(T).Assembly.FullName, GetType(T).FullName), T))
         Finally
             AppDomain.Unload(Domain)
         End Try
+    End Function
+
+    <Fact> Public Sub Update_EndsAfterTheLoadersSplash()
+        Assert.True(InOwnDomain(Of LoaderStart)(Function(Start) Start.SplashThenUpdate()), "the download did not end within 30 s with its file in UPDATE")
     End Sub
 
     ''' <summary>The loader's main thread: its splash shown and closed at Initialized, then an update started.</summary>
@@ -80,6 +83,30 @@ Public Class UpdaterTests
                     Return False
                 End If
                 Return Updated AndAlso File.Exists(Path.Combine(S.InstallFolder, "UPDATE", "Centry.dll"))
+            End Using
+        End Function
+    End Class
+
+    <Fact> Public Sub Update_EndsWhenTheDownloadFails()
+        Assert.True(InOwnDomain(Of ProgramStart)(Function(Start) Start.FailedSilentUpdate()), "the failed download did not end within 30 s, or it reported success")
+    End Sub
+
+    ''' <summary>The main window's thread starting a silent update whose download fails.</summary>
+    Public Class ProgramStart
+        Inherits MarshalByRefObject
+        Public Function FailedSilentUpdate() As Boolean
+            Using S As New UpdateServiceFolder(Today.AddDays(30))
+                Dim U As ObdaBex.Update.IUpdate = S.CreateUpdater("1.0.0.0")
+                U.SetDataServiceURL("http://127.0.0.1:9/DataService.asmx")
+                U.SetSilentUpdate(True)
+                Dim Updated As Boolean = True
+                Dim Main As New Threading.Thread(Sub()
+                                                     Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                                                     Updated = U.Update()
+                                                 End Sub) With {.IsBackground = True}
+                Main.SetApartmentState(Threading.ApartmentState.STA)
+                Main.Start()
+                Return Main.Join(30000) AndAlso Not Updated AndAlso Not Directory.Exists(Path.Combine(S.InstallFolder, "UPDATE"))
             End Using
         End Function
     End Class

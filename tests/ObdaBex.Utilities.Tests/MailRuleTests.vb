@@ -70,4 +70,24 @@ Public Class MailRuleTests
         Assert.Equal(3, Resource.ContentStream.Length)
     End Sub
 
+    ''' <summary>
+    ''' Storing keeps a named recipient written with a space before the ";", and the whole view text
+    ''' in its own charset each time the mail is stored; a mail stored without a valid To reads back.
+    ''' </summary>
+    <Fact> Public Sub SerializeMailMessage_StoresEveryRecipientAndTheWholeViewEachTime()
+        Dim Html As String = "Café à Noël"
+        Dim View As AlternateView = AlternateView.CreateAlternateViewFromString(Html, Text.Encoding.GetEncoding("iso-8859-1"), "text/html")
+        Dim Sent As EMail = Helpers.PrepareMail("desk@centry.test", "Ana <ana@centry.test> ;mia@centry.test", "", "", "Reminder", "Text", Html, Nothing, View)
+        Dim Serializer As New System.Xml.Serialization.XmlSerializer(GetType(XMLMail.Message))
+
+        For Each Time In {1, 2}
+            Dim Stored As MemoryStream = Helpers.SerializeMailMessage(Sent, Nothing)
+            Assert.Equal(Html, CType(Serializer.Deserialize(Stored), XMLMail.Message).Alternate_view.Html_text)
+            Stored.Position = 0
+            Assert.Equal("ana@centry.test;mia@centry.test", Helpers.DeserializeMailMessage(Stored).To)
+        Next
+        Sent.To = "no-address"
+        Assert.Equal("", Helpers.DeserializeMailMessage(Helpers.SerializeMailMessage(Sent, Nothing)).To)
+    End Sub
+
 End Class

@@ -72,6 +72,20 @@ Public Class MailServerTests
         Assert.Equal(Expected, Info.Connected)
     End Sub
 
+    ''' <summary>
+    ''' A client made for the STARTTLS port signs in there, and again after QUIT.
+    ''' </summary>
+    <Fact> Public Sub SMTPClient_SignsInWithStartTlsAndAgainAfterQuit()
+        Dim Client As New SMTPClient(TlsHost, NewUser(), MailServer.Password, SmtpPort) With {
+            .AuthHostName = TlsHost, .EncryptionType = EncryptedConnectionType.TLS}
+
+        For Each Session In {1, 2}
+            Assert.True(Client.Connect())
+            Assert.True(Client.AuthLogin())
+            Assert.True(Client.Quit())
+        Next
+    End Sub
+
     <Theory>
     <InlineData(EMailType.POP3)>
     <InlineData(EMailType.IMAP)>

@@ -162,6 +162,18 @@ Public Class SoftPhoneTests
         Assert.Equal(0, Phone.CurrentCallElapsedSeconds)
     End Sub
 
+    <Fact> Public Sub AnsweredCall_HasSound_InEitherDirection_AndItsStartNamesTheLine()
+        CallParty("200")
+        Assert.True(Phone.MediaHandlers.Microphone.IsStarted AndAlso Phone.MediaHandlers.Speaker.IsStarted)
+        Assert.Equal("100", Started.SIPUserName)
+        Phone.EndCall()
+        Assert.False(Phone.MediaHandlers.Microphone.IsStarted)
+
+        Party("201").Dial("100")
+        Phone.AnswerCall()
+        Assert.True(Phone.MediaHandlers.Microphone.IsStarted AndAlso Phone.MediaHandlers.Speaker.IsStarted)
+    End Sub
+
     <Fact> Public Sub StateMapping_GivesEachSdkStateItsNamesake()
         For Each state As CallState In [Enum].GetValues(GetType(CallState))
             Assert.Equal(state.ToString, VOIPFunctions.GetPhoneCallState(state).ToString)

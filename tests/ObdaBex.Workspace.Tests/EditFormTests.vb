@@ -145,4 +145,13 @@ Public Class EditFormTests
         Assert.Equal({"BeforeClosing", "BeforeClosing"}, form.Log)
     End Sub
 
+    <Fact> Public Sub Escape_InAnEditor_ClosesTheWindow()
+        Dim form As New PersonEditForm()
+        form.Show()
+        ' The key as Windows Forms hands it on from the focused editor: KeyPreview lets the form see it first.
+        Dim args As Object() = {Message.Create(form.NameEdit.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)}
+        GetType(Control).GetMethod("ProcessKeyPreview", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form.NameEdit, args)
+        Assert.True(form.IsDisposed)
+    End Sub
+
 End Class

@@ -106,6 +106,22 @@ Public Class EditorTests
         Assert.Null(combo.SelectedValueStr)
     End Sub
 
+    <Fact> Public Sub ComboBox_ARowWithoutAValue_DoesNotStopTheSelection()
+        Dim t = Statuses()
+        Dim none = t.NewRow()
+        none("name") = "Bez statusa"
+        t.Rows.InsertAt(none, 0)
+        Dim combo As New ElreVexComboBoxEdit With {.ValueMember = "code", .DisplayMember = "name"}
+        combo.DataSource = t
+
+        combo.SelectedValueStr = "done"
+        Assert.Equal("Završen", combo.Text)
+        combo.SelectedValue = "NEW"
+        Assert.Equal("Novi", combo.Text)
+        combo.SelectedIndex = 0
+        Assert.Null(combo.SelectedValueStr)
+    End Sub
+
     <Fact> Public Sub ComboBox_SelectedValue_MatchesOnlyTheSameType()
         Dim combo As New ElreVexComboBoxEdit With {.ValueMember = "rank", .DisplayMember = "name"}
         combo.DataSource = Statuses()

@@ -61,6 +61,14 @@ Public Class CasesInterestTests
         Assert.Equal("M", rows(0)("mark1"))
     End Sub
 
+    <Fact> Public Sub CompoundDailyRate_BooksOneRowOfOneDayPerDay()
+        Dim calc = Calculation(Rates({#1/1/2021#, "D", "K", 0.1D}), #3/1/2021#, #3/3/2021#, 1000D)
+        Dim rows = calc.GetKamata().Rows.Cast(Of DataRow).ToArray
+        ' 0.1 % a day, each day's interest added to the principal before the next day.
+        Assert.Equal({1, 1, 1}, rows.Select(Function(r) CInt(r("days"))).ToArray)
+        Assert.Equal({1000D, 1001D, 1002D}, rows.Select(Function(r) CDec(r("amount"))).ToArray)
+    End Sub
+
     <Fact> Public Sub NoRateInForceAtTheStart_GivesNoInterest()
         Dim calc = Calculation(Rates({#1/1/2022#, "G", "J", 10D}), #6/1/2021#, #6/30/2022#, 1000D)
         Assert.Equal(0, calc.GetKamata().Rows.Count)
@@ -72,7 +80,7 @@ Public Class CasesInterestTests
     ''' rates); the reading itself needs SQL Server, so the tables are handed in and the calculation
     ''' that follows is run.
     ''' </summary>
-    Private Shared Function CaseLedger(claim As Decimal, claimDate As Date, payments As Object()(), simulation As Date, locked As Boolean) As InterestClass
+    Private Shared Function CaseLedger(claim As Decimal, claimDate As Date, payments As Object()(), simulation As Date, locked As Boolean, Optional ByRef reported As Decimal = 0D) As InterestClass
         Dim ic As New InterestClass(simulation) With {.LockedDebt = locked}
         ic.StavkaTable = New DataTable
         With ic.StavkaTable.Columns
@@ -99,7 +107,7 @@ Public Class CasesInterestTests
         End With
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         GetType(InterestClass).GetField("InterestBodyTable", flags).SetValue(ic, Rates({#1/1/2019#, "G", "J", 10D}))
-        GetType(InterestClass).GetMethod("CalculateInterest", flags).Invoke(ic, Nothing)
+        reported = CDec(GetType(InterestClass).GetMethod("CalculateInterest", flags).Invoke(ic, Nothing))
         Return ic
     End Function
 
@@ -113,6 +121,12 @@ Public Class CasesInterestTests
         Assert.Equal(#7/2/2020#, ic.GetMaxObracunDugKamataDatum(#12/1/2020#, 11))
         ' The stand-in payment that carried the interest to the simulation date is gone again.
         Assert.Equal(1, ic.UplataTable.Rows.Count)
+    End Sub
+
+    <Fact> Public Sub TheCalculation_ReportsTheInterestItBooked()
+        Dim reported As Decimal
+        Dim ic = CaseLedger(1000D, #1/1/2020#, {New Object() {1, #7/1/2020#, 500D}}, #12/31/2020#, False, reported)
+        Assert.Equal(77.5D, reported)
     End Sub
 
     <Fact> Public Sub LockedDebt_EarnsNoInterest_AndAnOverpaymentIsBookedAsSuch()

@@ -82,11 +82,29 @@ Public Class AdminCalculationTests
         End Try
     End Sub
 
+    <Fact> Public Sub PrintTemplate_SavingBlanksEveryBookmarkLeft_AndClearingBlanksThemAll()
+        Dim keptWord = PrintSystem.mdlPrint.Active_Word
+        Try
+            Dim saved As New PrintTemplateDocument("KL_IME", "KL_ADRESA", "STARNET_FIELD1", "CAS_NUMBER", "CAS_NAME")
+            PrintSystem.mdlPrint.Active_Word = saved.App
+            PrintSystem.mdlPrint.EmptyFormFields(saved)
+            Assert.Equal({"STARNET_FIELD1"}, saved.BookMarks.List.Select(Function(b) b.Name).ToArray)
+
+            Dim cleared As New PrintTemplateDocument("CTR_AMOUNT", "CTR_NAME", "CTR_POS")
+            PrintSystem.mdlPrint.Active_Word = cleared.App
+            PrintSystem.mdlPrint.ClearBookMark(cleared)
+            Assert.Equal({"CTR_AMOUNT:  ", "CTR_NAME:  ", "CTR_POS:  "}, cleared.App.Selection.Typed.OrderBy(Function(t) t).ToArray)
+        Finally
+            PrintSystem.mdlPrint.Active_Word = keptWord
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>
 ''' A print template as the print module reaches it (late bound, as Word's document): numbered
 ''' bookmarks that select themselves in the application's selection, which records what is typed.
+''' As in Word, a bookmark typed over is gone, and the bookmarks are walked by their live index.
 ''' </summary>
 Public Class PrintTemplateDocument
     Public ReadOnly App As New PrintTemplateApp
@@ -94,7 +112,7 @@ Public Class PrintTemplateDocument
 
     Public Sub New(ParamArray names As String())
         For Each n In names
-            BookMarks.List.Add(New PrintTemplateBookmark With {.Name = n, .App = App})
+            BookMarks.List.Add(New PrintTemplateBookmark With {.Name = n, .App = App, .Owner = BookMarks.List})
         Next
     End Sub
 
@@ -117,16 +135,22 @@ Public Class PrintTemplateBookmarks
             Return List.Count
         End Get
     End Property
-    Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-        Return List.GetEnumerator()
+    Public Iterator Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+        Dim i As Integer = 0
+        While i < List.Count
+            Yield List(i)
+            i += 1
+        End While
     End Function
 End Class
 
 Public Class PrintTemplateBookmark
     Public Property Name As String
     Friend App As PrintTemplateApp
+    Friend Owner As List(Of PrintTemplateBookmark)
     Public Sub [Select]()
         App.Selection.At = Name
+        App.Selection.Bookmark = Me
     End Sub
 End Class
 
@@ -136,9 +160,11 @@ End Class
 
 Public Class PrintTemplateSelection
     Public At As String = ""
+    Friend Bookmark As PrintTemplateBookmark
     Public ReadOnly Typed As New List(Of String)
     Public Sub TypeText(Text As String)
         Typed.Add(At & ": " & Text)
+        If Bookmark IsNot Nothing Then Bookmark.Owner.Remove(Bookmark) : Bookmark = Nothing
     End Sub
     Public Sub InsertBreak(Optional Type As Integer = 7)
         Typed.Add(At & ": " & If(Type = 7, "<page break>", "<break " & Type & ">"))

@@ -63,6 +63,27 @@ Public Class ProjectsSurveyTests
         End Using
     End Sub
 
+    <Fact> Public Sub Survey_FieldAfterAShownGroup_StartsRightBelowIt()
+        Dim t = Definition()
+        Dim r = t.NewRow
+        r("id") = 6 : r("parent_object_id") = 2 : r("position") = 2 : r("object_type") = "TextBox"
+        r("name") = "radno_mjesto" : r("unformated_text") = "Radno mjesto" : r("default_value") = "Skladištar"
+        t.Rows.Add(r)
+        Dim survey As New SurveyControl With {.Width = 600, .Height = 400}
+        Using host As New Form With {.Width = 640, .Height = 480}
+            host.Controls.Add(survey)
+            host.Show()
+            survey.SetDataTableData(t)
+            ControlsOf(Of ElreVexCheckEdit)(survey).Single.Checked = True
+            Application.DoEvents()
+
+            Dim group = ControlsOf(Of ElreVexGroupControl)(survey).Single
+            Dim job = ControlsOf(Of ElreVexTextEdit)(survey).Single(Function(e) e.Text = "Skladištar")
+            Assert.True(group.Visible)
+            Assert.Equal(group.Top + group.Height + 5, job.Top)
+        End Using
+    End Sub
+
     <Fact> Public Sub Survey_AnswersBecomeTypedRows_AndAnEmptyTextIsNull()
         Using survey As New SurveyControl
             survey.SetDataTableData(Definition())

@@ -54,6 +54,14 @@ Public Class CasesFormTests
         Assert.Equal({300D, 300D, 300D, 100D}, rows.Select(Function(r) r.Amount).ToArray)
     End Sub
 
+    <Fact> Public Sub Annuity_RowsCoverTheWholeDebt_WhenAFractionRoundsUp()
+        Dim rows = Schedule(1000.6D, Sub(f) Find(Of DevExpress.XtraEditors.CalcEdit)(f, "BrojRata").EditValue = 7D, "pb_calc_amount")
+        Assert.Equal({143D, 143D, 143D, 143D, 143D, 143D, 142.6D}, rows.Select(Function(r) r.Amount).ToArray)
+        rows = Schedule(1000D, Sub(f) Find(Of DevExpress.XtraEditors.CalcEdit)(f, "IznosRate").EditValue = 10.6D, "pb_calc_number")
+        Assert.Equal(95, rows.Length)
+        Assert.Equal(1000D, rows.Sum(Function(r) r.Amount))
+    End Sub
+
     <Fact> Public Sub Tariff_AmountTaxAndTotal_FollowPriceQuantityAndRate()
         Using form As New frmDocumentTariff
             Find(Of DevExpress.XtraEditors.CalcEdit)(form, "TaxRate").EditValue = 25D

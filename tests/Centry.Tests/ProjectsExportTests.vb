@@ -40,6 +40,22 @@ Public Class ProjectsExportTests
         IO.File.Delete(file)
     End Sub
 
+    <Fact> Public Sub Csv_AQuoteInAValue_IsDoubled_SoTheFieldStaysWhole()
+        Dim data As New DataTable
+        data.Columns.Add("Naziv") : data.Columns.Add("Grad")
+        data.Rows.Add("Tvrtka ""Sjever"" d.o.o.", "Split")
+        Dim file As String = Path.GetTempFileName()
+        Using form As New frmDocumentExport, guard As New ModalGuard
+            SetPositions(form, "Naziv", 1, "Grad", 2)
+            Using writer As New StreamWriter(file)
+                CallPrivate(form, "WriteRowsCSV", data, writer, ";")
+            End Using
+            Assert.Empty(guard.Shown)
+        End Using
+        Assert.Equal({"""Tvrtka """"Sjever"""" d.o.o."";""Split"""}, IO.File.ReadAllLines(file))
+        IO.File.Delete(file)
+    End Sub
+
     <Fact> Public Sub Template_FieldsChosenFromTheTree_TakeTheNextPosition_OnceEach()
         Using form As New frmDocumentExport, guard As New ModalGuard
             Dim fields As New DataTable

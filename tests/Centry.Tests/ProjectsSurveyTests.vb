@@ -106,4 +106,26 @@ Public Class ProjectsSurveyTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The survey statistics of a project whose questions outnumber the answers stored (no survey
+    ''' filled in yet): one column per answer row there is, and no grid row from an incomplete run.
+    ''' </summary>
+    <Fact> Public Sub SurveyStatistics_FewerAnswersThanQuestions_LoadsTheColumnsThereAre()
+        Using form As New frmStatisticsSurvey
+            Dim values As New DataTable
+            values.Columns.Add("value") : values.Columns.Add("object_type") : values.Columns.Add("node")
+            values.Rows.Add("ime", "TextBox", "Ana Horvat")
+            values.Rows.Add("djeca", "Numeric", "2")
+            SetPrivate(form, "dtSurveyValues", values)
+            SetPrivate(form, "iNodeCount", 3)
+
+            CallPrivate(form, "FormatGridView")
+            CallPrivate(form, "PopulateData")
+
+            Dim grid = DirectCast(GetPrivate(form, "dtGridSource"), DataTable)
+            Assert.Equal({"ime", "djeca"}, grid.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray)
+            Assert.Empty(grid.Rows)
+        End Using
+    End Sub
+
 End Class

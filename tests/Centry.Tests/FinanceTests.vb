@@ -47,6 +47,31 @@ Public Class FinanceTests
         End Using
     End Sub
 
+    <Fact> Public Sub Invoice_DeletingSeveralSelectedLines_DeletesJustThose()
+        Using form As New frmInvoice, yes As New Timer With {.Interval = 100}
+            ' Answers Yes to the question before the lines are deleted.
+            AddHandler yes.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) w.Modal).ToArray
+                                         f.DialogResult = DialogResult.Yes
+                                     Next
+                                 End Sub
+            yes.Start()
+            CallPrivate(form, "InitializeInvoiceItemTable")
+            Dim items = DirectCast(Field(form, "dtItems").GetValue(form), DataTable)
+            For Each line In {"Opomena", "Poštarina", "Trošak", "Kamata"}
+                items.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing, 1, Nothing, line, 1D, 10D, Nothing, 0D, 1L)
+            Next
+            form.gcItems.DataSource = items
+            form.gvItems.ClearSelection()
+            form.gvItems.SelectRow(1)
+            form.gvItems.SelectRow(2)
+
+            CallPrivate(form, "ItemDelete")
+
+            Assert.Equal({"Opomena", "Kamata"}, items.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("name"))))
+        End Using
+    End Sub
+
     <Fact> Public Sub InputInvoice_TaxSplitsTheTotal_AndATotalBelowTheTaxLeavesNoNetAmount()
         Using form As New frmInputInvoice
             form.PaidAmount = 30D

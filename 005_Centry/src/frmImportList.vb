@@ -33,12 +33,12 @@ Public Class frmImportList
             View.FocusedRowHandle = svi_red
             View.Focus()
         Else
-            ' Updates the first selected row, so a row must be selected when an existing item
-            ' changes.
-            selRow = View.GetDataRow(View.GetSelectedRows()(0))
+            ' Updates the row found by the changed item's id.
+            svi_red = GetGridViewRowIndex(View, CStr(CInt(id)), "id")
+            selRow = View.GetDataRow(svi_red)
             CreateGridRow(Grid, selRow, CurrentQuery, CInt(id), eActionMode.UPDATE, CurrentAlias)
-            View.RefreshRow(View.GetSelectedRows()(0))
-            View.SelectRow(View.GetSelectedRows()(0))
+            View.RefreshRow(svi_red)
+            View.SelectRow(svi_red)
         End If
 
     End Sub

@@ -204,7 +204,7 @@ Partial Public Class frmDocumentExport
     End Sub
     ''' <summary>
     ''' Returns the id of the template that has the entered name, but only if the user agrees to
-    ''' overwrite it. Returns 0 when no template has that name and also when the user declines. The
+    ''' overwrite it. Returns 0 when no template has that name and -1 when the user declines. The
     ''' name's quotes are doubled so it can go inside the SQL literal.
     ''' </summary>
     Private Function CheckTemplateExists() As Long
@@ -219,7 +219,7 @@ Partial Public Class frmDocumentExport
             If MessageBox.Show("Predložak s tim nazivom već postoji. Prebrisati postojeći predložak?", "Upozorenje!", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                 Return nPredlozakID
             Else
-                Return Nothing
+                Return -1
             End If
         End If
 
@@ -321,14 +321,23 @@ Partial Public Class frmDocumentExport
             Else
                 ' An empty name cancels the save. The rollback ends the transaction that is
                 ' already open.
-                TemplateName = CustomInputBox("Naziv predloška", "Spremanje predloška...", "")
-                If TemplateName = "" Then
+                Dim newName As String = CustomInputBox("Naziv predloška", "Spremanje predloška...", "")
+                If newName = "" Then
                     Common.RollbackTransaction()
                     Exit Sub
                 End If
+                Dim previousName As String = TemplateName
+                TemplateName = newName
 
                 '      check if template with same name already exists
-                TemplateID = CheckTemplateExists()
+                Dim existingID As Long = CheckTemplateExists()
+                If existingID < 0 Then
+                    ' The name is taken and the user declined the overwrite, so the save stops.
+                    TemplateName = previousName
+                    Common.RollbackTransaction()
+                    Exit Sub
+                End If
+                TemplateID = existingID
                 If TemplateID <> Nothing Then
 
                     'update

@@ -281,13 +281,9 @@ Public Class Updater
 
     Private Sub GetUpdateContentCompleted(ByVal sender As Object, ByVal e As ObdaBex.Update.DataService.GetUpdateContentCompletedEventArgs)
         _UpdateError = e.Error
-        If Not e.Error Is Nothing Then
-            ProgressText("Update unsuccessful.")
-            Downloading = False
-            Return
-        End If
         If Downloading = True Then
-            Dim N As XmlNode = e.Result
+            ' A failed download has no result to read, so it ends as an empty one does.
+            Dim N As XmlNode = If(e.Error Is Nothing, e.Result, Nothing)
             If N Is Nothing Then
                 ProgressText("Update unsuccessful.")
                 Downloading = False

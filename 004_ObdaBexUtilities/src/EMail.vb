@@ -315,7 +315,7 @@ Public Class EMail
         Return Bytes.ToArray
     End Function
 
-    Private Shared Function TextOf(Bytes As Byte(), Charset As String) As String
+    Friend Shared Function TextOf(Bytes As Byte(), Charset As String) As String
         Dim TextEncoding As Encoding = Encoding.UTF8
         Try
             If Charset <> "" Then TextEncoding = Encoding.GetEncoding(Charset)

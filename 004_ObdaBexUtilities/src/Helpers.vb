@@ -24,15 +24,6 @@ Public Module Helpers
         End Using
     End Function
 
-    Private Function GetViewEncoding(ct As ContentType) As System.Text.Encoding
-        If String.IsNullOrEmpty(ct.CharSet) Then Return System.Text.Encoding.UTF8
-        Try
-            Return System.Text.Encoding.GetEncoding(ct.CharSet)
-        Catch ex As ArgumentException
-            Return System.Text.Encoding.UTF8
-        End Try
-    End Function
-
     ''' <summary>
     ''' Copies the arguments into a new EMail stamped with the current local time. Attachments are
     ''' appended in list order, and a Nothing list adds none.
@@ -247,7 +238,7 @@ Public Module Helpers
 
             xmlMail.Alternate_view.Content_type = mail.AltView.ContentType.MediaType
             ' The view is decoded with the charset its content type names, or UTF-8 when none is named.
-            xmlMail.Alternate_view.Html_text = GetViewEncoding(mail.AltView.ContentType).GetString(alternateViewByteArray)
+            xmlMail.Alternate_view.Html_text = EMail.TextOf(alternateViewByteArray, mail.AltView.ContentType.CharSet)
 
             ' Each resource keeps its ContentId so that "cid:" references in the HTML still
             ' resolve after deserializing.

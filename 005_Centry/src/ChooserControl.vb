@@ -851,6 +851,15 @@ Public Class ChooserControl
     End Sub
 
     ''' <summary>
+    ''' The field the chosen rows' text is built from: the second column in visible order, or the
+    ''' first when the second is the chosen checkbox.
+    ''' </summary>
+    Private Function TextFieldName() As String
+        TextFieldName = ViewSearch.VisibleColumns(1).FieldName
+        If TextFieldName = "chosen" Then TextFieldName = ViewSearch.VisibleColumns(0).FieldName
+    End Function
+
+    ''' <summary>
     ''' Moves the focused result row to the chosen side, then rebuilds IDArray, Text and ID from all
     ''' chosen rows.
     ''' </summary>
@@ -892,12 +901,10 @@ Public Class ChooserControl
             Me.IDArray.Clear()
             Me.Text = ""
 
-            ' Text is built from whichever column is second in visible order (the first when the
-            ' second is the chosen checkbox), while the id always
+            ' Text is built from the column TextFieldName names, while the id always
             ' comes from the "id" field. Example: chosen rows named A and B give "A;B" once the
             ' trailing ';' is cut.
-            Dim edit_field_name As String = ViewSearch.VisibleColumns(1).FieldName
-            If edit_field_name = "chosen" Then edit_field_name = ViewSearch.VisibleColumns(0).FieldName
+            Dim edit_field_name As String = TextFieldName()
             'pošto guid more bitt string, onda edit_field_id je id
             For Each dr1 As DataRow In dt1.Rows
                 Me.IDArray.Add(dr1("id"))
@@ -972,8 +979,7 @@ Public Class ChooserControl
             GridDefault.DataSource = dt
             GridSearch.DataSource = dt1
 
-            Dim edit_field_name As String = ViewSearch.VisibleColumns(1).FieldName
-            If edit_field_name = "chosen" Then edit_field_name = ViewSearch.VisibleColumns(0).FieldName
+            Dim edit_field_name As String = TextFieldName()
             Me.IDArray.Clear()
             Me.Text = ""
             For Each dr1 As DataRow In dt1.Rows
@@ -1039,8 +1045,7 @@ Public Class ChooserControl
             GridDefault.DataSource = dt
             GridSearch.DataSource = dt1
 
-            field_name_id = ViewSearch.VisibleColumns(1).FieldName
-            If field_name_id = "chosen" Then field_name_id = ViewSearch.VisibleColumns(0).FieldName
+            field_name_id = TextFieldName()
 
             Me.IDArray.Clear()
             Me.Text = ""
@@ -1100,8 +1105,7 @@ Public Class ChooserControl
             GridDefault.DataSource = dt
             GridSearch.DataSource = dt1
 
-            field_name_id = ViewSearch.VisibleColumns(1).FieldName
-            If field_name_id = "chosen" Then field_name_id = ViewSearch.VisibleColumns(0).FieldName
+            field_name_id = TextFieldName()
 
             Me.IDArray.Clear()
             Me.Text = ""

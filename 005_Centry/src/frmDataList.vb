@@ -37,9 +37,6 @@ Public Class frmDataList
     Private bAutoSearch As Boolean = True
     Private mCentryDataObjectType As DataObjectType = DataObjectType.None
 
-    <System.Runtime.InteropServices.DllImport("user32.dll")> Private Shared Function DestroyIcon(hIcon As IntPtr) As Boolean
-    End Function
-
 
     ''' <summary>
     ''' Setting this rebuilds the grid columns and sets the query, titles, glyphs and icons for the
@@ -644,11 +641,7 @@ Public Class frmDataList
             'Setiraj slike
             CaptionImage.Image = GlyphCaption
             ' GlyphFormIcon must not be Nothing here, or GetHicon throws.
-            Dim hFormIcon As IntPtr = GlyphFormIcon.GetHicon()
-            Using tmpIcon As System.Drawing.Icon = System.Drawing.Icon.FromHandle(hFormIcon)
-                Me.Icon = CType(tmpIcon.Clone(), System.Drawing.Icon)
-            End Using
-            If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hFormIcon)
+            Me.Icon = IconFromBitmap(GlyphFormIcon)
             Me.ShowIcon = True
 
         End Set

@@ -10,8 +10,6 @@ Public Class frmMediaCommunication
 #End Region
 
 #Region " MEDIA "
-    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
-
     Private mMedia As mdlEnumerators.MediaType
     Private mMediaAction As mdlEnumerators.MediaActionType
     Public Property Media() As mdlEnumerators.MediaType
@@ -50,11 +48,7 @@ Public Class frmMediaCommunication
                 Me.Text = Me.NC.SelectedLink.Item.Caption
 
                 Using bmpMedia As Bitmap = New Bitmap(Me.NC.SelectedLink.Item.SmallImage)
-                    Dim hIcon As IntPtr = bmpMedia.GetHicon
-                    Using tmpIcon As Icon = System.Drawing.Icon.FromHandle(hIcon)
-                        Me.Icon = CType(tmpIcon.Clone(), Icon)
-                    End Using
-                    If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
+                    Me.Icon = IconFromBitmap(bmpMedia)
                 End Using
                 Me.ShowIcon = True
 

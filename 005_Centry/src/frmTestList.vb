@@ -29,10 +29,6 @@ Public Class frmTestList
     Private bAutoSearch As Boolean = True                                   'Automatska pretraga podataka
 #End Region
 
-    <System.Runtime.InteropServices.DllImport("user32.dll")>
-    Private Shared Function DestroyIcon(hIcon As IntPtr) As Boolean
-    End Function
-
     ''' <summary>
     ''' Fields that a case does not assign keep their declared value or the value from an earlier
     ''' set. CurrentOrderBy, the glyphs and bAutoSearch are never reset here.
@@ -434,11 +430,7 @@ Public Class frmTestList
             ' The caption image and icon are set here, while the texts and glyphs are applied only
             ' in Load.
             CaptionImage.Image = GlyphCaption
-            Dim hIcon As IntPtr = GlyphFormIcon.GetHicon
-            Using tmpIcon As System.Drawing.Icon = System.Drawing.Icon.FromHandle(hIcon)
-                Me.Icon = CType(tmpIcon.Clone(), System.Drawing.Icon)
-            End Using
-            If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
+            Me.Icon = mdlFunctions.IconFromBitmap(GlyphFormIcon)
             Me.ShowIcon = True
         End Set
     End Property

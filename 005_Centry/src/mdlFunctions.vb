@@ -1264,6 +1264,21 @@ Module mdlFunctions
         Return o
     End Function
 
+    <System.Runtime.InteropServices.DllImport("user32.dll")> Private Function DestroyIcon(hIcon As IntPtr) As Boolean
+    End Function
+
+    ''' <summary>
+    ''' A window icon made from the bitmap. The icon handle GetHicon makes for it is destroyed once
+    ''' the icon is copied (on Windows; Mono has no user32).
+    ''' </summary>
+    Public Function IconFromBitmap(ByVal Image As Bitmap) As Icon
+        Dim hIcon As IntPtr = Image.GetHicon()
+        Using tmpIcon As Icon = Icon.FromHandle(hIcon)
+            IconFromBitmap = CType(tmpIcon.Clone(), Icon)
+        End Using
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(hIcon)
+    End Function
+
     ''' <summary>
     ''' A VB Case never falls through. An empty Case such as MaritalStatus, Project or Tax matches
     ''' and sets nothing, so those types end up with the workflow icon from the fallback below.

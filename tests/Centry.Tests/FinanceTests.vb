@@ -48,14 +48,8 @@ Public Class FinanceTests
     End Sub
 
     <Fact> Public Sub Invoice_DeletingSeveralSelectedLines_DeletesJustThose()
-        Using form As New frmInvoice, yes As New Timer With {.Interval = 100}
-            ' Answers Yes to the question before the lines are deleted.
-            AddHandler yes.Tick, Sub()
-                                     For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(w) w.Modal).ToArray
-                                         f.DialogResult = DialogResult.Yes
-                                     Next
-                                 End Sub
-            yes.Start()
+        ' The guard answers Yes to the question before the lines are deleted.
+        Using form As New frmInvoice, yes As New ModalGuard(DialogResult.Yes)
             CallPrivate(form, "InitializeInvoiceItemTable")
             Dim items = DirectCast(Field(form, "dtItems").GetValue(form), DataTable)
             For Each line In {"Opomena", "Poštarina", "Trošak", "Kamata"}

@@ -51,14 +51,15 @@ Friend Class ModalGuard
     Public ReadOnly Closed As New List(Of String)
     Private ReadOnly _timer As New System.Windows.Forms.Timer With {.Interval = 100}
 
-    Public Sub New()
+    ''' <param name="Answer">The answer each window is closed with; None closes it as its close box does.</param>
+    Public Sub New(Optional Answer As DialogResult = DialogResult.None)
         AddHandler _timer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
                                         If Not f.Modal Then Continue For
                                         Dim message = f.Controls.Find("MessageText", True)
                                         Shown.Add(If(message.Length > 0, message(0).Text, f.Text))
                                         Closed.Add(f.GetType.Name)
-                                        f.Close()
+                                        If Answer = DialogResult.None Then f.Close() Else f.DialogResult = Answer
                                     Next
                                 End Sub
         _timer.Start()

@@ -87,7 +87,7 @@ Public Module Functions
                               Optional Format As String = "",
                               Optional SortMode As Enumerators.ElreVexDataSortType = Enumerators.ElreVexDataSortType.None,
                               Optional Align As Enumerators.ElreVexAlignType = Enumerators.ElreVexAlignType.Left)
-        Dim visindex = 0
+        Dim visindex = GridView.VisibleColumns.Count
         Dim Column = New DevExpress.XtraGrid.Columns.GridColumn()
         With Column
             .Caption = Caption
@@ -418,7 +418,7 @@ Public Module Functions
             Case Enumerators.ElreVexTextFormatType.Email
                 ' The address must end with a dot and 2 to 4 Latin letters; the part before @ may
                 ' contain word characters, dots and hyphens.
-                Return "(\w|[\.\-])+@(\w|[\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}"
+                Return "(\w|[\.\-])+@([\w\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}"
             Case Enumerators.ElreVexTextFormatType.PhoneNumber
                 ' The value must have at least 3 characters: leading digits or '+', then 2 to 15
                 ' digits or hyphens. For example, "+1-555" matches as "+1" followed by "-555".

@@ -8,7 +8,7 @@ Imports Xunit
 Public Class EditorTests
 
     <Theory>
-    <InlineData(ElreVexTextFormatType.Email, "(\w|[\.\-])+@(\w|[\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}")>
+    <InlineData(ElreVexTextFormatType.Email, "(\w|[\.\-])+@([\w\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}")>
     <InlineData(ElreVexTextFormatType.PhoneNumber, "[0-9\+]{1,}[0-9\-]{2,15}")>
     Public Sub TextEdit_FormatType_SetsItsPatternMask(format As ElreVexTextFormatType, pattern As String)
         Dim edit As New ElreVexTextEdit With {.ElreVexTextType = format}

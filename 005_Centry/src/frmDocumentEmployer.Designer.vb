@@ -480,7 +480,7 @@ Partial Class frmDocumentEmployer
         Me.ElreVexTextEdit7.EnterMoveNextControl = True
         Me.ElreVexTextEdit7.Location = New System.Drawing.Point(194, 194)
         Me.ElreVexTextEdit7.Name = "ElreVexTextEdit7"
-        Me.ElreVexTextEdit7.Properties.Mask.EditMask = "(\w|[\.\-])+@(\w|[\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}"
+        Me.ElreVexTextEdit7.Properties.Mask.EditMask = "(\w|[\.\-])+@([\w\-]+\.)*(\w|[\-]){2,63}\.[a-zA-Z]{2,4}"
         Me.ElreVexTextEdit7.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.ElreVexTextEdit7.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.ElreVexTextEdit7.Properties.MaxLength = 200

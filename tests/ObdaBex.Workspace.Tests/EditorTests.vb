@@ -17,6 +17,12 @@ Public Class EditorTests
         Assert.True(edit.Properties.Mask.UseMaskAsDisplayFormat)
     End Sub
 
+    <Fact> Public Sub TextEdit_EmailMask_TakesAnAddressWithASubdomainAndATwoPartSuffix()
+        Dim edit As New ElreVexTextEdit With {.ElreVexTextType = ElreVexTextFormatType.Email}
+        edit.InnerControl.Text = "ana.horvat@mail.example.co.uk"
+        Assert.Equal("ana.horvat@mail.example.co.uk", edit.EditValue)
+    End Sub
+
     <Fact> Public Sub TextEdit_TextFormat_LeavesTheEditorUnmasked()
         Dim edit As New ElreVexTextEdit With {.ElreVexTextType = ElreVexTextFormatType.Text}
         Assert.Equal(MaskType.None, edit.Properties.Mask.MaskType)

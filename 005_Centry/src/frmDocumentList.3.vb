@@ -76,7 +76,7 @@ Partial Public Class frmDocumentList
         ' non-numeric entry drops out silently instead of failing the load.
         If Not Documents Is Nothing Then
             'create temp table with documents
-            Dim sTempTable As String = "##tempDocuments" & Guid.NewGuid().ToString("N")
+            Dim sTempTable As String = "##tempDocuments_" & Guid.NewGuid().ToString("N")
             sSql = "create table " & sTempTable & "(id bigint)"
             Common.ExecuteSQL(sSql)
             Try

@@ -20,7 +20,7 @@ Public Class frmDocumentResponsibleSet
 
         ' Without DocArr nothing is prefilled.
         If Not DocArr Is Nothing Then
-            Dim tempTable As String = "##tempDocuments" + Guid.NewGuid().ToString("N")
+            Dim tempTable As String = "##tempDocuments_" + Guid.NewGuid().ToString("N")
             sql = "create table " + tempTable + "(id bigint)"
             Common.ExecuteSQL(sql)
 

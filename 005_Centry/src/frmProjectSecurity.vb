@@ -102,6 +102,9 @@ Public Class frmProjectSecurity
 
     Private Function CheckUserGroupExists(id As Integer) As Boolean
 
+        ' The id is compared against user_id or group_id, depending on the selected option.
+        Dim sIdColumn As String = If(radioGroup.SelectedIndex = 0, "user_id", "group_id")
+
         For Each RowDta As DataRow In Me.ProjectPermissionTB.Rows
 
             ' A deleted row's fields cannot be read, so reading them would throw.
@@ -109,8 +112,6 @@ Public Class frmProjectSecurity
                 Continue For
             End If
 
-            ' The id is compared against user_id or group_id, depending on the selected option.
-            Dim sIdColumn As String = If(radioGroup.SelectedIndex = 0, "user_id", "group_id")
             If ObdaBex.Functions.Functions.DBNullLong(RowDta(sIdColumn)) = id Then
                 Return True
             End If

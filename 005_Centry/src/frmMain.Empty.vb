@@ -1,6 +1,0 @@
-Partial Public Class frmMain
-    Inherits DevExpress.XtraEditors.XtraForm
-
-
-
-End Class

@@ -27,14 +27,14 @@ Public Class IUpdate
         Dim result As SubscriptionInfo = New SubscriptionInfo
         ' The locals start as False and no date, so a call that sets neither reads as not
         ' subscribed.
-        Dim bool As Boolean = Nothing
-        Dim nullable As New Nullable(Of Date)
-        cUpdater.GetSubscriptionInfo(bool, nullable)
-        result.IsSubscripted = bool
+        Dim isSubscribed As Boolean = Nothing
+        Dim subscriptionDate As New Nullable(Of Date)
+        cUpdater.GetSubscriptionInfo(isSubscribed, subscriptionDate)
+        result.IsSubscripted = isSubscribed
         ' A missing date becomes Nothing, which for Date is Date.MinValue, so callers cannot tell
         ' "no date" from that value.
-        If nullable.HasValue Then
-            result.SubscriptionDate = nullable.Value
+        If subscriptionDate.HasValue Then
+            result.SubscriptionDate = subscriptionDate.Value
         Else
             result.SubscriptionDate = Nothing
         End If

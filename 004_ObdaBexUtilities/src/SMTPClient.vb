@@ -143,7 +143,7 @@ Public Class SMTPClient
     ''' This array holds 1025 bytes. SendCommand returns this same array every time, so a reply is
     ''' overwritten by the next command.
     ''' </summary>
-    Private bufferReceive As Byte() = New Byte(1024) {}
+    Private bufferReceive As Byte() = New Byte(BufferLength) {}
     Private bufferSend As Byte()
 
     Public Sub New()
@@ -387,7 +387,7 @@ Public Class SMTPClient
 
             ' Stale bytes from the previous reply are cleared so they cannot mix into a shorter
             ' one.
-            Array.Clear(bufferReceive, 0, 1024)
+            Array.Clear(bufferReceive, 0, BufferLength)
 
             If Me.EncryptionType = EncryptedConnectionType.SSL Then
                 ' One read per command. Any part of a reply that arrives later is left for the

@@ -260,26 +260,22 @@ Public Class EMailCommunicator
     ''' without a login attempt.
     ''' </summary>
     Public Function TestIncomingCredentials() As MailServerConnectionInformation
-        Dim SCI As MailServerConnectionInformation
         If EType = EMailType.POP3 Then
             With POP3CLient
                 If .Login = False Then
-                    SCI = New MailServerConnectionInformation With {.Connected = False, .ErrorText = "Login failed"}
-                    Return SCI
+                    Return New MailServerConnectionInformation With {.Connected = False, .ErrorText = "Login failed"}
                 End If
             End With
 
         ElseIf EType = EMailType.IMAP Then
             With ImapCLient
                 If .Login = False Then
-                    SCI = New MailServerConnectionInformation With {.Connected = False, .ErrorText = "Login failed"}
-                    Return SCI
+                    Return New MailServerConnectionInformation With {.Connected = False, .ErrorText = "Login failed"}
                 End If
                 .Disconnect()
             End With
         End If
-        SCI = New MailServerConnectionInformation With {.Connected = True}
-        Return SCI
+        Return New MailServerConnectionInformation With {.Connected = True}
     End Function
 
     ''' <summary>
@@ -580,13 +576,11 @@ Public Class MailReceiveInformation
     ''' </summary>
     Public ReadOnly Property DataStream As Byte()
         Get
-            Dim BArr As Byte() = Nothing
             Using MS As New MemoryStream
                 Helpers.SerializeMailMessage(Mail, MS)
                 MS.Position = 0
-                BArr = MS.ToArray
+                Return MS.ToArray
             End Using
-            Return BArr
         End Get
     End Property
 End Class

@@ -340,10 +340,10 @@ Public Class SMTPClient
 
     End Function
 
-    Private Function HashString(ByVal StringToHash As String, ByVal HachKey As String) As String
+    Private Function HashString(ByVal StringToHash As String, ByVal HashKey As String) As String
 
         Dim UTF As New UTF8Encoding
-        Dim DataToKey As Byte() = UTF.GetBytes(HachKey)
+        Dim DataToKey As Byte() = UTF.GetBytes(HashKey)
         Dim DataToHash As Byte() = UTF.GetBytes(StringToHash)
         Dim HMAC As New HMACSHA1(DataToKey)
         Dim HMACToHash As Byte() = HMAC.ComputeHash(DataToHash)

@@ -337,7 +337,7 @@ Public Class frmPrint
 
         Try
             ' The Exit Sub still passes through Finally, so the cursor is reset.
-            If ReportSource = 0 AndAlso SelectedDocument() Is Nothing Then Exit Sub
+            If ReportSource = ReportSourceType.TEMPLATE AndAlso SelectedDocument() Is Nothing Then Exit Sub
 
 
             ' Repaints before the long Word work and before the wait cursor is shown.

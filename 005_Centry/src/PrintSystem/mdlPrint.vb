@@ -332,8 +332,8 @@ Module mdlPrint
             If UCase(tDoc.BookMarks(i).Name) Like tField.ToUpper & "*" Then
                 tDoc.Bookmarks(i).Select
                 If tValue.ToUpper = "NEWPAGE" Then
-                    ' The value NEWPAGE inserts a page break (Word break type 7) instead of text.
-                    Active_Word.Selection.InsertBreak(Type:=7)
+                    ' The value NEWPAGE inserts a page break (wdPageBreak) instead of text.
+                    Active_Word.Selection.InsertBreak(Type:=wdPageBreak)
                 Else
                     Active_Word.Selection.TypeText(tValue)
                 End If
@@ -1293,7 +1293,7 @@ nxBookmark:
             Dim tFileInfo As New IO.FileInfo(tDokument)
             ' Word's default file path is set to the template's folder, so its file dialogs start
             ' there.
-            App.Options.DefaultFilePath(0) = tFileInfo.DirectoryName
+            App.Options.DefaultFilePath(wdDocumentsPath) = tFileInfo.DirectoryName
             App.Visible = True
         Catch ex As Exception
             Errors.Message(ex, True)

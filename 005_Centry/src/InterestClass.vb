@@ -475,7 +475,7 @@ Public Class InterestClass
 
                                                 Pozicija += 1
                                                 '*   ZATVARANJE GLAVNICE UPLATOM
-                                                ObracunInsert(r1.Item("id"), "G", 1, DatumUplate, KamataIznos, CStr(DBNullStr(r1.Item("name"))), , , , Pozicija, IdPerson)
+                                                ObracunInsert(r1.Item("id"), "G", 1, DatumUplate, KamataIznos, DBNullStr(r1.Item("name")), , , , Pozicija, IdPerson)
 
                                                 Uplata = Uplata - KamataIznos
                                             Else

@@ -1007,8 +1007,8 @@ Partial Public Class SurveyControl
                     If obj.Object1 IsNot Nothing Then
                         CurControl = CType(obj.Object1, ElreVexGroupControl)
                         Dim CurRealHeight As Integer = 0
-                        If CType(CurControl, ElreVexGroupControl).ShowCaption Then CurRealHeight = 25
-                        CType(CurControl, ElreVexGroupControl).BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+                        If CurControl.ShowCaption Then CurRealHeight = 25
+                        CurControl.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
                         CurControl.Left = CurCurrentX
                         CurControl.Top = CurCurrentY
 
@@ -1532,7 +1532,7 @@ Partial Public Class SurveyControl
                 Else
                     ' A radio group's answer is taken from EditValue, which holds the chosen
                     ' item's text.
-                    txt = CStr(DBNullStr(CType(cObject.Object2, ElreVexRadioGroup).EditValue))
+                    txt = DBNullStr(CType(cObject.Object2, ElreVexRadioGroup).EditValue)
                 End If
 
             Case "checkbox"

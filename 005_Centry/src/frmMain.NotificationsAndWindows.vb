@@ -388,11 +388,11 @@ Partial Public Class frmMain
 
     Private Sub Servers_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles Servers.ButtonClick
         ' Only the button tagged "SERVER" (any case) opens the server list.
-        If UCase(CStr(DBNullStr(e.Button.Tag))) = "SERVER" Then
+        If UCase(DBNullStr(e.Button.Tag)) = "SERVER" Then
             Try
                 ' The current choice is stored before the dialog so SetServerList can restore it
                 ' after the list reloads.
-                sLastServer = CStr(DBNullStr(Servers.EditValue))
+                sLastServer = DBNullStr(Servers.EditValue)
 
                 Dim form As New Centry.frmServerList
                 form.ShowDialog(Me)

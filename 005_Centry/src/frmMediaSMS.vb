@@ -203,7 +203,7 @@ Public Class frmMediaSMS
             Dim DbLayerParam() As ObdaBex.Database.DatabaseLayerParameter = Nothing
             AddDabaseLayerParameter(DbLayerParam, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, PersonId)
             Dim Q As String = "SELECT name FROM person WHERE id=@id"
-            Me.Title.Text = CStr(ObdaBex.Functions.Functions.DBNullStr(Common.GetSingleValue(Q, DbLayerParam)))
+            Me.Title.Text = ObdaBex.Functions.Functions.DBNullStr(Common.GetSingleValue(Q, DbLayerParam))
 
         Catch ex As Exception
             Errors.Message(ex, True)
@@ -306,7 +306,7 @@ Public Class frmMediaSMS
             End If
 
             ' This replaces whatever the user has already typed.
-            Me.SMSMessageText.Text = CStr(ObdaBex.Functions.Functions.DBNullStr(dr.Item("body")))
+            Me.SMSMessageText.Text = ObdaBex.Functions.Functions.DBNullStr(dr.Item("body"))
 
         Catch ex As Exception
             Errors.Message(ex, True)

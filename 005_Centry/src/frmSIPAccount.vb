@@ -90,7 +90,7 @@ Public Class frmSIPAccount
 
     Private Sub ComputerName_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles ComputerName.ButtonClick
         ' "ADD" is the tag of the extra button defined on this combo.
-        If CStr(ObdaBex.Functions.Functions.DBNullStr(e.Button.Tag)) = "ADD" Then
+        If ObdaBex.Functions.Functions.DBNullStr(e.Button.Tag) = "ADD" Then
             ComputerName.Text = My.Computer.Name
         End If
     End Sub

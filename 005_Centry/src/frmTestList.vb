@@ -727,7 +727,7 @@ Public Class frmTestList
                             View.DeleteRow(nDataRowIndex)
                             Continue For
                         Else
-                            mdlFunctions.ShowMessage(CStr(ObdaBex.Functions.Functions.DBNullStr(tbl.Rows(0)(1))), "")
+                            mdlFunctions.ShowMessage(ObdaBex.Functions.Functions.DBNullStr(tbl.Rows(0)(1)), "")
                             Exit Sub
                         End If
                 End Select

@@ -142,7 +142,7 @@ Module mdlCase
         If CurrentWorkflowItem.HasValue Then
             params(1).Value = DBNull.Value
         Else
-            Dim ProjectId As Long = CLng(DBNullLong(Common.GetSingleValue("document", "project_id", Documents(0), "", "")))
+            Dim ProjectId As Long = DBNullLong(Common.GetSingleValue("document", "project_id", Documents(0), "", ""))
             params(1).Value = ProjectId
         End If
         Dim tblPrevious As DataTable = Common.ExecuteProc("GetWorkflowItemPreviousItems", params)

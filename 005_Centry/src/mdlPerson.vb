@@ -99,7 +99,7 @@ Module mdlPerson
         Do
 
             ' Relies on implicit string-to-Integer conversion of the one-character digit.
-            a = CStr(Mid(IdNumber, i, 1))
+            a = Mid(IdNumber, i, 1)
             If i = 1 Then
                 ' The first digit is added to 10, which is the same as starting the running value
                 ' at 10.
@@ -120,7 +120,7 @@ Module mdlPerson
 
         Loop
 
-        a = CStr(Mid(IdNumber, 11, 1))
+        a = Mid(IdNumber, 11, 1)
         p = 11 - p
         ' p is between 1 and 10, so 11-p is between 1 and 10. Mapping 10 to 0 keeps the expected
         ' digit between 0 and 9.

@@ -10,8 +10,6 @@ Public Class GetDocumentPersonInterest
         Dim q = "select name from interest_head where id = " & GetInterestId(DBNullLong(txtDocumentPersonId.Text))
         Dim z = Common.GetSingleValue(q)
 
-        Dim i = z.ToString
-
-        lblInterest.Text = i
+        lblInterest.Text = z.ToString
     End Sub
 End Class

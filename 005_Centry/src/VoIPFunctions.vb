@@ -222,8 +222,7 @@ Module VoIPFunctions
             OutParameter.Direction = ParameterDirection.Output
             VoIPCommon.ExecuteSQL(SQL, Parameters)
 
-            Dim param_out As Long = CLng(OutParameter.Value)
-            Return param_out
+            Return CLng(OutParameter.Value)
         Catch ex As Exception
             Errors.Message(ex, True)
         End Try

@@ -158,9 +158,7 @@ Public Class WorkflowItemControl
     End Sub
 
     Public Function IsOnCaption(ByVal p As Point) As Boolean
-        Dim result = True
-
-        Return result
+        Return True
     End Function
 
     ' Sizing and Dragging

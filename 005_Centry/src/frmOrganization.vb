@@ -10,7 +10,7 @@ Public Class frmOrganization
     Dim sSQL As String = ""
 
     Private Sub pb_spremi_Click(sender As Object, e As EventArgs) Handles pb_spremi.Click
-        Dim atCurrentActionCenter As eActionMode
+        Dim actionMode As eActionMode
 
         ' Only a completely empty name is refused; a name of just spaces passes.
         If txtName.Text = "" Then
@@ -22,9 +22,9 @@ Public Class frmOrganization
         ' Read before saving, because after an insert the key is filled in and every save would
         ' otherwise log as an update.
         If TM.PrimaryKeyValue <> "" Then
-            atCurrentActionCenter = eActionMode.UPDATE
+            actionMode = eActionMode.UPDATE
         Else
-            atCurrentActionCenter = eActionMode.INSERT
+            actionMode = eActionMode.INSERT
         End If
 
         ' Members are written and the action logged only when the save returns zero or more;
@@ -49,7 +49,7 @@ Public Class frmOrganization
                 End If
             End If
 
-            CreateEventLog(DataObjectType.Organization, atCurrentActionCenter, CType(TM.PrimaryKeyValue, Long), 0L, "")
+            CreateEventLog(DataObjectType.Organization, actionMode, CType(TM.PrimaryKeyValue, Long), 0L, "")
             DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub

@@ -354,8 +354,8 @@ Public Class frmStatisticsCommunication
             ' The menu only checked the clicked row, so every selected row is checked again here.
             ' Incoming rows are skipped, and types other than MAIL and SMS fall through the Select
             ' without action.
-            For Each SlideIndex As Integer In View.GetSelectedRows
-                DRow = View.GetDataRow(SlideIndex)
+            For Each RowHandle As Integer In View.GetSelectedRows
+                DRow = View.GetDataRow(RowHandle)
                 Type = UCase(DBNullStr(DRow("type")))
                 If Not UCase(DBNullStr(DRow("direction"))) = "OUT" Then Continue For
 
@@ -376,13 +376,13 @@ Public Class frmStatisticsCommunication
     Private Sub CommunicationUnlock()
         If View.SelectedRowsCount <= 0 Then Exit Sub
 
-        For Each SlideIndex As Integer In View.GetSelectedRows
-            If View.GetDataRow(SlideIndex) Is Nothing Then Continue For
+        For Each RowHandle As Integer In View.GetSelectedRows
+            If View.GetDataRow(RowHandle) Is Nothing Then Continue For
 
             ' After the database update, the grid cell is changed in place, so the locked column
             ' updates without running the search again.
-            mdlFunctions.UnlockCommunication(DBNullLong(View.GetDataRow(SlideIndex).Item("id")))
-            View.SetRowCellValue(SlideIndex, "att_locked", False)
+            mdlFunctions.UnlockCommunication(DBNullLong(View.GetDataRow(RowHandle).Item("id")))
+            View.SetRowCellValue(RowHandle, "att_locked", False)
 
         Next
 
@@ -392,11 +392,11 @@ Public Class frmStatisticsCommunication
     Private Sub CommunicationLock()
         If View.SelectedRowsCount <= 0 Then Exit Sub
 
-        For Each SlideIndex As Integer In View.GetSelectedRows
-            If View.GetDataRow(SlideIndex) Is Nothing Then Continue For
+        For Each RowHandle As Integer In View.GetSelectedRows
+            If View.GetDataRow(RowHandle) Is Nothing Then Continue For
 
-            mdlFunctions.LockCommunication(DBNullLong(View.GetDataRow(SlideIndex).Item("id")))
-            View.SetRowCellValue(SlideIndex, "att_locked", True)
+            mdlFunctions.LockCommunication(DBNullLong(View.GetDataRow(RowHandle).Item("id")))
+            View.SetRowCellValue(RowHandle, "att_locked", True)
 
         Next
 

@@ -289,14 +289,14 @@ Partial Public Class frmMediaMail
 
                 Dim p As DataTable = Common.GetDataTable(sql, parameters)
 
-                Dim mail_deafult_sting = ""
+                Dim storedAddress = ""
                 For Each datarow As DataRow In p.Rows
-                    mail_deafult_sting = DBNullStr(datarow("name"))
-                    If StringExtension.IsValidEmail(mail_deafult_sting) Then
+                    storedAddress = DBNullStr(datarow("name"))
+                    If StringExtension.IsValidEmail(storedAddress) Then
                         ' An address already in the list is not added again, so reloading after
                         ' adding a new address does not duplicate existing ones.
-                        If EmailList.FindStringExact(mail_deafult_sting) = -1 Then
-                            EmailList.Items.Add(EmailList.Items.Count + 1, mail_deafult_sting)
+                        If EmailList.FindStringExact(storedAddress) = -1 Then
+                            EmailList.Items.Add(EmailList.Items.Count + 1, storedAddress)
                         End If
                     End If
                 Next
@@ -324,12 +324,12 @@ Partial Public Class frmMediaMail
                 sql = "SELECT DISTINCT id, name FROM person_data WHERE data_type='E' AND checked = 1 AND valid = 1 AND person_id IN (select items from dbo.Split('" & persons & "', ','))"
                 Dim p As DataTable = Common.GetDataTable(sql)
 
-                Dim mail_deafult_sting = ""
+                Dim storedAddress = ""
                 For Each datarow As DataRow In p.Rows
-                    mail_deafult_sting = DBNullStr(datarow("name"))
-                    If StringExtension.IsValidEmail(mail_deafult_sting) Then
-                        If EmailList.FindStringExact(mail_deafult_sting) = -1 Then
-                            EmailList.Items.Add(EmailList.Items.Count + 1, mail_deafult_sting)
+                    storedAddress = DBNullStr(datarow("name"))
+                    If StringExtension.IsValidEmail(storedAddress) Then
+                        If EmailList.FindStringExact(storedAddress) = -1 Then
+                            EmailList.Items.Add(EmailList.Items.Count + 1, storedAddress)
                         End If
                     End If
                 Next

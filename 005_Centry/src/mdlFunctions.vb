@@ -611,7 +611,7 @@ Module mdlFunctions
                              + " FROM config"
         Dim Caption As String = ""
         Dim UsePassword As Boolean = False
-        Dim DeletetPassword As String = ""
+        Dim DeletePassword As String = ""
 
         Dim ConfigDelete As DataRow = Common.GetDataRow(Sql)
         Select Case ItemType
@@ -619,19 +619,19 @@ Module mdlFunctions
                 If Not DBNullBool(ConfigDelete("delete_project")) Then Return False
                 Caption = "Brisanje projekta..."
                 UsePassword = DBNullBool(ConfigDelete("delete_project_pass_protected"))
-                DeletetPassword = DBNullStr(ConfigDelete("delete_project_password"))
+                DeletePassword = DBNullStr(ConfigDelete("delete_project_password"))
 
             Case ProgramItemType.CASE
                 If Not DBNullBool(ConfigDelete("delete_case")) Then Return False
                 Caption = "Brisanje predmeta..."
                 UsePassword = DBNullBool(ConfigDelete("delete_case_pass_protected"))
-                DeletetPassword = DBNullStr(ConfigDelete("delete_case_password"))
+                DeletePassword = DBNullStr(ConfigDelete("delete_case_password"))
 
             Case ProgramItemType.PERSON
                 If Not DBNullBool(ConfigDelete("delete_person")) Then Return False
                 Caption = "Brisanje osoba..."
                 UsePassword = DBNullBool(ConfigDelete("delete_person_pass_protected"))
-                DeletetPassword = DBNullStr(ConfigDelete("delete_person_password"))
+                DeletePassword = DBNullStr(ConfigDelete("delete_person_password"))
 
             ' Types other than project, case and person are never deletable here.
             Case Else
@@ -642,7 +642,7 @@ Module mdlFunctions
             .Caption = Caption
             .WarningText = warningText
             .UsePassword = UsePassword
-            .DeletePassword = DeletetPassword
+            .DeletePassword = DeletePassword
         End With
 
         If DeleteForm.ShowDialog() <> DialogResult.OK Then

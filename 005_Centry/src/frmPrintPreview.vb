@@ -83,14 +83,14 @@ Public Class frmPrintPreview
         '
         ' Svi pisaci na sustavu
         '
-        Dim mnuth As DevExpress.XtraBars.BarButtonItem = Nothing
+        Dim printerItem As DevExpress.XtraBars.BarButtonItem = Nothing
         ' The SelectedPrinter setter overwrites Duplex and Collation with the default printer's
         ' own settings. The defaults set above survive only when no installed printer is the
         ' default.
         For Each printerName As String In System.Drawing.Printing.PrinterSettings.InstalledPrinters
-            mnuth = New DevExpress.XtraBars.BarButtonItem
-            mnuth.Caption = printerName
-            mnuth.Glyph = My.Resources.printer_32
+            printerItem = New DevExpress.XtraBars.BarButtonItem
+            printerItem.Caption = printerName
+            printerItem.Glyph = My.Resources.printer_32
 
             Dim settings As New System.Drawing.Printing.PrinterSettings
             settings.PrinterName = printerName
@@ -100,9 +100,9 @@ Public Class frmPrintPreview
                 SelectedPrinter = printerName
             End If
 
-            AddHandler mnuth.ItemClick, AddressOf PrinterMenuClicked
+            AddHandler printerItem.ItemClick, AddressOf PrinterMenuClicked
 
-            PrinterPopupMenu.AddItem(mnuth)
+            PrinterPopupMenu.AddItem(printerItem)
         Next
         PrinterPopupMenu.MinWidth = pb_pisac.Width
         DuplexPopupMenu.MinWidth = pb_Duplex.Width

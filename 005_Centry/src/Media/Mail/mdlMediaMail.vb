@@ -121,8 +121,8 @@ Module mdlMediaMail
                 Dim typeOfImage As String = OfficeImage.GetContentType(GetActualImageFormat(oneImage.Image.RawFormat))
                 ' The stream is left open because the linked resource reads it when the message is
                 ' serialized.
-                Dim mins As New MemoryStream(imageByteArray)
-                Dim imgAtt As New LinkedResource(mins, typeOfImage)
+                Dim imageStream As New MemoryStream(imageByteArray)
+                Dim imgAtt As New LinkedResource(imageStream, typeOfImage)
                 imgAtt.ContentId = imgData
                 view.LinkedResources.Add(imgAtt)
                 imageIndex = imageIndex + 1

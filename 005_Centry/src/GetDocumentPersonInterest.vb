@@ -8,8 +8,8 @@ Public Class GetDocumentPersonInterest
         ' The typed ID goes through DBNullLong and GetInterestId; only the resulting interest id
         ' reaches the query.
         Dim q = "select name from interest_head where id = " & GetInterestId(DBNullLong(txtDocumentPersonId.Text))
-        Dim z = Common.GetSingleValue(q)
+        Dim InterestName = Common.GetSingleValue(q)
 
-        lblInterest.Text = z.ToString
+        lblInterest.Text = InterestName.ToString
     End Sub
 End Class

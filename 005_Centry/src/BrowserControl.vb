@@ -729,7 +729,7 @@ Public Class BrowserControl
         Return retVal
     End Function
 
-    Private Sub frmBrowseDocument_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BrowserControl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -173,10 +173,10 @@ Public Class CallListControl
         Me.popup_call_info.PopupControl = popupCallInfo
         Me.popup_call_info.ShowPopupCloseButton = False
         View.Columns("CallInfo").ColumnEdit = popup_call_info
-        AddHandler Me.Disposed, AddressOf Form1_Disposed
+        AddHandler Me.Disposed, AddressOf CallListControl_Disposed
     End Sub
 
-    Private Sub Form1_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+    Private Sub CallListControl_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
         ' A container that has a parent is disposed along with that parent, so it is disposed here
         ' only when it has none.
         If Not popupCallInfo.IsDisposed AndAlso popupCallInfo.Parent Is Nothing Then

@@ -5,7 +5,7 @@ Public Class frmAnalysisBILayout
 
     Dim LayoutTemplate As String
 
-    Private Sub frmAddAnalysisLayout_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmAnalysisBILayout_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Template text at load; the save compares against it to detect a template change.
         LayoutTemplate = TemplateID.Text
@@ -20,7 +20,7 @@ Public Class frmAnalysisBILayout
         TemplateID.ElreVexDatabaseLayer = Common
     End Sub
 
-    Private Sub btnSaveNewLayout_Click(sender As Object, e As EventArgs) Handles pb_spremi.Click
+    Private Sub pb_spremi_Click(sender As Object, e As EventArgs) Handles pb_spremi.Click
         Try
 
 

@@ -5,7 +5,7 @@ Public Class frmAnalysisBILayoutSave
     ''' <summary>
     ''' Evento load del form
     ''' </summary>
-    Private Sub frmAnalysisLayoutSave_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAnalysisBILayoutSave_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' ---------------------------------------------------
         'carico le opzioni di salvataggio

@@ -516,7 +516,7 @@ Partial Public Class frmAnalysisProject
         viewProjectFilter.UpdateCurrentRow()
     End Sub
 
-    Private Sub viewProjectFields_MouseUp(sender As Object, e As MouseEventArgs) Handles viewProjectFields.MouseDown
+    Private Sub viewProjectFields_MouseDown(sender As Object, e As MouseEventArgs) Handles viewProjectFields.MouseDown
         Dim view As GridView = CType(sender, GridView)
 
         If e.Button = MouseButtons.Right AndAlso Control.ModifierKeys = Keys.None Then
@@ -550,7 +550,7 @@ Partial Public Class frmAnalysisProject
         End If
     End Sub
 
-    Private Sub viewProjectFilter_MouseUp(sender As Object, e As MouseEventArgs) Handles viewProjectFilter.MouseDown
+    Private Sub viewProjectFilter_MouseDown(sender As Object, e As MouseEventArgs) Handles viewProjectFilter.MouseDown
         Dim view As GridView = CType(sender, GridView)
 
         If e.Button = MouseButtons.Right AndAlso Control.ModifierKeys = Keys.None Then

@@ -10,7 +10,7 @@ Public Class frmChoosePasteFrom
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub _Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_copy_clipboard.Click
+    Private Sub pb_copy_clipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pb_copy_clipboard.Click
         _PasteFrom = PasteFromType.CLIPBOARD
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub

@@ -233,7 +233,7 @@ Public Class frmContentType
   ''' <summary>
   ''' Dodavanje stavke
   ''' </summary>
-  Private Sub gvItems_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles gvFields.InitNewRow
+  Private Sub gvFields_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles gvFields.InitNewRow
     Try
       ' This stops CellValueChanged from reacting to the position set below. It is reset outside
       ' the Try so it is cleared even after an error.

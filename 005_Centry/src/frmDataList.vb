@@ -650,7 +650,7 @@ Public Class frmDataList
     ''' Runs after CentryDataObjectType has been set, and copies its titles and glyphs onto the
     ''' toolbar and the context menu.
     ''' </summary>
-    Private Sub frmStatusList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDataList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'Database Layer
         DatabaseLayer = Common
@@ -1155,7 +1155,7 @@ Public Class frmDataList
     ''' <summary>
     ''' Routes every edit form this list opens into a tabbed window instead of a modal dialog.
     ''' </summary>
-    Private Sub frmProjectList_ElreVexOnEditWindowPositioning(sender As Object, e As ElreVexEventArgs, ByRef EditForm As ElreVexEditForm, ID As Object) Handles Me.ElreVexOnEditWindowPositioning
+    Private Sub frmDataList_ElreVexOnEditWindowPositioning(sender As Object, e As ElreVexEventArgs, ByRef EditForm As ElreVexEditForm, ID As Object) Handles Me.ElreVexOnEditWindowPositioning
 
         'Ako je postavljen ID onda je edit, ako ne nije insert. Samo je "string" value u ID potreban, radije nego da radimo cast.
         '"" je onda insert.
@@ -1175,7 +1175,7 @@ Public Class frmDataList
     ''' Keeps the grid in step with a record saved in a tabbed editor: a new id adds a row, a known
     ''' id reloads the selected row.
     ''' </summary>
-    Private Sub frmProjectList_ElreVexOnItemChanged(sender As Object, e As ElreVexEventArgs, id As Object, newdata As Boolean) Handles Me.ElreVexOnItemChanged
+    Private Sub frmDataList_ElreVexOnItemChanged(sender As Object, e As ElreVexEventArgs, id As Object, newdata As Boolean) Handles Me.ElreVexOnItemChanged
         'Note the priority of the returns - do not return ID if it is 0 or less
         If id <= 0 Then Exit Sub
 

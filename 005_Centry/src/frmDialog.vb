@@ -41,7 +41,7 @@ Public Class frmDialog
         End Try
     End Sub
 
-    Private Sub pb_spremi_Click(sender As Object, e As EventArgs) Handles pb_confirm.Click
+    Private Sub pb_confirm_Click(sender As Object, e As EventArgs) Handles pb_confirm.Click
         Call Confirm()
     End Sub
 End Class

@@ -38,7 +38,7 @@ Public Class frmFileReplace
 
     End Property
 
-    Private Sub frmDocumentReplace_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmFileReplace_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Keeps the clashing name, because confirming a new name overwrites FileName.
         OldFileName = FileName

@@ -8,7 +8,7 @@ Public Class frmImportList
     Dim CurrentOrderBy As String = ""
     Dim dtGridSource As New DataTable
 
-    Private Sub frmImportProcList_ElreVexOnEditWindowPositioning(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef EditForm As ObdaBex.Workspace.ElreVexEditForm, ID As Object) Handles Me.ElreVexOnEditWindowPositioning
+    Private Sub frmImportList_ElreVexOnEditWindowPositioning(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef EditForm As ObdaBex.Workspace.ElreVexEditForm, ID As Object) Handles Me.ElreVexOnEditWindowPositioning
         Dim pID As String = ""
         ' A missing ID gives an empty string to CreateTabbedWindow.
         If ID IsNot Nothing Then
@@ -17,7 +17,7 @@ Public Class frmImportList
         CreateTabbedWindow(EditForm, pID, False)
     End Sub
 
-    Private Sub frmImportProcList_ElreVexOnItemChanged(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles Me.ElreVexOnItemChanged
+    Private Sub frmImportList_ElreVexOnItemChanged(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles Me.ElreVexOnItemChanged
 
         ' Ids of zero or less are ignored and the grid is left unchanged.
         If id <= 0 Then Return

@@ -289,7 +289,7 @@ Public Class frmImportProc
     ''' Trazi reloads the grid from the database, so unsaved row edits are replaced whenever the
     ''' file type changes. groupCsv is only ever made visible here and is never hidden again.
     ''' </summary>
-    Private Sub ComboTip_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lookupType.EditValueChanged
+    Private Sub lookupType_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lookupType.EditValueChanged
         CurrentQuery = "SELECT * FROM vwProjectImportDefinitionFields"
         Trazi()
 
@@ -396,7 +396,7 @@ Public Class frmImportProc
     ''' <summary>
     ''' The first check uses the stored code "csv", while the later checks compare display text.
     ''' </summary>
-    Private Sub frmImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportProc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Trazi()
 
         If Not lookupType Is Nothing AndAlso Not IsDBNull(lookupType.EditValue) Then
@@ -626,7 +626,7 @@ Public Class frmImportProc
     ''' other kind the selection is cleared, so a debt option does not stay chosen under another
     ''' import type.
     ''' </summary>
-    Private Sub radImportTypess_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radImportTypes.SelectedIndexChanged
+    Private Sub radImportTypes_SelectedIndexChanged(sender As Object, e As EventArgs) Handles radImportTypes.SelectedIndexChanged
         If Not IsDBNull(radImportTypes.EditValue) AndAlso radImportTypes.EditValue = "dug" Then
             groupProcedureOptions.Visible = True
             If radProcedureOptions.SelectedIndex = -1 Then

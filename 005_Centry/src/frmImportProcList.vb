@@ -51,7 +51,7 @@ Public Class frmImportProcList
 
     End Sub
 
-    Private Sub frmImportList_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportProcList_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.CurrentTable = "import_definition"
 

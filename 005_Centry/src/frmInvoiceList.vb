@@ -460,7 +460,7 @@ Public Class frmInvoiceList
         InvoiceNew()
     End Sub
 
-    Private Sub pb_inovice_edit_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_invoice_edit.ItemClick
+    Private Sub pb_invoice_edit_ItemClick(sender As Object, e As ItemClickEventArgs) Handles pb_invoice_edit.ItemClick
         InvoiceEdit()
     End Sub
 

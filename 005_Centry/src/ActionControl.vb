@@ -110,21 +110,21 @@ Public Class ActionControl
 
             ' This holds the id returned by EditRecord, which is then looked up in the grid's "id"
             ' column.
-            Dim documentId As Long? = Nothing
+            Dim actionId As Long? = Nothing
 
             ' When both ids are set, the person id wins. Otherwise DocumentId.Value throws if it
             ' is also empty, and the catch below shows the error.
             If Me.DocumentPersonId.HasValue Then
-                documentId = EditRecord(New frmDocumentAction, Nothing, Nothing, "document_person_id", Me.DocumentPersonId.Value.ToString)
+                actionId = EditRecord(New frmDocumentAction, Nothing, Nothing, "document_person_id", Me.DocumentPersonId.Value.ToString)
             Else
-                documentId = EditRecord(New frmDocumentAction, Nothing, Nothing, "document_id", Me.DocumentId.Value.ToString)
+                actionId = EditRecord(New frmDocumentAction, Nothing, Nothing, "document_id", Me.DocumentId.Value.ToString)
             End If
 
-            If documentId.HasValue Then
+            If actionId.HasValue Then
                 ' CInt throws OverflowException for ids above Integer.MaxValue.
-                CreateGridRow(ActionGrid, Nothing, CurrentActionQuery, CInt(documentId.Value), mdlEnumerators.eActionMode.INSERT, CurrentActionAlias)
+                CreateGridRow(ActionGrid, Nothing, CurrentActionQuery, CInt(actionId.Value), mdlEnumerators.eActionMode.INSERT, CurrentActionAlias)
                 ActionView.ClearSelection()
-                Dim rowIndex As Integer = GetGridViewRowIndex(ActionView, CStr(documentId.Value), "id")
+                Dim rowIndex As Integer = GetGridViewRowIndex(ActionView, CStr(actionId.Value), "id")
                 ActionView.FocusedRowHandle = rowIndex
                 ActionView.Focus()
             End If

@@ -124,26 +124,26 @@ Partial Public Class DocumentTariffControl
 
             ' Ids are collected first and each row handle is looked up again by id, because
             ' DeleteRow shifts the handles of the rows after it.
-            Dim SelectedCases() As String = GetGridViewListArray(TariffView, "id", True)
+            Dim SelectedTariffIds() As String = GetGridViewListArray(TariffView, "id", True)
             Dim RowIndex As Integer = 0
-            Dim CaseId As Integer = 0
-            For Each CaseId In SelectedCases
-                RowIndex = GetGridViewRowIndex(TariffView, CStr(CaseId), "id")
+            Dim TariffId As Integer = 0
+            For Each TariffId In SelectedTariffIds
+                RowIndex = GetGridViewRowIndex(TariffView, CStr(TariffId), "id")
                 ' This local shadows the DocumentId property for the rest of the loop.
                 Dim DocumentId As Long
-                If Long.TryParse(Common.GetSingleValue("document_tariff", "document_id", CStr(CaseId), "", "").ToString(), DocumentId) Then
-                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.DELETE, CaseId, DocumentId, "case")
+                If Long.TryParse(Common.GetSingleValue("document_tariff", "document_id", CStr(TariffId), "", "").ToString(), DocumentId) Then
+                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.DELETE, TariffId, DocumentId, "case")
                 Else
-                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.DELETE, CaseId, 0, "")
+                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.DELETE, TariffId, 0, "")
                 End If
                 Dim myParams() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                AddDabaseLayerParameter(myParams, "document_tariff_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, CaseId)
+                AddDabaseLayerParameter(myParams, "document_tariff_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, TariffId)
                 ' Invoice lines that point at this item are removed before the item itself.
                 Dim strSQL As String = "DELETE FROM invoice_body WHERE document_tariff_id = @document_tariff_id"
                 Common.ExecuteSQL(strSQL, myParams)
                 ' A zero result stops the loop. Items already deleted stay deleted, and the icon
                 ' refresh and change event are skipped.
-                If Common.DeleteDataRow(CurrentTable, CaseId.ToString(), "") > 0 Then
+                If Common.DeleteDataRow(CurrentTable, TariffId.ToString(), "") > 0 Then
                     TariffView.DeleteRow(RowIndex)
                 Else
                     Exit Sub
@@ -333,25 +333,25 @@ Partial Public Class DocumentTariffControl
     Private Sub CheckForCalculation(ForCalculation As Boolean)
         Try
             If TariffView.SelectedRowsCount <= 0 Then Exit Sub
-            Dim SelectedCases() As String = GetGridViewListArray(TariffView, "id", True)
+            Dim SelectedTariffIds() As String = GetGridViewListArray(TariffView, "id", True)
             Dim RowIndex As Integer = 0
-            Dim CaseId As Integer = 0
+            Dim TariffId As Integer = 0
             Dim selRow As DataRow = Nothing
-            For Each CaseId In SelectedCases
-                RowIndex = GetGridViewRowIndex(TariffView, CStr(CaseId), "id")
+            For Each TariffId In SelectedTariffIds
+                RowIndex = GetGridViewRowIndex(TariffView, CStr(TariffId), "id")
                 ' Invoiced items keep their flag. They are skipped without a message.
-                If Not mdlFinancial.IsDocumentTariffInvoiced(CaseId) Then
+                If Not mdlFinancial.IsDocumentTariffInvoiced(TariffId) Then
 
                     selRow = TariffView.GetDataRow(RowIndex)
                     ' Unlike delete, the log takes document_id straight from the grid row.
-                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.UPDATE, CaseId, CLng(selRow("document_id")), "case")
+                    CreateEventLog(DataObjectType.DocumentTariff, eActionMode.UPDATE, TariffId, CLng(selRow("document_id")), "case")
                     Dim myParams() As ObdaBex.Database.DatabaseLayerParameter = Nothing
-                    AddDabaseLayerParameter(myParams, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, CaseId)
+                    AddDabaseLayerParameter(myParams, "id", ObdaBex.Database.Types.DatabaseLayerDBType.Number, TariffId)
                     AddDabaseLayerParameter(myParams, "for_calculation", ObdaBex.Database.Types.DatabaseLayerDBType.Boolean, ForCalculation)
                     Dim strSQL As String = "UPDATE Document_Tariff SET for_calculation = @for_calculation WHERE id = @id"
                     Common.ExecuteSQL(strSQL, myParams)
                     ' Reloads this row from the view so the grid shows the stored flag.
-                    CreateGridRow(TariffGrid, selRow, CurrentQuery, CaseId, eActionMode.UPDATE, CurrentAlias)
+                    CreateGridRow(TariffGrid, selRow, CurrentQuery, TariffId, eActionMode.UPDATE, CurrentAlias)
                 End If
             Next
             ' Rows reloaded above have no icon until this runs.

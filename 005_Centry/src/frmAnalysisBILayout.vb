@@ -44,19 +44,19 @@ Public Class frmAnalysisBILayout
 
             LabelGroupStatus.Visible = False
 
-            Dim EalMode As eActionMode
+            Dim actionMode As eActionMode
 
             ' Mode is chosen before the save; an empty key here means a new row.
             If TM.PrimaryKeyValue <> "" Then
-                EalMode = eActionMode.UPDATE
+                actionMode = eActionMode.UPDATE
             Else
-                EalMode = eActionMode.INSERT
+                actionMode = eActionMode.INSERT
             End If
 
             ' A negative result stops here, with no log entry and the dialog left open.
             If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
 
-            CreateEventLog(DataObjectType.BILayout, EalMode, TM.PrimaryKeyValue, 0, "")
+            CreateEventLog(DataObjectType.BILayout, actionMode, TM.PrimaryKeyValue, 0, "")
 
             DialogResult = DialogResult.OK
 

@@ -13,19 +13,19 @@ Public Class frmCompanyStatus
             Exit Sub
         End If
 
-        Dim tmp As eActionMode
+        Dim actionMode As eActionMode
 
         ' Captured before saving; an empty key means a new record, so the event log records an
         ' insert.
         If TM.PrimaryKeyValue <> "" Then
-            tmp = eActionMode.UPDATE
+            actionMode = eActionMode.UPDATE
         Else
-            tmp = eActionMode.INSERT
+            actionMode = eActionMode.INSERT
         End If
 
         ' A negative result leaves the dialog open and writes no event log entry.
         If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
-            CreateEventLog(DataObjectType.CompanyStatus, tmp, CLng(TM.PrimaryKeyValue), 0, "")
+            CreateEventLog(DataObjectType.CompanyStatus, actionMode, CLng(TM.PrimaryKeyValue), 0, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub

@@ -5,17 +5,17 @@ Public Class frmContactStrategy
             Naziv.Focus()
             Exit Sub
         End If
-        Dim ADB As eActionMode
+        Dim actionMode As eActionMode
         ' Mode is fixed before Save runs; an empty key is logged as an insert.
         If Not TM.PrimaryKeyValue = "" Then
-            ADB = eActionMode.UPDATE
+            actionMode = eActionMode.UPDATE
         Else
-            ADB = eActionMode.INSERT
+            actionMode = eActionMode.INSERT
         End If
 
         ' A negative result keeps the dialog open and writes no log entry.
         If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
-            CreateEventLog(DataObjectType.ContactStrategy, ADB, CLng(TM.PrimaryKeyValue), 0L, "")
+            CreateEventLog(DataObjectType.ContactStrategy, actionMode, CLng(TM.PrimaryKeyValue), 0L, "")
             Me.DialogResult = DialogResult.OK
         End If
   

@@ -16,12 +16,12 @@ Public Class frmDocumentTariff
         ' With a tariff chosen, the free-text name is cleared so the row keeps only tariff_id.
         If Tariff.IdExists Then TariffName.Text = ""
         Dim Success As Integer
-        Dim EventLog As eActionMode
+        Dim actionMode As eActionMode
         ' An empty primary key means a new row, so the save is logged as an insert.
         If TM.PrimaryKeyValue <> "" Then
-            EventLog = eActionMode.UPDATE
+            actionMode = eActionMode.UPDATE
         Else
-            EventLog = eActionMode.INSERT
+            actionMode = eActionMode.INSERT
         End If
         Success = TM.Command(TransactionManager.CommandType.Save)
         If Success >= 0 Then
@@ -29,9 +29,9 @@ Public Class frmDocumentTariff
             ' document_id is read back after the save; if it does not parse, the log entry gets 0
             ' and no parent type.
             If Long.TryParse(Common.GetSingleValue(TM.TableViewName, "document_id", TM.PrimaryKeyValue, "", "").ToString, CaseId) Then
-                CreateEventLog(DataObjectType.DocumentTariff, EventLog, CLng(TM.PrimaryKeyValue), CaseId, "case")
+                CreateEventLog(DataObjectType.DocumentTariff, actionMode, CLng(TM.PrimaryKeyValue), CaseId, "case")
             Else
-                CreateEventLog(DataObjectType.DocumentTariff, EventLog, CLng(TM.PrimaryKeyValue), 0, "")
+                CreateEventLog(DataObjectType.DocumentTariff, actionMode, CLng(TM.PrimaryKeyValue), 0, "")
             End If
             DialogResult = Windows.Forms.DialogResult.OK
         End If

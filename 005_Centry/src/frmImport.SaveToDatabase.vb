@@ -50,18 +50,18 @@ Partial Public Class frmImport
             ' The insert and SCOPE_IDENTITY run in one batch. @param_out therefore receives the
             ' identity created by this insert, not one created by a trigger or another scope.
             sSQL = "INSERT INTO Document_import (description, import_definition_id) VALUES (@description, @import_definition_id) SELECT @param_out=SCOPE_IDENTITY()"
-            Dim parameterz(2) As ObdaBex.Database.DatabaseLayerParameter
-            parameterz(0) = New ObdaBex.Database.DatabaseLayerParameter("@description", ObdaBex.Database.Types.DatabaseLayerDBType.String)
-            parameterz(0).Value = meDescription.Text
-            parameterz(1) = New ObdaBex.Database.DatabaseLayerParameter("@import_definition_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
-            parameterz(1).Value = chooserImportProc.ID
-            parameterz(2) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
-            parameterz(2).Direction = ParameterDirection.Output
+            Dim parametersImport(2) As ObdaBex.Database.DatabaseLayerParameter
+            parametersImport(0) = New ObdaBex.Database.DatabaseLayerParameter("@description", ObdaBex.Database.Types.DatabaseLayerDBType.String)
+            parametersImport(0).Value = meDescription.Text
+            parametersImport(1) = New ObdaBex.Database.DatabaseLayerParameter("@import_definition_id", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+            parametersImport(1).Value = chooserImportProc.ID
+            parametersImport(2) = New ObdaBex.Database.DatabaseLayerParameter("@param_out", ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+            parametersImport(2).Direction = ParameterDirection.Output
             ' The header is inserted only when the description is not Nothing. Otherwise importId
             ' stays 0, and 0 is what gets written into every row's import_id.
-            If Not parameterz(0).Value Is Nothing Then
-                Common.ExecuteSQL(sSQL, parameterz)
-                importId = parameterz(2).Value
+            If Not parametersImport(0).Value Is Nothing Then
+                Common.ExecuteSQL(sSQL, parametersImport)
+                importId = parametersImport(2).Value
             End If
 
             Dim parametersIdentificator(0) As ObdaBex.Database.DatabaseLayerParameter

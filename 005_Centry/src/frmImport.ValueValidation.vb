@@ -149,42 +149,42 @@ Partial Public Class frmImport
     Private Function CheckValueType(ByVal columnName As String, ByVal value As String, ByRef dr As DataRow) As Boolean
         Try
             Dim fieldName = GetFieldNameFromFieldList(columnName)
-            Dim table_name = fieldName.Substring(fieldName.IndexOf(".") + 1, fieldName.Length - (fieldName.IndexOf(".") + 1))
-            Dim column_name As String = fieldName.Substring(0, fieldName.IndexOf("."))
+            Dim column_name = fieldName.Substring(fieldName.IndexOf(".") + 1, fieldName.Length - (fieldName.IndexOf(".") + 1))
+            Dim table_name As String = fieldName.Substring(0, fieldName.IndexOf("."))
 
-            table_name = table_name.ToLower()
             column_name = column_name.ToLower()
+            table_name = table_name.ToLower()
 
-            If table_name = "debtor_position_id" Then
-                table_name = "name"
-                column_name = "debtor_position"
-            ElseIf table_name = "status_id" Then
-                table_name = "name"
-                column_name = "status"
-            ElseIf table_name = "city_id" Then
-                table_name = "name"
-                column_name = "city"
-            ElseIf table_name = "residence_city_id" Then
-                table_name = "name"
-                column_name = "city"
-            ElseIf table_name = "zipcode" Then
-                table_name = "zip"
-                column_name = "city"
-            ElseIf table_name = "residence_zipcode" Then
-                table_name = "zip"
-                column_name = "city"
-            ElseIf table_name = "person_type_id" Then
-                table_name = "name"
-                column_name = "person_type"
-            ElseIf table_name = "telefon" Or table_name = "mobitel" Or table_name = "email" Then
-                table_name = "name"
+            If column_name = "debtor_position_id" Then
+                column_name = "name"
+                table_name = "debtor_position"
+            ElseIf column_name = "status_id" Then
+                column_name = "name"
+                table_name = "status"
+            ElseIf column_name = "city_id" Then
+                column_name = "name"
+                table_name = "city"
+            ElseIf column_name = "residence_city_id" Then
+                column_name = "name"
+                table_name = "city"
+            ElseIf column_name = "zipcode" Then
+                column_name = "zip"
+                table_name = "city"
+            ElseIf column_name = "residence_zipcode" Then
+                column_name = "zip"
+                table_name = "city"
+            ElseIf column_name = "person_type_id" Then
+                column_name = "name"
+                table_name = "person_type"
+            ElseIf column_name = "telefon" Or column_name = "mobitel" Or column_name = "email" Then
+                column_name = "name"
             End If
 
-            Dim query As String = "select data_type from information_schema.columns where table_name = '" & column_name & "' and column_name = '" & table_name & "'"
+            Dim query As String = "select data_type from information_schema.columns where table_name = '" & table_name & "' and column_name = '" & column_name & "'"
 
             Dim datatype As String = Common.GetSingleValue(query)
             If datatype = "nvarchar" Or datatype = "varchar" Or datatype = "char" Or datatype = "nchar" Or datatype = "ntext" Or datatype = "text" Then
-                query = "select character_maximum_length from information_schema.columns where table_name = '" & column_name & "' and column_name = '" & table_name & "'"
+                query = "select character_maximum_length from information_schema.columns where table_name = '" & table_name & "' and column_name = '" & column_name & "'"
 
                 Dim maxLength As Integer = Common.GetSingleValue(query)
 
@@ -197,7 +197,7 @@ Partial Public Class frmImport
 
                 End If
             ElseIf datatype = "numeric" Then
-                query = "SELECT NUMERIC_PRECISION, NUMERIC_SCALE FROM INFORMATION_SCHEMA.COLUMNS where table_name = '" & column_name & "' and column_name = '" & table_name & "'"
+                query = "SELECT NUMERIC_PRECISION, NUMERIC_SCALE FROM INFORMATION_SCHEMA.COLUMNS where table_name = '" & table_name & "' and column_name = '" & column_name & "'"
                 Dim dt As DataRow = Common.GetDataRow(query)
 
                 Dim dec As Decimal = ToNumberExt(value)
@@ -300,39 +300,39 @@ Partial Public Class frmImport
     End Function
     Private Function getDataType(ByVal columnName As String) As Type
         Dim fieldName = GetFieldNameFromFieldList(columnName)
-        Dim table_name = fieldName.Substring(fieldName.IndexOf(".") + 1, fieldName.Length - (fieldName.IndexOf(".") + 1))
-        Dim column_name As String = fieldName.Substring(0, fieldName.IndexOf("."))
+        Dim column_name = fieldName.Substring(fieldName.IndexOf(".") + 1, fieldName.Length - (fieldName.IndexOf(".") + 1))
+        Dim table_name As String = fieldName.Substring(0, fieldName.IndexOf("."))
 
-        table_name = table_name.ToLower()
         column_name = column_name.ToLower()
+        table_name = table_name.ToLower()
 
-        If table_name = "debtor_position_id" Then
-            table_name = "name"
-            column_name = "debtor_position"
-        ElseIf table_name = "status_id" Then
-            table_name = "name"
-            column_name = "status"
-        ElseIf table_name = "city_id" Then
-            table_name = "name"
-            column_name = "city"
-        ElseIf table_name = "residence_city_id" Then
-            table_name = "name"
-            column_name = "city"
-        ElseIf table_name = "zipcode" Then
-            table_name = "zip"
-            column_name = "city"
-        ElseIf table_name = "residence_zipcode" Then
-            table_name = "zip"
-            column_name = "city"
-        ElseIf table_name = "person_type_id" Then
-            table_name = "name"
-            column_name = "person_type"
-        ElseIf table_name = "telefon" Or table_name = "mobitel" Or table_name = "email" Then
-            table_name = "name"
+        If column_name = "debtor_position_id" Then
+            column_name = "name"
+            table_name = "debtor_position"
+        ElseIf column_name = "status_id" Then
+            column_name = "name"
+            table_name = "status"
+        ElseIf column_name = "city_id" Then
+            column_name = "name"
+            table_name = "city"
+        ElseIf column_name = "residence_city_id" Then
+            column_name = "name"
+            table_name = "city"
+        ElseIf column_name = "zipcode" Then
+            column_name = "zip"
+            table_name = "city"
+        ElseIf column_name = "residence_zipcode" Then
+            column_name = "zip"
+            table_name = "city"
+        ElseIf column_name = "person_type_id" Then
+            column_name = "name"
+            table_name = "person_type"
+        ElseIf column_name = "telefon" Or column_name = "mobitel" Or column_name = "email" Then
+            column_name = "name"
         End If
 
 
-        Dim query As String = "select data_type from information_schema.columns where table_name = '" & column_name & "' and column_name = '" & table_name & "'"
+        Dim query As String = "select data_type from information_schema.columns where table_name = '" & table_name & "' and column_name = '" & column_name & "'"
         Dim datatype As String = Common.GetSingleValue(query)
         If datatype = "nvarchar" Or datatype = "varchar" Or datatype = "char" Or datatype = "nchar" Or datatype = "ntext" Or datatype = "text" Then
 

@@ -146,24 +146,24 @@ Public Class frmImportProcList
 
             Dim ar As String() = GetGridViewListArray(View, "id", True)
             Dim row As Integer = 0
-            Dim count As Integer = 0
+            Dim definitionId As Integer = 0
             For Each ID As String In ar
-                count = CInt(ID)
+                definitionId = CInt(ID)
 
                 ' The row handle is looked up by id on every pass, because each DeleteRow shifts
                 ' the handles of the rows after it.
-                row = mdlFunctions.GetGridViewRowIndex(View, CStr(count), "id")
+                row = mdlFunctions.GetGridViewRowIndex(View, CStr(definitionId), "id")
 
                 'obrisi import_definition_field (onda i tu)
-                strSQL = "DELETE FROM import_definition_fields WHERE import_definition_id = " + CStr(count)
+                strSQL = "DELETE FROM import_definition_fields WHERE import_definition_id = " + CStr(definitionId)
                 Common.ExecuteSQL(strSQL)
 
 
                 'ovdje brisanje
-                mdlFunctions.CreateEventLog(DataObjectType.ImportDefinition, eActionMode.DELETE, CLng(count), 0, "")
+                mdlFunctions.CreateEventLog(DataObjectType.ImportDefinition, eActionMode.DELETE, CLng(definitionId), 0, "")
                 ' A result of zero or less ends the loop, and the ids after it stay in both the
                 ' grid and the database.
-                If Common.DeleteDataRow(Me.CurrentTable, count.ToString, "") <= 0 Then Exit Sub
+                If Common.DeleteDataRow(Me.CurrentTable, definitionId.ToString, "") <= 0 Then Exit Sub
 
                 View.DeleteRow(row)
 

@@ -201,15 +201,15 @@ Public Class frmInputInvoice
             If ViewPayments.SelectedRowsCount <= 0 Then Exit Sub
             ' Only the first selected row is used.
             Dim PosRow As Integer = ViewPayments.GetSelectedRows(0)
-            Dim rowGroup As DataRow = ViewPayments.GetDataRow(PosRow)
+            Dim paymentRow As DataRow = ViewPayments.GetDataRow(PosRow)
 
             Dim dialog As New frmInputInvoicePayment
-            dialog.PaymentDate.EditValue = DBNullDate(rowGroup("payment_date"))
-            dialog.PaymentAmount.EditValue = DBNullDec(rowGroup("amount"))
+            dialog.PaymentDate.EditValue = DBNullDate(paymentRow("payment_date"))
+            dialog.PaymentAmount.EditValue = DBNullDec(paymentRow("amount"))
 
             If dialog.ShowDialog = DialogResult.OK Then
-                rowGroup("payment_date") = dialog.PDate
-                rowGroup("amount") = dialog.PAmount
+                paymentRow("payment_date") = dialog.PDate
+                paymentRow("amount") = dialog.PAmount
                 GridPayments.DataSource = dtPayments
                 ViewPayments.ClearSelection()
                 ViewPayments.SelectRow(PosRow)
@@ -231,11 +231,11 @@ Public Class frmInputInvoice
         Try
             If ViewPayments.SelectedRowsCount <= 0 Then Exit Sub
             Dim PosRow As Integer = ViewPayments.GetSelectedRows(0)
-            Dim rowGroup As DataRow = ViewPayments.GetDataRow(PosRow)
+            Dim paymentRow As DataRow = ViewPayments.GetDataRow(PosRow)
 
             ' The row is only marked Deleted, or dropped outright if it was added in this session.
             ' The total below skips Deleted rows.
-            rowGroup.Delete()
+            paymentRow.Delete()
             '// Recalculate the total payment and the unpaid invoice amount 
             '// Amount has no effect on the payment calculation
             PaidAmount = GetTotalPayment()

@@ -30,8 +30,8 @@ Public Class frmInputInvoicePayment
             ' The save button has no DialogResult of its own, so the dialog closes only here,
             ' after all checks pass.
             Me.DialogResult = Windows.Forms.DialogResult.OK
-        Catch gingerexception As Exception
-            Errors.Message(gingerexception, True)
+        Catch ex As Exception
+            Errors.Message(ex, True)
         End Try
     End Sub
 

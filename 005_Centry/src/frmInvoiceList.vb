@@ -174,20 +174,20 @@ Public Class frmInvoiceList
 
         Try
 
-            Dim objTest As Nullable(Of Long) = Nothing
+            Dim invoiceId As Nullable(Of Long) = Nothing
 
             ' Only a returned id means an invoice was saved. Nothing leaves the grid unchanged.
-            objTest = EditRecord(New frmInvoice, Nothing, Nothing)
+            invoiceId = EditRecord(New frmInvoice, Nothing, Nothing)
 
-            If objTest.HasValue Then
+            If invoiceId.HasValue Then
 
                 ' The new row is fetched with the same query, so its computed columns match those
                 ' of a full search.
-                CreateGridRow(gcInvoice, Nothing, sQuery, objTest.Value, mdlEnumerators.eActionMode.INSERT, "ih")
+                CreateGridRow(gcInvoice, Nothing, sQuery, invoiceId.Value, mdlEnumerators.eActionMode.INSERT, "ih")
                 ' The selection is cleared first so that SetInvoiceAmounts, which reads the first
                 ' selected row, shows the new invoice.
                 gvInvoice.ClearSelection()
-                Dim intFocusedRow As Integer = GetGridViewRowIndex(gvInvoice, objTest.Value, "id")
+                Dim intFocusedRow As Integer = GetGridViewRowIndex(gvInvoice, invoiceId.Value, "id")
                 gvInvoice.SelectRow(intFocusedRow)
                 gvInvoice.FocusedRowHandle = intFocusedRow
                 gvInvoice.Focus()
@@ -211,16 +211,16 @@ Public Class frmInvoiceList
 
             If gvInvoice.SelectedRowsCount <= 0 Then Exit Sub
 
-            Dim objTest As Nullable(Of Long) = Nothing,
+            Dim invoiceId As Nullable(Of Long) = Nothing,
                 drInvoiceHead As DataRow = gvInvoice.GetDataRow(gvInvoice.GetSelectedRows(0))
 
             ' Edits the first selected invoice when several are selected.
-            objTest = CType(drInvoiceHead("id"), Long?)
-            objTest = EditRecord(New frmInvoice, objTest, Nothing)
+            invoiceId = CType(drInvoiceHead("id"), Long?)
+            invoiceId = EditRecord(New frmInvoice, invoiceId, Nothing)
 
-            If objTest.HasValue Then
+            If invoiceId.HasValue Then
 
-                CreateGridRow(gcInvoice, drInvoiceHead, sQuery, objTest.Value, mdlEnumerators.eActionMode.UPDATE, "ih")
+                CreateGridRow(gcInvoice, drInvoiceHead, sQuery, invoiceId.Value, mdlEnumerators.eActionMode.UPDATE, "ih")
                 gvInvoice.RefreshRow(gvInvoice.GetSelectedRows(0))
                 gvInvoice.SelectRow(gvInvoice.GetSelectedRows(0))
 

@@ -27,7 +27,7 @@ Public Class DMSManager
     Public Sub Initialize()
         If Url <> "" AndAlso ApplicationId <> "" Then
             Dim settings As New DMSApiSettings
-            settings.ApiRoot = CStr(ObdaBex.Functions.Functions.DBNullStr(Url))
+            settings.ApiRoot = ObdaBex.Functions.Functions.DBNullStr(Url)
             DMSapi = New ApiHelper(settings)
             DMSapi.AppID = ApplicationId
             ' A login that returns no token value throws instead of leaving the manager half
@@ -110,7 +110,7 @@ Public Class DMSManager
     ''' </summary>
     Public Function Ping(Optional ReLoginIfDown As Boolean = True) As String
         Dim settings As New DMSApiSettings
-        settings.ApiRoot = CStr(ObdaBex.Functions.Functions.DBNullStr(Url))
+        settings.ApiRoot = ObdaBex.Functions.Functions.DBNullStr(Url)
         Return New ApiHelper(settings).Ping
     End Function
 

@@ -246,7 +246,7 @@ Public Class DocumentPersonEditControl
 
         ' "A" is the instalment option and "O" (the designer default) is pay-at-once. The annuity
         ' panel shows only for "A".
-        Me.PanelAnnuity.Visible = CBool(If(Me.opt_payment_type.EditValue.ToString = "A", True, False))
+        Me.PanelAnnuity.Visible = If(Me.opt_payment_type.EditValue.ToString = "A", True, False)
 
 
         ' Counts only rows not marked Deleted. The amount shown is the first live row's amount.

@@ -80,8 +80,8 @@ Imports ObdaBex.Functions
     Private Sub LinkClick(Optional ByVal ForceAction As mdlEnumerators.PhoneActionType = mdlEnumerators.PhoneActionType.None)
         Try
             Dim RowD As DataRow = GetSelectedRow()
-            Dim Name As String = CStr(Functions.DBNullStr(RowD("name")))
-            Dim DataType As String = CStr(Functions.DBNullStr(RowD("data_type")))
+            Dim Name As String = Functions.DBNullStr(RowD("name"))
+            Dim DataType As String = Functions.DBNullStr(RowD("data_type"))
             Dim ListOfId() As Long = Nothing
             Select Case DataType
                 Case "P", "C", "F"
@@ -177,7 +177,7 @@ Imports ObdaBex.Functions
             pb_popup_phone_call.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             pb_popup_sms.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             pb_popup_email.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-            Dim DataType As String = CStr(Functions.DBNullStr(Row("data_type")))
+            Dim DataType As String = Functions.DBNullStr(Row("data_type"))
             Select Case DataType
                 Case "P", "C", "F"
                     pb_popup_phone_call.Visibility = DevExpress.XtraBars.BarItemVisibility.Always

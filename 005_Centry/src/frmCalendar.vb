@@ -249,7 +249,7 @@ Public Class frmCalendar
 
     Private Sub SelectChargeList(SelectAll As Boolean)
         If ChargeTB IsNot Nothing Then
-            FillDataColumnWithValue(ChargeTB, "checked", CType(SelectAll, Boolean))
+            FillDataColumnWithValue(ChargeTB, "checked", SelectAll)
             View.UpdateCurrentRow()
             ViewChargeList()
         End If

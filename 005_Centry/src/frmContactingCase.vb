@@ -42,7 +42,7 @@ Public Class frmContactingCase
 
             ' Index 2 is the CaseID output parameter, so this must follow the array order above; a
             ' result of 0 counts as no case created.
-            _CaseID = CLng(DBNullLong(arlParameters(2).Value))
+            _CaseID = DBNullLong(arlParameters(2).Value)
             If CaseID = 0 Then
                 Centry.mdlFunctions.ShowMessage("Kreiranje predmeta nije uspjelo.", "")
             Else

@@ -60,8 +60,8 @@ Public Class frmContent
                 ' file, located through the bound path and name, is deleted before the new content
                 ' is written.
                 If documentChanged Then
-                    Dim sPath As String = CStr(DBNullStr(txtDocumentPath.EditValue))
-                    Dim sFileName As String = CStr(DBNullStr(txtDocumentName.EditValue))
+                    Dim sPath As String = DBNullStr(txtDocumentPath.EditValue)
+                    Dim sFileName As String = DBNullStr(txtDocumentName.EditValue)
                     If FileSystem.mdlFileSystem.FileExists(sPath, sFileName) Then
                         ' Prvo se obrise fajl sa diska, a zatim ponovo snimi.
                         FileSystem.mdlFileSystem.FileDelete(sPath, sFileName, Nothing)

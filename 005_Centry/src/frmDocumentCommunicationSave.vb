@@ -141,14 +141,14 @@ Public Class frmDocumentCommunicationSave
                 MsgBox("Ne postoji povijest poziva.")
                 Exit Sub
             End If
-            Dim sound_file As String = CStr(Functions.DBNullStr(dr("sound_file")))
+            Dim sound_file As String = Functions.DBNullStr(dr("sound_file"))
             ' Any value other than "IN", including null, gives False.
             Dim HasInDirection As Boolean = Functions.DBNullStr(dr("direction")) = "IN"
             Dim start_time As Date = CDate(Functions.DBNullDate(dr("start_time")))
             Dim end_time As Date = CDate(Functions.DBNullDate(dr("end_time")))
-            Dim from_to As String = CStr(Functions.DBNullStr(dr("from_to")))
-            Dim local_number As String = CStr(Functions.DBNullStr(dr("local_number")))
-            Dim state As String = CStr(Functions.DBNullStr(dr("state")))
+            Dim from_to As String = Functions.DBNullStr(dr("from_to"))
+            Dim local_number As String = Functions.DBNullStr(dr("local_number"))
+            Dim state As String = Functions.DBNullStr(dr("state"))
 
             ' Checked before anything is saved, so a call without a recording writes nothing.
             If sound_file = "" Then

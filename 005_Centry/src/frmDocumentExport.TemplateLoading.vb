@@ -85,7 +85,7 @@ Partial Public Class frmDocumentExport
                 Next
             End If
 
-            lbl_export_template.Text = "Predložak: " & CStr(TemplateName)
+            lbl_export_template.Text = "Predložak: " & TemplateName
             lblSelectedFieldsCount.Text = DBNullStr(dtActiveTemplateFields.Rows.Count)
 
             ' Unselecting needs at least one row in the grid, so the button stays disabled for a

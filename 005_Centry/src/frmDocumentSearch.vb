@@ -29,8 +29,8 @@ Public Class frmDocumentSearch
             DocumentSearch.ResponsibleBeforeUserId = SearchUserBefore.ID
             DocumentSearch.MyCases = SearchMyDocuments.Checked
             DocumentSearch.NonResponsible = SearchNonResponisible.Checked
-            DocumentSearch.MultilineField = CStr(DBNullStr(SearchMultilineField.EditValue))
-            DocumentSearch.MultilineText = CStr(DBNullStr(SearchMultilineText.Text))
+            DocumentSearch.MultilineField = DBNullStr(SearchMultilineField.EditValue)
+            DocumentSearch.MultilineText = DBNullStr(SearchMultilineText.Text)
 
             DocumentSearch.SurveyFinished = SearchSurveyFinished.Checked
             DocumentSearch.SurveyCanceled = SearchSurveyCanceled.Checked ' Otkazane ankete

@@ -184,7 +184,7 @@ Public Class frmGroupAppFunction
         DependencyCode = ""
         For Each nd As DevExpress.XtraTreeList.Nodes.TreeListNode In T1.Nodes
             dr = CType(T1.GetDataRecordByNode(nd), DataRowView).Row
-            DependencyCode = CStr(DBNullStr(dr.Item("dependency_code")))
+            DependencyCode = DBNullStr(dr.Item("dependency_code"))
             If DependencyCode <> "" Then
                 ActivateDependency(nd, DependencyCode)
             End If
@@ -197,7 +197,7 @@ Public Class frmGroupAppFunction
         DependencyCode = ""
         For Each nd As DevExpress.XtraTreeList.Nodes.TreeListNode In ParentNode.Nodes
             dr = CType(T1.GetDataRecordByNode(nd), DataRowView).Row
-            DependencyCode = CStr(DBNullStr(dr.Item("dependency_code")))
+            DependencyCode = DBNullStr(dr.Item("dependency_code"))
             If DependencyCode <> "" Then
                 ActivateDependency(nd, DependencyCode)
             End If
@@ -217,7 +217,7 @@ Public Class frmGroupAppFunction
         NodeCode = ""
         For Each nd As DevExpress.XtraTreeList.Nodes.TreeListNode In T1.Nodes
             dr = CType(T1.GetDataRecordByNode(nd), DataRowView).Row
-            NodeCode = CStr(DBNullStr(dr.Item("code")))
+            NodeCode = DBNullStr(dr.Item("code"))
             If NodeCode <> "" Then
                 If NodeCode = DependencyCode Then
                     SourceNode.Visible = nd.Checked
@@ -233,7 +233,7 @@ Public Class frmGroupAppFunction
         NodeCode = ""
         For Each nd As DevExpress.XtraTreeList.Nodes.TreeListNode In ParentNode.Nodes
             dr = CType(T1.GetDataRecordByNode(nd), DataRowView).Row
-            NodeCode = CStr(DBNullStr(dr.Item("code")))
+            NodeCode = DBNullStr(dr.Item("code"))
             If NodeCode <> "" Then
                 If NodeCode = DependencyCode Then
                     SourceNode.Visible = nd.Checked

@@ -67,7 +67,7 @@ Partial Public Class frmImport
 
                 For T = dt.Rows.Count - 1 To 0 Step -1
                     If identificatorType Is GetType(String) Or identificatorType Is GetType(System.DateTime) Then
-                        query = "SELECT TOP 1 id FROM " & sqlTable & " WHERE " & identificator & " = '" & Replace(CStr(DBNullStr(dt.Rows(T).Item(fieldName))), "'", "''") & "'" & projectWhereSql
+                        query = "SELECT TOP 1 id FROM " & sqlTable & " WHERE " & identificator & " = '" & Replace(DBNullStr(dt.Rows(T).Item(fieldName)), "'", "''") & "'" & projectWhereSql
                     Else
                         query = "SELECT TOP 1 id FROM " & sqlTable & " WHERE " & identificator & " = " & DBNullDec(dt.Rows(T).Item(fieldName)) & projectWhereSql
                     End If
@@ -144,7 +144,7 @@ Partial Public Class frmImport
             For T = dt_new.Rows.Count - 1 To 0 Step -1
                 If tableName <> "document" And tableName <> "person" And identificator <> "" Then
                     If identificatorType Is GetType(String) Or identificatorType Is GetType(System.DateTime) Then
-                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = '" & Replace(CStr(DBNullStr(dt_new.Rows(T).Item(fieldName))), "'", "''") & "'" & If(projectWhereSql <> "", " AND " & projectWhereSql, "")
+                        query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = '" & Replace(DBNullStr(dt_new.Rows(T).Item(fieldName)), "'", "''") & "'" & If(projectWhereSql <> "", " AND " & projectWhereSql, "")
                     Else
                         query = "SELECT TOP 1 id FROM document WHERE " & identificator & " = " & DBNullDec(dt_new.Rows(T).Item(fieldName)) & If(projectWhereSql <> "", " AND " & projectWhereSql, "")
                     End If

@@ -376,7 +376,7 @@ Public Class frmIncomingCommunication
 
                 For Each row As DataRow In tb.Rows
 
-                    cn_from_to = CType(DBNullStr(row("from_to")), String)
+                    cn_from_to = DBNullStr(row("from_to"))
                     If cn_from_to <> "" Then
 
                         If cn_from_to.Contains("<") And cn_from_to.Contains(">") Then
@@ -534,7 +534,7 @@ Public Class frmIncomingCommunication
 
                 For Each r As DataRow In dt.Rows
                     ' MailDelete receives the names without extension.
-                    fn = System.IO.Path.GetFileNameWithoutExtension(CType(DBNullStr(r("file_name")), String))
+                    fn = System.IO.Path.GetFileNameWithoutExtension(DBNullStr(r("file_name")))
                     files.Add(fn)
                 Next
 

@@ -12,11 +12,8 @@ Public Class frmBusinessSpace
             If TM.PrimaryKeyValue = "" Then
             End If
 
-            Dim lngCommand As Long
-
-            lngCommand = TM.Command(TransactionManager.CommandType.Save)
             ' A negative result means the save failed, so the dialog stays open.
-            If lngCommand < 0 Then
+            If TM.Command(TransactionManager.CommandType.Save) < 0 Then
                 Exit Sub
             End If
 

@@ -90,8 +90,6 @@ Public Class frmCalendarScheduler
     Private Sub SC_EditAppointmentFormShowing(sender As Object, e As DevExpress.XtraScheduler.AppointmentFormEventArgs) Handles SC.EditAppointmentFormShowing
         Dim Frm As frmCalendar = Nothing
         Try
-            Dim Msg As String = ""
-
             Frm = New frmCalendar
             ' Handled replaces the built-in edit form in every case.
             e.Handled = True
@@ -109,8 +107,7 @@ Public Class frmCalendarScheduler
                 ' The row is reloaded under its new key before the add. CLng throws on an empty
                 ' key, and the Catch reports it.
                 If e.DialogResult = Windows.Forms.DialogResult.OK AndAlso SS.Appointments.IsNewAppointment(e.Appointment) Then
-                    Msg = Frm.TM.PrimaryKeyValue
-                    UpdateAppointment(e.Appointment, CLng(Msg))
+                    UpdateAppointment(e.Appointment, CLng(Frm.TM.PrimaryKeyValue))
                     SS.Appointments.Add(e.Appointment)
                 End If
             Else

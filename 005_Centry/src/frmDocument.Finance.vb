@@ -108,10 +108,9 @@ Partial Public Class frmDocument
                 ' The log entry is written before the delete runs, so a failed delete still leaves
                 ' a log entry.
                 CreateEventLog(DataObjectType.DocumentTransaction, eActionMode.DELETE, DataID, TM.PrimaryKeyValue, "case")
-                Dim nResult As Integer = Common.DeleteDataRow(CurrentDebtTable, DataID.ToString, "")
                 ' The first failed delete ends the loop. Rows already deleted stay deleted, the
                 ' remaining rows stay, and the total is not recalculated.
-                If nResult <= 0 Then
+                If Common.DeleteDataRow(CurrentDebtTable, DataID.ToString, "") <= 0 Then
                     Exit Sub
                 End If
                 FinanceDebtView.DeleteRow(RowIndex)
@@ -224,8 +223,7 @@ Partial Public Class frmDocument
             For Each DataID In IdList
                 RowIndex = GetGridViewRowIndex(FinancePaymentView, DataID, "id")
                 CreateEventLog(DataObjectType.DocumentTransaction, eActionMode.DELETE, DataID, TM.PrimaryKeyValue, "case")
-                Dim nResult As Integer = Common.DeleteDataRow(CurrentPaymentTable, DataID.ToString, "")
-                If nResult <= 0 Then
+                If Common.DeleteDataRow(CurrentPaymentTable, DataID.ToString, "") <= 0 Then
                     Exit Sub
                 End If
                 FinancePaymentView.DeleteRow(RowIndex)
@@ -281,10 +279,7 @@ Partial Public Class frmDocument
                 SaveData(False)
             End If
 
-            Dim data As String()
-            data = GetStringArray(TM.PrimaryKeyValue)
-
-            PrintSystem.mdlPrint.DocumentPrint(data, DocumentGrupaType.CASE, True, Nothing)
+            PrintSystem.mdlPrint.DocumentPrint(GetStringArray(TM.PrimaryKeyValue), DocumentGrupaType.CASE, True, Nothing)
         Catch ex As Exception
             Errors.Message(ex, True)
         End Try

@@ -46,10 +46,9 @@ Public Class frmDocumentData
             actionMode = eActionMode.INSERT
         End If
 
-        Dim res As Integer = TM.Command(TransactionManager.CommandType.Save)
         ' A negative result means the save failed; the dialog stays open and no log entry is
         ' written.
-        If res < 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) < 0 Then
             Exit Sub
         End If
 

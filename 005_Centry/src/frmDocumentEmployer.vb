@@ -35,9 +35,7 @@ Public Class frmDocumentEmployer
         If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
 
             Dim personId As Long
-            Dim personIdVal As Object
-            personIdVal = mdlVariables.Common.GetSingleValue(TM.TableViewName, "person_id", TM.PrimaryKeyValue, "", "")
-            If Long.TryParse(personIdVal.ToString(), personId) Then
+            If Long.TryParse(mdlVariables.Common.GetSingleValue(TM.TableViewName, "person_id", TM.PrimaryKeyValue, "", "").ToString(), personId) Then
                 CreateEventLog(DataObjectType.PersonEmployer, action, CType(TM.PrimaryKeyValue, Long), personId, "person")
             Else
                 ' Without a readable person_id the entry is logged unlinked, with 0.

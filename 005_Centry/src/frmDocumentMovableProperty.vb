@@ -15,10 +15,8 @@ Public Class frmDocumentMovableProperty
         If Not (TM.PrimaryKeyValue = "") Then mode = eActionMode.UPDATE Else mode = eActionMode.INSERT
 
 
-        Dim returnValue As Long = TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save)
-
         ' A negative result leaves the dialog open without logging.
-        If returnValue >= 0 Then
+        If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) >= 0 Then
 
             Dim person_id As Long
 

@@ -15,7 +15,6 @@ Public Class frmDocumentTariff
         End If
         ' With a tariff chosen, the free-text name is cleared so the row keeps only tariff_id.
         If Tariff.IdExists Then TariffName.Text = ""
-        Dim Success As Integer
         Dim actionMode As eActionMode
         ' An empty primary key means a new row, so the save is logged as an insert.
         If TM.PrimaryKeyValue <> "" Then
@@ -23,8 +22,7 @@ Public Class frmDocumentTariff
         Else
             actionMode = eActionMode.INSERT
         End If
-        Success = TM.Command(TransactionManager.CommandType.Save)
-        If Success >= 0 Then
+        If TM.Command(TransactionManager.CommandType.Save) >= 0 Then
             Dim CaseId As Long
             ' document_id is read back after the save; if it does not parse, the log entry gets 0
             ' and no parent type.

@@ -371,8 +371,7 @@ Public Class frmInputInvoice
     End Sub
 
     Private Sub TM_TM_Post_Bind(ByVal source As Object, ByVal e As ObdaBex.Database.TransactionManager.DataSetEventArgs) Handles TM.TM_Post_Bind
-        Dim PKV As String = TM.PrimaryKeyValue
-        If PKV <> "" Then
+        If TM.PrimaryKeyValue <> "" Then
             GetPayments()
 
             '// Get total payment

@@ -3,7 +3,7 @@ Imports Centry
 Imports Xunit
 
 ''' <summary>
-''' Statistics, analysis, the database upgrade and printing (issue 19): the calculations these
+''' Statistics, analysis, the database upgrade and printing: the calculations these
 ''' make on the rows they are given, without a server.
 ''' </summary>
 Public Class AdminCalculationTests

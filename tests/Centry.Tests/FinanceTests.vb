@@ -3,7 +3,7 @@ Imports Centry
 Imports Xunit
 
 ''' <summary>
-''' Finance (issue 19): the invoice's line and total sums with their taxes, the input invoice's
+''' Finance: the invoice's line and total sums with their taxes, the input invoice's
 ''' amounts, the invoice list's totals, the tariff's kind of value and the interest rate entry.
 ''' </summary>
 Public Class FinanceTests

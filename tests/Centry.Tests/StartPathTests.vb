@@ -2,7 +2,7 @@ Imports System.IO
 Imports Centry
 Imports Xunit
 
-' The start path of Centry (issue 15): the licence check on the refusing CryptoLicensing stand-in, the loader's
+' The start path of Centry: the licence check on the refusing CryptoLicensing stand-in, the loader's
 ' arguments, the server list kept between starts, the application functions and the error window.
 ' Modal windows are closed by a timer that runs inside their message loop, so no test waits on one.
 Public Class StartPathTests

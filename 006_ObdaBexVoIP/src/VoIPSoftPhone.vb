@@ -799,7 +799,7 @@ Public Class VoIPSoftPhone
             If ServerAddresses.Length = 4 Then
                 For Each adapter As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces()
                     Select Case adapter.NetworkInterfaceType
-                        Case NetworkInterfaceType.Ethernet, NetworkInterfaceType.Ppp, CType(53, NetworkInterfaceType), NetworkInterfaceType.GigabitEthernet, NetworkInterfaceType.Wireless80211, NetworkInterfaceType.VeryHighSpeedDsl, NetworkInterfaceType.FastEthernetFx, NetworkInterfaceType.FastEthernetT, NetworkInterfaceType.Ethernet3Megabit
+                        Case NetworkInterfaceType.Ethernet, NetworkInterfaceType.Ppp, CType(Enumerators.NetworkInterfaceTypeExtension.VirtualAdapter, NetworkInterfaceType), NetworkInterfaceType.GigabitEthernet, NetworkInterfaceType.Wireless80211, NetworkInterfaceType.VeryHighSpeedDsl, NetworkInterfaceType.FastEthernetFx, NetworkInterfaceType.FastEthernetT, NetworkInterfaceType.Ethernet3Megabit
                             For Each ip As UnicastIPAddressInformation In adapter.GetIPProperties().UnicastAddresses
                                 ' Only IPv4 unicast addresses are considered.
                                 If ip.Address.AddressFamily = Sockets.AddressFamily.InterNetwork Then

@@ -436,8 +436,7 @@ Public Class ElreVexChooserControl
     End Sub
 
     Private Sub PopUpEdit_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PopUpEdit.KeyDown
-        If e.KeyCode = 121 Then
-            'F10
+        If e.KeyCode = Keys.F10 Then
             If Not bPopupActive AndAlso ElreVexEnabled Then PopUpEdit.ShowPopup()
         End If
     End Sub
@@ -1071,7 +1070,7 @@ Public Class ElreVexChooserControl
     End Sub
 
     Private Sub View_KeyDown(sender As Object, e As KeyEventArgs) Handles View.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             DataSelected()
         End If
     End Sub
@@ -1103,8 +1102,8 @@ Public Class ElreVexChooserControl
     End Sub
 
     Private Sub Grid_KeyDown(sender As Object, e As KeyEventArgs) Handles Grid.KeyDown
-        ' 116 is F5. The refresh only reacts while the popup is open.
-        If e.KeyCode = 116 AndAlso bPopupActive Then
+        ' The refresh only reacts while the popup is open.
+        If e.KeyCode = Keys.F5 AndAlso bPopupActive Then
             RefreshData()
         End If
     End Sub

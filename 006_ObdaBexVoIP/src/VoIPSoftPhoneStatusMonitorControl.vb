@@ -189,7 +189,7 @@ Public Class VoIPSoftPhoneStatusMonitorControl
 	''' <summary>
 	''' Handles CallEnded. CallState keeps its last value, so only the flags and line info change.
 	''' </summary>
-	Private Sub VoIPPhone_PhoneCallStateHasChanged(sender As Object, Stat As PhoneCallStat, CustomPhoneCallInfo As Object) Handles VoIPPhone.CallEnded
+	Private Sub VoIPPhone_CallEnded(sender As Object, Stat As PhoneCallStat, CustomPhoneCallInfo As Object) Handles VoIPPhone.CallEnded
 		InvokeGUIThread(
 			Sub()
 				ShowInfo()

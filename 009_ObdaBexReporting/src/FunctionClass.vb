@@ -25,8 +25,7 @@ Friend Class FunctionClass
             FileNamePart = fi.FullName
         End If
 
-        Dim xmlFileName As String = FileNamePart & ".xml"
-        Return xmlFileName
+        Return FileNamePart & ".xml"
     End Function
 
     ''' <summary>

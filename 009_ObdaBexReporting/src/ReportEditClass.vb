@@ -109,9 +109,8 @@ Public Class ReportEditClass
             Dim sampleRecord As Report = Nothing
             Dim reader As BinaryReader = New BinaryReader(File.OpenRead(FileXMLName))
             Dim buffer As Byte() = reader.ReadBytes(reader.BaseStream.Length)
-            Dim len As Long = buffer.Length
 
-            Dim memStream As New MemoryStream(buffer, 0, len)
+            Dim memStream As New MemoryStream(buffer, 0, buffer.Length)
             memStream.Position = 0
             sampleRecord = CType(objSerializer.Deserialize(memStream), Report)
 
@@ -388,9 +387,8 @@ Public Class ReportEditClass
                     Dim report As New XtraReport
                     Dim reader As BinaryReader = New BinaryReader(File.OpenRead(FileXMLName))
                     Dim buffer As Byte() = reader.ReadBytes(reader.BaseStream.Length)
-                    Dim len As Long = buffer.Length
 
-                    Dim memStream As New MemoryStream(buffer, 0, len)
+                    Dim memStream As New MemoryStream(buffer, 0, buffer.Length)
                     memStream.Position = 0
                     sampleRecord = CType(objSerializer.Deserialize(memStream), Report)
 

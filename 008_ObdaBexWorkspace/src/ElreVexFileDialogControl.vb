@@ -88,13 +88,13 @@ Public Class ElreVexFileDialogControl
 
                 Select Case ElreVexFileDialogStyle
                     Case Enumerators.ElreVexFileDialogStyleType.ObdaBexStyle
-                        Using Che As New ElreVexFileBrowse
-                            Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileOpen
-                            Che.ElreVexFilter = ElreVexFileFilter
-                            Che.ElreVexRootFolder = Root
+                        Using FileBrowse As New ElreVexFileBrowse
+                            FileBrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.FileOpen
+                            FileBrowse.ElreVexFilter = ElreVexFileFilter
+                            FileBrowse.ElreVexRootFolder = Root
                             ' Cancelling leaves EditValue unchanged.
-                            If Che.ShowDialog <> DialogResult.OK Then Exit Sub
-                            NomeFile = Che.ElreVexSelectedFile
+                            If FileBrowse.ShowDialog <> DialogResult.OK Then Exit Sub
+                            NomeFile = FileBrowse.ElreVexSelectedFile
                         End Using
                     Case Enumerators.ElreVexFileDialogStyleType.SystemStyle
                         Using DialogoFile As New OpenFileDialog
@@ -129,13 +129,13 @@ Public Class ElreVexFileDialogControl
             Case Enumerators.ElrevexFileDialogControlType.FolderSelection
                 Select Case ElreVexFileDialogStyle
                     Case Enumerators.ElreVexFileDialogStyleType.ObdaBexStyle
-                        Using Che As New ElreVexFileBrowse
-                            Che.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.BrowseFolder
+                        Using FileBrowse As New ElreVexFileBrowse
+                            FileBrowse.ElreVexDialogType = Enumerators.ElreVexFileBrowserDialogTypeEnum.BrowseFolder
                             ' Folder selection passes the property as is, without the trimming and
                             ' trailing backslash applied for files.
-                            Che.ElreVexRootFolder = ElreVexFileRootFolder
-                            If Che.ShowDialog <> DialogResult.OK Then Exit Sub
-                            EditValue = Che.ElreVexSelectedFolder
+                            FileBrowse.ElreVexRootFolder = ElreVexFileRootFolder
+                            If FileBrowse.ShowDialog <> DialogResult.OK Then Exit Sub
+                            EditValue = FileBrowse.ElreVexSelectedFolder
                         End Using
                     Case Enumerators.ElreVexFileDialogStyleType.SystemStyle
                         Using DialogoCartella As New FolderBrowserDialog

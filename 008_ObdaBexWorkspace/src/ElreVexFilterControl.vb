@@ -298,7 +298,7 @@ Partial Public Class ElreVexFilterControl
         LevelCollection = New Collection()
 
 
-        Dim exRowLegth As Integer = 0
+        Dim editorHeight As Integer = 0
         Dim exFormat As String = ""
         Dim filterFieldIndex As Integer = 0
         ' After the loop, FlowLayout points at the panel of the highest level built, which is what
@@ -378,7 +378,7 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(textEdit)
                                 textEdit.Left = filterF.LabelWidth
                                 textEdit.Top = 0
-                                exRowLegth = textEdit.Height
+                                editorHeight = textEdit.Height
 
                                 FilterControls.Add(New FilterControlsClass(filterF, textEdit, filterF.Compare1))
 
@@ -408,7 +408,7 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(checkEdit)
                                 checkEdit.Left = filterF.LabelWidth
                                 checkEdit.Top = 0
-                                exRowLegth = checkEdit.Height
+                                editorHeight = checkEdit.Height
 
                                 FilterControls.Add(New FilterControlsClass(filterF, checkEdit, filterF.Compare1))
 
@@ -429,7 +429,7 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(dateedit)
                                 dateedit.Left = filterF.LabelWidth
                                 dateedit.Top = 0
-                                exRowLegth = dateedit.Height
+                                editorHeight = dateedit.Height
                                 FilterControls.Add(New FilterControlsClass(filterF, dateedit, filterF.Compare1))
 
                                 ' In a range, the dash sits 2 px after the first editor and the
@@ -458,7 +458,7 @@ Partial Public Class ElreVexFilterControl
                                     root.Controls.Add(dateeditL)
                                     dateeditL.Left = filterF.LabelWidth + dateedit.Width + 10
                                     dateeditL.Top = 0
-                                    exRowLegth = dateeditL.Height
+                                    editorHeight = dateeditL.Height
 
                                     root.Width = dateeditL.Left + dateeditL.Width + 5
                                     ' The second editor is registered with Compare2 and RangeIndex
@@ -485,7 +485,7 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(numedit)
                                 numedit.Left = filterF.LabelWidth
                                 numedit.Top = 0
-                                exRowLegth = numedit.Height
+                                editorHeight = numedit.Height
                                 FilterControls.Add(New FilterControlsClass(filterF, numedit, filterF.Compare1))
 
                                 If filterF.RangedValue Then
@@ -510,7 +510,7 @@ Partial Public Class ElreVexFilterControl
                                     root.Controls.Add(numeditL)
                                     numeditL.Left = filterF.LabelWidth + numedit.Width + 10
                                     numeditL.Top = 0
-                                    exRowLegth = numeditL.Height
+                                    editorHeight = numeditL.Height
 
                                     root.Width = numeditL.Left + numeditL.Width + 5
                                     FilterControls.Add(New FilterControlsClass(filterF, numeditL, filterF.Compare2, 2))
@@ -541,7 +541,7 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(chooser)
                                 chooser.Left = filterF.LabelWidth
                                 chooser.Top = 0
-                                exRowLegth = chooser.Height
+                                editorHeight = chooser.Height
                                 FilterControls.Add(New FilterControlsClass(filterF, chooser, filterF.Compare1))
 
                             Case Enumerators.ElreVexFilterColumnType.Custom
@@ -553,14 +553,14 @@ Partial Public Class ElreVexFilterControl
                                 root.Controls.Add(customobject)
                                 customobject.Left = filterF.LabelWidth
                                 customobject.Top = 0
-                                exRowLegth = customobject.Height
+                                editorHeight = customobject.Height
                                 customobject.Width = filterF.Width
                                 FilterControls.Add(New FilterControlsClass(filterF, customobject, filterF.Compare1))
                         End Select
 
                         ' Centres the caption on the editor height, and the division is rounded on
                         ' assignment. For example, a 13 px label beside a 20 px editor gets Top 4.
-                        fieldLabel.Top = Math.Abs(fieldLabel.Height - exRowLegth) / 2
+                        fieldLabel.Top = Math.Abs(fieldLabel.Height - editorHeight) / 2
                         FlowLayout.Controls.Add(root)
 
                     End If

@@ -100,9 +100,9 @@ Friend Class FunctionClass
     ''' Nothing is requested.
     ''' </summary>
     Friend Function GetCurrentReportDataDefinitionCollection(ByVal Col As Collection, ByVal report As XtraReport, Optional ByVal ReturnNullIfNotFound As Boolean = False) As ReportDataDefinitionCollection
-        For Each ab As ReportDataClass In Col
-            If ab.Report.Equals(report) Then
-                Return ab.DataDefinitionCollection
+        For Each reportData As ReportDataClass In Col
+            If reportData.Report.Equals(report) Then
+                Return reportData.DataDefinitionCollection
             End If
         Next
 

@@ -106,19 +106,19 @@ Public Class ReportEditClass
             Dim FileXMLName As String = Me.FuncClass.GetXMLNameFromFileName(ReportName)
 
             Dim objSerializer As New XmlSerializer(GetType(Report))
-            Dim sampleRecord As Report = Nothing
+            Dim record As Report = Nothing
             Dim reader As BinaryReader = New BinaryReader(File.OpenRead(FileXMLName))
             Dim buffer As Byte() = reader.ReadBytes(reader.BaseStream.Length)
 
             Dim memStream As New MemoryStream(buffer, 0, buffer.Length)
             memStream.Position = 0
-            sampleRecord = CType(objSerializer.Deserialize(memStream), Report)
+            record = CType(objSerializer.Deserialize(memStream), Report)
 
-            If sampleRecord.Report_layout Is Nothing Then
+            If record.Report_layout Is Nothing Then
                 Exit Sub
             End If
 
-            Dim cvt() As Byte = Convert.FromBase64String(sampleRecord.Report_layout)
+            Dim cvt() As Byte = Convert.FromBase64String(record.Report_layout)
 
             Dim report As New XtraReport
             Using receiveStream As New MemoryStream(cvt)
@@ -129,8 +129,8 @@ Public Class ReportEditClass
 
             If Me.DataSource Is Nothing Then
 
-                If sampleRecord.Report_data_definition IsNot Nothing Then
-                    Dim cvtDefinition() As Byte = Convert.FromBase64String(sampleRecord.Report_data_definition)
+                If record.Report_data_definition IsNot Nothing Then
+                    Dim cvtDefinition() As Byte = Convert.FromBase64String(record.Report_data_definition)
 
                     Dim DatadefinitionCollection As ReportDataDefinitionCollection
                     Dim bf As New BinaryFormatter()
@@ -282,11 +282,11 @@ Public Class ReportEditClass
             Dim CurrentDataTable As DataTable = Nothing
             Dim SQLQuery As String = ""
 
-            For Each DeltaDef As ReportDataDefinitionItem In col
-                SQLQuery = Trim(DeltaDef.SQLQuery)
+            For Each Definition As ReportDataDefinitionItem In col
+                SQLQuery = Trim(Definition.SQLQuery)
                 If SQLQuery <> "" Then
                     CurrentDataTable = Me.DatabaseConnection.GetDataTable(SQLQuery)
-                    CurrentDataTable.TableName = DeltaDef.Name
+                    CurrentDataTable.TableName = Definition.Name
                     ds.Tables.Add(CurrentDataTable)
                 End If
             Next
@@ -382,7 +382,7 @@ Public Class ReportEditClass
 
 
                     Dim objSerializer As New XmlSerializer(GetType(Report))
-                    Dim sampleRecord As Report = Nothing
+                    Dim record As Report = Nothing
 
                     Dim report As New XtraReport
                     Dim reader As BinaryReader = New BinaryReader(File.OpenRead(FileXMLName))
@@ -390,13 +390,13 @@ Public Class ReportEditClass
 
                     Dim memStream As New MemoryStream(buffer, 0, buffer.Length)
                     memStream.Position = 0
-                    sampleRecord = CType(objSerializer.Deserialize(memStream), Report)
+                    record = CType(objSerializer.Deserialize(memStream), Report)
 
-                    If sampleRecord.Report_layout Is Nothing Then
+                    If record.Report_layout Is Nothing Then
                         Exit Sub
                     End If
 
-                    Dim cvt() As Byte = Convert.FromBase64String(sampleRecord.Report_layout)
+                    Dim cvt() As Byte = Convert.FromBase64String(record.Report_layout)
 
                     Using receiveStream As New MemoryStream(cvt)
                         receiveStream.Position = 0
@@ -405,8 +405,8 @@ Public Class ReportEditClass
                     End Using
 
                     If Me.Datasource Is Nothing Then
-                        If sampleRecord.Report_data_definition IsNot Nothing Then
-                            Dim cvtDefinition() As Byte = Convert.FromBase64String(sampleRecord.Report_data_definition)
+                        If record.Report_data_definition IsNot Nothing Then
+                            Dim cvtDefinition() As Byte = Convert.FromBase64String(record.Report_data_definition)
 
                             Dim DatadefinitionCollection As ReportDataDefinitionCollection
                             Dim bf As New BinaryFormatter()

@@ -600,7 +600,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoSearchColumnIndex As Integer
         Public Property CaseSensitiveSearch As Boolean
         Public Property AllowNullInput As DefaultBoolean
-        Public Property ShowDropDown2 As Boolean
         Public Event ProcessNewValue As ProcessNewValueEventHandler
         Public Sub RaiseProcessNewValue(ByVal sender As Object, ByVal e As ProcessNewValueEventArgs)
             RaiseEvent ProcessNewValue(sender, e)
@@ -852,7 +851,6 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemPopupContainerEdit
         Inherits RepositoryItemPopupBase
         Public Property PopupControl As PopupContainerControl
-        Public Property ShowPopupShadow2 As Boolean
         Public Event QueryResultValue As QueryResultValueEventHandler
         Public Event QueryDisplayText As QueryDisplayTextEventHandler
         Public Sub RaiseQueryResultValue(ByVal sender As Object, ByVal e As QueryResultValueEventArgs)

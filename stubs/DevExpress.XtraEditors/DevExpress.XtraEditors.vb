@@ -397,7 +397,6 @@ Namespace DevExpress.XtraEditors
         End Property
         Public Property ErrorIcon As Image
         Public Property ErrorImageOptions As New EditorButtonImageOptions
-        Public Property CausesValidation2 As Boolean
         Public Property MenuManager As DevExpress.Utils.Menu.IDXMenuManager
         Public Property EnterMoveNextControl As Boolean
         Public Property [ReadOnly] As Boolean
@@ -438,9 +437,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Overridable Sub SelectAll()
         End Sub
-        Public Overridable Function CanFocus2() As Boolean
-            Return CanFocus
-        End Function
         ''' Applies the settings of Properties to the inner control; called whenever they change.
         Protected Friend Overridable Sub ApplyProperties()
             If _inner Is Nothing Then Return
@@ -1555,7 +1551,6 @@ Namespace DevExpress.XtraEditors
                 EditValue = value
             End Set
         End Property
-        Public Event Spin2 As EventHandler
     End Class
 
     ''' A number editor: the text reads as a Decimal rounded to Precision.
@@ -2817,7 +2812,6 @@ Namespace DevExpress.XtraEditors
                 _split.IsSplitterFixed = value
             End Set
         End Property
-        Public Property SplitterWidth2 As Integer
         Public Sub SwapPanels()
             Dim a = Panel1.Controls.Cast(Of Control).ToArray(), b = Panel2.Controls.Cast(Of Control).ToArray()
             Panel1.Controls.Clear() : Panel2.Controls.Clear() : Panel1.Controls.AddRange(b) : Panel2.Controls.AddRange(a)
@@ -2922,9 +2916,6 @@ Namespace DevExpress.XtraEditors
         Public Sub SelectAll()
             For i As Integer = 0 To Items.Count - 1 : SetSelected(i, True) : Next
         End Sub
-        Public Function IndexFromPoint2(ByVal p As Point) As Integer
-            Return IndexFromPoint(p)
-        End Function
     End Class
 
     ''' A list of images and texts over an owner-drawn Windows Forms ListBox.
@@ -3021,9 +3012,6 @@ Namespace DevExpress.XtraEditors
         End Sub
         Public Sub UnCheckAll()
             For i As Integer = 0 To MyBase.Items.Count - 1 : SetItemChecked(i, False) : Next
-        End Sub
-        Public Sub SetItemCheckState2(ByVal index As Integer, ByVal state As CheckState)
-            SetItemCheckState(index, state)
         End Sub
         ''' Raised after an item's check state changed, with the new state.
         Public Shadows Event ItemCheck As DevExpress.XtraEditors.Controls.ItemCheckEventHandler

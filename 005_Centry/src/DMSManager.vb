@@ -3,7 +3,7 @@ Imports Newtonsoft.Json
 Imports System.IO
 ''' <summary>
 ''' Every file call passes DMSClientData, which is only set when a Login response arrives in
-''' api_OnUploadEnded.
+''' DMSapi_OnUploadEnded.
 ''' </summary>
 Public Class DMSManager
     Private WithEvents DMSapi As ApiHelper
@@ -69,7 +69,7 @@ Public Class DMSManager
     ''' Enum.Parse throws for a method name not in Methods; the Catch below reports that in a
     ''' message box.
     ''' </summary>
-    Private Sub api_OnUploadEnded(sender As Object, e As ApiWebRequestArgs) Handles DMSapi.OnUploadEnded
+    Private Sub DMSapi_OnUploadEnded(sender As Object, e As ApiWebRequestArgs) Handles DMSapi.OnUploadEnded
         If e.Error Is Nothing AndAlso e.Response IsNot Nothing Then
             Try
                 Dim result = System.Text.Encoding.UTF8.GetString(e.Content)

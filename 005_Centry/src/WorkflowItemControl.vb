@@ -179,7 +179,7 @@ Public Class WorkflowItemControl
     End Class
 
 
-    Private Sub pnl_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseDown
+    Private Sub MainPanel_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseDown
         If Moveable = False And Sizeable = False Then Return
         If InSizableArea = False Then
             If MainPanel.IsOnCaption(e.Location) = True Then
@@ -198,7 +198,7 @@ Public Class WorkflowItemControl
         End If
     End Sub
 
-    Private Sub pnl_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseUp
+    Private Sub MainPanel_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseUp
         If Dragging = True Then
             Dragging = False
             ' The model gets the new position only on release, so a drag raises one update.
@@ -216,7 +216,7 @@ Public Class WorkflowItemControl
 
 
 
-    Private Sub pnl_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseMove
+    Private Sub MainPanel_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseMove
         If Dragging = True Then
             EndCursorPoint = Cursor.Position
             Dim NewPanelPoint As New Point
@@ -312,7 +312,7 @@ Public Class WorkflowItemControl
 
     End Sub
 
-    Private Sub pnl_MouseLeave(sender As Object, e As EventArgs) Handles MainPanel.MouseLeave
+    Private Sub MainPanel_MouseLeave(sender As Object, e As EventArgs) Handles MainPanel.MouseLeave
         ' Reset the cursor when leaving, or a resize cursor stays after the mouse exits.
         Me.Cursor = Cursors.Default
     End Sub

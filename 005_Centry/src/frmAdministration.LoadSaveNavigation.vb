@@ -179,7 +179,7 @@ Partial Public Class frmAdministration
     Private Sub chkProjectAllowDelete_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProjectAllowDelete.CheckedChanged
         Visibility()
     End Sub
-    Private Sub chkProjectUsePass_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProjectUserPass.CheckedChanged
+    Private Sub chkProjectUserPass_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkProjectUserPass.CheckedChanged
         Visibility()
     End Sub
     Private Sub barBtnClose_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnClose.ItemClick

@@ -627,7 +627,7 @@ Public Class frmAnalysis
         End If
     End Sub
 
-    Private Sub SurveyStatisticsView_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles viewSurveyStatistics.SelectionChanged
+    Private Sub viewSurveyStatistics_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles viewSurveyStatistics.SelectionChanged
         GetInfo()
     End Sub
 

@@ -919,7 +919,7 @@ Public Class frmAnalysisBI
         Me.Close()
     End Sub
 
-    Private Sub pb_save_layout_as_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_save_as.ItemClick
+    Private Sub pb_save_as_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_save_as.ItemClick
         Dim f As New frmAnalysisBILayoutSave
         f.Controls("txt_layout_name").Text = LayoutName
         f.Controls("memo_layout_description").Text = LayoutDescription

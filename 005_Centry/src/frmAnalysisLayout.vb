@@ -636,7 +636,7 @@ Public Class frmAnalysisLayout
         Print()
     End Sub
 
-    Private Sub barBtnExport_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnPrintMenuExportCsv.ItemClick, barBtnPrintMenuExportXls.ItemClick, barBtnPrintMenuExportPdf.ItemClick
+    Private Sub barBtnExport_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnPrintMenuExportCsv.ItemClick, barBtnPrintMenuExportXls.ItemClick, barBtnPrintMenuExportPdf.ItemClick
         ' The menu item's caption is the action key, so the captions ".CSV", ".XLS" and ".PDF"
         ' must match the Case labels in PrintAnalysis exactly. Renaming one makes its click do
         ' nothing.

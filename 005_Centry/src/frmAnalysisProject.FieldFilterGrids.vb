@@ -387,7 +387,7 @@ Partial Public Class frmAnalysisProject
 
     End Sub
 
-    Private Sub barBtnFieldCopyFilter_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnContextFieldCopyFilterAll.ItemClick, barBtnFieldMenuCopyFilterAll.ItemClick
+    Private Sub barBtnFieldCopyFilterAll_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnContextFieldCopyFilterAll.ItemClick, barBtnFieldMenuCopyFilterAll.ItemClick
 
         Dim dr As DataRow
         Dim bFlag As Boolean
@@ -415,7 +415,7 @@ Partial Public Class frmAnalysisProject
         End If
     End Sub
 
-    Private Sub barBtnFilterCopyField_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnContextFilterCopyFieldAll.ItemClick, barBtnFilterMenuCopyFileldAll.ItemClick
+    Private Sub barBtnFilterCopyFieldAll_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBtnContextFilterCopyFieldAll.ItemClick, barBtnFilterMenuCopyFileldAll.ItemClick
         Dim dr As DataRow
         Dim bFlag As Boolean
         If Me.viewProjectFilter.DataRowCount > 0 Then

@@ -241,7 +241,7 @@ Public Class frmCustomReminderForm
         End Try
     End Sub
 
-    Private Sub CustomReminderForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmCustomReminderForm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error Resume Next
 
         ' Cancelling every user close request keeps this instance alive so OnReminderAlert can show it
@@ -259,7 +259,7 @@ Public Class frmCustomReminderForm
         End If
     End Sub
 
-    Private Sub CustomReminderForm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub frmCustomReminderForm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
     End Sub
 
     Private Sub pb_otvori_Click(sender As System.Object, e As System.EventArgs) Handles pb_otvori.Click

@@ -119,7 +119,7 @@ Partial Public Class frmDocumentExport
         UnselectField()
     End Sub
 
-    Private Sub BarButtonSave_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarBtnSave.ItemClick
+    Private Sub BarBtnSave_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarBtnSave.ItemClick
         SaveTemplate(False)
     End Sub
 

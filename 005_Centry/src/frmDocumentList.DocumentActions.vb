@@ -357,7 +357,7 @@ Partial Public Class frmDocumentList
 
     End Sub
 
-    Private Sub barBtnExport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles barBtnExport.ItemClick, barBtnContextExportSel.ItemClick
+    Private Sub barBtnExport_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles barBtnExport.ItemClick, barBtnContextExportSel.ItemClick
         If Me.viewSelectedDocuments.DataRowCount > 0 Then
             Dim projectids() As String
             projectids = mdlFunctions.GetGridViewListArray(Me.viewSelectedDocuments, "project_id", False)
@@ -373,12 +373,12 @@ Partial Public Class frmDocumentList
         End If
 
     End Sub
-    Private Sub barBtnSelectedClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles barBtnSelectedClear.ItemClick
+    Private Sub barBtnSelectedClear_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles barBtnSelectedClear.ItemClick
         ' Clear removes all rows outright, so no Deleted rows remain for CheckRowExists to skip.
         dtSelected.Clear()
     End Sub
 
-    Private Sub barBtnSelectedNewProject_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles barBtnSelectedNewProject.ItemClick
+    Private Sub barBtnSelectedNewProject_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles barBtnSelectedNewProject.ItemClick
         Dim frm As New frmNewProjectFromDocument
         Dim arrValues() As String
         arrValues = mdlFunctions.GetGridViewListArray(Me.viewSelectedDocuments, "id", False)

@@ -645,7 +645,7 @@ Public Class frmIncomingCommunication
         Dim pt As Point = View.GridControl.PointToClient(MousePosition)
         DoRowDoubleClick(pt)
     End Sub
-    Private Sub CommunicationView_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles View.MouseDown
+    Private Sub View_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles View.MouseDown
         ' The menu acts on the current selection, and a right click does not select the row under
         ' the cursor.
         If e.Button = Windows.Forms.MouseButtons.Right Then
@@ -653,7 +653,7 @@ Public Class frmIncomingCommunication
         End If
     End Sub
 
-    Private Sub CommunicationView_CustomUnboundColumnData(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles View.CustomUnboundColumnData
+    Private Sub View_CustomUnboundColumnData(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles View.CustomUnboundColumnData
 
         Dim drv As DataRowView = TryCast(e.Row, DataRowView)
 

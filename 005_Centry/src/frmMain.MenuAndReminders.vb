@@ -140,7 +140,7 @@ Partial Public Class frmMain
         ShowWorkflow()
     End Sub
 
-    Private Sub pb_menu_data_processing_document_create_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_menu_case.ItemClick
+    Private Sub pb_menu_case_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_menu_case.ItemClick
         ShowDocuments()
     End Sub
 
@@ -392,7 +392,7 @@ Partial Public Class frmMain
         GetReminderData()
     End Sub
 
-    Private Sub VoIPPanel2_ClosingPanel(sender As Object, e As DevExpress.XtraBars.Docking.DockPanelCancelEventArgs) Handles VoIPPanel.ClosingPanel
+    Private Sub VoIPPanel_ClosingPanel(sender As Object, e As DevExpress.XtraBars.Docking.DockPanelCancelEventArgs) Handles VoIPPanel.ClosingPanel
         VoIPPanel.Hide()
         e.Cancel = True
     End Sub

@@ -175,7 +175,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub VoIPPhone_PhoneLineStatusChanged(sender As Object, Registered As Boolean, PhoneLineInformation As String) Handles VoIPPhone.PhoneRegistrationChanged
+    Private Sub VoIPPhone_PhoneRegistrationChanged(sender As Object, Registered As Boolean, PhoneLineInformation As String) Handles VoIPPhone.PhoneRegistrationChanged
         On Error Resume Next
 
         ' The registration event can arrive off the UI thread. IsDisposed is checked inside the

@@ -187,7 +187,7 @@ Public Class frmMediaCommunication
     End Sub
 
 
-    Private Sub View_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles DocumentView.PopupMenuShowing
+    Private Sub DocumentView_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles DocumentView.PopupMenuShowing
         ' InRow is False for a right-click on a header or empty area. The menu still opens, but
         ' only with the send item disabled.
         Dim _InRow As Boolean = e.HitInfo.InRow

@@ -184,7 +184,7 @@ Partial Public Class frmMediaMail
         Return value
     End Function
 
-    Private Sub pb_info_data_add_Click(sender As Object, e As EventArgs) Handles pb_data_add.Click
+    Private Sub pb_data_add_Click(sender As Object, e As EventArgs) Handles pb_data_add.Click
         Try
 
             ' Free typing is used when forwarding or when there is no person. Otherwise a new

@@ -111,7 +111,7 @@ Public Class frmMediaSMS
 
 #Region "PersonNote data add"
 
-    Private Sub pb_info_data_add_Click(sender As Object, e As EventArgs) Handles pb_data_add.Click
+    Private Sub pb_data_add_Click(sender As Object, e As EventArgs) Handles pb_data_add.Click
 
         Try
             ' This local shadows the PersonDataId property, so the default number passed in stays

@@ -77,7 +77,7 @@ Public Class frmNewProjectFromDocument
             End If
         End If
     End Sub
-    Private Sub template_project_id_OnIdChanged(source As Object, e As EventArgs) Handles TemplateProjectID.OnIdChanged
+    Private Sub TemplateProjectID_OnIdChanged(source As Object, e As EventArgs) Handles TemplateProjectID.OnIdChanged
         If Not TemplateProjectID.ID Is Nothing Then
             Dim sql As String = "SELECT * FROM project WHERE id=" & CLng(TemplateProjectID.ID).ToString
             Dim dr As DataRow

@@ -13,7 +13,7 @@ Public Class frmPhoneBookList
     Private CurrentOrderBy As String = ""
     Private PrintName As String = ""
 
-    Private Sub frmStatusList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPhoneBookList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DatabaseLayer = Common
         ' Default cap of 50 rows until the user picks another.
         SearchMax.Text = "50"

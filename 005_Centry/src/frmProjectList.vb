@@ -65,7 +65,7 @@ Public Class frmProjectList
 #End Region
 
 #Region "Load"
-    Private Sub frmGroupsList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProjectList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The item order matters: index 0 ("Svi") is the default here and is restored by the clear
         ' button.
         SearchActive.Properties.Items.AddRange(New String() {"Svi", "Da", "Ne"})
@@ -503,12 +503,12 @@ Public Class frmProjectList
         SearchOrganization.Text = ""
     End Sub
 
-    Private Sub pb_export_cases_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_export_documents.ItemClick
+    Private Sub pb_export_documents_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles pb_export_documents.ItemClick
         ExportDocuments()
 
     End Sub
 
-    Private Sub popupmenuExportCases_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles popupmenuExportDocuments.ItemClick
+    Private Sub popupmenuExportDocuments_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles popupmenuExportDocuments.ItemClick
         ExportDocuments()
     End Sub
 

@@ -281,7 +281,7 @@ Partial Public Class frmProjectNew
         Common.CommitTransaction()
     End Sub
 
-    Private Sub frmProject_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProjectNew_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         With dtDelNodes.Columns
             .Add("id")
             .Add("object_type")

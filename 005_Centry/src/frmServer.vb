@@ -74,7 +74,7 @@ Public Class frmServer
         Return txt
     End Function
 
-    Private Sub pb_save_Click(sender As System.Object, e As System.EventArgs) Handles pb_spremi.Click
+    Private Sub pb_spremi_Click(sender As System.Object, e As System.EventArgs) Handles pb_spremi.Click
         Try
             SaveXML(False)
             ' Setting OK closes the dialog. The caller then reads XMLDefinition.

@@ -598,7 +598,7 @@ Public Class frmStatisticsCommunication
     End Sub
 
 
-    Private Sub CommunicationView_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles View.CustomDrawCell
+    Private Sub View_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles View.CustomDrawCell
         ' Only the displayed text is flattened to one line. The underlying body value keeps its
         ' line breaks.
         If e.Column.FieldName = "body" Then

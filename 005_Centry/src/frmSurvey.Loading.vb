@@ -227,17 +227,17 @@ Partial Public Class frmSurvey
         Next
     End Sub
 
-    Private Sub dtDocContact_RowChanged(sender As Object, e As DataRowChangeEventArgs) Handles dtChooseItems.RowChanged
+    Private Sub dtChooseItems_RowChanged(sender As Object, e As DataRowChangeEventArgs) Handles dtChooseItems.RowChanged
         CheckForChanges()
     End Sub
-    Private Sub dtDocContact_RowDeleted(sender As Object, e As DataRowChangeEventArgs) Handles dtChooseItems.RowDeleted
+    Private Sub dtChooseItems_RowDeleted(sender As Object, e As DataRowChangeEventArgs) Handles dtChooseItems.RowDeleted
         CheckForChanges()
     End Sub
     ''' <summary>
     ''' TableNewRow fires on NewRow, before the row is in Rows, so the new name appears only when
     ''' RowChanged fires on Add.
     ''' </summary>
-    Private Sub dtDocContact_TableNewRow(sender As Object, e As DataTableNewRowEventArgs) Handles dtChooseItems.TableNewRow
+    Private Sub dtChooseItems_TableNewRow(sender As Object, e As DataTableNewRowEventArgs) Handles dtChooseItems.TableNewRow
         CheckForChanges()
     End Sub
 

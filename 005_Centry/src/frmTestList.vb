@@ -436,7 +436,7 @@ Public Class frmTestList
     End Property
 
     'Iniciraj podatke forme pri pozivanju forme
-    Private Sub frmStatusList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTestList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Podesi veze
         MyBase.DatabaseLayer = mdlVariables.Common
 
@@ -747,7 +747,7 @@ Public Class frmTestList
 
 #Region "Events"
     'Novi zapis iz pretraživanja
-    Private Sub frmProjectList_ElreVexOnEditWindowPositioning(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef EditForm As ObdaBex.Workspace.ElreVexEditForm, ID As Object) Handles MyBase.ElreVexOnEditWindowPositioning
+    Private Sub frmTestList_ElreVexOnEditWindowPositioning(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, ByRef EditForm As ObdaBex.Workspace.ElreVexEditForm, ID As Object) Handles MyBase.ElreVexOnEditWindowPositioning
         Dim tabid As String = ""
         ' With no ID the tabbed window gets an empty tab id.
         If ID IsNot Nothing Then tabid = ID.ToString()
@@ -755,7 +755,7 @@ Public Class frmTestList
     End Sub
 
     'Osvježavanje i selektiranje podataka u pregledu
-    Private Sub frmProjectList_ElreVexOnItemChanged(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles MyBase.ElreVexOnItemChanged
+    Private Sub frmTestList_ElreVexOnItemChanged(sender As Object, e As ObdaBex.Workspace.Classes.ElreVexEventArgs, id As Object, newdata As Boolean) Handles MyBase.ElreVexOnItemChanged
         ' Ids of zero or less are ignored.
         If id <= 0 Then Exit Sub
         Dim nRowIndex As Integer

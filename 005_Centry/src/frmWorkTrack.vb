@@ -155,7 +155,7 @@ Public Class frmWorkTrack
         End Try
     End Sub
 
-    Private Sub frmWorkTrack_DoubleClick(sender As Object, e As EventArgs) Handles gcWorkTrack.DoubleClick  'Row double click function
+    Private Sub gcWorkTrack_DoubleClick(sender As Object, e As EventArgs) Handles gcWorkTrack.DoubleClick  'Row double click function
         Try
 
             Dim pt As Point = gvWorkTrack.GridControl.PointToClient(Control.MousePosition)

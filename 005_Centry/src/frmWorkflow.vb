@@ -133,7 +133,7 @@ Public Class frmWorkflow
         CreateEventLog(DataObjectType.Workflow, actMode, CLng(TM.PrimaryKeyValue), 0, "")
     End Sub
 
-    Private Sub Naziv_EditValueChanged(sender As Object, e As EventArgs) Handles WorkflowName.EditValueChanged
+    Private Sub WorkflowName_EditValueChanged(sender As Object, e As EventArgs) Handles WorkflowName.EditValueChanged
         Info()
     End Sub
 

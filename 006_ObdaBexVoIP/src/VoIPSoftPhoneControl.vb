@@ -350,7 +350,7 @@ Public Class VoIPSoftPhoneControl
         )
     End Sub
 
-    Private Sub VoIPPhone_PhoneLineStatusChanged(sender As Object, Registered As Boolean, state As Enumerators.PhoneLineState) Handles VoIPPhone.PhoneRegistrationChanged
+    Private Sub VoIPPhone_PhoneRegistrationChanged(sender As Object, Registered As Boolean, state As Enumerators.PhoneLineState) Handles VoIPPhone.PhoneRegistrationChanged
 
         On Error Resume Next
 

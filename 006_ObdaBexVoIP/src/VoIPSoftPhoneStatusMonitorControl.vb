@@ -175,7 +175,7 @@ Public Class VoIPSoftPhoneStatusMonitorControl
 	End Sub
 
 
-	Private Sub VoIPPhone_PhoneLineStatusChanged(sender As Object, Registered As Boolean, PhoneLineState As Enumerators.PhoneLineState) Handles VoIPPhone.PhoneRegistrationChanged
+	Private Sub VoIPPhone_PhoneRegistrationChanged(sender As Object, Registered As Boolean, PhoneLineState As Enumerators.PhoneLineState) Handles VoIPPhone.PhoneRegistrationChanged
 		On Error Resume Next
 
 		InvokeGUIThread(

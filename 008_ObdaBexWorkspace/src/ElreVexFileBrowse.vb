@@ -349,7 +349,7 @@ Public Class ElreVexFileBrowse
 
     End Function
     '------------------------------------------------------------------------------------------------------
-    Private Sub frmFileBrowse_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ElreVexFileBrowse_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Visibility()
         ' The caption is moved to the top, because it replaces the tree and grid when no root is
         ' set.

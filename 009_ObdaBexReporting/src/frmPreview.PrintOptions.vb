@@ -60,7 +60,7 @@ Partial Friend Class frmPreview
 
     End Sub
 
-    Private Sub frmPrintForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPreview_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' These captions must be set before the Duplex and Collation assignments below,
         ' because those setters copy the item caption into the button text. Moving them later

@@ -65,7 +65,7 @@ Public Class ElreVexComboBoxEdit
             ' Returns Nothing when there is no data source, no selection or a selection not built
             ' from a row.
             If DataSource Is Nothing OrElse SelectedItem Is Nothing OrElse TypeOf SelectedItem IsNot DataItem Then Return Nothing
-            Return If(CType(SelectedItem, DataItem).Value Is Nothing, Nothing, CType(SelectedItem, DataItem).Value.ToString)
+            Return CType(SelectedItem, DataItem).Value?.ToString
         End Get
         Set(ByVal value As String)
             ' Nothing clears the selection. Matching compares string forms ignoring case, so "abc"

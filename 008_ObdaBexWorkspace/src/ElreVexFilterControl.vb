@@ -1262,8 +1262,10 @@ Partial Public Class ElreVexFilterControl
         For Each fcontrol As FilterControlsClass In FilterControls
             filterfcObject = fcontrol.FilterObject
 
-            If maxtHeight < filterfcObject.Bottom + filterfcObject.Parent.Top + filterfcObject.Parent.Parent.Top Then
-                maxtHeight = filterfcObject.Bottom + filterfcObject.Parent.Top + filterfcObject.Parent.Parent.Top
+            ' The editor's bottom edge in the scroll panel: it sits in its field's panel inside its level's panel.
+            Dim editorBottom As Integer = filterfcObject.Bottom + filterfcObject.Parent.Top + filterfcObject.Parent.Parent.Top
+            If maxtHeight < editorBottom Then
+                maxtHeight = editorBottom
             End If
         Next
         Return maxtHeight

@@ -8,7 +8,7 @@ Public Class frmDocumentType
 
         ' On a negative result nothing is logged and the dialog stays open.
         If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
-        CreateEventLog(DataObjectType.DebtorStatus, ActionMode, CLng(TM.PrimaryKeyValue), 0, "")
+        CreateEventLog(DataObjectType.DocumentType, ActionMode, CLng(TM.PrimaryKeyValue), 0, "")
 
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub

@@ -29,7 +29,7 @@ Public Class frmDocumentationType
 
         ' A negative result leaves the dialog open and logs nothing.
         If TM.Command(ObdaBex.Database.TransactionManager.CommandType.SAVE) >= 0 Then
-            mdlFunctions.CreateEventLog(mdlEnumerators.DataObjectType.Action, ActionMode, CLng(TM.PrimaryKeyValue), 0L, "")
+            mdlFunctions.CreateEventLog(mdlEnumerators.DataObjectType.DocumentationType, ActionMode, CLng(TM.PrimaryKeyValue), 0L, "")
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
 

@@ -173,7 +173,7 @@ Public Class PersonCaseControl
                     ' The total covers only the loaded rows, so it follows the project filter. For
                     ' example, rows of 150 and 75 show "225.00", since n2 gives two decimals with
                     ' group separators.
-                    full_debt += DBNullLong(dr("current_debt"))
+                    full_debt += DBNullDec(dr("current_debt"))
                 Next
             End If
             LabelDebt.Text = Format(full_debt, "n2")

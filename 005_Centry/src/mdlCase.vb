@@ -55,7 +55,7 @@ Module mdlCase
             Case DelayType.TimeDelay
                 params(2).Value = DocumentDelay.DelayMinute
                 params(3).Value = DocumentDelay.DelayHour
-                params(4).Value = DocumentDelay.DelayHour
+                params(4).Value = DocumentDelay.DelayDay
             Case DelayType.DateDelay
                 params(1).Value = DocumentDelay.DelayDate
         End Select

@@ -255,46 +255,48 @@ Public Class frmAnalysis
         If treeList.FocusedNode.HasChildren Then
             GetChildNodesToDelete(treeList.FocusedNode)
             treeList.LockReloadNodes()
-            For index As Integer = 0 To dtDelNodes.Rows.Count - 1
-                If dtDelNodes.Rows.Count <= 0 Then Exit For
-                countID = CInt(dtDelNodes.Rows(index)("id"))
+            Try
+                For index As Integer = 0 To dtDelNodes.Rows.Count - 1
+                    If dtDelNodes.Rows.Count <= 0 Then Exit For
+                    countID = CInt(dtDelNodes.Rows(index)("id"))
 
-                treeNode = New TreeListDelete(countID)
-                ' Each node is found again by its id. TreeListDelete collects the matches, and
-                ' Collection is one-based, so hasTab(1) is the first match.
+                    treeNode = New TreeListDelete(countID)
+                    ' Each node is found again by its id. TreeListDelete collects the matches, and
+                    ' Collection is one-based, so hasTab(1) is the first match.
+                    treeList.NodesIterator.DoOperation(treeNode)
+                    hasTab = treeNode._Col
+
+                    treeList.DeleteNode(CType(hasTab(1), DevExpress.XtraTreeList.Nodes.TreeListNode))
+
+                    ' Field and filter rows are removed before the bi_project row. The loop stops at
+                    ' the first failed row delete, and rows already removed stay removed.
+                    Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & dtDelNodes.Rows(index)("id"))
+                    Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & dtDelNodes.Rows(index)("id"))
+                    If Common.DeleteDataRow("bi_project", CStr(dtDelNodes.Rows(index)("id")), "") <= 0 Then
+                        Exit Sub
+                    End If
+                Next
+
+                treeList.FocusedNode = treeList.Nodes.Item(nodeIndex)
+                treeNode = New TreeListDelete(folderID)
                 treeList.NodesIterator.DoOperation(treeNode)
                 hasTab = treeNode._Col
 
                 treeList.DeleteNode(CType(hasTab(1), DevExpress.XtraTreeList.Nodes.TreeListNode))
 
-                ' Field and filter rows are removed before the bi_project row. The loop stops at
-                ' the first failed row delete, and rows already removed stay removed.
-                Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & dtDelNodes.Rows(index)("id"))
-                Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & dtDelNodes.Rows(index)("id"))
-                If Common.DeleteDataRow("bi_project", CStr(dtDelNodes.Rows(index)("id")), "") <= 0 Then
-                    Exit Sub
-                End If
-            Next
-
-            treeList.FocusedNode = treeList.Nodes.Item(nodeIndex)
-            treeNode = New TreeListDelete(folderID)
-            treeList.NodesIterator.DoOperation(treeNode)
-            hasTab = treeNode._Col
-
-            treeList.DeleteNode(CType(hasTab(1), DevExpress.XtraTreeList.Nodes.TreeListNode))
-
-            Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & folderID)
-            Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & folderID)
-            If Common.DeleteDataRow("bi_project", folderID.ToString(), "") > 0 Then
+                Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & folderID)
+                Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & folderID)
+                Common.DeleteDataRow("bi_project", folderID.ToString(), "")
+            Finally
                 treeList.UnlockReloadNodes()
-            End If
+            End Try
         Else
             treeList.DeleteSelectedNodes()
 
             Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & folderID)
             Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & folderID)
 
-            If Common.DeleteDataRow("bi_project", folderID.ToString(), "") <= 0 Then
+            If Common.DeleteDataRow("bi_project", folderID.ToString(), "") > 0 Then
                 CreateEventLog(DataObjectType.Analysis, eActionMode.DELETE, folderID, 0L, "")
             End If
         End If

@@ -33,15 +33,6 @@ Public Class frmAnalysisBILayout
                 Exit Sub
             End If
 
-            ' Compared by display text. Only existing views are cleared, as a new one has no
-            ' stored layouts.
-            If TemplateID.Text <> LayoutTemplate And TM.PrimaryKeyValue <> "" Then
-                ' Quotes in the key are doubled so it stays a single SQL string literal.
-                Dim str As String = "UPDATE Bi_Layout SET grid_layout = null, chart_layout = null WHERE id = '" + TM.PrimaryKeyValue.Replace("'", "''") + "'"
-                Common.ExecuteSQL(str)
-            End If
-
-
             LabelGroupStatus.Visible = False
 
             Dim actionMode As eActionMode
@@ -55,6 +46,14 @@ Public Class frmAnalysisBILayout
 
             ' A negative result stops here, with no log entry and the dialog left open.
             If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
+
+            ' Compared by display text. Only existing views are cleared, as a new one has no
+            ' stored layouts, and only once the view itself is saved.
+            If TemplateID.Text <> LayoutTemplate And actionMode = eActionMode.UPDATE Then
+                ' Quotes in the key are doubled so it stays a single SQL string literal.
+                Dim str As String = "UPDATE Bi_Layout SET grid_layout = null, chart_layout = null WHERE id = '" + TM.PrimaryKeyValue.Replace("'", "''") + "'"
+                Common.ExecuteSQL(str)
+            End If
 
             CreateEventLog(DataObjectType.BILayout, actionMode, TM.PrimaryKeyValue, 0, "")
 

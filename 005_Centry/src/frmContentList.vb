@@ -88,9 +88,9 @@ Public Class frmContentList
             ' The new record's content_type_id is preset to the type picked in the chooser dialog.
             id = EditRecord(frmC, Nothing, Nothing, New String() {"content_type_id", CStr(contentTypeId.Value)})
             If id.HasValue Then
-                ' A row is added to the grid only while a type is selected, because without one
-                ' the grid has no columns.
-                If ContentType.ID.HasValue Then
+                ' A row is added to the grid only while the new document's type is the one listed,
+                ' because the grid has that type's columns (and none while no type is selected).
+                If ContentType.ID.HasValue AndAlso ContentType.ID.Value = contentTypeId.Value Then
                     CreateGridRow(gcContent, Nothing, sQuery, id.Value, eActionMode.INSERT, "")
                     gvContent.ClearSelection()
                     ' The new row is found by its id so that it can be selected and focused.

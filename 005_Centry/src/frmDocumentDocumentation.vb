@@ -2,10 +2,10 @@ Public Class frmDocumentDocumentation
 
 #Region "Methods"
 
-    Private Sub Save(Optional SaveAndContinue As Boolean = False)
+    Private Function Save(Optional SaveAndContinue As Boolean = False) As Boolean
         If DocumentationType.IdExists = False Then
             MsgBox("Odredite vrstu dokumentacije.", MsgBoxStyle.Critical)
-            Return
+            Return False
         End If
 
         Dim ActionMode As eActionMode
@@ -33,8 +33,10 @@ Public Class frmDocumentDocumentation
             If SaveAndContinue = True AndAlso Not TM Is Nothing Then
                 TM.Command(ObdaBex.Database.TransactionManager.CommandType.[New])
             End If
+            Return True
         End If
-    End Sub
+        Return False
+    End Function
 
     Private ReadOnly Property IsNew() As Boolean
         Get
@@ -66,8 +68,7 @@ Public Class frmDocumentDocumentation
     End Sub
 
     Private Sub pb_save_Click(sender As System.Object, e As System.EventArgs) Handles pb_save.Click
-        Save()
-        Me.DialogResult = Windows.Forms.DialogResult.OK
+        If Save() Then Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub pb_save_continue_Click(sender As System.Object, e As System.EventArgs) Handles pb_save_continue.Click

@@ -73,6 +73,15 @@ Public Class CasesFormTests
         End Using
     End Sub
 
+    <Fact> Public Sub CaseDocumentation_SaveWithoutAType_KeepsTheDialogOpen()
+        Using guard As New ModalGuard, form As New frmDocumentDocumentation
+            form.Show()
+            Click(Find(Of Button)(form, "pb_save"))
+            Assert.Single(guard.Shown)
+            Assert.Equal(DialogResult.None, form.DialogResult)
+        End Using
+    End Sub
+
     <Fact> Public Sub WorkTrackMultiEntry_TakesEveryDayOfTheRange_OrItsWorkingDays()
         ' Friday 1 March to Monday 4 March 2024.
         Assert.Equal(4, frmWorkTrackMultiEntry.WorkDates(#3/1/2024#, #3/4/2024#, False).Count)

@@ -96,19 +96,23 @@ Public Class frmInputInvoiceList
                 Dim dParams() As DatabaseLayerParameter = Nothing
                 AddDabaseLayerParameter(dParams, "input_invoice_id", DatabaseLayerDBType.Number, iID)
                 ' Payments are removed before the head row so no payment is left for a deleted
-                ' invoice.
+                ' invoice, in one transaction with it so an invoice that stays keeps its payments.
+                Common.BeginTransaction()
                 Dim sSql As String = "DELETE FROM input_invoice_payment WHERE input_invoice_id = @input_invoice_id"
                 Common.ExecuteSQL(sSql, dParams)
 
                 ' When a head row is not deleted, the loop stops and the remaining selected
                 ' invoices stay, while the earlier ones remain deleted.
                 If Common.DeleteDataRow("input_invoice_head", iID.ToString, "") <= 0 Then
+                    Common.RollbackTransaction()
                     Exit Sub
                 End If
+                Common.CommitTransaction()
 
                 gvInputInvoice.DeleteRow(iRowIndex)
             Next iID
         Catch ex As Exception
+            Common.RollbackTransaction()
             Errors.Message(ex, True)
         End Try
     End Sub

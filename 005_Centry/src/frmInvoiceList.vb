@@ -309,7 +309,9 @@ Public Class frmInvoiceList
                     Dim DLPs As DatabaseLayerParameter() = Nothing
 
                     'CISTI PLACANJA
-
+                    ' Payments, body lines, the tariff links and the head row go in one
+                    ' transaction, so an invoice whose head row stays keeps them all.
+                    Common.BeginTransaction()
                     AddDabaseLayerParameter(DLPs, "invoice_head_id", DatabaseLayerDBType.Number, lngIHDeleteID)
                     Dim sDM As String = "DELETE FROM invoice_payment WHERE invoice_head_id = @invoice_head_id"
                     Common.ExecuteSQL(sDM, DLPs)
@@ -330,10 +332,12 @@ Public Class frmInvoiceList
                     ' refreshed.
                     If Common.DeleteDataRow("invoice_head", lngIHDeleteID.ToString, "") > 0 Then
 
+                        Common.CommitTransaction()
                         gvInvoice.DeleteRow(intRow)
 
                     Else
 
+                        Common.RollbackTransaction()
                         Exit Sub
 
                     End If
@@ -347,6 +351,7 @@ Public Class frmInvoiceList
 
         Catch ex As Exception
 
+            Common.RollbackTransaction()
             Errors.Message(ex, True)
 
         End Try

@@ -37,12 +37,6 @@ Public Class frmPersonList
 
             Dim cPar As DatabaseLayerParameter() = Nothing
 
-            If DataCheckRequested.Checked Then
-                AddDabaseLayerParameter(cPar, "data_check_requested", DatabaseLayerDBType.Boolean, True)
-                sWhere &= " AND data_check_requested=@data_check_requested "
-            End If
-
-
             ' Spaces become %, so "ana kos" gives @name "ana%kos": the words in that order with
             ' anything between. Only the SearchAll clause uses @name.
             AddDabaseLayerParameter(cPar, "name", DatabaseLayerDBType.String, sName.Replace(" ", "%"))
@@ -66,7 +60,14 @@ Public Class frmPersonList
             End If
 
             If SearchAll.Checked Then
-                sWhere &= " OR address LIKE '%' + @name + '%' OR city_name LIKE '%' + @name + '%' OR phone_preview LIKE '%' + @name + '%'"
+                ' The name clause and these three are kept in one parenthesis, so the AND filters
+                ' below apply to every match.
+                sWhere = " OR (" & Mid(sWhere, 4) & " OR address LIKE '%' + @name + '%' OR city_name LIKE '%' + @name + '%' OR phone_preview LIKE '%' + @name + '%')"
+            End If
+
+            If DataCheckRequested.Checked Then
+                AddDabaseLayerParameter(cPar, "data_check_requested", DatabaseLayerDBType.Boolean, True)
+                sWhere &= " AND data_check_requested=@data_check_requested "
             End If
 
             If Trim(SearchCase.Text) <> "" Then

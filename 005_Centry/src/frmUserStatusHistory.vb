@@ -42,8 +42,12 @@ Public Class frmUserStatusHistory
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         ' Each tick starts a fresh thread so the two queries don't block the UI. All table and
-        ' grid changes happen later, inside Invoke.
-        Dim bw2 As Thread = New Thread(AddressOf GetUserStatuses)
+        ' grid changes happen later, inside Invoke. The timer waits until that merge, so one fetch
+        ' at a time uses the connection, and the query and its parameters are taken here, on the
+        ' UI thread that Trazi changes them on.
+        Timer1.Stop()
+        Dim query As String = sSql, parameters As DatabaseLayerParameter() = p
+        Dim bw2 As Thread = New Thread(Sub() GetUserStatuses(query, parameters))
         bw2.Start()
 
         ' The first tick fires 100 ms after load. Every later refresh waits 3000 ms unless Trazi
@@ -57,9 +61,9 @@ Public Class frmUserStatusHistory
         bInitialized = True
     End Sub
 
-    Private Sub GetUserStatuses()
-        Dim dt As DataTable = con.GetDataTable(sSql, p)
-        Dim dtStatusUsers = con.GetDataTable(sSQL2, p)
+    Private Sub GetUserStatuses(query As String, parameters As DatabaseLayerParameter())
+        Dim dt As DataTable = con.GetDataTable(query, parameters)
+        Dim dtStatusUsers = con.GetDataTable(sSQL2, parameters)
 
         If Not bInitialized Then
             ' Clone copies only the schema, so the bound tables start empty. The merge below fills
@@ -141,6 +145,7 @@ Public Class frmUserStatusHistory
                        Next
                        If Not bFound Then dtStatusUserNUmber.ImportRow(dr)
                    Next
+                   Timer1.Start()
                End Sub)
 
     End Sub

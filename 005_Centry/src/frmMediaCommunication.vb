@@ -119,6 +119,10 @@ Public Class frmMediaCommunication
                 Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                CurrentQuery = "SELECT * FROM vwCommunication"
+                CurrentTable = "communication"
+                CurrentWhere = "type='SMS'"
+                CurrentOrderBy = "send_received"
             Case MediaType.VOICE_MESSAGE
                 Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
@@ -126,8 +130,15 @@ Public Class frmMediaCommunication
                 Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
+                CurrentQuery = "SELECT * FROM vwCommunication"
+                CurrentTable = "communication"
+                CurrentWhere = "type='VOICE'"
+                CurrentOrderBy = "send_received"
             Case MediaType.PHONE_CALL
-
+                CurrentQuery = "SELECT * FROM vwCommunication"
+                CurrentTable = "communication"
+                CurrentWhere = "type='CALL'"
+                CurrentOrderBy = "send_received"
         End Select
     End Sub
 

@@ -50,7 +50,7 @@ Friend Class FunctionClass
         DataDefinitions = Nothing
         If record.Report_data_definition IsNot Nothing Then
             Using definition As New MemoryStream(Convert.FromBase64String(record.Report_data_definition))
-                DataDefinitions = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(definition), ReportDataDefinitionCollection)
+                DataDefinitions = CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter() With {.Binder = New ReportDataDefinitionBinder()}.Deserialize(definition), ReportDataDefinitionCollection)
             End Using
         End If
         Return rep

@@ -133,7 +133,7 @@ Public Class ReportEditClass
                     Dim cvtDefinition() As Byte = Convert.FromBase64String(record.Report_data_definition)
 
                     Dim DatadefinitionCollection As ReportDataDefinitionCollection
-                    Dim bf As New BinaryFormatter()
+                    Dim bf As New BinaryFormatter() With {.Binder = New ReportDataDefinitionBinder()}
 
                     Using receiveDefinitionStream As New MemoryStream(cvtDefinition)
                         receiveDefinitionStream.Position = 0
@@ -409,7 +409,7 @@ Public Class ReportEditClass
                             Dim cvtDefinition() As Byte = Convert.FromBase64String(record.Report_data_definition)
 
                             Dim DatadefinitionCollection As ReportDataDefinitionCollection
-                            Dim bf As New BinaryFormatter()
+                            Dim bf As New BinaryFormatter() With {.Binder = New ReportDataDefinitionBinder()}
 
                             Using receiveDefinitionStream As New MemoryStream(cvtDefinition)
                                 receiveDefinitionStream.Position = 0

@@ -181,7 +181,7 @@ Public Class WorkflowItemControl
 
     Private Sub MainPanel_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MainPanel.MouseDown
         If Moveable = False And Sizeable = False Then Return
-        If InSizableArea = False Then
+        If InSizableArea = False AndAlso Moveable = True Then
             If MainPanel.IsOnCaption(e.Location) = True Then
                 Dragging = True
                 StartCursorPoint = Cursor.Position

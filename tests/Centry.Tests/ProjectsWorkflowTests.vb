@@ -63,6 +63,20 @@ Public Class ProjectsWorkflowTests
         End Using
     End Sub
 
+    <Fact> Public Sub StartStep_NotMovableButSizeable_StaysPutWhenItsCaptionIsDragged()
+        Dim start = Steps()(0)
+        start.Width = 200 : start.Height = 100 : start.Moveable = False
+        Using control As New WorkflowItemControl With {.WorkflowItem = start, .Location = New Point(10, 10)}
+            Dim onCaption As New MouseEventArgs(MouseButtons.Left, 1, 50, 5, 0)
+            For Each handler In {"MainPanel_MouseDown", "MainPanel_MouseMove", "MainPanel_MouseUp"}
+                If handler = "MainPanel_MouseMove" Then Cursor.Position = Cursor.Position + New Size(30, 20)
+                GetType(WorkflowItemControl).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {control.MainPanel, onCaption})
+            Next
+            Assert.Equal(New Point(10, 10), control.Location)
+            Assert.Equal(0, start.X)
+        End Using
+    End Sub
+
     <Fact> Public Sub ItemTypeCodes_RoundTrip_AndUnknownCodesAreCustom()
         For Each t As mdlEnumerators.WorkflowItemTypeType In [Enum].GetValues(GetType(mdlEnumerators.WorkflowItemTypeType))
             Assert.Equal(t, mdlWorkflow.WorkflowItemCode2Type(mdlWorkflow.WorkflowItemType2Code(t)))

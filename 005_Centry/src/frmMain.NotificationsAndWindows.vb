@@ -298,7 +298,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub LoginVisibility()
-        pb_login.Enabled = ((Trim(username.Text) <> "") OrElse (Trim(password.Text) = ""))
+        pb_login.Enabled = ((Trim(username.Text) <> "") AndAlso (Trim(password.Text) <> ""))
     End Sub
 
     Private Sub username_EditValueChanged(sender As Object, e As EventArgs) Handles username.EditValueChanged
@@ -310,8 +310,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub password_KeyDown(sender As Object, e As KeyEventArgs) Handles password.KeyDown
-        ' Enter in the password box signs in only when the user name is not blank.
-        If e.KeyCode = Keys.Enter AndAlso Trim(username.Text) <> "" Then
+        ' Enter in the password box signs in only when both the user name and the password are filled.
+        If e.KeyCode = Keys.Enter AndAlso Trim(username.Text) <> "" AndAlso Trim(password.Text) <> "" Then
             Login()
         End If
     End Sub

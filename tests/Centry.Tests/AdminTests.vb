@@ -336,6 +336,20 @@ Public Class MainWindowJobTests
         Assert.Equal({"frmErrorMessage"}, modals)
     End Sub
 
+    <Fact> Public Sub LoginButton_WaitsForBothUserNameAndPassword()
+        Dim keptName As String = _main.username.Text
+        Try
+            _main.username.Text = "ana" : _main.password.Text = ""
+            Assert.False(_main.pb_login.Enabled)
+            _main.username.Text = "" : _main.password.Text = "tajna"
+            Assert.False(_main.pb_login.Enabled)
+            _main.username.Text = "ana"
+            Assert.True(_main.pb_login.Enabled)
+        Finally
+            _main.username.Text = keptName : _main.password.Text = ""
+        End Try
+    End Sub
+
     <Fact> Public Sub DatabaseUpgradeAtLogin_AsksSqlServerForTheGroupsStillToRun()
         Assert.Throws(Of SqlClient.SqlException)(Sub() Call New DatabaseUpdater().CheckDatabaseUpgrade())
     End Sub

@@ -270,9 +270,10 @@ Public Class frmPrintPreview
        ByVal e As PrintDocumentEventArgs)
 
 
-        ' Copies and duplex are applied to the print document when printing starts, because the
-        ' printing system creates that document only at that moment.
+        ' Copies, collation and duplex are applied to the print document when printing starts,
+        ' because the printing system creates that document only at that moment.
         e.PrintDocument.PrinterSettings.Copies = Me.PrintCopies
+        e.PrintDocument.PrinterSettings.Collate = Collation = PrintCollationType.Collated
 
 
         ' duplexna ponuda

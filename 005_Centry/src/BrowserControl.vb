@@ -476,7 +476,7 @@ Public Class BrowserControl
                 Dim dtDirectories As DataTable = Common.GetDataTable(query)
                 dtDirectories = RemoveDataTableDBNull(dtDirectories)
                 For Each item As DataRow In dtDirectories.Rows
-                    newNode = Me.TL.AppendNode(New Object() {path + "\" + item("subpath").ToString, item("broj").ToString & IIf(item("protivnik_naziv") <> "", " - " & item("protivnik_naziv"), ""), Nothing, Nothing, "", "FOLDER", "", "", ""}, pNode)
+                    newNode = Me.TL.AppendNode(New Object() {"CASE\" + item("file_path").ToString, item("case_id").ToString & IIf(item("name") <> "", " - " & item("name"), ""), Nothing, Nothing, "", "FOLDER", "", "", ""}, pNode)
                     newNode.HasChildren = True
                     newNode.Tag = True
                 Next

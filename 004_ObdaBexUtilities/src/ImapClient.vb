@@ -361,8 +361,8 @@ Public Class ImapClient
 
             UID = UID.Trim()
             CT = CommandType.FetchMail
-            ' BODY without PEEK makes the server set \Seen on the message.
-            SendCommand(commandTag.ToString() & " UID FETCH " & UID & " (body[header.fields (Message-ID)])")
+            ' PEEK leaves the \Seen flag unchanged.
+            SendCommand(commandTag.ToString() & " UID FETCH " & UID & " (BODY.PEEK[HEADER.FIELDS (Message-ID)])")
             Return Response()
         Catch ex As Exception
             Return Nothing

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Net.Mail
+Imports System.Net.Sockets
 Imports ObdaBex.Utilities
 Imports Xunit
 
@@ -150,8 +151,8 @@ Public Class MailServerTests
     End Sub
 
     ''' <summary>
-    ''' Another session reads two of three mails after A's SELECT, so Dovecot tells A of their \Seen
-    ''' flags in untagged FETCH lines within its UID SEARCH reply: A still lists each mail once.
+    ''' Another session marks two of three mails read after A's SELECT, so Dovecot tells A of their
+    ''' \Seen flags in untagged FETCH lines within its UID SEARCH reply: A still lists each mail once.
     ''' </summary>
     <Fact> Public Sub ImapListing_AfterAnotherSessionReadMails_ListsEachMailOnce()
         Dim User As String = NewUser()
@@ -161,16 +162,44 @@ Public Class MailServerTests
         Dim A As New ImapClient(Host, User, MailServer.Password, False, ImapPort)
         Assert.True(A.Login())
         A.SelectInbox()
-        Dim Other As New ImapClient(Host, User, MailServer.Password, False, ImapPort)
-        Assert.True(Other.Login())
-        Other.SelectInbox()
-        Other.GetMessageIDs("1")
-        Other.GetMessageIDs("2")
-        Other.Disconnect()
+        ImapReply(User, "UID STORE 1:2 +FLAGS (\Seen)")
 
         Assert.Equal({"1", "2", "3"}, A.GetMailList(False).Cast(Of EMail).Select(Function(m) m.UniqueID))
         A.Disconnect()
     End Sub
+
+    ''' <summary>
+    ''' Listing the ids reads no mail: an unread mail stays unread on the server.
+    ''' </summary>
+    <Fact> Public Sub ImapIdListing_LeavesUnreadMailUnread()
+        Dim User As String = NewUser()
+        Deliver(User, PlainMail(User, "Unread", "b"))
+
+        Assert.Single(Incoming(EMailType.IMAP, User).ReceiveEmailIDs())
+
+        Assert.Contains("* SEARCH 1" & vbLf, ImapReply(User, "UID SEARCH UNSEEN"))
+    End Sub
+
+    ''' <summary>
+    ''' Sends Command in a session of its own with User's INBOX selected and returns its reply lines.
+    ''' </summary>
+    Private Shared Function ImapReply(User As String, Command As String) As String
+        Dim Reply As String = ""
+        Using Client As New TcpClient(Host, ImapPort), Stream As NetworkStream = Client.GetStream(),
+              Reader As New StreamReader(Stream), Writer As New StreamWriter(Stream) With {.NewLine = vbCrLf, .AutoFlush = True}
+            Reader.ReadLine()
+            For Each Request In {"a LOGIN " & User & " " & MailServer.Password, "b SELECT INBOX", "c " & Command}
+                Writer.WriteLine(Request)
+                Reply = ""
+                Dim Line As String
+                Do
+                    Line = Reader.ReadLine()
+                    Reply &= Line & vbLf
+                Loop Until Line Is Nothing OrElse Line.StartsWith(Request.Substring(0, 2))
+            Next
+        End Using
+        Return Reply
+    End Function
 
     ''' <summary>
     ''' A mail made by EncodeMail and read back by the POP3 client keeps the attachment's bytes,

@@ -94,6 +94,11 @@ Public Class frmMediaCommunication
     Private Sub Visiblity()
         ' Columns are cleared first so each switch rebuilds the grid from an empty column set.
         MediaView.Columns.Clear()
+        ' These four fields are what MediaSearch builds its statement from. Every medium reads
+        ' vwCommunication; each case below sets its type filter, literal SQL text, not a parameter.
+        CurrentQuery = "SELECT * FROM vwCommunication"
+        CurrentTable = "communication"
+        CurrentOrderBy = "send_received"
         Select Case Me.Media
             Case MediaType.EMAIL
                 Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
@@ -105,12 +110,7 @@ Public Class frmMediaCommunication
                 Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
 
-                ' These four fields are what MediaSearch builds its statement from; the type
-                ' filter is literal SQL text, not a parameter.
-                CurrentQuery = "SELECT * FROM vwCommunication"
-                CurrentTable = "communication"
                 CurrentWhere = "type='MAIL'"
-                CurrentOrderBy = "send_received"
             Case MediaType.SMS
                 Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
@@ -119,10 +119,7 @@ Public Class frmMediaCommunication
                 Call AddViewColumn(MediaView, "Poruka", "body", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                CurrentQuery = "SELECT * FROM vwCommunication"
-                CurrentTable = "communication"
                 CurrentWhere = "type='SMS'"
-                CurrentOrderBy = "send_received"
             Case MediaType.VOICE_MESSAGE
                 Call AddViewColumn(MediaView, "Osoba", "document_name", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Smjer", "direction", 100, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
@@ -130,15 +127,9 @@ Public Class frmMediaCommunication
                 Call AddViewColumn(MediaView, "Pošiljatelj/primatelj", "from_to", 200, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Obrađen", "processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
                 Call AddViewColumn(MediaView, "Datum obrade", "date_processed", 80, True, GridViewColumnType.Text, "", "", DevExpress.XtraGrid.ColumnSortMode.Default, 0)
-                CurrentQuery = "SELECT * FROM vwCommunication"
-                CurrentTable = "communication"
                 CurrentWhere = "type='VOICE'"
-                CurrentOrderBy = "send_received"
             Case MediaType.PHONE_CALL
-                CurrentQuery = "SELECT * FROM vwCommunication"
-                CurrentTable = "communication"
                 CurrentWhere = "type='CALL'"
-                CurrentOrderBy = "send_received"
         End Select
     End Sub
 

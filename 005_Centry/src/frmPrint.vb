@@ -180,12 +180,11 @@ Public Class frmPrint
             Select Case t.Duplex
                 Case Printing.Duplex.Simplex
                     Duplex = PrintDuplexType.OneSided
-                ' Vertical maps to short-edge and Horizontal to long-edge, which matches the
-                ' captions set in Load.
+                ' Vertical is the flip on the long edge and Horizontal the one on the short edge.
                 Case Printing.Duplex.Vertical
-                    Duplex = PrintDuplexType.BothSidedShortEdge
-                Case Printing.Duplex.Horizontal
                     Duplex = PrintDuplexType.BothSidedLongEdge
+                Case Printing.Duplex.Horizontal
+                    Duplex = PrintDuplexType.BothSidedShortEdge
             End Select
 
             Select Case t.Collate

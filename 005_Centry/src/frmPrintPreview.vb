@@ -134,15 +134,15 @@ Public Class frmPrintPreview
             Dim settings As New System.Drawing.Printing.PrinterSettings
             settings.PrinterName = _SelectedPrinter
             ' Only these three duplex values are matched. Any other value from the driver leaves
-            ' Duplex unchanged. Vertical maps to short edge and Horizontal to long edge, the same
+            ' Duplex unchanged. Vertical maps to long edge and Horizontal to short edge, the same
             ' pairing PrintingSystem_StartPrint uses in reverse.
             Select Case settings.Duplex
                 Case System.Drawing.Printing.Duplex.Simplex
                     Duplex = PrintDuplexType.OneSided   ' No duplex
                 Case System.Drawing.Printing.Duplex.Vertical
-                    Duplex = PrintDuplexType.BothSidedShortEdge
-                Case System.Drawing.Printing.Duplex.Horizontal
                     Duplex = PrintDuplexType.BothSidedLongEdge
+                Case System.Drawing.Printing.Duplex.Horizontal
+                    Duplex = PrintDuplexType.BothSidedShortEdge
             End Select
             If settings.Collate = True Then
                 Collation = PrintCollationType.Collated
@@ -281,9 +281,9 @@ Public Class frmPrintPreview
             Case PrintDuplexType.OneSided
                 e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Simplex
             Case PrintDuplexType.BothSidedShortEdge
-                e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Vertical
-            Case PrintDuplexType.BothSidedLongEdge
                 e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Horizontal
+            Case PrintDuplexType.BothSidedLongEdge
+                e.PrintDocument.PrinterSettings.Duplex = System.Drawing.Printing.Duplex.Vertical
         End Select
 
 

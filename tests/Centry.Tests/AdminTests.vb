@@ -99,14 +99,17 @@ Public Class AdminCalculationTests
         End Try
     End Sub
 
-    <Fact> Public Sub PrintPreview_UncollatedChoice_ReachesThePrintDocument()
+    <Fact> Public Sub PrintPreview_UncollatedAndLongEdgeChoices_ReachThePrintDocument()
         Using preview As New frmPrintPreview With {.PrintCopies = 3}
             Dim document As New Printing.PrintDocument
             document.PrinterSettings.Collate = True
             GetType(frmPrintPreview).GetMethod("collation_uncollated_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, Nothing})
+            GetType(frmPrintPreview).GetMethod("duplex_both_horizontal_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, Nothing})
             GetType(frmPrintPreview).GetMethod("PrintingSystem_StartPrint", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, New DevExpress.XtraPrinting.PrintDocumentEventArgs(document)})
             Assert.Equal(3S, document.PrinterSettings.Copies)
             Assert.False(document.PrinterSettings.Collate)
+            ' Vertical is the flip on the long edge.
+            Assert.Equal(Printing.Duplex.Vertical, document.PrinterSettings.Duplex)
         End Using
     End Sub
 

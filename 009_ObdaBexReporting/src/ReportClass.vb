@@ -46,6 +46,8 @@ Public Class ReportClass
     Public Property FolderBrowserEnabled As Boolean = True
     Private Property ReportType As ReportTypeType = ReportTypeType.Report
     Private ReportForm As frmPreview = Nothing
+    ' The form is created once, so its handlers are attached once however often it is filled.
+    Private ReportFormHandlersAdded As Boolean = False
     Private WithEvents ReportEdit As ReportEditClass
     Private DatabaseConnection As DatabaseLayer
     Private FuncClass As New FunctionClass
@@ -165,7 +167,8 @@ Public Class ReportClass
         Return ReportForm
     End Function
     Private Sub AddReportFormHandlers()
-        If ReportForm IsNot Nothing Then
+        If ReportForm IsNot Nothing AndAlso Not ReportFormHandlersAdded Then
+            ReportFormHandlersAdded = True
             AddHandler ReportForm.OnExport, AddressOf OnExport
             AddHandler ReportForm.OnPrintClick, AddressOf OnPrint
             AddHandler ReportForm.OnReportChanged, AddressOf OnReportChanged

@@ -238,6 +238,19 @@ Public Class ReportingTests
         End Using
     End Sub
 
+    <Fact> Public Sub PrintObjectCollection_CalledTwice_PrintsOnceAClick()
+        Dim report As New ReportClass()
+        report.PrintObjectCollection(SurveyGrid())
+        Dim f = CType(report.PrintObjectCollection(SurveyGrid()), frmPreview)
+        Dim prints As Integer = 0
+        AddHandler CType(f.TabPrintControl.TabPages(0).Tag, PrintingSystem).StartPrint, Sub(s, e) AddHandler e.PrintDocument.BeginPrint, Sub(d, p)
+                                                                                                                                          prints += 1
+                                                                                                                                          p.Cancel = True
+                                                                                                                                      End Sub
+        UI.Click(f.pb_print)
+        Assert.Equal(1, prints)
+    End Sub
+
     <Theory>
     <InlineData(Variables.ElreVexDuplexType.BothSidedShortEdge, Variables.ElreVexCollationType.Uncollated, 3, Duplex.Horizontal, False)>
     <InlineData(Variables.ElreVexDuplexType.BothSidedLongEdge, Variables.ElreVexCollationType.Collated, 1, Duplex.Vertical, True)>

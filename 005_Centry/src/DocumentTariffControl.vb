@@ -197,7 +197,7 @@ Partial Public Class DocumentTariffControl
                 End If
             Next
             Common.UpdateDataTable(CurrentTable, dtDocumentTariff, "id",
-                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
+                                   New String() {"tax_name", "currency_name", "invoice_date", "invoice_number", "total", "image"}, Nothing, False, ObdaBex.Database.Types.DatabaseLayerDBType.Number)
             TariffList()
             TariffView.ClearSelection()
             TariffView.SelectRow(FocusedRowHanle)

@@ -237,9 +237,9 @@ Public Class frmInvoicePayment
                     Dim uta As Decimal = 0
                     Dim ua As Decimal = 0
 
-                    ' Invoices with nothing open get no payment row and do not consume any of the
-                    ' amount.
-                    If oa <> 0 Then
+                    ' Invoices with nothing open, or a negative open amount (a credit note or an
+                    ' overpaid invoice), get no payment row and do not consume any of the amount.
+                    If oa > 0 Then
 
                         ' ua is what stays open on this invoice, and uta is the part of the
                         ' remaining amount applied to it.

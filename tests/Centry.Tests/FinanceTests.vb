@@ -4,7 +4,8 @@ Imports Xunit
 
 ''' <summary>
 ''' Finance: the invoice's line and total sums with their taxes, the input invoice's
-''' amounts, the invoice list's totals, the tariff's kind of value and the interest rate entry.
+''' amounts, the invoice list's totals, a payment spread over the open invoices, the tariff's kind
+''' of value and the interest rate entry.
 ''' </summary>
 Public Class FinanceTests
 
@@ -112,6 +113,31 @@ Public Class FinanceTests
                           form.lbl_payment_total_amount.Text, form.lbl_payment_total_paid_amount.Text, form.lbl_payment_total_open_amount.Text})
             ' The count leaves the deleted invoice out too.
             Assert.Equal("Ukupno stavaka: 2", form.group_total_amounts.Text)
+        End Using
+    End Sub
+
+    <Fact> Public Sub InvoicePayment_ACreditNoteGetsNoPayment_AndAddsNothingToTheAmountSpread()
+        Using guard As New ModalGuard, form As New frmInvoicePayment
+            CallPrivate(form, "InitializePaymentsTable")
+            Dim invoices As New DataTable
+            invoices.Columns.Add("id", GetType(Long)) : invoices.Columns.Add("invoice_number") : invoices.Columns.Add("invoice_date", GetType(DateTime))
+            For Each c In {"invoice_amount", "invoice_tax_amount", "paid_amount"}
+                invoices.Columns.Add(c, GetType(Decimal))
+            Next
+            ' A credit note of -50, then invoices with 125 and 80 open.
+            invoices.Rows.Add(1L, "1/2024", #1/10/2024#, -40D, -10D, 0D)
+            invoices.Rows.Add(2L, "2/2024", #2/10/2024#, 100D, 25D, 0D)
+            invoices.Rows.Add(3L, "3/2024", #3/10/2024#, 80D, 0D, 0D)
+            Field(form, "dtInvoices").SetValue(form, invoices)
+            form.PaymentDate.EditValue = #4/1/2024#
+            form.PaymentAmount.EditValue = 150D
+
+            CallPrivate(form, "SetPayments")
+
+            ' 150 pays the first invoice in full and 25 of the second.
+            Dim payments = DirectCast(Field(form, "dtPayments").GetValue(form), DataTable)
+            Assert.Equal({2L, 3L}, payments.Rows.Cast(Of DataRow).Select(Function(r) CLng(r("invoice_head_id"))))
+            Assert.Equal({125D, 25D}, payments.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("payment_amount"))))
         End Using
     End Sub
 

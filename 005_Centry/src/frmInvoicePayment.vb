@@ -29,7 +29,8 @@ Public Class frmInvoicePayment
 
     ''' <summary>
     ''' Inserts one Invoice_payment row per previewed allocation and then closes the dialog with OK,
-    ''' even when there was nothing to insert. On an exception the dialog stays open.
+    ''' even when there was nothing to insert. The inserts share one transaction, so on an exception
+    ''' none of them is kept and the dialog stays open.
     ''' </summary>
     Private Sub Save()
         Try
@@ -40,6 +41,7 @@ Public Class frmInvoicePayment
                     Dim sql As String = "INSERT INTO Invoice_payment (user_id, invoice_head_id, payment_date, amount) VALUES (@user_id, @invoice_head_id, @payment_date, @amount)"
 
                     Dim r As Object
+                    Common.BeginTransaction()
                     For Each r In dtPayments.Rows
 
                         ' Each insert gets a new parameter array, because AddDabaseLayerParameter
@@ -53,6 +55,7 @@ Public Class frmInvoicePayment
                         Common.ExecuteSQL(sql, par)
 
                     Next
+                    Common.CommitTransaction()
 
                 End If
             End If
@@ -60,6 +63,7 @@ Public Class frmInvoicePayment
             Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Catch ex As Exception
+            Common.RollbackTransaction()
             Message(ex, True)
         End Try
     End Sub

@@ -870,6 +870,8 @@ Public Class ElreVexChooserControl
 
     Private Sub ReCreateGridColumns()
         Dim sCachedColumns As Classes.ElreVexGridColumnCollection = New Classes.ElreVexGridColumnCollection
+        ' Filter fields are cleared before rebuilding so a reset does not duplicate them.
+        BF.ElreVexFilterFields.Clear()
         Select Case ElreVexDataTable
             Case Enumerators.ElreVexDataTableType.Custom
                 ' This is the same collection object as ElreVexGridColumns, not a copy, so the default

@@ -105,4 +105,24 @@ Public Class ChooserTests
         End Try
     End Sub
 
+    <Fact> Public Sub NewWherePart_ThenPopupAgain_KeepsOneSetOfFilterFields()
+        Dim chooser As New ElreVexChooserControl With {.ElreVexDataTable = Enumerators.ElreVexDataTableType.City}
+        Dim form = UI.Host(chooser)
+        Try
+            Dim edit = UI.Part(Of PopupContainerEdit)(chooser, "PopUpEdit")
+            Dim filter = UI.Part(Of ElreVexFilterControl)(chooser, "BF")
+            UI.PressKey(edit, Keys.F10)
+            Assert.Equal(2, filter.ElreVexFilterFields.Count)
+            edit.ClosePopup()
+
+            chooser.ElreVexWherePart = "country_id=1"
+            UI.PressKey(edit, Keys.F10)
+
+            ' City filters by postal code and name, once each.
+            Assert.Equal({"code", "name"}, filter.ElreVexFilterFields.Cast(Of Classes.ElreVexFilterField).Select(Function(f) f.FieldName))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
 End Class

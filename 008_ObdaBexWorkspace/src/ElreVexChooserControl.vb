@@ -809,14 +809,15 @@ Public Class ElreVexChooserControl
             sFilterWherePart = BF.GetFilterWherePart("")
             oParams = BF.GetFilterParameters()
             ' Type-and-search conditions are added only when the filter panel returns no
-            ' parameters. Each non-blank grid column gets its own parameter holding the typed
-            ' text, matched anywhere in the value.
-            If FromTypeAndSearch AndAlso oParams Is Nothing AndAlso ElreVexGridColumns IsNot Nothing Then
+            ' parameters. Each non-blank column of the grid, as ReCreateGridColumns built it for
+            ' the table type, gets its own parameter holding the typed text, matched anywhere in
+            ' the value.
+            If FromTypeAndSearch AndAlso oParams Is Nothing Then
                 Dim iParamIndex As Integer = 0
                 Dim sTempParamName As String = ""
                 Dim sTempWhere As String = ""
-                ReDim Preserve oParams(ElreVexGridColumns.Count - 1)
-                For Each cColumn As Classes.ElreVexGridColumn In ElreVexGridColumns
+                ReDim Preserve oParams(View.Columns.Count - 1)
+                For Each cColumn As DevExpress.XtraGrid.Columns.GridColumn In View.Columns
                     If Trim(cColumn.FieldName) <> "" Then
                         sTempParamName = "@typeandsearchparameter" & iParamIndex.ToString
                         sTempWhere = sTempWhere & " OR " & cColumn.FieldName & " LIKE '%' + " & sTempParamName & " + '%'"

@@ -749,12 +749,21 @@ Public Class ElreVexChooserControl
         End If
         PrepareSQLDefinition()
         Dim sTempValue As String = ""
-        ' For a full custom query the key condition is appended as " WHERE key=value", and the
-        ' display field is read from the returned row.
+        ' For a full custom query the key condition reaches the query through its own {0}, with
+        ' WHERE or AND as SearchData gives its filters, or is appended as " WHERE key=@id" when
+        ' the query has no {0}. The key goes as a parameter, a text key as text, and the display
+        ' field is read from the returned row.
         If Mid(UCase(Trim(SQLSelect)), 1, 7) = "SELECT " Then
             Dim sSQL As String = SQLSelect
-            sSQL = sSQL & " WHERE " & SQLPrimaryKey & "=" & ID.ToString
-            sTempValue = ElreVexDatabaseLayer.GetDataRow(sSQL).Item(SQLDisplayField).ToString
+            Dim oKeyParam As Database.DatabaseLayerParameter = New Database.DatabaseLayerParameter("@id", Database.Types.DatabaseLayerDBType.Number)
+            If TypeOf ID Is String Then oKeyParam.LayerDBType = Database.Types.DatabaseLayerDBType.String
+            oKeyParam.Value = ID
+            If sSQL.Contains("{0}") Then
+                sSQL = String.Format(sSQL, If(SQLWherePart = "", " WHERE ", " AND ") & SQLPrimaryKey & "=@id")
+            Else
+                sSQL = sSQL & " WHERE " & SQLPrimaryKey & "=@id"
+            End If
+            sTempValue = ElreVexDatabaseLayer.GetDataRow(sSQL, oKeyParam).Item(SQLDisplayField).ToString
         Else
             ' Otherwise the text comes from a single-value lookup by table, display field and key.
             sTempValue = (ElreVexDatabaseLayer.GetSingleValue(SQLTableName, SQLDisplayField, ID.ToString, , SQLPrimaryKey)).ToString

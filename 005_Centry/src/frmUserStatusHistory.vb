@@ -62,8 +62,17 @@ Public Class frmUserStatusHistory
     End Sub
 
     Private Sub GetUserStatuses(query As String, parameters As DatabaseLayerParameter())
-        Dim dt As DataTable = con.GetDataTable(query, parameters)
-        Dim dtStatusUsers = con.GetDataTable(sSQL2, parameters)
+        Dim dt As DataTable, dtStatusUsers As DataTable
+        Try
+            dt = con.GetDataTable(query, parameters)
+            dtStatusUsers = con.GetDataTable(sSQL2, parameters)
+        Catch ex As Exception
+            ' A failed fetch is reported, and the timer starts again on the UI thread so the
+            ' refreshes go on, unless the form has closed meanwhile.
+            Errors.Message(ex, True)
+            If Not IsDisposed AndAlso IsHandleCreated Then Invoke(Sub() Timer1.Start())
+            Return
+        End Try
 
         If Not bInitialized Then
             ' Clone copies only the schema, so the bound tables start empty. The merge below fills
@@ -72,6 +81,8 @@ Public Class frmUserStatusHistory
             dtStatusUserNUmber = dtStatusUsers.Clone
         End If
 
+        ' A form closed while the queries ran has no grids left to merge into.
+        If IsDisposed OrElse Not IsHandleCreated Then Return
         Invoke(Sub()
 
                    ' The grids are bound on the UI thread, and only once. Later refreshes change

@@ -158,11 +158,11 @@ Public Class PersonCaseControl
                                     & " FROM vwDocumentPerson WHERE person_id=@person_id"
             Dim SQLParameters() As DatabaseLayerParameter = Nothing
             Call AddDabaseLayerParameter(SQLParameters, "person_id", DatabaseLayerDBType.Number, PersonId)
-            ' The filter is added when ProjectId has a value, but the bound value is read from the
-            ' lookup editor. Project_EditValueChanged keeps the two in step.
+            ' The filter and its value both come from ProjectId, which Project_EditValueChanged sets
+            ' from the lookup editor and a caller may set directly.
             If ProjectId.HasValue Then
                 SQLCommand += " AND project_id=@project_id"
-                Call AddDabaseLayerParameter(SQLParameters, "project_id", DatabaseLayerDBType.Number, GetProjectId())
+                Call AddDabaseLayerParameter(SQLParameters, "project_id", DatabaseLayerDBType.Number, ProjectId)
             End If
             pt = Common.GetDataTable(SQLCommand, SQLParameters)
             Grid.DataSource = pt

@@ -138,10 +138,11 @@ Public Class PersonCaseControl
         If Me.DesignMode Then
             Return
         End If
-        ' The grid keeps its previous DataSource here. Visiblity hides the grid in this state
-        ' instead.
+        ' With no project chosen the grid is emptied, so no rows or ticks of an earlier project
+        ' stay behind the grid that Visiblity hides in this state.
         If MustChooseProject Then
             If Not GetProjectId().HasValue Then
+                Grid.DataSource = Nothing
                 Return
             End If
         End If

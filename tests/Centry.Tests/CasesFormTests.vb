@@ -132,6 +132,26 @@ Public Class CasesFormTests
         Assert.Equal({Path.GetFileName(file) & "=claim", "Opomena.msg=mail"}, got.ToArray)
     End Sub
 
+    <Fact> Public Sub PersonCases_ClearingTheChosenProject_LeavesNoTicksOfItsCases()
+        Using host As New Form, cases As New PersonCaseControl With {.MustChooseProject = True, .CanCheckData = True}
+            host.Controls.Add(cases)
+            host.Show()
+            Dim project = DirectCast(GetPrivate(cases, "Project"), DevExpress.XtraEditors.LookUpEdit)
+            project.EditValue = 5L
+            ' The chosen project's cases as the list loads them, one of them ticked.
+            cases._PersonId = 7
+            Dim rows As New DataTable
+            rows.Columns.Add("document_id", GetType(Long)) : rows.Columns.Add("column_check_data", GetType(Boolean))
+            rows.Rows.Add(11L, True) : rows.Rows.Add(12L, False)
+            DirectCast(GetPrivate(cases, "Grid"), DevExpress.XtraGrid.GridControl).DataSource = rows
+            Assert.Equal({11L}, cases.GetCheckedCases)
+
+            project.EditValue = Nothing
+            Assert.Equal(0, cases.CheckedCasesCount)
+            Assert.Equal(0, cases.GetCaseCount)
+        End Using
+    End Sub
+
     <Fact> Public Sub Reminders_DueOnTheStorage_AreListedOncePerAppointment_WithFiveMinutesOffered()
         Using storage As New DevExpress.XtraScheduler.SchedulerStorage With {.RemindersCheckInterval = 50}
             Using form As New frmCustomReminderForm(storage)

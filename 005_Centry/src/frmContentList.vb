@@ -322,12 +322,13 @@ Public Class frmContentList
             End If
             ' The filter is sized to its flow panel plus 35 and placed 5 px under the type
             ' chooser. The group then wraps the filter with 5 px to spare, and the grid starts 5
-            ' px below the group. For example, a flow height of 60 gives a filter height of 95.
+            ' px below the group and ends 12 px above the bottom of the client area, as designed.
+            ' For example, a flow height of 60 gives a filter height of 95.
             SearchFilter.Height = sFlowSize.Height + 35
             SearchFilter.Location = New System.Drawing.Point(SearchFilter.Location.X, Me.ContentType.Location.Y + Me.ContentType.Height + 5)
             Me.ElreVexGroupControl1.Height = SearchFilter.Location.Y + SearchFilter.Height + 5
             Me.gcContent.Location = New Point(gcContent.Location.X, ElreVexGroupControl1.Location.Y + ElreVexGroupControl1.Height + 5)
-            Me.gcContent.Height = Location.Y + Height - gcContent.Location.Y
+            Me.gcContent.Height = ClientSize.Height - 12 - gcContent.Location.Y
 
         Catch ex As Exception
             Errors.Message(ex, True)
@@ -425,7 +426,7 @@ Public Class frmContentList
                 SearchFilter.Location = New System.Drawing.Point(SearchFilter.Location.X, Me.ContentType.Location.Y + Me.ContentType.Height + 5)
                 Me.ElreVexGroupControl1.Height = SearchFilter.Location.Y + SearchFilter.Height + 5
                 Me.gcContent.Location = New Point(gcContent.Location.X, ElreVexGroupControl1.Location.Y + ElreVexGroupControl1.Height + 5)
-                Me.gcContent.Height = Location.Y + Height - gcContent.Location.Y
+                Me.gcContent.Height = ClientSize.Height - 12 - gcContent.Location.Y
             End If
         Catch ex As Exception
             Errors.Message(ex, True)

@@ -152,6 +152,19 @@ Public Class CasesFormTests
         End Using
     End Sub
 
+    <Fact> Public Sub ContentList_AwayFromTheTopOfTheScreen_KeepsItsGridInsideTheForm()
+        Using form As New frmContentList With {.StartPosition = FormStartPosition.Manual, .Location = New Point(20, 200)}
+            form.Show()
+            ' A type's field in the filter, as a type change adds it; then the form is resized.
+            Find(Of ObdaBex.Workspace.ElreVexFilterControl)(form, "SearchFilter").ElreVexFilterFields.Add(
+                New ObdaBex.Workspace.ElreVexFilterField With {.Caption = "Naziv", .FieldName = "text1", .Visible = True, .Width = 200, .LabelWidth = 80,
+                    .ColumnType = ObdaBex.Database.Types.DatabaseLayerDBType.String, .FilterType = ObdaBex.Workspace.Enumerators.ElreVexFilterColumnType.Text})
+            form.Height -= 40
+            Dim grid = Find(Of DevExpress.XtraGrid.GridControl)(form, "gcContent")
+            Assert.InRange(grid.Bottom, grid.Top + 1, form.ClientSize.Height)
+        End Using
+    End Sub
+
     <Fact> Public Sub Reminders_DueOnTheStorage_AreListedOncePerAppointment_WithFiveMinutesOffered()
         Using storage As New DevExpress.XtraScheduler.SchedulerStorage With {.RemindersCheckInterval = 50}
             Using form As New frmCustomReminderForm(storage)

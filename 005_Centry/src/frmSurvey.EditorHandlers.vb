@@ -66,17 +66,18 @@ Partial Public Class frmSurvey
         If Not calcEditDefault Is Nothing Then
             If Not IsDBNull(calcEditDefault.EditValue) AndAlso calcEditDefault.Visible = True Then
                 ' Clamp to the lower bound first, then the upper. With From 10 and To 50, a
-                ' default of 5 becomes 10 and 80 becomes 50. Both bounds stay 0 until the From and
-                ' To editors get a value.
+                ' default of 5 becomes 10 and 80 becomes 50. The lower bound stays 0 until the From
+                ' editor gets a value; the upper bound is the To editor's value and applies only
+                ' while it holds one, also when it came with a loaded question.
                 If calcEditDefault.EditValue < dNumericMin Then
                     MessageBox.Show("Vrijednost je manja od definirane minimalne vrijednosti.")
                     ' Assigning EditValue raises this handler again. The clamped value passes both
                     ' checks, so that second run changes nothing.
                     calcEditDefault.EditValue = dNumericMin
                 End If
-                If calcEditDefault.EditValue > dNumericMax Then
+                If calcEditTo.EditValue IsNot Nothing AndAlso Not IsDBNull(calcEditTo.EditValue) AndAlso calcEditDefault.EditValue > calcEditTo.Value Then
                     MessageBox.Show("Vrijednost je veća od definirane maksimalne vrijednosti.")
-                    calcEditDefault.EditValue = dNumericMax
+                    calcEditDefault.EditValue = calcEditTo.Value
                 End If
             End If
         End If

@@ -107,6 +107,35 @@ Public Class ProjectsSurveyTests
     End Sub
 
     ''' <summary>
+    ''' The number editor of a survey question, shown (its panel on a host form, as the editor's load
+    ''' reads SQL Server): a default typed while no upper bound is set is kept, and one above an
+    ''' upper bound the question came with is brought down to it.
+    ''' </summary>
+    <Fact> Public Sub SurveyEditor_NumberDefault_IsLimitedOnlyByAnUpperBoundThatIsSet()
+        Using guard As New ModalGuard, editor As New frmSurvey, host As New Form
+            Dim panel = DirectCast(GetPrivate(editor, "panelPodaciNumeric"), Control)
+            Dim calc = Function(name As String) ControlsOf(Of ElreVexCalcEdit)(panel).Single(Function(c) c.Name = name)
+            host.Controls.Add(panel)
+            host.Show()
+            ' As a Numeric question's editor shows it.
+            panel.Visible = True
+            calc("calcEditDefault").EditValue = 25D
+            Assert.Equal(25D, calc("calcEditDefault").Value)
+            Assert.Empty(guard.Shown)
+
+            ' The question's bounds are read before its editor shows.
+            panel.Visible = False
+            calc("calcEditTo").EditValue = 50D
+            panel.Visible = True
+            calc("calcEditDefault").EditValue = 30D
+            Assert.Equal(30D, calc("calcEditDefault").Value)
+            calc("calcEditDefault").EditValue = 80D
+            Assert.Equal(50D, calc("calcEditDefault").Value)
+            Assert.Single(guard.Shown)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The survey statistics of a project whose questions outnumber the answers stored (no survey
     ''' filled in yet): one column per answer row there is, and no grid row from an incomplete run.
     ''' </summary>

@@ -167,6 +167,9 @@ Public Class frmAnalysisBITemplate
     'handles template save operation
     Private Sub pb_save_template_Click(sender As Object, e As EventArgs) Handles pb_save_template.Click
 
+        'template key before the save (empty for a new template), restored when the save is undone
+        Dim templateID As String = TM.PrimaryKeyValue
+
         Try
 
             'restore the saved view
@@ -202,11 +205,14 @@ Public Class frmAnalysisBITemplate
                     mode = mdlEnumerators.eActionMode.INSERT
                 End If
 
-                'try to insert/update template record
-                If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then Exit Sub
-
-                'begin transaction
+                'begin transaction (the template record and its fields are saved together)
                 Common.BeginTransaction()
+
+                'try to insert/update template record
+                If TM.Command(ObdaBex.Database.TransactionManager.CommandType.Save) < 0 Then
+                    Common.RollbackTransaction()
+                    Exit Sub
+                End If
 
                 'link fields to the saved template
                 For Each field_row As DataRow In CType(grd_template_fields.DataSource, DataTable).Rows
@@ -233,6 +239,9 @@ Public Class frmAnalysisBITemplate
 
         Catch ex As Exception
 
+            'undo the template record and its fields; a new template drops the key of its undone row
+            Common.RollbackTransaction()
+            TM.PrimaryKeyValue = templateID
             MessageBox.Show(ex.Message)
 
         End Try

@@ -552,8 +552,8 @@ Public Class frmAnalysisBI
 
             Dim SQL As String = ""
             ' There are 15 parameters (indexes 0 to 14). @layout_id is used only by the UPDATE and
-            ' @description only by the INSERT, so a plain save leaves the stored description
-            ' unchanged.
+            ' @name, @template_id and @description only by the INSERT, so a plain save leaves the
+            ' stored name, template and description as they are (the layout edit window sets them).
             Dim params(14) As DatabaseLayerParameter
 
             params(0) = New DatabaseLayerParameter("@name", DatabaseLayerDBType.String)
@@ -621,15 +621,25 @@ Public Class frmAnalysisBI
             If saveAs Then
                 op = eActionMode.INSERT
                 SQL = "INSERT INTO bi_layout(template_id, name, description, grid_layout, chart_layout, splitter_orientation, fixed, splitter_position, grid_visible, chart_visible, data, chart_display_selected, table_visible, table_layout) VALUES(@template_id, @name, @description, @layout_grid, @layout_chart, @splitter_orientation, " &
-                    " @fixed, @splitter_position, @grid_visible, @chart_visible, @data, @chart_display_selected, @table_visible, @layout_table)"
+                    " @fixed, @splitter_position, @grid_visible, @chart_visible, @data, @chart_display_selected, @table_visible, @layout_table); SELECT SCOPE_IDENTITY()"
             Else
                 op = eActionMode.UPDATE
-                SQL = "UPDATE bi_layout SET template_id = @template_id, name = @name, grid_layout = @layout_grid, chart_layout = @layout_chart, " &
+                SQL = "UPDATE bi_layout SET grid_layout = @layout_grid, chart_layout = @layout_chart, " &
                     "splitter_orientation = @splitter_orientation, splitter_position = @splitter_position, fixed = @fixed, grid_visible = @grid_visible, chart_visible = @chart_visible, chart_display_selected = @chart_display_selected, data = @data, table_visible = @table_visible, table_layout = @layout_table WHERE id = @layout_id"
 
             End If
 
-            Common.ExecuteSQL(SQL, params)
+            If saveAs Then
+                ' The new row becomes the loaded layout: the list focus, the log and later plain
+                ' saves go to it, with its name, description and kind.
+                layoutID = CLng(Common.GetSingleValue(SQL, params))
+                LayoutName = sLayoutName
+                LayoutDescription = sLayoutDescription
+                lbl_LayoutName.Caption = LayoutName
+                isLayoutFixed = Fixed
+            Else
+                Common.ExecuteSQL(SQL, params)
+            End If
             ' The list for the saved kind is reloaded and its tab selected. The tab change fires
             ' SelectedPageChanged, which resets the editable/fixed selection flags to match.
             If Fixed Then

@@ -291,7 +291,7 @@ Public Class frmAnalysis
                 treeList.UnlockReloadNodes()
             End Try
         Else
-            treeList.DeleteSelectedNodes()
+            treeList.DeleteNode(treeList.FocusedNode)
 
             Common.ExecuteSQL("DELETE FROM bi_project_field WHERE bi_project_id = " & folderID)
             Common.ExecuteSQL("DELETE FROM bi_project_filter WHERE bi_project_id = " & folderID)

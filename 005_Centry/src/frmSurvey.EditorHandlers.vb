@@ -2,6 +2,7 @@ Imports DevExpress.XtraCharts
 Imports DevExpress.XtraCharts.Wizard
 Imports DevExpress.XtraCharts.Native
 Imports ObdaBex.Workspace
+Imports ObdaBex.Functions
 
 Partial Public Class frmSurvey
     Inherits DevExpress.XtraEditors.XtraForm
@@ -56,7 +57,7 @@ Partial Public Class frmSurvey
 
     Private Sub calcEditTo_EditValueChanged(sender As Object, e As EventArgs) Handles calcEditTo.EditValueChanged
         If Not calcEditTo Is Nothing Then
-            If Not IsDBNull(calcEditTo.EditValue) AndAlso calcEditTo.Visible = True Then
+            If Not IsDBNull(calcEditTo.EditValue) Then
                 dNumericMax = calcEditTo.EditValue
             End If
         End If
@@ -67,17 +68,17 @@ Partial Public Class frmSurvey
             If Not IsDBNull(calcEditDefault.EditValue) AndAlso calcEditDefault.Visible = True Then
                 ' Clamp to the lower bound first, then the upper. With From 10 and To 50, a
                 ' default of 5 becomes 10 and 80 becomes 50. The lower bound stays 0 until the From
-                ' editor gets a value; the upper bound is the To editor's value and applies only
-                ' while it holds one, also when it came with a loaded question.
+                ' editor gets a value; the upper bound follows the To editor, also when a loaded
+                ' question fills it, and applies only while it holds a value.
                 If calcEditDefault.EditValue < dNumericMin Then
                     MessageBox.Show("Vrijednost je manja od definirane minimalne vrijednosti.")
                     ' Assigning EditValue raises this handler again. The clamped value passes both
                     ' checks, so that second run changes nothing.
                     calcEditDefault.EditValue = dNumericMin
                 End If
-                If calcEditTo.EditValue IsNot Nothing AndAlso Not IsDBNull(calcEditTo.EditValue) AndAlso calcEditDefault.EditValue > calcEditTo.Value Then
+                If Not Is_Nothing(calcEditTo.EditValue) AndAlso calcEditDefault.EditValue > dNumericMax Then
                     MessageBox.Show("Vrijednost je veća od definirane maksimalne vrijednosti.")
-                    calcEditDefault.EditValue = calcEditTo.Value
+                    calcEditDefault.EditValue = dNumericMax
                 End If
             End If
         End If

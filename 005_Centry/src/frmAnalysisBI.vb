@@ -633,7 +633,7 @@ Public Class frmAnalysisBI
                 ' The new row becomes the loaded layout: the list focus, the log and later plain
                 ' saves go to it, with its name, description and kind.
                 layoutID = CLng(Common.GetSingleValue(SQL, params))
-                LayoutName = sLayoutName
+                LayoutName = params(0).Value
                 LayoutDescription = sLayoutDescription
                 lbl_LayoutName.Caption = LayoutName
                 isLayoutFixed = Fixed

@@ -14,11 +14,11 @@ Public Class frmUserStatusHistory
     ''' </summary>
     Dim sSql As String = "select u.id as userId, u.name + ' ' + u.surname as djelatnik, us.name as status_name, us.color, ush.time_stamp, datediff(minute, ush.time_stamp, getdate()) as time_passed from Users u left join UserStatusHistory ush on u.user_status_history_id = ush.id left join UserStatus us on us.id = ush.user_status_id WHERE u.active = 1 "
     ''' <summary>
-    ''' This counts users per status. Users with no status fall into statusId 0, 'Nema status', with
-    ''' an empty color. The UNION ALL adds each status with no users, matched by name, with a count
-    ''' of '0'.
+    ''' This counts active users per status, the users the list above shows. Users with no status
+    ''' fall into statusId 0, 'Nema status', with an empty color. The UNION ALL adds each status
+    ''' with no users, matched by name, with a count of '0'.
     ''' </summary>
-    Dim sSQL2 As String = "WITH statusUserNumber AS (select isnull(us.id, 0) as statusId, isnull(us.name, 'Nema status') as status, isnull(us.color, '') as color, count(*) as djelatnika from Users u left join UserStatusHistory ush on u.user_status_history_id = ush.id left join UserStatus us on us.id = ush.user_status_id  group by us.id, us.name, us.color) Select * from statusUserNumber UNION ALL " _
+    Dim sSQL2 As String = "WITH statusUserNumber AS (select isnull(us.id, 0) as statusId, isnull(us.name, 'Nema status') as status, isnull(us.color, '') as color, count(*) as djelatnika from Users u left join UserStatusHistory ush on u.user_status_history_id = ush.id left join UserStatus us on us.id = ush.user_status_id WHERE u.active = 1 group by us.id, us.name, us.color) Select * from statusUserNumber UNION ALL " _
                 + "select isnull(us.id, 0) as statusId, us.name as status,isnull(us.color, '') as boja, '0' as djelatnika from userstatus us where not exists (select 1 from statusUserNumber sun where sun.Status = us.name) "
 
     Dim dtUsersStatus As DataTable = Nothing

@@ -2131,7 +2131,7 @@ Module mdlFunctions
                     EventText = EventText + " status"
 
                 Case DataObjectType.DocumentWorkflow
-                    SqlString = SqlString + "SELECT * FROM  WHERE id = " & ObjectID & " FOR XML AUTO"
+                    SqlString = SqlString + "SELECT * FROM Document_workflow WHERE id = " & ObjectID & " FOR XML AUTO"
                     EventText = EventText + " tijek predmeta"
 
                 Case DataObjectType.DocumentPerson

@@ -518,9 +518,9 @@ Public Class ElreVexChooserControl
             Return _ElreVexActiveDataFieldName
         End Get
         Set(value As String)
-            ' The name is kept only while ElreVexActiveEnabled is already True, so ElreVexActiveEnabled
-            ' has to be set first. Visibility is refreshed either way.
-            If value IsNot Nothing AndAlso ElreVexActiveEnabled Then
+            ' The name is kept whatever ElreVexActiveEnabled is, so the two can be set in either
+            ' order (the designer sets the name first). Visibility is refreshed either way.
+            If value IsNot Nothing Then
                 _ElreVexActiveDataFieldName = value
             End If
             ChooserControlVisiblity()

@@ -125,4 +125,13 @@ Public Class ChooserTests
         End Try
     End Sub
 
+    <Fact> Public Sub ActiveFieldName_SetBeforeTheFlag_AsTheDesignerDoes_IsKept()
+        Dim chooser = NewChooser()
+        ' The designer writes the properties in alphabetical order: the name, then the flag.
+        chooser.ElreVexActiveDataFieldName = "enabled"
+        chooser.ElreVexActiveEnabled = True
+
+        Assert.Equal("enabled", chooser.ElreVexActiveDataFieldName)
+    End Sub
+
 End Class

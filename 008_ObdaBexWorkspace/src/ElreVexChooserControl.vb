@@ -948,7 +948,7 @@ Public Class ElreVexChooserControl
                 BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Naziv", "name", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Inventorni broj", "inventory_code", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
                 BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Opis", "description", 200, Enumerators.ElreVexFilterColumnType.Text, Database.Types.DatabaseLayerDBType.String, Enumerators.ElreVexFilterCompareType.XLikeX))
-                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Vrsta", "equipment_id", 200, Enumerators.ElreVexFilterColumnType.Chooser, Database.Types.DatabaseLayerDBType.Number, Enumerators.ElreVexFilterCompareType.XLikeX, Enumerators.ElreVexDataTableType.EquipmentType))
+                BF.ElreVexFilterFields.Add(New Classes.ElreVexFilterField("Vrsta", "equipment_id", 200, Enumerators.ElreVexFilterColumnType.Chooser, Database.Types.DatabaseLayerDBType.Number, Enumerators.ElreVexFilterCompareType.Equal, Enumerators.ElreVexDataTableType.EquipmentType))
                 Exit Select
             Case Enumerators.ElreVexDataTableType.EquipmentCondition
                 sCachedColumns.Add(New Classes.ElreVexGridColumn("Naziv", "name", 100))

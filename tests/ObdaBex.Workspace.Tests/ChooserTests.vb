@@ -125,6 +125,21 @@ Public Class ChooserTests
         End Try
     End Sub
 
+    <Fact> Public Sub EquipmentFilteredByType_ComparesTheTypeIdForEquality()
+        Dim chooser As New ElreVexChooserControl With {.ElreVexDataTable = Enumerators.ElreVexDataTableType.Equipment}
+        Dim form = UI.Host(chooser)
+        Try
+            UI.PressKey(UI.Part(Of PopupContainerEdit)(chooser, "PopUpEdit"), Keys.F10)
+            Dim filter = UI.Part(Of ElreVexFilterControl)(chooser, "BF")
+
+            filter.SetFieldValue("equipment_id", 5L)
+
+            Assert.Equal("  equipment_id=@filter_field3", filter.GetFilterWherePart(""))
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
     <Fact> Public Sub ActiveFieldName_SetBeforeTheFlag_AsTheDesignerDoes_IsKept()
         Dim chooser = NewChooser()
         ' The designer writes the properties in alphabetical order: the name, then the flag.

@@ -207,7 +207,8 @@ Public Class frmPrintPreview
                     pb_Orientation.Text = Orientation_landscape.Caption
             End Select
             ' Orientation is applied only to the print controls on the selected tab. Other tabs
-            ' keep their current page setting.
+            ' keep their current page setting, and with no tabs there is nothing to apply it to.
+            If Me.xtpPrintControl.SelectedTabPage Is Nothing Then Exit Property
             For Each PC As DevExpress.XtraPrinting.Control.PrintControl In Me.xtpPrintControl.SelectedTabPage.Controls
                 If PC.PrintingSystem Is Nothing Then
                     Exit Property

@@ -101,6 +101,9 @@ Public Class AdminCalculationTests
 
     <Fact> Public Sub PrintPreview_UncollatedAndLongEdgeChoices_ReachThePrintDocument()
         Using preview As New frmPrintPreview With {.PrintCopies = 3}
+            ' Opened with no documents, the preview loads to its end, where the menus take their buttons' width.
+            preview.Show()
+            Assert.Equal(preview.pb_Orientation.Width, preview.OrientationPopupMenu.MinWidth)
             Dim document As New Printing.PrintDocument
             document.PrinterSettings.Collate = True
             GetType(frmPrintPreview).GetMethod("collation_uncollated_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, Nothing})

@@ -207,7 +207,8 @@ Public Class frmPrintPreview
                     pb_Orientation.Text = Orientation_landscape.Caption
             End Select
             ' Orientation is applied only to the print controls on the selected tab. Other tabs
-            ' keep their current page setting, and with no tabs there is nothing to apply it to.
+            ' keep their current page setting until pb_print_Click applies it to every document,
+            ' and with no tabs there is nothing to apply it to.
             If Me.xtpPrintControl.SelectedTabPage Is Nothing Then Exit Property
             For Each PC As DevExpress.XtraPrinting.Control.PrintControl In Me.xtpPrintControl.SelectedTabPage.Controls
                 If PC.PrintingSystem Is Nothing Then
@@ -237,19 +238,19 @@ Public Class frmPrintPreview
         '
         ' Pripremanje ispisa
         '
-        For Each PC As DevExpress.XtraPrinting.Control.PrintControl In Me.xtpPrintControl.SelectedTabPage.Controls
-            If PC.PrintingSystem Is Nothing Then
+        For Each clsPS As clsPrinterSystem In printingSystemCollection
+            If clsPS.PrintingSystem Is Nothing Then
                 Exit Sub
             End If
-            ' The printer name, orientation and start-print handler are applied only to the
-            ' printing systems on the selected tab.
-            PC.PrintingSystem.PageSettings.PrinterName = SelectedPrinter
+            ' The printer name, orientation and start-print handler are applied to the printing
+            ' system of every document, as every one is printed below, not only the visible tab.
+            clsPS.PrintingSystem.PageSettings.PrinterName = SelectedPrinter
             If bLayoutPrint = False Then
-                PC.PrintingSystem.PageSettings.Landscape = Orientation = PrintOrientationType.Landscape
+                clsPS.PrintingSystem.PageSettings.Landscape = Orientation = PrintOrientationType.Landscape
                 '
                 ' Ovaj dio pripada Glavnom printing systemu
                 '
-                AddHandler PC.PrintingSystem.StartPrint, AddressOf PrintingSystem_StartPrint
+                AddHandler clsPS.PrintingSystem.StartPrint, AddressOf PrintingSystem_StartPrint
             End If
         Next
 

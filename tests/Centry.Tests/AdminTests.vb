@@ -116,6 +116,27 @@ Public Class AdminCalculationTests
         End Using
     End Sub
 
+    <Fact> Public Sub PrintPreview_SeveralDocuments_EachPrintsWithTheChosenCopiesAndOrientation()
+        Using preview As New frmPrintPreview With {.PrintCopies = 2}
+            For Each name In {"Tablica", "Graf"}
+                preview.printingSystemCollection.Add(New frmPrintPreview.clsPrinterSystem(New DevExpress.XtraPrinting.PrintingSystem, New DevExpress.XtraPrinting.PrintableComponentLink, name))
+            Next
+            preview.Show()
+            GetType(frmPrintPreview).GetMethod("Orientation_landscape_ItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, Nothing})
+            ' Each document's settings are read when it starts printing; the print stops there, as there is no printer here.
+            Dim printed As New List(Of String)
+            For Each doc As frmPrintPreview.clsPrinterSystem In preview.printingSystemCollection
+                AddHandler doc.PrintingSystem.StartPrint, Sub(s, e) AddHandler e.PrintDocument.BeginPrint, Sub(d, p)
+                                                                                                             printed.Add(doc.text & ": " & e.PrintDocument.PrinterSettings.Copies & " " & doc.PrintingSystem.PageSettings.Landscape)
+                                                                                                             p.Cancel = True
+                                                                                                         End Sub
+            Next
+            GetType(frmPrintPreview).GetMethod("pb_print_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(preview, {Nothing, Nothing})
+            ' The first tab is the visible one; the other is printed with the same choices.
+            Assert.Equal({"Tablica: 2 True", "Graf: 2 True"}, printed)
+        End Using
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -239,15 +239,15 @@ Public Class frmAnalysisBI
                 If MessageBox.Show("Spremiti pregled prije zatvaranja?", "Upozorenje!", MessageBoxButtons.YesNo) = DialogResult.Yes Then
                     ' SaveLayout reloads the layout lists and moves the focus. The user's selected
                     ' rows are captured first and refocused afterwards, so the load below still
-                    ' picks the row the user chose. Both grids need a selected row here; an empty
-                    ' list makes GetSelectedRows()(0) throw, and the Catch ends the load.
+                    ' picks the row the user chose. A list without a selected row (an empty one)
+                    ' captures nothing, so the save and the load still go ahead.
                     Dim currentRowEditable As DataRow
                     Dim editableRowIndex As Integer
-                    currentRowEditable = gridEditableLayouts.GetDataRow(gridEditableLayouts.GetSelectedRows()(0))
+                    If gridEditableLayouts.SelectedRowsCount > 0 Then currentRowEditable = gridEditableLayouts.GetDataRow(gridEditableLayouts.GetSelectedRows()(0))
 
                     Dim currentRowFixed As DataRow
                     Dim fixedRowIndex As Integer
-                    currentRowFixed = gridFixedLayouts.GetDataRow(gridFixedLayouts.GetSelectedRows()(0))
+                    If gridFixedLayouts.SelectedRowsCount > 0 Then currentRowFixed = gridFixedLayouts.GetDataRow(gridFixedLayouts.GetSelectedRows()(0))
 
                     Dim selectedTabIndex As Integer
                     selectedTabIndex = tabControlLayouts.SelectedTabPageIndex

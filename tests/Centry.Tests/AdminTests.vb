@@ -50,6 +50,21 @@ Public Class AdminCalculationTests
         End Using
     End Sub
 
+    <Fact> Public Sub AnalysisLayouts_SavingBeforeTheNextLoad_WithNoFixedLayouts_GoesOnToTheChosenLayout()
+        Using form As New frmAnalysisBI, closer As New ModalGuard(DialogResult.Yes)
+            Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+            form.grdEditableLayouts.DataSource = Table({"id:System.Int64", "name", "template_id:System.Int64", "description"}, {8L, "Prodaja", 3L, ""})
+            form.grdFixedLayouts.DataSource = Table({"id:System.Int64", "name", "template_id:System.Int64", "description"})
+            ' A layout is open with changes not saved, and the user answers Yes to saving them.
+            GetType(frmAnalysisBI).GetField("isFormLoaded", flags).SetValue(form, True)
+
+            GetType(frmAnalysisBI).GetMethod("LoadLayout").Invoke(form, Nothing)
+
+            ' The save and the load end at the database, which is not here, but the load has taken the chosen row.
+            Assert.Equal("Prodaja", GetType(frmAnalysisBI).GetField("LayoutName", flags).GetValue(form))
+        End Using
+    End Sub
+
     <Fact> Public Sub DatabaseUpgrade_RunsTheGroupsTheServerNames_InItsOrder_AndNoneWhenItNamesNone()
         Dim first As New UpdateGroup("BD26A279-BCED-4E4D-B800-B073B2C4966F"), second As New UpdateGroup("D23FACC6-9BD3-47AB-A392-32FA5DFF7069"), third As New UpdateGroup("1431AA00-48A2-45D2-85B6-27A2A06699AD")
         Dim all As New List(Of UpdateGroup) From {first, second, third}

@@ -753,6 +753,9 @@ Public Class frmAnalysisBI
                 splitContainerAnalysisBI.Horizontal = False
                 check_orientation.Checked = True
             End If
+            ' The check handlers are off during the restore, so the orientation that the split
+            ' below and a later save use is taken from the split container here.
+            sSplitterOrient = IIf(splitContainerAnalysisBI.Horizontal, "H", "V")
 
             If Not IsDBNull(layoutRow.Item("splitter_position")) Then
                 sSplitterPosition = layoutRow.Item("splitter_position")

@@ -405,7 +405,8 @@ Public Class frmAnalysisBI
                 ' Every template field starts hidden in the pivot filter area. Only a restored
                 ' layout or the user moves it into rows, columns or data.
                 Dim field As New PivotGridField(CStr(row("field_name")), PivotArea.FilterArea)
-                field.Caption = CStr(row("caption"))
+                ' A NULL caption falls back to the field name, as in the filter fields.
+                field.Caption = CStr(IIf(Not IsDBNull(row("caption")), row("caption"), row("field_name")))
                 ' Saved grid_layout and table_layout XML refer to fields and columns by name. The
                 ' "Column" suffix must stay the same here and at the grid column, or saved layouts
                 ' no longer line up.
@@ -415,7 +416,7 @@ Public Class frmAnalysisBI
 
             For Each row As DataRow In dt.Rows
                 Dim col As New DevExpress.XtraGrid.Columns.GridColumn
-                col.Caption = CStr(row("caption"))
+                col.Caption = CStr(IIf(Not IsDBNull(row("caption")), row("caption"), row("field_name")))
                 col.Name = CStr(row("field_name") & "Column")
                 col.FieldName = CStr(row("field_name"))
                 col.Visible = True

@@ -444,9 +444,8 @@ Public Class frmAnalysisBI
             End If
 
             dtPivotSource = Common.GetDataTable(sql, Filter.GetFilterParameters)
-            ' An empty result exits before rebinding, so the pivot grid, chart and table keep
-            ' showing the previous data.
-            If dtPivotSource.Rows.Count <= 0 Then Exit Sub
+            ' An empty result is bound as well, so the pivot grid, chart and table show that no
+            ' rows match instead of the previous data.
             pivGridAnalysisBI.BeginUpdate()
             pivGridAnalysisBI.DataSource = dtPivotSource
             pivGridAnalysisBI.EndUpdate()

@@ -1105,10 +1105,12 @@ Public Class frmAnalysisBI
                             Dim dataSet As New DataSet()
                             If check_pivotgrid_visible.Checked Then
                                 ' The pivot's DataSource is the raw DataTable, so XML export
-                                ' writes source rows, not the pivot summary.
-                                dataSet.Tables.Add(pivGridAnalysisBI.DataSource)
+                                ' writes source rows, not the pivot summary. A copy is added:
+                                ' the shown table itself would stay in this DataSet, and the
+                                ' next export's add would throw.
+                                dataSet.Tables.Add(CType(pivGridAnalysisBI.DataSource, DataTable).Copy())
                             Else
-                                dataSet.Tables.Add(gridTable.DataSource)
+                                dataSet.Tables.Add(CType(gridTable.DataSource, DataTable).Copy())
                             End If
                             dataSet.WriteXml(saveFileDialog.FileName)
                         Case Else

@@ -537,7 +537,9 @@ Public Class frmAnalysis
         dtSurveyValues = New DataTable
 
         ' The node count must be read first because FormatGridView and PopulateData both depend on
-        ' it. The grid is bound only after dtGridSource has been rebuilt.
+        ' it. The grid is bound only after dtGridSource has been rebuilt. Values that do not fit
+        ' the nodes (fewer values than nodes, a repeated question) are reported, and the grid then
+        ' shows what was built before the fault instead of the previous survey's rows.
         Dim strSql As String = "SELECT dbo.getXMLNodeCount(" & surveyProjectID & ")"
         Dim dr As DataRow = Common.GetDataRow(strSql)
         iNodeCount = CInt(dr(0))
@@ -546,8 +548,12 @@ Public Class frmAnalysis
         dtSurveyValues = Common.GetDataTable(strSql)
 
 
-        FormatGridView()
-        PopulateData()
+        Try
+            FormatGridView()
+            PopulateData()
+        Catch ex As Exception
+            Errors.Message(ex, True)
+        End Try
 
         gridSurveyStatistics.DataSource = dtGridSource
     End Sub
